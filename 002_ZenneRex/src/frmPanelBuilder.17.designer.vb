@@ -1,0 +1,53 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_WhiteboardNO5 As TormeNex
+    Friend WithEvents Ex_WhiteboardNO2 As TormeNex
+    Friend WithEvents Ex_WhiteboardNO3 As TormeNex
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Whiteboard2 As TormeNex
+    Friend WithEvents TabPage25 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_Architectural12 As TormeNex
+    Friend WithEvents Ex_Architectural10 As TormeNex
+    Friend WithEvents Ex_Architectural8 As TormeNex
+    Friend WithEvents Ex_Architectural6 As TormeNex
+    Friend WithEvents Ex_Architectural5 As TormeNex
+    Friend WithEvents Ex_Architectural3 As TormeNex
+    Friend WithEvents Ex_Architectural2 As TormeNex
+    Friend WithEvents Ex_Architectural1 As TormeNex
+    Friend WithEvents Ex_Architectural0 As TormeNex
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents Label246 As System.Windows.Forms.Label
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Whiteboard6 As TormeNex
+    Friend WithEvents TabPage18 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_Whiteboard3 As TormeNex
+    Friend WithEvents Label242 As System.Windows.Forms.Label
+    Friend WithEvents Label243 As System.Windows.Forms.Label
+    Friend WithEvents Label241 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+End Class

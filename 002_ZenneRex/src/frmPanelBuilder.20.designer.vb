@@ -1,0 +1,54 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ex_Fabric_FloorFlushCW20 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Architectural_Floor35 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label255 As System.Windows.Forms.Label
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents lblAddOnHeight As System.Windows.Forms.Label
+    Friend WithEvents TabPage35 As System.Windows.Forms.TabPage
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel_raceway As System.Windows.Forms.Panel
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Friend WithEvents lblPanelType As System.Windows.Forms.Label
+    Friend WithEvents lblInMark2 As System.Windows.Forms.Label
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Friend WithEvents lblNumberOfAddOn As System.Windows.Forms.Label
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_WoodPower8 As ZenneRex.TormeNex
+    Friend WithEvents Tab_Page14 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+    Friend WithEvents Ex_WoodPower As TormeNex
+    Friend WithEvents Label259 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Ex_WoodPower6 As ZenneRex.TormeNex
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents ex_WoodPower_FS7 As System.Windows.Forms.PictureBox
+    Friend WithEvents ex_WoodPower_FS4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents ex_WoodPower_FS9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label265 As System.Windows.Forms.Label
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+    Friend WithEvents Label264 As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel_0 As System.Windows.Forms.Panel
+    Friend WithEvents lblInMark3 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark0 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark1 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark2 As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel0 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark3 As System.Windows.Forms.Label
+    Friend WithEvents OutsidePanel_0 As System.Windows.Forms.Panel
+    Friend WithEvents lblOutMark1 As System.Windows.Forms.Label
+    Friend WithEvents lblOutMark0 As System.Windows.Forms.Label
+    Friend WithEvents outsidePic_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut1 As System.Windows.Forms.Label
+    Public WithEvents OutsidePanel_3 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLablel1 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLablel2 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCMatch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuCProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Protected WithEvents mnuPopupTile As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuTileColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuTileToDefault As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDefaultToTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuEditColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCatalogView_Tile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInsertTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuDeleteTile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuTileProperties As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents pnlGroup As System.Windows.Forms.Panel
+    Friend WithEvents Tab_Page5 As System.Windows.Forms.TabControl
+    Friend WithEvents tbStandard As System.Windows.Forms.TabPage
+    Friend WithEvents PanelOptions4 As System.Windows.Forms.PictureBox
+    Public WithEvents Label158 As System.Windows.Forms.Label
+    Public WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_S_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label160 As System.Windows.Forms.Label
+    Public WithEvents Label161 As System.Windows.Forms.Label
+    Public WithEvents Label162 As System.Windows.Forms.Label
+    Public WithEvents Label163 As System.Windows.Forms.Label
+    Public WithEvents Label164 As System.Windows.Forms.Label
+    Public WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents tbPower As System.Windows.Forms.TabPage
+    Friend WithEvents PanelOptions1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label108 As System.Windows.Forms.Label
+    Public WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_P_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_1 As System.Windows.Forms.PictureBox
+End Class

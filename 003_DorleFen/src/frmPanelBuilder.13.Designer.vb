@@ -1,0 +1,55 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents TabG_11 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_7 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlDesign As System.Windows.Forms.Panel
+    Friend WithEvents pnlType As System.Windows.Forms.Panel
+    Friend WithEvents pnlRacewayCover As System.Windows.Forms.Panel
+    Friend WithEvents picRacewayCover As System.Windows.Forms.PictureBox
+    Friend WithEvents lblRacewayCover As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel4 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut4 As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel0 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel1 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut1 As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel2 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut2 As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel3 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut3 As System.Windows.Forms.Label
+    Friend WithEvents pnlSideLabel As System.Windows.Forms.Panel
+    Friend WithEvents lblInside As System.Windows.Forms.Label
+    Friend WithEvents lblOutside As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents lblAddOnNumber4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage18 As System.Windows.Forms.TabPage
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page1 As System.Windows.Forms.TabControl
+    Friend WithEvents Acoustic As System.Windows.Forms.TabPage
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents ABase As System.Windows.Forms.TabPage
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AccessDoor_ADH As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_AccessDoor__AD As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_AccessDoor_APC As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_AccessDoor_AEC As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_AccessDoor_APD As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_AccessDoor_AED As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_CableModule As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_Laminate13 As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_Laminate12 As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_Laminate11 As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_Laminate10 As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_Laminate9 As DorleFen.GaldaLinPAD
+    Friend WithEvents Ex_Laminate8 As DorleFen.GaldaLinPAD
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+End Class

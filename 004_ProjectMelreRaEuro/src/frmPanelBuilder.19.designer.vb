@@ -1,0 +1,55 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ex_Laminate_FS13 As System.Windows.Forms.PictureBox
+    Friend WithEvents ex_Laminate_FS4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents ex_Laminate_FS9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents ex_Laminate_FS7 As System.Windows.Forms.PictureBox
+    Friend WithEvents ex_Laminate_FSC4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page13 As System.Windows.Forms.TabControl
+    Friend WithEvents ex_Laminate_FSC7 As System.Windows.Forms.PictureBox
+    Friend WithEvents ex_Laminate_FSC11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents ex_Laminate_FSC9 As System.Windows.Forms.PictureBox
+    Friend WithEvents ex_Laminate_FS11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents ex_Laminate_FSC13 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page12 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage23 As System.Windows.Forms.TabPage
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents pnlSideLabel As System.Windows.Forms.Panel
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents lblDoorSwing As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber45 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_45 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label292 As System.Windows.Forms.Label
+    Friend WithEvents picTopTrimOption As System.Windows.Forms.PictureBox
+    Friend WithEvents Label291 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents lblAddOnNumber0 As System.Windows.Forms.Label
+    Friend WithEvents Label290 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber2 As System.Windows.Forms.Label
+    Friend WithEvents Label289 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_25 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Ex_DoubleArchGlazed15 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label250 As System.Windows.Forms.Label
+    Friend WithEvents Ex_DoubleArchGlazed30 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblAddOnNumber60 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber6 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_60 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber40 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber80 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_80 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents pnlAddOn As System.Windows.Forms.Panel
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_40 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblAddOnNumber25 As System.Windows.Forms.Label
+    Friend WithEvents KPO As System.Windows.Forms.TabPage
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Ex_DoubleGlazedCorridor14 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Ex_GlasedCorridor14 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Ex_GlasedCorridor8 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Ex_GlasedCorridor5 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Ex_GlasedCorridor6 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Ex_GlasedCorridor3 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents TabG_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents TabG_11 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Ex_DoubleGlazedCorridor3 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents TabG_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents Ex_DoubleGlazedCorridor6 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents TabG_5 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuSaveAs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuPreviewPanelType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuClose As System.Windows.Forms.ToolStripMenuItem
+    Protected WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuImportPaneltype As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImport_Express As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImport_SIF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuImport_Project As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPN As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Acoustic_Corridor12 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Ex_Acoustic_FloorFlushCW29 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Acoustic_FloorFlushCW41 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Acoustic_Corridor10 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Ex_Acoustic_FloorFlushCW35 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Acoustic_FloorFlushCW20 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_DoubleGlazed3 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Ex_DoubleGlazed8 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Ex_DoubleGlazed6 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Ex_DoubleGlazed5 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Ex_DoubleGlazed2 As ProjectMelreRa_Euro.TormeNex
+    Friend WithEvents TabPage34 As System.Windows.Forms.TabPage
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents TabPage33 As System.Windows.Forms.TabPage
+    Friend WithEvents Label299 As System.Windows.Forms.Label
+    Friend WithEvents Label298 As System.Windows.Forms.Label
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+End Class

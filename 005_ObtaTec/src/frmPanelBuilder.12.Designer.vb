@@ -1,0 +1,56 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabG_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_9 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_6 As System.Windows.Forms.RadioButton
+    Friend WithEvents lstTypesList As System.Windows.Forms.ListBox
+    Friend WithEvents TabG_7 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_5 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_0 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_10 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_8 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlDesign As System.Windows.Forms.Panel
+    Friend WithEvents InsidePanel_0 As System.Windows.Forms.Panel
+    Friend WithEvents lblInMark3 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark2 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark0 As System.Windows.Forms.Label
+    Friend WithEvents lblInMark1 As System.Windows.Forms.Label
+    Public WithEvents OutsidePanel_1 As System.Windows.Forms.Panel
+    Public WithEvents OutsidePanel_2 As System.Windows.Forms.Panel
+    Public WithEvents OutsidePanel_3 As System.Windows.Forms.Panel
+    Public WithEvents OutsidePanel_4 As System.Windows.Forms.Panel
+    Public WithEvents InsidePanel_4 As System.Windows.Forms.Panel
+    Public WithEvents InsidePanel_1 As System.Windows.Forms.Panel
+    Public WithEvents InsidePanel_3 As System.Windows.Forms.Panel
+    Public WithEvents OutsidePanel_raceway As System.Windows.Forms.Panel
+    Public WithEvents lblPowerOut As System.Windows.Forms.Label
+    Friend WithEvents InsidePanel_raceway As System.Windows.Forms.Panel
+    Public WithEvents lblPowerIn As System.Windows.Forms.Label
+    Public WithEvents picHeightBox As System.Windows.Forms.Panel
+    Public WithEvents lblBaseHeight As System.Windows.Forms.Label
+    Public WithEvents LabelBaseHeight As System.Windows.Forms.Label
+    Friend WithEvents lblNumberOfAddOn As System.Windows.Forms.Label
+    Public WithEvents lblAddOnHeight As System.Windows.Forms.Label
+    Public WithEvents lblTotalHeight As System.Windows.Forms.Label
+    Public WithEvents LabelTotalHeight As System.Windows.Forms.Label
+    Public WithEvents LabelStackHeight As System.Windows.Forms.Label
+    Public WithEvents InsidePanel_2 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page9 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage25 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page4 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_Page0 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage21 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page11 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage19 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage20 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage22 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page3 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage18 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_Page10 As System.Windows.Forms.TabControl
+End Class

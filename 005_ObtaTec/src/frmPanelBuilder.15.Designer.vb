@@ -1,0 +1,65 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents pnlSideLabel As System.Windows.Forms.Panel
+    Friend WithEvents lblInside As System.Windows.Forms.Label
+    Friend WithEvents lblOutside As System.Windows.Forms.Label
+    Friend WithEvents pnlLablel4 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLablel0 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLablel1 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLablel2 As System.Windows.Forms.Panel
+    Friend WithEvents pnlLablel3 As System.Windows.Forms.Panel
+    Friend WithEvents pnlTopTrim As System.Windows.Forms.Panel
+    Friend WithEvents lblTopTrimText As System.Windows.Forms.Label
+    Friend WithEvents lblTopTrim As System.Windows.Forms.Label
+    Friend WithEvents picTopTrimOption As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents tbStandard As System.Windows.Forms.TabPage
+    Public WithEvents Label158 As System.Windows.Forms.Label
+    Public WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_S_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S_6 As System.Windows.Forms.PictureBox
+    Public WithEvents Label160 As System.Windows.Forms.Label
+    Public WithEvents Label161 As System.Windows.Forms.Label
+    Public WithEvents Label162 As System.Windows.Forms.Label
+    Public WithEvents Label163 As System.Windows.Forms.Label
+    Public WithEvents Label164 As System.Windows.Forms.Label
+    Public WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents PanelOptions4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents TabPage16 As System.Windows.Forms.TabPage
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed_Centered7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed_Centered5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed_Centered6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed_Centered9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+
+End Class

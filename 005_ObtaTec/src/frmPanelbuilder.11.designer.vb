@@ -1,0 +1,53 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pnlGroup As System.Windows.Forms.Panel
+    Friend WithEvents Tab_Page6 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents lblAddOnNumber0 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber1 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents lblAddOnNumber6 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lblAddOnNumber5 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AddFrame_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_AddFrame_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page5 As System.Windows.Forms.TabControl
+    Friend WithEvents tbPower As System.Windows.Forms.TabPage
+    Public WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_P_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_P_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PanelOptions1 As System.Windows.Forms.PictureBox
+    Public WithEvents _lblComm_21 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_20 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_17 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_18 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_19 As System.Windows.Forms.Label
+    Public WithEvents _lblComm_3 As System.Windows.Forms.Label
+    Friend WithEvents tbModular As System.Windows.Forms.TabPage
+    Public WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_MP_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_MP_6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_MP_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_MP_2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label101 As System.Windows.Forms.Label
+    Public WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page1 As System.Windows.Forms.TabControl
+    Friend WithEvents Acoustic As System.Windows.Forms.TabPage
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents ABase As System.Windows.Forms.TabPage
+    Friend WithEvents TabG_12 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_11 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabG_2 As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tstpad2 As TSTPAD
+    Friend WithEvents Tstpad3 As TSTPAD
+    Friend WithEvents Tstpad1 As TSTPAD
+    Friend WithEvents Tstpad0 As TSTPAD
+    Friend WithEvents mnuInput As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btCatalogView As System.Windows.Forms.ToolStripButton
+    Friend WithEvents mnuCatalogView_Panel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblPanelType As System.Windows.Forms.Label
+    Friend WithEvents picInfo1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picInfo2 As System.Windows.Forms.PictureBox
+    Friend WithEvents fraPanelInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lstPanelPartnumber As System.Windows.Forms.ListBox
+    Friend WithEvents pnlTileProperty As System.Windows.Forms.Panel
+    Friend WithEvents lblPropPanelPartnum As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelColor As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelLocation As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelWidth As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelHeight As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelLevel As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelSide As System.Windows.Forms.Label
+    Friend WithEvents lblPropPanelType As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents txtTag2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPanelTypeDescription As System.Windows.Forms.TextBox
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents TabPage23 As System.Windows.Forms.TabPage
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Power3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents pnlType As System.Windows.Forms.Panel
+    Friend WithEvents mnuImport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents Ex_AccessDoor3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_AccessDoor4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Public WithEvents Label133 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_MPR_4 As System.Windows.Forms.PictureBox
+    Public WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_MPR_2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_MPR_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_MPR_0 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,66 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Ex_BaseFrame_MPR_1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label136 As System.Windows.Forms.Label
+    Public WithEvents Label137 As System.Windows.Forms.Label
+    Public WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_SR4 As System.Windows.Forms.PictureBox
+    Public WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_SR2 As System.Windows.Forms.PictureBox
+    Public WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Ex_BaseFrame_SR3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_SR0 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_SR1 As System.Windows.Forms.PictureBox
+    Public WithEvents Label143 As System.Windows.Forms.Label
+    Public WithEvents Label144 As System.Windows.Forms.Label
+    Public WithEvents Label145 As System.Windows.Forms.Label
+    Public WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel0 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_0 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut0 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel1 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut1 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel2 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut2 As System.Windows.Forms.Label
+    Friend WithEvents pnlLabel3 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut3 As System.Windows.Forms.Label
+    Friend WithEvents pnlSideLabel As System.Windows.Forms.Panel
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents lblDoorSwing As System.Windows.Forms.Label
+    Friend WithEvents pnlTopTrim As System.Windows.Forms.Panel
+    Friend WithEvents lblTopTrimText As System.Windows.Forms.Label
+    Friend WithEvents lblTopTrim As System.Windows.Forms.Label
+    Friend WithEvents picTopTrimOption As System.Windows.Forms.PictureBox
+    Friend WithEvents pnlLabel4 As System.Windows.Forms.Panel
+    Friend WithEvents outsidePic_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblPanelOut4 As System.Windows.Forms.Label
+    Public WithEvents Label150 As System.Windows.Forms.Label
+    Public WithEvents Label149 As System.Windows.Forms.Label
+    Public WithEvents Label152 As System.Windows.Forms.Label
+    Public WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Whiteboard4 As System.Windows.Forms.PictureBox
+
+End Class

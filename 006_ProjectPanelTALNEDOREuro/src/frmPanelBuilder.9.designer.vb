@@ -1,0 +1,50 @@
+Partial Class frmPanelBuilder
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbSuper As System.Windows.Forms.TabPage
+    Friend WithEvents PanelOptions1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_BaseFrame_S0 As System.Windows.Forms.PictureBox
+    Public WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Tab_Page11 As System.Windows.Forms.TabControl
+    Friend WithEvents tabSingleGlazed As System.Windows.Forms.TabPage
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Glazed1 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabDoubleGlazed As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage22 As System.Windows.Forms.TabPage
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Open2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Ex_Open1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page1 As System.Windows.Forms.TabControl
+    Friend WithEvents tbAcoustic As System.Windows.Forms.TabPage
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Acoustic4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Acoustic1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Acoustic0 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Tackable As System.Windows.Forms.PictureBox
+    Friend WithEvents Tab_Page7 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Ex_Door As System.Windows.Forms.PictureBox
+End Class
