@@ -68,6 +68,7 @@ Public Class cPanelBuilder
         INIFileName = iniName
         ManufacturerCode = MC 'used on printing at utlOLE_Word
         strProductName = ProductName
+        strVersion = Application.ProductVersion 'shown by frmSplash
 
 
         lb = PlanName2.GetLowerBound(0) 'get the lowerbound of the array.

@@ -249,43 +249,43 @@ Friend Class cPrintPreview
     ''' </summary>
     Public Sub DrawPanelType(ByVal g As System.Drawing.Graphics, ByVal Index As Integer, ByVal showTypeNum As Boolean)
 
-        If mDeclare.PanelTypeBitmap(Index) Is Nothing Then Return
+        If mDeclare.PanelTypeDocument(Index) Is Nothing Then Return
         CurrentX = XPosition()
 
 
-        Dim rectangle As New Rectangle(CurrentX, CurrentY, TheTypeViewWidth, mDeclare.PanelTypeBitmap(Index).Height + 70)
+        Dim rectangle As New Rectangle(CurrentX, CurrentY, TheTypeViewWidth, mDeclare.PanelTypeDocument(Index).Height + 70)
         g.DrawRectangle(Pens.Black, rectangle)
 
         If IsCenterOnPage = True Then
-            CurrentX += (TheTypeViewWidth - mDeclare.PanelTypeBitmap(Index).Width) / 2
+            CurrentX += (TheTypeViewWidth - mDeclare.PanelTypeDocument(Index).Width) / 2
         Else
             CurrentX += 5
         End If
         CurrentY += 1
-        g.DrawImage(mDeclare.PanelTypeBitmap(Index), CurrentX, CurrentY + 2)
+        g.DrawImage(mDeclare.PanelTypeDocument(Index), CurrentX, CurrentY + 2)
 
 
-        CurrentY += CInt(mDeclare.PanelTypeBitmap(Index).Height + 15)
+        CurrentY += CInt(mDeclare.PanelTypeDocument(Index).Height + 15)
         DrawPanelInfo(g, Index, showTypeNum)
 
     End Sub
 
     ''' <summary>
-    ''' With showType set, this reads PanelTypeBitmap(Index).Width, so that bitmap must exist. The
+    ''' With showType set, this reads PanelTypeDocument(Index).Width, so that bitmap must exist. The
     ''' type number shown is Index + 1.
     ''' </summary>
     Public Sub DrawPanelInfo(ByVal g As Graphics, ByVal Index As Integer, ByVal showType As Boolean)
         CurrentX = XPosition()
         If showType = True Then
-            g.DrawString("Type " & CStr(Index + 1) & " of " & CStr(mDeclare.SelectedListIndex), Fnt, Brushes.Black, CurrentX + mDeclare.PanelTypeBitmap(Index).Width + 30, CurrentY)
+            g.DrawString("Type " & CStr(Index + 1) & " of " & CStr(mDeclare.SelectedListIndex), Fnt, Brushes.Black, CurrentX + mDeclare.PanelTypeDocument(Index).Width + 30, CurrentY)
         End If
         CurrentX += 5
-        g.DrawString("Panel Type: " & mDeclare.PreviewPanelType(Index), Fnt, Brushes.Black, CurrentX, CurrentY)
-        CurrentY += g.MeasureString(mDeclare.PreviewPanelType(Index), Fnt).Height + 1
-        g.DrawString("Type Description: " & mDeclare.PreviewPanelTypeDescription(Index), Fnt, Brushes.Black, CurrentX, CurrentY)
-        CurrentY += g.MeasureString(mDeclare.PreviewPanelType(Index), Fnt).Height + 1
+        g.DrawString("Panel Type: " & mDeclare.PanelTypeName(Index), Fnt, Brushes.Black, CurrentX, CurrentY)
+        CurrentY += g.MeasureString(mDeclare.PanelTypeName(Index), Fnt).Height + 1
+        g.DrawString("Type Description: " & mDeclare.PanelTypeDescription(Index), Fnt, Brushes.Black, CurrentX, CurrentY)
+        CurrentY += g.MeasureString(mDeclare.PanelTypeName(Index), Fnt).Height + 1
         g.DrawString("Project Name: " & mDeclare.strTheProjectName, Fnt, Brushes.Black, CurrentX, CurrentY)
-        CurrentY += g.MeasureString(mDeclare.PreviewPanelType(Index), Fnt).Height + 5
+        CurrentY += g.MeasureString(mDeclare.PanelTypeName(Index), Fnt).Height + 5
 
     End Sub
     ' draw a heading for every column
@@ -473,7 +473,7 @@ Friend Class cPrintPreview
             CurrentX = XPosition()
             CurrentY += 5
             For i = 0 To 2
-                g.DrawString(mDeclare.Text_Notes(index, i), Fnt, Brushes.Black, CurrentX, CurrentY)
+                g.DrawString(mDeclare.Notes(index, i), Fnt, Brushes.Black, CurrentX, CurrentY)
                 CurrentY += 20
                 If i <> 2 Then
                     g.DrawLine(Pens.Black, CurrentX, CurrentY, CurrentX + TheTypeViewWidth, CurrentY)

@@ -17,6 +17,7 @@ Public Class cSifDataStructure
         Dim ODs(,) As String
         Dim OGs(,) As String
         Dim OLs(,) As String
+        Dim OriginalON(,) As String
 
     End Structure
 

@@ -264,7 +264,54 @@ Public Class frmExportToExcel
         ExcelError = False
 
         lstPanelTypes.Items.Clear()
+        For i As Integer = 0 To TypeIndex - 1
+            lstPanelTypes.Items.Add(PanelTypeName(i))
+        Next
+        lstPanelTypes.SetSelected(CurrentPage, True)
+        lstPanelTypes.SetItemChecked(CurrentPage, True)
         
+    End Sub
+
+    ''' <summary>
+    ''' Starts Excel when it is not running yet, so both New and Open work on xlAPP.
+    ''' </summary>
+    Private Function GetExcel() As Boolean
+        Try
+            If xlAPP Is Nothing Then xlAPP = CreateObject("Excel.Application")
+            xlAPP.Visible = True
+            DetectExcel = True
+            Return True
+        Catch ex As Exception
+            ExcelError = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Export to Excel - Error")
+            Return False
+        End Try
+    End Function
+
+    Private Sub CreateNewExcelWorkbook()
+        If Not GetExcel() Then Exit Sub
+        Try
+            XlBOok = xlAPP.Workbooks.Add()
+            XlSheet = XlBOok.ActiveSheet
+            ' A new workbook is saved into the project folder under its own name.
+            FilePath = strTheProjectPath & "\"
+            txtBook.Text = XlBOok.Name
+        Catch ex As Exception
+            ExcelError = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Export to Excel - Error")
+        End Try
+    End Sub
+
+    Private Sub OpenExcelWorkbook()
+        If Not GetExcel() Then Exit Sub
+        Try
+            ' BrowseExcelFile has set FilePath and txtBook to the file picked.
+            XlBOok = xlAPP.Workbooks.Open(FilePath & txtBook.Text)
+            XlSheet = XlBOok.ActiveSheet
+        Catch ex As Exception
+            ExcelError = True
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Export to Excel - Error")
+        End Try
     End Sub
 
     Private Sub InitializeCtrls()

@@ -195,6 +195,56 @@ Public Class frmExportToWord
         SaveDoc()
     End Sub
 
+    Private Sub frmExportToWord_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        lstPanelTypes.Items.Clear()
+        For i As Integer = 0 To TypeIndex - 1
+            lstPanelTypes.Items.Add(PanelTypeName(i))
+        Next
+        lstPanelTypes.SetSelected(CurrentPage, True)
+        lstPanelTypes.SetItemChecked(CurrentPage, True)
+    End Sub
+
+    ''' <summary>
+    ''' Starts Word when it is not running yet, so both New and Open work on wdApp.
+    ''' </summary>
+    Private Function GetWord() As Boolean
+        Try
+            If wdApp Is Nothing Then wdApp = CreateObject("Word.Application")
+            wdApp.Visible = True
+            DetectWord = True
+            Return True
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Export to Word - Error")
+            Return False
+        End Try
+    End Function
+
+    Private Sub CreateNewWordDocument()
+        If GetWord() Then
+            Try
+                wdDoc = wdApp.Documents.Add()
+                ' A new document is saved into the project folder under its own name.
+                FilePath = strTheProjectPath & "\"
+                txtDoc.Text = wdDoc.Name
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Export to Word - Error")
+            End Try
+        End If
+        Cursor = Cursors.Default
+    End Sub
+
+    Private Sub OpenExistingWordDoc()
+        If GetWord() Then
+            Try
+                ' BrowseWordFile has set FilePath and txtDoc to the file picked.
+                wdDoc = wdApp.Documents.Open(FilePath & txtDoc.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Export to Word - Error")
+            End Try
+        End If
+        Cursor = Cursors.Default
+    End Sub
+
     Private Sub bntOk_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bntOk.MouseMove
         ' If Word or its document is gone, the shown name is left unchanged.
         On Error Resume Next

@@ -25,6 +25,7 @@ Partial Class frmProjectBuilt
         Me.FolderBrowser = New System.Windows.Forms.FolderBrowserDialog()
         Me.lblProjectName = New System.Windows.Forms.Label()
         Me.lstTypesBuilt = New System.Windows.Forms.ListBox()
+        Me.mnuTypesSelect = New System.Windows.Forms.ContextMenu(New System.Windows.Forms.MenuItem() {New System.Windows.Forms.MenuItem("&Delete Type(s)", AddressOf mnuTypesSelect_Click), New System.Windows.Forms.MenuItem("-"), New System.Windows.Forms.MenuItem("&Refresh", AddressOf mnuTypesSelect_Click)})
         Me.lstTypeWidths = New System.Windows.Forms.ListBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -73,6 +74,7 @@ Partial Class frmProjectBuilt
         'lstTypesBuilt
         '
         Me.lstTypesBuilt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lstTypesBuilt.ContextMenu = Me.mnuTypesSelect
         Me.lstTypesBuilt.Cursor = System.Windows.Forms.Cursors.Hand
         Me.lstTypesBuilt.FormattingEnabled = True
         Me.lstTypesBuilt.Location = New System.Drawing.Point(5, 100)
@@ -278,6 +280,7 @@ Partial Class frmProjectBuilt
     Friend WithEvents FolderBrowser As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents lblProjectName As System.Windows.Forms.Label
     Friend WithEvents lstTypesBuilt As System.Windows.Forms.ListBox
+    Friend WithEvents mnuTypesSelect As System.Windows.Forms.ContextMenu
     Friend WithEvents lstTypeWidths As System.Windows.Forms.ListBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

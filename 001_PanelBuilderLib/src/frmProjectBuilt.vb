@@ -299,7 +299,7 @@ Public Class frmProjectBuilt
             Case ".PRJ"
                 Try
                     MkDir(FolderPathToCheck)
-                    MkDir(FolderPathToCheck & "\3DSYM ")
+                    MkDir(FolderPathToCheck & "\3DSYM")
                     MkDir(FolderPathToCheck & "\DRAWINGS")
                     MkDir(FolderPathToCheck & "\SIFFILES")
                 Catch ex As Exception When Err.Number = 75
@@ -309,10 +309,10 @@ Public Class frmProjectBuilt
 
                 ' When MkDir succeeds, the folder did not exist, so the folders just created are
                 ' removed again and False is returned.
-                RmDir(FolderPathToCheck)
                 RmDir(FolderPathToCheck & "\3DSYM")
                 RmDir(FolderPathToCheck & "\DRAWINGS")
                 RmDir(FolderPathToCheck & "\SIFFILES")
+                RmDir(FolderPathToCheck)
                 Return False
             Case Else
                 'Folder selected was not a valid project folder, selected.
@@ -359,7 +359,7 @@ Public Class frmProjectBuilt
 
         Try
             MkDir(strTheProjectPath)
-            MkDir(strTheProjectPath & "\3DSYM ")
+            MkDir(strTheProjectPath & "\3DSYM")
             MkDir(strTheProjectPath & "\DRAWINGS")
             MkDir(strTheProjectPath & "\SIFFILES")
         Catch ex As Exception When Err.Number = 75
@@ -633,7 +633,7 @@ Public Class frmProjectBuilt
         Dim msREttemp As String
         With CType(sender, MenuItem)
             Select Case .Index
-                ' Only menu indexes 0 and 3 do anything here.
+                ' Menu index 0 is Delete and 2 is Refresh; 1 is the separator.
                 Case 0  'Delete Type(s)
                     If CStr(lstTypesBuilt.SelectedItem) = "" Then
                         MsgBox("No type is selected to delete.", , "  No Type Selected")
@@ -665,7 +665,7 @@ Public Class frmProjectBuilt
                         End If
                     End If
 
-                Case 3  'Refresh the type list
+                Case 2  'Refresh the type list
                     lstTypesBuilt.Refresh()
             End Select
         End With

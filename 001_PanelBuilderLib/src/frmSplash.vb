@@ -1,6 +1,6 @@
 Option Strict Off
 Option Explicit On
-Public Class frmAbout
+Public Class frmSplash
 
     Private Sub frmSplash_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Click
 
@@ -16,6 +16,17 @@ Public Class frmAbout
             ' rounds the result into Left.
             .Left = Me.Width / 2 - .Width / 2
         End With
+
+        ' As a splash the form closes by itself when the timer runs out; as About it waits for a
+        ' click.
+        tmTimer.Enabled = Not ShowAsAbout
+
+    End Sub
+
+    Private Sub tmTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmTimer.Tick
+
+        tmTimer.Enabled = False
+        Me.Close()
 
     End Sub
 

@@ -62,6 +62,7 @@ Module mDeclare
     Public boolRegistered As Boolean
     Public bool2DPlanFinished As Boolean
     Public ShowAsAbout As Boolean
+    Public strVersion As String
     Public boolPrjProject As Boolean
     Public Design As Boolean
     Public ClosePanelBuilder As Boolean
