@@ -572,12 +572,14 @@ Public Class cPanelBuilder
             ' Every Kill runs even when an earlier one fails, so a missing file does not stop the
             ' remaining deletions.
             On Error Resume Next
-            Kill(strTheProjectPath & "\" & PanelFileNameMain & ".PTY")
+            Kill(strTheProjectPath & "\" & PanelFileNameMain & ".pty")
             Kill(strTheSIFFiles_Dir & "\" & PanelFileNameMain & ".Jpeg")
-            Kill(strThe3DSym_Dir & "\" & PanelFileNameMain & ".MSB")
-            ' The leading * removes every .SIF and .typ file whose name ends with the base name.
-            ' For base P1, that includes both P1.SIF and A_P1.SIF.
-            Kill(strTheSIFFiles_Dir & "\" & "*" & PanelFileNameMain & ".SIF")
+            Kill(strThe3DSym_Dir & "\" & PanelFileNameMain & ".msb")
+            ' The extensions are spelt as the programs write them (x.pty, x.msb, <width>x.sif), which
+            ' matters where file names are case-sensitive.
+            ' The leading * removes every .sif and .typ file whose name ends with the base name.
+            ' For base P1, that includes both P1.sif and 48P1.sif.
+            Kill(strTheSIFFiles_Dir & "\" & "*" & PanelFileNameMain & ".sif")
             Kill(strTheSIFFiles_Dir & "\" & "*" & PanelFileNameMain & ".typ")
         End If
     End Sub

@@ -491,7 +491,8 @@ Public Class frmPreview
             If Dir(strTheProjectPath & "\" & PanelTypeName(i) & ".bmp") <> "" Then
                 Kill(strTheProjectPath & "\" & PanelTypeName(i) & ".bmp")
             End If
-            PanelTypeDocument(i).Save(strTheProjectPath & "\" & PanelTypeName(i) & ".bmp")
+            ' GDI+ writes the file itself, so the path takes this system's separator.
+            PanelTypeDocument(i).Save((strTheProjectPath & "\" & PanelTypeName(i) & ".bmp").Replace("\", IO.Path.DirectorySeparatorChar))
         Next
     End Sub
 

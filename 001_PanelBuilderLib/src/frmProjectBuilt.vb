@@ -186,7 +186,8 @@ Public Class frmProjectBuilt
             strTheBitMapName = strTheSIFFiles_Dir & "\" & strTheSelectedPanelTypeFile & ".Jpeg"
 
             If Dir(strTheBitMapName) <> "" Then
-                bmpPanelType = New Bitmap(strTheBitMapName)
+                ' GDI+ opens the file itself, so the path takes this system's separator.
+                bmpPanelType = New Bitmap(strTheBitMapName.Replace("\", IO.Path.DirectorySeparatorChar))
             Else
                 bmpPanelType = Nothing
             End If
@@ -331,7 +332,8 @@ Public Class frmProjectBuilt
             .SelectedPath = SelectPath
             myResults = FolderBrowser.ShowDialog
             If myResults = Windows.Forms.DialogResult.OK Then
-                Return .SelectedPath
+                ' The callers split the path at "\", so it comes back with that separator.
+                Return .SelectedPath.Replace(IO.Path.DirectorySeparatorChar, "\"c)
             Else
                 Return ""
             End If

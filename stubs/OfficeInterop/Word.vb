@@ -4,6 +4,7 @@
 Namespace Microsoft.Office.Interop.Word
 
     Public Interface Range
+        Sub Paste()
     End Interface
 
     Public Enum WdAlertLevel

@@ -1,0 +1,272 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports PanelBuilderLib
+
+''' <summary>
+''' 001_PanelBuilderLib: one test a job through the library's own code, started as the programs
+''' start it (StartApp, in DEMO MODE behind the licence check), then the rules the jobs rest on.
+''' Modal windows are answered by a WinForms timer that runs inside their modal loop.
+''' </summary>
+Public Class PanelBuilderLibTests
+
+    Private Const IniName As String = "PBLibTest"
+    Private Shared cPB As New cPanelBuilder
+    Private Shared cPrint As New cPanelTypePreview
+    Private Shared started As Boolean
+    Private Shared startResult As Boolean
+    Private Shared root As String = Path.Combine(Path.GetTempPath(), "pblib" & Process.GetCurrentProcess().Id)
+
+    '--- answering modal windows ---------------------------------------------------------------
+
+    Private Class Rule
+        Public Match As Func(Of Form, Boolean)
+        Public Act As Action(Of Form)
+        Public Once As Boolean
+    End Class
+
+    ''' <summary>Applies the rules to the visible forms until the blocking call returns.</summary>
+    Private Shared Sub Answering(ByVal rules As Rule(), ByVal call_ As Action)
+        Dim pending As New List(Of Rule)(rules)
+        Dim ticks As Integer
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick,
+            Sub()
+                ticks += 1
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                    For Each r As Rule In pending.ToList()
+                        If r.Match(f) Then
+                            If r.Once Then pending.Remove(r)
+                            r.Act(f)
+                            Exit For
+                        End If
+                    Next
+                Next
+                ' A window nothing answers would hang the run: close everything after 60 s.
+                If ticks > 400 Then
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Close()
+                    Next
+                End If
+            End Sub
+        t.Start()
+        Try
+            call_()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Box(ByVal caption As String, ByVal button As String) As Rule
+        Return New Rule With {
+            .Match = Function(f) f.Text = caption,
+            .Act = Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()}
+    End Function
+
+    Private Shared Function Shown(ByVal formName As String, ByVal act As Action(Of Form)) As Rule
+        Return New Rule With {.Match = Function(f) f.Name = formName, .Act = act, .Once = True}
+    End Function
+
+    Private Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
+        Return CType(f.Controls.Find(name, True)(0), T)
+    End Function
+
+    Private Shared Function MenuItem(ByVal f As Form, ByVal name As String) As ToolStripItem
+        Return CType(f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ToolStripItem)
+    End Function
+
+    '--- the program's start and an open project ----------------------------------------------
+
+    ''' <summary>
+    ''' StartApp as the programs call it, without AutoCAD (-NOACAD): the licence stand-in answers
+    ''' "not registered", so the DEMO MODE message comes first. The INI folder is made first, as the
+    ''' installer would.
+    ''' </summary>
+    Private Shared Sub Start()
+        If started Then Return
+        started = True
+        Directory.CreateDirectory(Path.GetDirectoryName(cPB.iniPath(IniName).Replace("\", "/")))
+        Answering({Box("  ProjectPanelBuilder - DEMO MODE", "OK"), Box("Screen resolution", "Yes")},
+                  Sub() startResult = cPB.StartApp(False, True, root, "PBLib", New Bitmap(20, 20), "P1,P2", "Plan 1,Plan 2",
+                                                   SystemIcons.Application, 1, IniName, "TALNEDOR"))
+    End Sub
+
+    ''' <summary>A project Job.prj with type T100 (two widths and a preview) and type Q2.</summary>
+    Private Shared Function MakeProject() As String
+        Dim prj As String = Path.Combine(root, "Job" & Guid.NewGuid.ToString("N").Substring(0, 6) & ".prj")
+        Directory.CreateDirectory(Path.Combine(prj, "3DSYM"))
+        Directory.CreateDirectory(Path.Combine(prj, "DRAWINGS"))
+        Directory.CreateDirectory(Path.Combine(prj, "SIFFILES"))
+        File.WriteAllLines(Path.Combine(prj, "3DSYM", "T100.msb"), {"[Type]", "PW=24", "PH=60", "PW=36", "PW=24"})
+        File.WriteAllLines(Path.Combine(prj, "T100.pty"), {"[Panel]", "Name=T100", "[Notes]", "Notes_0=old"})
+        Call New Bitmap(30, 20).Save(Path.Combine(prj, "SIFFILES", "T100.Jpeg"), Imaging.ImageFormat.Jpeg)
+        For Each f As String In {"Q2.pty", "3DSYM/Q2.msb", "SIFFILES/Q2.Jpeg", "SIFFILES/24Q2.sif", "SIFFILES/Q2.typ"}
+            File.WriteAllText(Path.Combine(prj, f), "")
+        Next
+        Return prj
+    End Function
+
+    ''' <summary>Opens the project manager on prj (as saved in the INI) and goes to Design.</summary>
+    Private Shared Sub OpenProject(ByVal prj As String, Optional ByVal inManager As Action(Of Form) = Nothing)
+        Start()
+        cPB.INI_Write(IniName, "Project Path", prj, cPB.PathINI)
+        cPB.INI_Write(IniName, "Project Name", Path.GetFileName(prj), cPB.PathINI)
+        Answering({Shown("frmProjectBuilt", Sub(f)
+                                                If inManager IsNot Nothing Then inManager(f)
+                                                Ctl(Of Button)(f, "cmdDesign").PerformClick()
+                                            End Sub)},
+                  Sub() cPB.ShowProjectBuilt())
+    End Sub
+
+    '--- one test a job -------------------------------------------------------------------------
+
+    <Fact>
+    Public Sub StartApp_RunsInDemoMode_AndWritesRootDir()
+        Start()
+        Assert.True(startResult)
+        Assert.False(cPB.PMRegistered)
+        Assert.Equal(root, cPB.INI_Read(IniName, "RootDir", cPB.PathINI))
+    End Sub
+
+    <Fact>
+    Public Sub ProjectManager_PickingAType_ShowsItsWidthsAndPreview_ThenDesign()
+        Dim prj As String = MakeProject()
+        Dim types, widths As String() : Dim preview As Image = Nothing
+        OpenProject(prj, Sub(f)
+                             Dim lst As ListBox = Ctl(Of ListBox)(f, "lstTypesBuilt")
+                             types = lst.Items.Cast(Of String).OrderBy(Function(s) s).ToArray()
+                             lst.SetSelected(lst.Items.IndexOf("T100.msb"), True)
+                             Dim r As Rectangle = lst.GetItemRectangle(lst.SelectedIndex)
+                             GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(lst, {New MouseEventArgs(MouseButtons.Left, 1, r.X + 2, r.Y + 2, 0)})
+                             widths = Ctl(Of ListBox)(f, "lstTypeWidths").Items.Cast(Of String).ToArray()
+                             preview = Ctl(Of PictureBox)(f, "picPanelType").Image
+                         End Sub)
+        Assert.Equal({"Q2.msb", "T100.msb"}, types)
+        Assert.Equal({"24", "36"}, widths)
+        Assert.NotNull(preview)
+        Assert.True(cPB.PanelDesign)
+        Assert.Equal("T100", cPB.CurrentSelectedType)
+        Assert.Equal(prj & "\3DSYM", cPB.The3DSym_Dir)
+    End Sub
+
+    <Fact>
+    Public Sub ProjectPath_ShowsTheOpenProject()
+        Dim prj As String = MakeProject()
+        Dim shownPath As String = ""
+        OpenProject(prj)
+        Answering({Shown("frmProjectExplorer", Sub(f)
+                                                   shownPath = Ctl(Of Label)(f, "lblProjectPath").Text
+                                                   Ctl(Of Button)(f, "cmdClose").PerformClick()
+                                               End Sub)},
+                  Sub() cPB.ShowProjectPath())
+        Assert.Equal(prj, shownPath)
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreview_SavesNotesIntoThePty_AndTheBitmap()
+        Dim prj As String = MakeProject()
+        OpenProject(prj)
+        Dim view(0) As cPanelTypePreview.PanelOptionPreviewType
+        With view(0)
+            .ItemCount = 0 : .Side = {"In"} : .PN = {"PN-24"} : .OC = {"OC1"} : .OD = {"Option"} : .UL = {"0"} : .IndexLevel = {0}
+        End With
+        Dim notReady As Func(Of Form, Boolean) = Function(f) CBool(GetType(frmPreview).GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+        Answering({New Rule With {
+                      .Match = Function(f) f.Name = "frmPreview" AndAlso Not notReady(f), .Once = True,
+                      .Act = Sub(f)
+                                 Ctl(Of TextBox)(f, "txtNote_1").Text = "Hello"
+                                 MenuItem(f, "mnuSave").PerformClick()
+                                 MenuItem(f, "mnuBitmap").PerformClick()
+                                 MenuItem(f, "mnuExit").PerformClick()
+                             End Sub}},
+                  Sub() cPrint.LoadPrintPreview({New Bitmap(40, 30)}, "10|20", "C1|C2", {"x\T100.pty"}, {{"Fab A,Fab B", "Fab A,Fab B"}},
+                                                 600, New Bitmap(40, 10), {{"n1", "n2", "n3"}}, 0, 1, {"A type"}, view))
+        Dim pty As String() = File.ReadAllLines(Path.Combine(prj, "T100.pty"))
+        Assert.Equal({"[Panel]", "Name=T100", "[Notes]", "Notes_0=Hello", "Notes_1=n2", "Notes_2=n3"}, pty)
+        Assert.True(File.Exists(Path.Combine(prj, "T100.bmp")))
+        Assert.Equal("True", cPB.INI_Read("Print", "Note TextBox", cPB.PathINI))
+    End Sub
+
+    <Fact>
+    Public Sub PrintSelection_CheckedTypesBecomeTheTypesToPrint()
+        Dim prj As String = MakeProject()
+        OpenProject(prj)
+        Answering({Shown("frmPrintSelection", Sub(f)
+                                                  Dim lst As CheckedListBox = Ctl(Of CheckedListBox)(f, "chklstPanelType")
+                                                  lst.SetItemChecked(lst.Items.IndexOf("Q2.pty"), True)
+                                                  lst.SetItemChecked(lst.Items.IndexOf("T100.pty"), False)
+                                                  Ctl(Of Button)(f, "bntOK").PerformClick()
+                                              End Sub)},
+                  Sub() Assert.True(cPrint.DoPrint()))
+        Assert.Equal({"Q2.pty"}, cPB.SelectedTypesToPrint.Where(Function(s) s IsNot Nothing).ToArray())
+        Assert.Equal(1, cPB.SelectedListIndexToPrint)
+    End Sub
+
+    <Fact>
+    Public Sub ColorPicker_OkReturnsThePaletteAndTheColour()
+        Start()
+        Dim clr As New cACADColor
+        Answering({Shown("frmColorPicker", Sub(f) Ctl(Of Button)(f, "btnOk").PerformClick())},
+                  Sub() clr.LoadColorPicker(Color.Red, "255 65280 16711680 0 0 0 0 0 0 0", "RED GREEN BLUE D E F G H I J"))
+        Assert.True(clr.OkToChangeColor)
+        Assert.Equal(Color.Red.ToArgb, clr.ColorToChangeTo.ToArgb)
+        Assert.Equal(Color.FromArgb(0, 255, 0).ToArgb, clr.ColorPal_Color(2).ToArgb)
+        Assert.Equal("BLUE", New cACADColor().ColorPal_Label(3))
+    End Sub
+
+    <Fact>
+    Public Sub DeletePanelTypes_RemovesTheTypeFilesOnly()
+        Dim prj As String = MakeProject()
+        Dim sif As String = Path.Combine(prj, "SIFFILES")
+        File.WriteAllText(Path.Combine(sif, "24T100.sif"), "")
+        File.WriteAllText(Path.Combine(sif, "36T100.sif"), "")
+        File.WriteAllText(Path.Combine(sif, "T100.typ"), "")
+        Dim lst As New ListBox With {.SelectionMode = SelectionMode.MultiExtended}
+        lst.Items.AddRange({"Q2.pty", "T100.pty"})
+        lst.SetSelected(1, True)
+        Dim deleted As Boolean
+        Answering({Box("  Confirm Delete", "Yes")},
+                  Sub() deleted = cPB.DeletPanelTypeSelected(lst, prj, prj & "\3DSYM", prj & "\SIFFILES"))
+        Assert.True(deleted)
+        Assert.Equal({"Q2.pty"}, lst.Items.Cast(Of String).ToArray())
+        Dim left As String() = Directory.GetFiles(prj, "*", SearchOption.AllDirectories).Select(Function(p) p.Substring(prj.Length + 1)).OrderBy(Function(s) s).ToArray()
+        Assert.Equal({"3DSYM/Q2.msb", "Q2.pty", "SIFFILES/24Q2.sif", "SIFFILES/Q2.Jpeg", "SIFFILES/Q2.typ"}, left)
+    End Sub
+
+    '--- the rules the jobs rest on -------------------------------------------------------------
+
+    <Fact>
+    Public Sub IniWriteThenRead_RoundTrips_AndMissingKeyGivesTheDefault()
+        Directory.CreateDirectory(root)
+        Dim ini As String = Path.Combine(root, "rt.ini")
+        cPB.INI_Write("Print", "Charge", "False", ini)
+        cPB.INI_Write("Print", "Page Label", "True", ini)
+        cPB.INI_Write("Print", "Charge", "True", ini)
+        Assert.Equal("True", cPB.INI_Read("Print", "Charge", ini, "x"))
+        Assert.Equal("True", cPB.INI_Read("Print", "Page Label", ini))
+        Assert.Equal("dflt", cPB.INI_Read("Print", "Surface Color", ini, "dflt"))
+    End Sub
+
+    <Fact>
+    Public Sub IniPath_IsTheNameUnderLanleVelInCommonApplicationData()
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\LanleVel\Panel.ini", cPB.iniPath("Panel"))
+    End Sub
+
+    <Fact>
+    Public Sub FindPartNumberFull_PutsTheWidthInPlaceOfXX()
+        Assert.Equal("ab-36-9", cPB.FindPartNumber_Full("ab-xx-9", "36"))
+        Assert.Equal("PN-100", cPB.FindPartNumber_Full("PN-100", "36"))
+    End Sub
+
+    <Fact>
+    Public Sub FindACADColor_GivesTheNearestColourIndex()
+        Dim clr As New cACADColor
+        clr.SetACADColors()
+        Assert.Equal("1", clr.FindACAD_Color(Color.Red))
+        Assert.Equal("7", clr.FindACAD_Color(Color.White))
+        Assert.Equal("20", clr.FindACAD_Color(Color.FromArgb(255, 63, 0)))
+        Assert.Equal("250", clr.FindACAD_Color(Color.FromArgb(50, 52, 51)))
+    End Sub
+
+End Class
