@@ -694,6 +694,8 @@ Public Class frmPreview
     End Sub
 
     Private Sub txtNote_2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtNote_2.TextChanged
+        ' As for txtNote_1: the designer sets this text before TextNotes is filled.
+        On Error Resume Next
         Call RestorTextNotes(1)
     End Sub
 

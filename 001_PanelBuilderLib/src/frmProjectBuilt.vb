@@ -524,7 +524,6 @@ Public Class frmProjectBuilt
                         msgPromptResult = MsgBox("Are you sure you do not want to create new project?", vbYesNo + MsgBoxStyle.DefaultButton2, "Cancel Input New Project")
                         If msgPromptResult = MsgBoxResult.Yes Then
                             theProjectName = ""
-                            Me.ShowDialog()
                             Exit Sub
                         Else
                             theProjectName = ""

@@ -84,7 +84,8 @@ Public Class PanelBuilderLibTests
     ''' installer would.
     ''' </summary>
     Private Shared Sub Start()
-        If started Then Return
+        ' Another test class may have started the library under its own INI name since.
+        If started AndAlso cPB.PathINI = cPB.iniPath(IniName) Then Return
         started = True
         Directory.CreateDirectory(Path.GetDirectoryName(cPB.iniPath(IniName).Replace("\", "/")))
         Answering({Box("  ProjectPanelBuilder - DEMO MODE", "OK"), Box("Screen resolution", "Yes")},
