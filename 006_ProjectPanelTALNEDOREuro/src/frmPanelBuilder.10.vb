@@ -405,10 +405,10 @@ Partial Public Class frmPanelBuilder
         For tile = 0 To 4
             With Outsidepanel(tile)
                 If .Visible Then
-                    If mDeclare.cPanel(0).sifdata.PL <> "" Then
+                    If mDeclare.cPanel(tile).sifdata.PL <> "" Then
                         ' An empty PL counts as zero; non-numeric text makes CDbl throw, and this
                         ' function does not catch it.
-                        tempDP = CDbl(mDeclare.cPanel(0).sifdata.PL)
+                        tempDP = CDbl(mDeclare.cPanel(tile).sifdata.PL)
                     Else
                         tempDP = 0
                     End If
@@ -480,6 +480,8 @@ Partial Public Class frmPanelBuilder
         ' The PTY save alone decides success. The SIF, MSB, TYP and bitmap saves run only after
         ' it, and their outcomes are not checked. The MSB goes to the 3D symbol folder and the
         ' rest to the SIF folder.
+        'calculate list price total
+        ListPriceTotal = TotalListPrice()
         If Save_PTY(mDeclare.strTheProjectPath & "\" & mDeclare.strPanelTypeName, False) Then
 
             Save_SIF(mDeclare.strTheSIFFiles_Dir)

@@ -19,7 +19,7 @@ Partial Public Class frmPanelBuilder
         Try
             ' With overwrite chosen, every permitted width's file is removed before any is
             ' written. Each file is deleted again just before it is rewritten below.
-            If boolReplaceExistFile Then
+            If ReplaceExistingFile Then
                 For tmpWidth = 40 To 150 Step 10
                     If WidthOK(tmpWidth) Then
                         tpFileName = filePath & "\" & tmpWidth & strPanelTypeName & ".typ"

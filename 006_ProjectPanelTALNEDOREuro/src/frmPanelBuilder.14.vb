@@ -31,7 +31,11 @@ Partial Public Class frmPanelBuilder
         ' "Type1.Jpeg".
         Dim strFullFilename As String = filePath & "." & myImageFormat.ToString
 
-        bmpPanelType.Save(strFullFilename, myImageFormat)
+        ' Written through a file stream: the image library itself would take a path with '\'
+        ' separators as one file name.
+        Using fs As New IO.FileStream(strFullFilename, IO.FileMode.Create)
+            bmpPanelType.Save(fs, myImageFormat)
+        End Using
 
     End Sub
 

@@ -69,7 +69,7 @@ Partial Public Class frmPanelBuilder
                     ' Only 15 tiles (0 to 14) are scanned. Unplaced tiles keep their colour even
                     ' if it matches. ACADColor is recomputed with ButtonColor so the two stay
                     ' paired.
-                    If cTile.Item(x).Placed Then
+                    If cTile(x).Placed Then
                         If cTile(x).ButtonColor = cColor.PreviouseColor Then
                             cTile(x).ButtonColor = cColor.ColorToChangeTo
                             cTile(x).ACADColor = cColor.FindACAD_Color(cColor.ColorToChangeTo)
@@ -77,10 +77,10 @@ Partial Public Class frmPanelBuilder
                     End If
                 Next x
                 'change selected tile's color'
-                cTile.Item(IntcurrentTile).ButtonColor = cColor.ColorToChangeTo
+                cTile(IntcurrentTile).ButtonColor = cColor.ColorToChangeTo
                 ' The selected tile is always recoloured, even if its old colour did not match
                 ' PreviouseColor.
-                cTile.Item(IntcurrentTile).ACADColor = cColor.FindACAD_Color(cColor.ColorToChangeTo)
+                cTile(IntcurrentTile).ACADColor = cColor.FindACAD_Color(cColor.ColorToChangeTo)
 
             Else 'change status bar color'
                 picStatusBarColor.BackColor = cColor.ColorToChangeTo
@@ -109,7 +109,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuEditColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuEditColor.Click
-        EditTileColor(cTile.Item(IntcurrentTile).ButtonColor, True)
+        EditTileColor(cTile(IntcurrentTile).ButtonColor, True)
     End Sub
 
     Private Sub picStatusBarColor_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picStatusBarColor.Click
@@ -134,7 +134,7 @@ Partial Public Class frmPanelBuilder
         Select Case e.KeyCode
             ' Delete goes straight to the delete routine. Enter opens only when an item is
             ' selected.
-            Case Keys.Delete : cPB.DeletPanelTypeSelected(lstTypesList)
+            Case Keys.Delete : cPB.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
             Case Keys.Enter
                 If SelectedListIndex >= 0 Then OpenPanelTypeSelected()
         End Select
@@ -169,7 +169,7 @@ Partial Public Class frmPanelBuilder
         End If
 
         'Delete file
-        cPB.DeletPanelTypeSelected(lstTypesList)
+        cPB.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
 
         'file not in the list so delete the file that is being edited'
         If findFile = (strPanelTypeName & ".pty") Then
@@ -322,22 +322,22 @@ Partial Public Class frmPanelBuilder
         Dim index As Integer = CType(CType(sender, PictureBox).Tag, Integer)
 
         'Panel index always ZERO ONLY one panel can hold base'
-        cPanel.Item(0).Index = 0
+        cPanel(0).Index = 0
 
         'Hide all buttons 
         ClearAll()
 
         'Set Panel Height'
         Select Case index
-            Case 0 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
-            Case 1 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
-            Case 2 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
-            Case 3 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
-            Case 4 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
+            Case 0 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
+            Case 1 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
+            Case 2 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
+            Case 3 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
+            Case 4 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
         End Select
         'Set Panel Type' 
-        cPanel.Item(0).Type = cTALNEDORPanel.PanelTypes.Modular_Panel_Raceway 'set to be modular panel'
-        SetBaseFrameInfo(cPanel.Item(0).Type, False)
+        cPanel(0).Type = cTALNEDORPanel.PanelTypes.Modular_Panel_Raceway 'set to be modular panel'
+        SetBaseFrameInfo(cPanel(0).Type, False)
 
         'Set Type name'
         strPanelTypeName = lblTotalHeight.Text
@@ -366,22 +366,22 @@ Partial Public Class frmPanelBuilder
     Private Sub Ex_BaseFrame_MP_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_BaseFrame_MP_0.MouseDown, Ex_BaseFrame_MP_1.MouseDown, Ex_BaseFrame_MP_2.MouseDown, Ex_BaseFrame_MP_3.MouseDown, Ex_BaseFrame_MP_4.MouseDown
         Dim index As Integer = CType(CType(sender, PictureBox).Tag, Integer)
         'Panel index always ZERO ONLY one panel can hold base'
-        cPanel.Item(0).Index = 0
+        cPanel(0).Index = 0
 
         'Hide all buttons 
         ClearAll()
 
         'Set Panel Height'
         Select Case index
-            Case 0 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
-            Case 1 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
-            Case 2 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
-            Case 3 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
-            Case 4 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
+            Case 0 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
+            Case 1 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
+            Case 2 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
+            Case 3 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
+            Case 4 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
         End Select
         'Set Panel Type' 
-        cPanel.Item(0).Type = cTALNEDORPanel.PanelTypes.Modular_Panel 'set to be modular panel'
-        SetBaseFrameInfo(cPanel.Item(0).Type, False)
+        cPanel(0).Type = cTALNEDORPanel.PanelTypes.Modular_Panel 'set to be modular panel'
+        SetBaseFrameInfo(cPanel(0).Type, False)
 
         'Set Type name'
         strPanelTypeName = lblTotalHeight.Text
@@ -418,21 +418,21 @@ Partial Public Class frmPanelBuilder
         ClearAll()
 
         'Panel index always ZERO ONLY one panel can hold base'
-        cPanel.Item(0).Index = 0
+        cPanel(0).Index = 0
 
         'Set Panel Height'
         Select Case index
-            Case 0 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
-            Case 1 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
-            Case 2 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
-            Case 3 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
-            Case 4 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
+            Case 0 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
+            Case 1 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
+            Case 2 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
+            Case 3 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
+            Case 4 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
         End Select
 
         'Set Panel Type' 
-        cPanel.Item(0).Type = cTALNEDORPanel.PanelTypes.Super_Panel_Raceway
+        cPanel(0).Type = cTALNEDORPanel.PanelTypes.Super_Panel_Raceway
 
-        SetBaseFrameInfo(cPanel.Item(0).Type, False)
+        SetBaseFrameInfo(cPanel(0).Type, False)
 
         'Set Type name'
         strPanelTypeName = lblTotalHeight.Text
@@ -458,20 +458,20 @@ Partial Public Class frmPanelBuilder
         ClearAll()
 
         'Panel index always ZERO ONLY one panel can hold base'
-        cPanel.Item(0).Index = 0
+        cPanel(0).Index = 0
 
         'Set Panel Height'
         Select Case index
-            Case 0 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
-            Case 1 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
-            Case 2 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
-            Case 3 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
-            Case 4 : cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
+            Case 0 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_76
+            Case 1 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107
+            Case 2 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130
+            Case 3 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168
+            Case 4 : cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
         End Select
 
         'Set Panel Type' 
-        cPanel.Item(0).Type = cTALNEDORPanel.PanelTypes.Super_Panel
-        SetBaseFrameInfo(cPanel.Item(0).Type, False)
+        cPanel(0).Type = cTALNEDORPanel.PanelTypes.Super_Panel
+        SetBaseFrameInfo(cPanel(0).Type, False)
 
         'Set Type name'
         strPanelTypeName = lblTotalHeight.Text
@@ -487,7 +487,7 @@ Partial Public Class frmPanelBuilder
         runcatalog = False
     End Sub
 
-    Private Sub Ex_BaseFrame_S_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_BaseFrame_S0.MouseLeave, Ex_BaseFrame_S1.Leave, Ex_BaseFrame_S2.Leave, Ex_BaseFrame_S3.Leave, Ex_BaseFrame_S4.Leave, Ex_BaseFrame_SR0.MouseLeave, Ex_BaseFrame_SR1.MouseLeave, Ex_BaseFrame_SR2.MouseLeave, Ex_BaseFrame_SR3.MouseLeave, Ex_BaseFrame_SR4.MouseLeave
+    Private Sub Ex_BaseFrame_S_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_BaseFrame_S0.MouseLeave, Ex_BaseFrame_S1.MouseLeave, Ex_BaseFrame_S2.MouseLeave, Ex_BaseFrame_S3.MouseLeave, Ex_BaseFrame_S4.MouseLeave, Ex_BaseFrame_SR0.MouseLeave, Ex_BaseFrame_SR1.MouseLeave, Ex_BaseFrame_SR2.MouseLeave, Ex_BaseFrame_SR3.MouseLeave, Ex_BaseFrame_SR4.MouseLeave
         CType(sender, Control).Cursor = Cursors.Default
         Status_Text_Icon("", Nothing)
     End Sub
@@ -507,10 +507,10 @@ Partial Public Class frmPanelBuilder
         ClearAll()
 
         'Set Panel Height'
-        cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
+        cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206
         'Set Panel Type' 
-        cPanel.Item(0).Type = cTALNEDORPanel.PanelTypes.Door_Panel
-        SetBaseFrameInfo(cPanel.Item(0).Type, False)
+        cPanel(0).Type = cTALNEDORPanel.PanelTypes.Door_Panel
+        SetBaseFrameInfo(cPanel(0).Type, False)
 
         'Set Type name'
         strPanelTypeName = lblTotalHeight.Text
@@ -540,26 +540,26 @@ Partial Public Class frmPanelBuilder
 #End Region
 #End Region
 #Region "EX_AddFrame"
-    Private Sub Ex_AddFrame_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame0.MouseDown, Ex_AddFrame1.MouseDown, Ex_AddFrame2.MouseDown
+    Private Sub Ex_AddFrame_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame0.MouseDown, Ex_AddFrame1.MouseDown, Ex_AddFrame2.MouseDown, Ex_AddFrame3.MouseDown, Ex_AddFrame4.MouseDown, Ex_AddFrame5.MouseDown, Ex_AddFrame6.MouseDown
         ' Only act if the preceding MouseMove on this picture allowed stacking.
         If Stack_Ok Then
             Dim index As Integer = CType(CType(sender, PictureBox).Tag, Integer)
 
             Select Case index
-                Case 6 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_76, cTALNEDORPanel.PanelTypes.AddOn_TPM42)
-                Case 5 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_38, cTALNEDORPanel.PanelTypes.AddOn_TPM42)
-                Case 4 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_15, cTALNEDORPanel.PanelTypes.AddOn_TPM42)
-                Case 3 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_38, cTALNEDORPanel.PanelTypes.AddOn_LayIn)
-                Case 2 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_76, cTALNEDORPanel.PanelTypes.AddOn)
-                Case 1 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_38, cTALNEDORPanel.PanelTypes.AddOn)
-                Case 0 : cPanel.Item(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_15, cTALNEDORPanel.PanelTypes.AddOn)
+                Case 6 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_76, cTALNEDORPanel.PanelTypes.AddOn_TPM42)
+                Case 5 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_38, cTALNEDORPanel.PanelTypes.AddOn_TPM42)
+                Case 4 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_15, cTALNEDORPanel.PanelTypes.AddOn_TPM42)
+                Case 3 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_38, cTALNEDORPanel.PanelTypes.AddOn_LayIn)
+                Case 2 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_76, cTALNEDORPanel.PanelTypes.AddOn)
+                Case 1 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_38, cTALNEDORPanel.PanelTypes.AddOn)
+                Case 0 : cPanel(0).AddOn_Add(cTALNEDORPanel.PanelHeights.PH_15, cTALNEDORPanel.PanelTypes.AddOn)
             End Select
 
             ' After AddOn_Add, StackOnCount is used as the index of the new add-on. Item 0 is
             ' always the base.
-            cPanel.Item(CInt(cPanel.Item(0).StackOnCount)).Index = CInt(cPanel.Item(0).StackOnCount)
+            cPanel(CInt(cPanel(0).StackOnCount)).Index = CInt(cPanel(0).StackOnCount)
 
-            cPanel.Item(CInt(cPanel.Item(0).StackOnCount)).TFR = TFR_Value(cPanel.Item(CInt(cPanel.Item(0).StackOnCount)).Type)
+            cPanel(CInt(cPanel(0).StackOnCount)).TFR = TFR_Value(cPanel(CInt(cPanel(0).StackOnCount)).Type)
 
             AddOn_Added(index)
 
@@ -569,14 +569,14 @@ Partial Public Class frmPanelBuilder
 
             runcatalog = True
             'Catalog View'
-            CatalogView_Panel(cPanel.Item(0).StackOnCount, boolCatalogView, False)
+            CatalogView_Panel(cPanel(0).StackOnCount, boolCatalogView, False)
             ' runcatalog must be back to False before the Cancel check. Cancelling in catalog view
             ' removes the add-on just placed, so no half-configured add-on stays on the panel.
             runcatalog = False
 
             'Check if cancel was click for catalog view no need to run button click event
             If Cancel Then
-                AddOn_Remove(cPanel.Item(0).StackOnCount)
+                AddOn_Remove(cPanel(0).StackOnCount)
                 Cancel = False
             End If
 
@@ -585,17 +585,17 @@ Partial Public Class frmPanelBuilder
 
     Sub AddOn_Added(ByVal index As Integer)
         'set panel total height' 
-        SetPanelFrameHeights(CInt(cPanel.Item(0).StackOnCount), cPanel.Item(CInt(cPanel.Item(0).StackOnCount)).pHeight)
+        SetPanelFrameHeights(CInt(cPanel(0).StackOnCount), cPanel(CInt(cPanel(0).StackOnCount)).pHeight)
         'set ex frame picture, icons, and others'
-        SetExFrameImage(cPanel.Item(CInt(cPanel.Item(0).StackOnCount)).Type)
+        SetExFrameImage(cPanel(CInt(cPanel(0).StackOnCount)).Type)
         'set panel name'
         SetAddOnInfo(index)
         'part number'
-        SetListPanelPartnumber(CInt(cPanel.Item(0).StackOnCount), cPanel.Item(CInt(cPanel.Item(0).StackOnCount)).PartNumber)
+        SetListPanelPartnumber(CInt(cPanel(0).StackOnCount), cPanel(CInt(cPanel(0).StackOnCount)).PartNumber)
 
     End Sub
 
-    Private Sub Ex_AddFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_AddFrame0.MouseLeave, Ex_AddFrame1.MouseLeave, Ex_AddFrame2.MouseLeave
+    Private Sub Ex_AddFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_AddFrame0.MouseLeave, Ex_AddFrame1.MouseLeave, Ex_AddFrame2.MouseLeave, Ex_AddFrame3.MouseLeave, Ex_AddFrame4.MouseLeave, Ex_AddFrame5.MouseLeave, Ex_AddFrame6.MouseLeave
         Status_Text_Icon("", Nothing)
     End Sub
 
@@ -604,7 +604,7 @@ Partial Public Class frmPanelBuilder
     ''' therefore places an add-on only if the last hover over that picture passed every check.
     ''' Stack_Ok starts as True here, so it stays True while Wait is set.
     ''' </summary>
-    Private Sub Ex_AddFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame0.MouseMove, Ex_AddFrame1.MouseMove, Ex_AddFrame2.MouseMove
+    Private Sub Ex_AddFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_AddFrame0.MouseMove, Ex_AddFrame1.MouseMove, Ex_AddFrame2.MouseMove, Ex_AddFrame3.MouseMove, Ex_AddFrame4.MouseMove, Ex_AddFrame5.MouseMove, Ex_AddFrame6.MouseMove
         Dim msg As String = "", index As Integer, addOnheight As cTALNEDORPanel.PanelHeights
         index = CInt(CType(sender, PictureBox).Tag)
         Stack_Ok = True
@@ -613,16 +613,16 @@ Partial Public Class frmPanelBuilder
             ' The checks run in a fixed order and the first failure wins. First the add-on count
             ' must be under 3. Then no 15cm add-on may be stacked already, and the base may not be
             ' 107 or 206. Last, the new total must not pass 225.
-            If cPanel.Item(0).StackOnCount < 3 Then
+            If cPanel(0).StackOnCount < 3 Then
                 If bool6InchAdded = True Then             'if there is a 6 inch addon stacked on the panel'
                     Stack_Ok = False
                     CheckOkPlaceAddOn(sender, Stack_Ok, "No other Add-On can be placed above the 15cm Add-On.")
                 Else
-                    If cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107 Then
+                    If cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_107 Then
                         Stack_Ok = False
                         CheckOkPlaceAddOn(sender, Stack_Ok, "The 107cm high panel has a 15cm addon already attached, no other Add-On can be placed above the 15cm Add-On.")
                     Else
-                        If cPanel.Item(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206 Then
+                        If cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_206 Then
                             Stack_Ok = False
                             CheckOkPlaceAddOn(sender, Stack_Ok, "The max panel height is 206cm.")
                         Else
@@ -637,7 +637,7 @@ Partial Public Class frmPanelBuilder
                             ' The total is pHeightTotal plus the enum value of the add-on. For
                             ' example, a total of 200 plus 38 gives 238, which is over 225, so the
                             ' add-on is refused.
-                            If cPanel.Item(0).pHeightTotal + CInt(addOnheight) > 225 Then
+                            If cPanel(0).pHeightTotal + CInt(addOnheight) > 225 Then
                                 Stack_Ok = False
                                 CheckOkPlaceAddOn(sender, Stack_Ok, "The max panel height is 206cm.")
                             End If
@@ -707,7 +707,7 @@ Partial Public Class frmPanelBuilder
 
     Private Sub pnlDesign_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlDesign.MouseDown
         ' Right-click popups are attached only once a base or first add-on is visible.
-        If cPanel.Item(0).Visible = True Or cPanel.Item(1).Visible = True Then
+        If cPanel(0).Visible = True Or cPanel(1).Visible = True Then
             ShowTileProperties(False, 0)
             If e.Button = Windows.Forms.MouseButtons.Right Then
                 pnlDesign.ContextMenuStrip = mnuPopupPanel
@@ -735,7 +735,7 @@ Partial Public Class frmPanelBuilder
         Dim index As Integer, curText As String = cboTypes.Text
         cboTypes.Items.Clear()
         ' There are no suggestions until a base or a first add-on is shown.
-        If cPanel.Item(0).Visible = True Or cPanel.Item(1).Visible = True Then
+        If cPanel(0).Visible = True Or cPanel(1).Visible = True Then
             ' Suggestions are the height label plus one letter from A to Z (character codes 65 to
             ' 90). For example, a label of "168" gives "168A" to "168Z".
             For index = 65 To 90
@@ -771,9 +771,9 @@ Partial Public Class frmPanelBuilder
 #Region "Design PAGE 1 _ Top option"
     Private Sub lblDoorSwing_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblDoorSwing.MouseMove
         Dim strTipTxt As String = " - click to change door options."
-        If cPanel.Item(0).Type = cTALNEDORPanel.PanelTypes.Door_Panel Then
+        If cPanel(0).Type = cTALNEDORPanel.PanelTypes.Door_Panel Then
             ' The swing hint appears only for a door panel.
-            If cPanel.Item(0).DoorSwingRight Then strTipTxt = "Right Swing" & strTipTxt Else strTipTxt = "Left Swing" & strTipTxt
+            If cPanel(0).DoorSwingRight Then strTipTxt = "Right Swing" & strTipTxt Else strTipTxt = "Left Swing" & strTipTxt
             Status_Text_Icon(strTipTxt, Nothing)
         End If
     End Sub
@@ -793,7 +793,7 @@ Partial Public Class frmPanelBuilder
     End Sub
     Private Sub lblTopTrim_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblTopTrim.MouseMove
         Dim txt As String = "  - Right click to change top trim type; left click for more options."
-        Select Case cPanel.Item(0).TopTrim
+        Select Case cPanel(0).TopTrim
             Case cTALNEDORPanel.TopTrims.R : txt = "Top Trim, Standard." & txt
             ' For no top trim the whole text is replaced, so the click hint is not shown.
             Case cTALNEDORPanel.TopTrims.N : txt = "Top Trim, None."

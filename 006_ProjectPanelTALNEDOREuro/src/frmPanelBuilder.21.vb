@@ -215,7 +215,7 @@ Partial Public Class frmPanelBuilder
     ''' Ctrl counts only while a tile is captured, and it also stops panel dragging. Pressing any
     ''' other key clears Ctrl mode.
     ''' </summary>
-    Private Sub frmBuilder_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmBuilder_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.ControlKey And Captured = True Then
             CtrL_Down = True
             Dragging = False
@@ -227,7 +227,7 @@ Partial Public Class frmPanelBuilder
     ''' <summary>
     ''' Releasing any key ends Ctrl mode and blanks status fields 1 and 2.
     ''' </summary>
-    Private Sub frmBuilder_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmBuilder_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         CtrL_Down = False
         StatusBar.Items(2).Text = ""
         StatusBar.Items(1).Text = ""

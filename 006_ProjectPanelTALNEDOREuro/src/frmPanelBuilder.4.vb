@@ -143,11 +143,11 @@ Partial Public Class frmPanelBuilder
         End If
 
     End Sub
-    Private Sub frmPanelBuilder_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPanelBuilder_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Call PicturePanelType()
 
     End Sub
-    Private Sub frmPanelBuilder_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPanelBuilder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Set again on every activation, which keeps this window above others whenever it regains
         ' focus.
         TopMost = True

@@ -8,7 +8,7 @@ Imports System.Windows.Forms
 Partial Public Class frmPanelBuilder
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmPanelBuilder_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmPanelBuilder_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Wait = False
         strThe3DSym_Dir = cPB.The3DSym_Dir
         strTheProjectName = cPB.ThheProjectNam
@@ -149,7 +149,7 @@ Partial Public Class frmPanelBuilder
         End If
     End Function
 
-    Private Sub frmBuilder_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmBuilder_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Cancelling the close keeps the unsaved type on screen.
         If PromptForSaving() Then
@@ -189,7 +189,7 @@ Partial Public Class frmPanelBuilder
 
     End Sub
 
-    Private Sub frmBuilder_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmBuilder_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
 
         CloseBuilder()

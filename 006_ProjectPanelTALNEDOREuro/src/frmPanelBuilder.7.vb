@@ -77,13 +77,13 @@ Partial Public Class frmPanelBuilder
             End If
 
 
-            .TopTrimOption.PD = cPB.INI_Read("Panels", 0 & "_" & i & "_trPD", FilePath, "")
-            .TopTrimOption.PL = cPB.INI_Read("Panels", 0 & "_" & i & "_trPL", FilePath, "")
-            .TopTrimOption.WT = cPB.INI_Read("Panels", 0 & "_" & i & "_trWT", FilePath, "")
-            .TopTrimOption.PZ = cPB.INI_Read("Panels", 0 & "_" & i & "_trPZ", FilePath, "")
-            .TopTrimOption.IM = cPB.INI_Read("Panels", 0 & "_" & i & "_trIM", FilePath, "")
-            .TopTrimOption.CG = cPB.INI_Read("Panels", 0 & "_" & i & "_trCG", FilePath, "")
-            .TopTrimOption.VO = cPB.INI_Read("Panels", 0 & "_" & i & "_trVO", FilePath, "")
+            .TopTrimOption.PD = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trPD", FilePath, "")
+            .TopTrimOption.PL = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trPL", FilePath, "")
+            .TopTrimOption.WT = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trWT", FilePath, "")
+            .TopTrimOption.PZ = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trPZ", FilePath, "")
+            .TopTrimOption.IM = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trIM", FilePath, "")
+            .TopTrimOption.CG = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trCG", FilePath, "")
+            .TopTrimOption.VO = cPB.INI_Read("Panels", 0 & "_" & 0 & "_trVO", FilePath, "")
 
             If .TopTrimON_Counter > 0 Then
 

@@ -88,7 +88,7 @@ Partial Public Class frmPanelBuilder
     ''' </summary>
     Private Const TILEDRIFTALLOWANCE As Integer = 3
 
-    Private typeItem As cTypeStructure
+    Private typeItem As New cTypeStructure
     ''' <summary>
     ''' Dragging and m_Drag are separate flags, and both start False. Setting one does not change
     ''' the other.
@@ -144,51 +144,48 @@ Partial Public Class frmPanelBuilder
     Private bool_TAG1 As Boolean
 
     ' Control arrays replacing by collections of objects inserted into arrays
-    Dim Pages() As RadioButton
+    Dim Pages(12) As RadioButton
     ''' <summary>
-    ''' At class level a Dim field is Private. These arrays are declared without a size, so each is
-    ''' Nothing until assigned or ReDim'd. Indexing one before that throws NullReferenceException.
-    ''' If Tab_Page is filled by the 0 to 12 suffixes, it needs an upper bound of 12.
+    ''' At class level a Dim field is Private. Each array is sized for the controls SetControlArray
+    ''' puts in it: Tab_Page is filled by the 0 to 12 suffixes, so its upper bound is 12.
     ''' </summary>
-    Dim Tab_Page() As TabControl
+    Dim Tab_Page(12) As TabControl
     ''' <summary>
     ''' Outsidepanel and Insidepanel differ from the OutsidePanel_N and InsidePanel_N fields only by
     ''' case and the underscore suffix. VB names are not case-sensitive, so "Outsidepanel" and
     ''' "OutsidePanel" are the same identifier. Only the "_N" suffix keeps the array apart from the
     ''' single controls.
     ''' </summary>
-    Dim Outsidepanel() As Panel
-    Dim Insidepanel() As Panel
+    Dim Outsidepanel(4) As Panel
+    Dim Insidepanel(4) As Panel
     ''' <summary>
-    ''' outsidePic starts as Nothing, like the other arrays here. The outsidePic_0 to outsidePic_4
-    ''' fields are separate references and are not elements of this array until code puts them
-    ''' there.
+    ''' The outsidePic_0 to outsidePic_4 fields are separate references and are not elements of
+    ''' this array until code puts them there.
     ''' </summary>
-    Dim outsidePic() As PictureBox
-    Dim pnlLabel() As Panel
+    Dim outsidePic(4) As PictureBox
+    Dim pnlLabel(4) As Panel
     ''' <summary>
     ''' Ex_MPBaseFrame is an array field. It is distinct from the Ex_BaseFrame_MP_0 to
-    ''' Ex_BaseFrame_MP_4 picture boxes and starts as Nothing.
+    ''' Ex_BaseFrame_MP_4 picture boxes.
     ''' </summary>
-    Dim Ex_MPBaseFrame() As PictureBox
+    Dim Ex_MPBaseFrame(4) As PictureBox
     ''' <summary>
     ''' Ex_AddFrame is an array with the same base name as the Ex_AddFrame0 to Ex_AddFrame6 fields.
     ''' The digit suffix is what keeps each single field from colliding with the array.
     ''' </summary>
-    Dim Ex_AddFrame() As PictureBox
-    Dim lblpanelout() As Label
+    Dim Ex_AddFrame(6) As PictureBox
+    Dim lblpanelout(4) As Label
     ''' <summary>
-    ''' lblAddOnNumber also shares its base name with lblAddOnNumber0 to lblAddOnNumber6. It is
-    ''' Nothing until filled.
+    ''' lblAddOnNumber also shares its base name with lblAddOnNumber0 to lblAddOnNumber6.
     ''' </summary>
-    Dim lblAddOnNumber() As Label
+    Dim lblAddOnNumber(6) As Label
 
     ' Tips for all images
     ' Methode to avoid array creation for imaging tooltip
-    Private Text_Note() As String
+    Private Text_Note(2) As String
 
     ' Control arrays replacing when declaring them by an array
-    Dim PanelOptions() As PictureBox
+    Dim PanelOptions(2) As PictureBox
 
     Dim boolReplaceExistFile As Boolean    'declare new variable
     ''' <summary>
@@ -224,17 +221,16 @@ Partial Public Class frmPanelBuilder
     Dim Captured_Index As Integer
     ''' <summary>
     ''' intTileInside and intTileOutside are both Short arrays. In VB the parentheses on each name
-    ''' make it an array, and the shared As clause gives both the element type Short. Both are
-    ''' Nothing until ReDim'd.
+    ''' make it an array, and the shared As clause gives both the element type Short. The per-level
+    ''' arrays reach level 8, the top of a PH_206 panel with three add-ons.
     ''' </summary>
-    Dim intTileInside(), intTileOutside() As Short
+    Dim intTileInside(8), intTileOutside(8) As Short
     ''' <summary>
-    ''' boolFoundInside and boolFoundOutside are both Boolean arrays, and both are Nothing until
-    ''' ReDim'd. After ReDim every element is False.
+    ''' boolFoundInside and boolFoundOutside are both Boolean arrays; every element starts False.
     ''' </summary>
-    Dim boolFoundInside(), boolFoundOutside() As Boolean
+    Dim boolFoundInside(8), boolFoundOutside(8) As Boolean
     ' Boolean variable used to check if there is a Tile on each rail level
-    Dim TileOn_InsideLevel(), TileOn_OutsideLevel() As Boolean
+    Dim TileOn_InsideLevel(8), TileOn_OutsideLevel(8) As Boolean
     'declare new variable
     Dim FileOpened As Boolean
     ''' <summary>

@@ -27,7 +27,7 @@ Partial Public Class frmPanelBuilder
 
         Try
             'first, if the Report/Replace checkbox is checked, strip any exist sif files regarded to current panel
-            If boolReplaceExistFile Then
+            If ReplaceExistingFile Then
                 ' All matching files are deleted before any is written. If a later write throws,
                 ' widths not yet reached are left with no file at all.
                 For b = 40 To 150 Step 10
@@ -209,7 +209,7 @@ Partial Public Class frmPanelBuilder
                         PrintLine(FileNumber, "MC=" & CatalogCode)
                         PrintLine(FileNumber, "QT=" & 1)
                         PrintLine(FileNumber, "T3=Raceway")
-                        PrintLine(FileNumber, "GC=" & strTag2)
+                        PrintLine(FileNumber, "GC=" & strsifTag2)
                         PrintLine(FileNumber, "T1=" & strTag1)
                     End If
 
