@@ -183,7 +183,11 @@ Public Class frmProjectBuilt
         'Show the proper type bitmap
         If Dir(strFileLocation, FileAttribute.Normal) <> "" Then
             ' A Bitmap built from a path holds the file open until that Bitmap is disposed.
-            bmpPanelType = New Bitmap(strFileLocation)
+            ' Read through a file stream: the image library itself would take a path with '\'
+            ' separators as one file name.
+            Using fs As New IO.FileStream(strFileLocation, IO.FileMode.Open, IO.FileAccess.Read)
+                bmpPanelType = New Bitmap(Image.FromStream(fs))
+            End Using
         Else
             bmpPanelType = Nothing
         End If
@@ -323,7 +327,8 @@ Public Class frmProjectBuilt
             .Description = Desc
             .SelectedPath = SelectPath
             fbResult = FolderBrowser.ShowDialog()
-            If fbResult = DialogResult.OK Then Return .SelectedPath
+            ' The callers split the path at "\", so it comes back with that separator.
+            If fbResult = DialogResult.OK Then Return .SelectedPath.Replace(IO.Path.DirectorySeparatorChar, "\"c)
         End With
         Return ""
     End Function
@@ -406,8 +411,19 @@ Public Class frmProjectBuilt
         Me.Close()
 
         bStart = False
+        ' The designer is 005's and works on 005's globals, so the chosen project is handed over.
+        ObtaTec.mDeclare.strTheProjectName = strTheProjectName
+        ObtaTec.mDeclare.strTheProjectPath = strTheProjectPath
+        ObtaTec.mDeclare.strThe3DSym_Dir = strThe3DSym_Dir
+        ObtaTec.mDeclare.strTheSIFFiles_Dir = strTheSIFFiles_Dir
+        ObtaTec.mDeclare.strPathINI = strPathINI
+        ObtaTec.mDeclare.cColor = cColor
         Dim MyForm As New frmPanelBuilder()
+        MyForm.PlugIn = True
         MyForm.ShowDialog()
+        ' Back to the plug-in's project manager, where Place writes the host's file.
+        Dim frmBack As New frmProjectBuilt
+        frmBack.ShowDialog()
     End Sub
 
 #End Region

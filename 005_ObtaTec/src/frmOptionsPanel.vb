@@ -17,58 +17,56 @@ Public Class frmOptionsPanel
 
         '  Save options
         '  ------------
-        With mDeclare
             ' The handle is written only for door panels; if no handle option is checked,
             ' DoorHandle keeps its previous value.
-            If .cPanel(0).Type = cGaldaLinPanel.PanelTypes.Door_Panel Then
+            If mDeclare.cPanel(0).Type = cGaldaLinPanel.PanelTypes.Door_Panel Then
                 If optBall.Checked Then
-                    .cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.Ball
+                    mDeclare.cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.Ball
                 ElseIf optLeverDeadbolt.Checked Then
-                    .cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.Lever_Deadbolt
+                    mDeclare.cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.Lever_Deadbolt
                 ElseIf optLeverNoLock.Checked Then
-                    .cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.Lever_NoLock
+                    mDeclare.cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.Lever_NoLock
                 ElseIf optNo.Checked Then
-                    .cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.None
+                    mDeclare.cPanel(0).DoorHandle = cGaldaLinPanel.DoorHandles.None
                 End If
             End If
 
             If optStandard.Checked Then
-                .cPanel(0).TopTrim = cGaldaLinPanel.TopTrims.T
+                mDeclare.cPanel(0).TopTrim = cGaldaLinPanel.TopTrims.T
             Else
-                .cPanel(0).TopTrim = cGaldaLinPanel.TopTrims.N
+                mDeclare.cPanel(0).TopTrim = cGaldaLinPanel.TopTrims.N
             End If
 
             ' Swing is written for every panel type, but Load does not restore it, so it saves as
             ' left unless Right is picked.
             If optRight.Checked Then
-                .cPanel(0).DoorSwingRight = True
+                mDeclare.cPanel(0).DoorSwingRight = True
             Else
-                .cPanel(0).DoorSwingRight = False
+                mDeclare.cPanel(0).DoorSwingRight = False
             End If
 
             ' Standard panels never get a raceway cover, whatever the hidden option shows.
-            If .cPanel(0).Type = cGaldaLinPanel.PanelTypes.Standard_Panel Then
-                .cPanel(0).RacewayCover = False
+            If mDeclare.cPanel(0).Type = cGaldaLinPanel.PanelTypes.Standard_Panel Then
+                mDeclare.cPanel(0).RacewayCover = False
             Else
-                .cPanel(0).RacewayCover = optRacewayCover.Checked
+                mDeclare.cPanel(0).RacewayCover = optRacewayCover.Checked
             End If
 
             If chkDisplayWindow.CheckState = CheckState.Checked Then
-                .ShowOptionWindow = True
+                mDeclare.ShowOptionWindow = True
             Else
-                .ShowOptionWindow = False
+                mDeclare.ShowOptionWindow = False
             End If
 
             ' Any choice other than ESR or SIS is saved as EOS, matching the fallback in Load.
             If optESR.Checked Then
-                .CatalogCode = "ESR"
+                mDeclare.CatalogCode = "ESR"
             ElseIf optSIS.Checked Then
-                .CatalogCode = "SIS"
+                mDeclare.CatalogCode = "SIS"
             Else
-                .CatalogCode = "EOS"
+                mDeclare.CatalogCode = "EOS"
             End If
 
-        End With
 
         ' OK must be set before Close, because FormClosing reads it to set mDeclare.Cancel.
         OK = True

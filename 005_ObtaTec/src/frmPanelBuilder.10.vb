@@ -22,7 +22,7 @@ Partial Public Class frmPanelBuilder
         Try
             ' Deletes the files for all 12 widths first, so a width that no longer passes WidthOK
             ' does not leave an old file behind.
-            If boolReplaceExistFile Then
+            If ReplaceExistingFile Then
                 For iWidth = 40 To 150 Step 10
                     If Dir(FilePath & "\" & CStr(iWidth) & mDeclare.strPanelTypeName & ".sif") <> "" Then
                         Kill(FilePath & "\" & CStr(iWidth) & mDeclare.strPanelTypeName & ".sif")

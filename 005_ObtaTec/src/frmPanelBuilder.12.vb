@@ -37,7 +37,11 @@ Partial Public Class frmPanelBuilder
         ' The extension comes from the format name, so "C:\Proj\T1" is saved as "C:\Proj\T1.Jpeg"
         ' in JPEG format.
         Dim pnlPic As String = (filePath & "." & imageFmt.ToString())
-        bmpPanelType.Save(pnlPic, imageFmt)
+        ' Written through a file stream: the image library itself would take a path with '\'
+        ' separators as one file name.
+        Using fs As New IO.FileStream(pnlPic, IO.FileMode.Create)
+            bmpPanelType.Save(fs, imageFmt)
+        End Using
 
     End Sub
 

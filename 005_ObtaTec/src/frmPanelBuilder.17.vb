@@ -389,7 +389,7 @@ Partial Public Class frmPanelBuilder
 
     Private Sub lstTypesList_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstTypesList.KeyDown
         Select Case e.KeyCode
-            Case Keys.Delete : cPB.DeletPanelTypeSelected(lstTypesList)
+            Case Keys.Delete : cPB.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
             ' Enter opens a type only when an item is selected. Double-click calls
             ' OpenPanelTypeSelected without this check.
             Case Keys.Enter : If SelectedListIndex >= 0 Then OpenPanelTypeSelected()
@@ -551,13 +551,12 @@ Partial Public Class frmPanelBuilder
         Call Status_Text_Icon("Click to select a base frame.", Nothing)
 	End Sub
 	
-	Private Sub Ex_BaseFrame_S_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_BaseFrame_S_3.MouseDown, Ex_BaseFrame_S_4.MouseDown, Ex_BaseFrame_S_5.MouseDown, Ex_BaseFrame_S_6.MouseDown
+	Private Sub Ex_BaseFrame_S_0_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_BaseFrame_S_0.MouseDown, Ex_BaseFrame_S_1.MouseDown, Ex_BaseFrame_S_2.MouseDown, Ex_BaseFrame_S_3.MouseDown, Ex_BaseFrame_S_4.MouseDown, Ex_BaseFrame_S_5.MouseDown, Ex_BaseFrame_S_6.MouseDown
         Dim BaseFrameNo As Integer
 		
         BaseFrameNo = ConvertStrToInt(CType(sender, System.Windows.Forms.PictureBox).Tag.ToString)
         Call ClearFrame()
-        ' Only frames with Tags 3 to 6 are wired to this handler, although all seven heights are
-        ' listed.
+        ' Tags 0 to 6 map to heights 91 to 206.
         Select Case BaseFrameNo
             Case Is = 0 : cPanel(0).pHeight = cGaldaLinPanel.PanelHeights.PH_91
             Case Is = 1 : cPanel(0).pHeight = cGaldaLinPanel.PanelHeights.PH_107
@@ -571,12 +570,12 @@ Partial Public Class frmPanelBuilder
         Call SetBaseFrameInfo(cPanel(0).Type, True)
 	End Sub
 	
-    Private Sub Ex_BaseFrame_S_0_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_BaseFrame_S_3.MouseLeave, Ex_BaseFrame_S_4.MouseLeave, Ex_BaseFrame_S_5.MouseLeave, Ex_BaseFrame_S_6.MouseLeave
+    Private Sub Ex_BaseFrame_S_0_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_BaseFrame_S_0.MouseLeave, Ex_BaseFrame_S_1.MouseLeave, Ex_BaseFrame_S_2.MouseLeave, Ex_BaseFrame_S_3.MouseLeave, Ex_BaseFrame_S_4.MouseLeave, Ex_BaseFrame_S_5.MouseLeave, Ex_BaseFrame_S_6.MouseLeave
         CType(sender, System.Windows.Forms.Control).Cursor = System.Windows.Forms.Cursors.Default
         Call Status_Text_Icon("", Nothing)
     End Sub
 
-	Private Sub Ex_BaseFrame_S_0_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_BaseFrame_S_3.MouseMove, Ex_BaseFrame_S_4.MouseMove, Ex_BaseFrame_S_5.MouseMove, Ex_BaseFrame_S_6.MouseMove
+	Private Sub Ex_BaseFrame_S_0_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_BaseFrame_S_0.MouseMove, Ex_BaseFrame_S_1.MouseMove, Ex_BaseFrame_S_2.MouseMove, Ex_BaseFrame_S_3.MouseMove, Ex_BaseFrame_S_4.MouseMove, Ex_BaseFrame_S_5.MouseMove, Ex_BaseFrame_S_6.MouseMove
         CType(sender, System.Windows.Forms.Control).Cursor = System.Windows.Forms.Cursors.Hand
         Call Status_Text_Icon("Click to select a base frame.", Nothing)
 	End Sub

@@ -50,7 +50,7 @@ Partial Public Class frmPanelBuilder
                     Next
                 End If
 
-                cPB.DeletPanelTypeSelected(lstTypesList)
+                cPB.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
                 ' The name captured before the delete decides whether the open type went with it;
                 ' if so the editor is emptied and typeChanged reset.
                 If strSelected = strPanelTypeName & ".pty" Then

@@ -26,7 +26,7 @@ Partial Public Class frmPanelBuilder
         Dim idx As Integer
 
         Try
-            If boolReplaceExistFile Then
+            If ReplaceExistingFile Then
                 ' In replace mode, every width's old file is deleted, including widths WidthOK now
                 ' rejects, so no stale file for a dropped width remains. The later loop only
                 ' deletes files for accepted widths.

@@ -838,7 +838,7 @@ Partial Class frmPanelBuilder
         Me.btnOpenPanelType.ImageTransparentColor = System.Drawing.Color.White
         Me.btnOpenPanelType.Name = "btnOpenPanelType"
         Me.btnOpenPanelType.Size = New System.Drawing.Size(23, 22)
-        Me.btnOpenPanelType.Tag = "OPen"
+        Me.btnOpenPanelType.Tag = "Open"
         Me.btnOpenPanelType.ToolTipText = "Open selected panel type"
         '
         'btnPreviewPanelType

@@ -1,0 +1,285 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports ObtaTec
+
+''' <summary>
+''' 005_ObtaTec and 003_DorleFen (Selrilia GARDAVAN Euro T/O/S): the exe's start (StartApp in DEMO
+''' MODE behind the licence check, the project manager's Design, the globals Main copies), one job
+''' a test through the designer's own handlers, and the plug-in as a host launches it. Modal
+''' windows are answered by a WinForms timer that runs inside their modal loop.
+''' </summary>
+<Collection("PanelBuilderLib")>
+Public Class SelriliaTests
+
+    Private Shared started As Boolean
+    Private Shared root As String = Path.Combine(Path.GetTempPath(), "selrilia" & Process.GetCurrentProcess().Id)
+
+    ''' <summary>Runs call_ while a timer hands each visible form to answer until it says done.</summary>
+    Private Shared Sub Answering(ByVal answer As Func(Of Form, Boolean), ByVal call_ As Action)
+        Dim t As New Timer With {.Interval = 150}
+        Dim ticks As Integer
+        AddHandler t.Tick, Sub()
+                               ticks += 1
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                                   If answer(f) Then Exit For
+                               Next
+                               ' A window nothing answers would hang the run.
+                               If ticks > 400 Then Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(x) x.Close())
+                           End Sub
+        t.Start()
+        Try
+            call_()
+        Finally
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Click(ByVal f As Form, ByVal button As String) As Boolean
+        Dim b As Control = f.Controls.Find(button, True).FirstOrDefault()
+        If b Is Nothing Then b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
+        If b Is Nothing Then Return False
+        CType(b, Button).PerformClick()
+        Return True
+    End Function
+
+    ''' <summary>Raises a control's mouse event the way the mouse does.</summary>
+    Private Shared Sub Fire(ByVal c As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    Private Shared Function CallPrivate(ByVal f As Object, ByVal name As String, ParamArray args As Object()) As Object
+        Return f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
+    End Function
+
+    Private Shared Function MakeProject() As String
+        Dim prj As String = Path.Combine(root, "Job" & Guid.NewGuid.ToString("N").Substring(0, 6) & ".prj")
+        For Each d As String In {"3DSYM", "DRAWINGS", "SIFFILES"}
+            Directory.CreateDirectory(Path.Combine(prj, d))
+        Next
+        Return prj
+    End Function
+
+    ''' <summary>mMain.Main's start: StartApp without AutoCAD; the licence stand-in refuses.</summary>
+    Private Shared Sub Start()
+        If started Then Return
+        started = True
+        Directory.CreateDirectory(Path.GetDirectoryName(cPB.iniPath("PPTOSTest").Replace("\", "/")))
+        Dim demo As Boolean
+        Answering(Function(f)
+                      If f.Text <> "  ProjectPanelBuilder - DEMO MODE" Then Return False
+                      demo = True
+                      Return Click(f, "OK")
+                  End Function,
+                  Sub() Assert.True(cPB.StartApp(False, True, root, "ObtaTec", New Bitmap(20, 20), planSymbol2D, planName2D,
+                                                 SystemIcons.Application, 425, "PPTOSTest", CatalogCode, STITLE)))
+        Assert.True(demo)
+    End Sub
+
+    ''' <summary>The project manager on prj answered with Design, Main's copies, the designer shown.</summary>
+    Private Shared Function OpenDesigner(ByVal prj As String, Optional ByVal catalogView As Boolean = False) As frmPanelBuilder
+        Start()
+        cPB.INI_Write("PPTOSTest", "Project Path", prj, cPB.PathINI)
+        cPB.INI_Write("PPTOSTest", "Project Name", Path.GetFileName(prj), cPB.PathINI)
+        Answering(Function(f) f.Name = "frmProjectBuilt" AndAlso Click(f, "cmdDesign"), Sub() cPB.ShowProjectBuilt())
+        strThe3DSym_Dir = cPB.The3DSym_Dir
+        strTheProjectName = cPB.ThheProjectNam
+        strTheProjectPath = cPB.TheProjectPath
+        strPathINI = cPB.PathINI
+        strTheSIFFiles_Dir = cPB.TheSIFFiles_Dir
+        cPB.INI_Write("Options", "Catalog View", CStr(catalogView), strPathINI)
+        ShowOptionWindow = False
+        cPB.CurrentSelectedType = ""
+        Dim builder As New frmPanelBuilder
+        builder.Show()
+        Application.DoEvents()
+        Return builder
+    End Function
+
+    ''' <summary>Closes a designer without its prompt; the project manager it returns to is closed.</summary>
+    Private Shared Sub Done(ByVal f As frmPanelBuilder)
+        typeChanged = False
+        Answering(Function(m)
+                      If m.Name <> "frmProjectBuilt" Then Return False
+                      Type.GetType("PanelBuilderLib.mDeclare, PanelBuilderLib").GetField("Design").SetValue(Nothing, False)
+                      m.Close()
+                      Return True
+                  End Function, Sub() f.Close())
+    End Sub
+
+    Private Shared Sub Pick(ByVal picture As Control)
+        Fire(picture, "OnMouseMove")
+        Fire(picture, "OnMouseDown")
+    End Sub
+
+    ''' <summary>Drags a catalogue element with its top left onto a level of the outside face.</summary>
+    Private Shared Function Drop(ByVal f As frmPanelBuilder, ByVal palette As Control, ByVal level As Integer) As Integer
+        Fire(palette, "OnMouseDown")
+        Dim i As Integer = IntcurrentTile
+        cTile(i).Location = New Point(outsidePanelLeft, level)
+        Fire(palette, "OnMouseMove")
+        Fire(palette, "OnMouseUp")
+        Return i
+    End Function
+
+    <Fact>
+    Public Sub Start_DesignerOpensOnTheProject_InDemoMode()
+        Dim prj As String = MakeProject()
+        File.WriteAllText(Path.Combine(prj, "Old.pty"), "")
+        Dim f As frmPanelBuilder = OpenDesigner(prj)
+        Try
+            Assert.Equal({"Old.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
+            Assert.Equal(15, f.Controls.OfType(Of GaldaLinPAD)().Count())
+            Assert.False(f.mnuSave.Enabled)
+            CallPrivate(f, "Timer_Tick", f, EventArgs.Empty)
+            Assert.EndsWith("- DEMO MODE", f.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BaseFrame_SetsHeightTypeAndPartNumber_AndReadsItsCatalogueOptions()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), True)
+        Try
+            Pick(f.Ex_BaseFrame_S_1)
+            Assert.Equal(cGaldaLinPanel.PanelHeights.PH_107, cPanel(0).pHeight)
+            Assert.Equal(cGaldaLinPanel.PanelTypes.Standard_Panel, cPanel(0).Type)
+            Assert.Equal("107", strPanelTypeName)
+            Assert.Equal("MPS11xx", cPanel(0).PartNumber)
+            Assert.Equal("236.00", cPanel(0).sifData.PL)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AddOns_StackOnTheBase_AndRemoveTopTakesTheLastOff()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Try
+            Pick(f.Ex_BaseFrame_P_2)
+            Pick(f.Ex_AddFrame_1)
+            Pick(f.Ex_AddFrame_4)
+            Assert.Equal(2, CInt(cPanel(0).StackOnCount))
+            Assert.Equal(cGaldaLinPanel.PanelTypes.Cable_LayIn, cPanel(2).Type)
+            Assert.Equal("176", f.lblTotalHeight.Text)
+            f.mnuRemoveTop.PerformClick()
+            Assert.Equal(1, CInt(cPanel(0).StackOnCount))
+            Assert.Equal("168", f.lblTotalHeight.Text)
+            Assert.Equal("1", f.lblAddOnNumber1.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Element_FillsTheFrameAboveTheBase_OnlyInTheHeightThatFrameTakes()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), True)
+        Try
+            Pick(f.Ex_BaseFrame_S_1)
+            ' A 107 standard frame takes a 30 element between its 66 base and its top.
+            Dim wrong As Integer = Drop(f, f.Ex_Acoustic5, Tile_Level2 + 2)
+            Assert.False(cTile(wrong).Placed)
+            Dim i As Integer = Drop(f, f.Ex_Acoustic3, Tile_Level2 + 2)
+            Assert.True(cTile(i).Placed)
+            Assert.Equal(2, CInt(cTile(i).Level))
+            Assert.Equal(Tile_Level2, cTile(i).Top)
+            Assert.Equal("MPAA03xx", cTile(i).PartNumber)
+            Assert.Equal("124.00", cTile(i).sifData.PL)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    ''' <summary>The type with a 30 element that Save writes; the test's designer stays open.</summary>
+    Private Shared Function SavedType(ByVal prj As String) As frmPanelBuilder
+        Dim f As frmPanelBuilder = OpenDesigner(prj, True)
+        Pick(f.Ex_BaseFrame_S_1)
+        Drop(f, f.Ex_Acoustic3, Tile_Level2 + 2)
+        ' In DEMO MODE the Save menu is off; the toolbar's Save is not (its ToolStrip's ItemClicked).
+        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.btSave.Owner, {New ToolStripItemClickedEventArgs(f.btSave)})
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Save_WritesTypeSifTypAndMsb_ForEachWidthThePanelIsMadeIn()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = SavedType(prj)
+        Try
+            Dim sif As String() = File.ReadAllLines(Path.Combine(prj, "SIFFILES", "90107.sif"))
+            Assert.Contains("PN=MPS1109", sif)
+            Assert.Contains("PN=MPAA0309", sif)
+            Assert.False(File.Exists(Path.Combine(prj, "SIFFILES", "50107.sif")))
+            Assert.True(File.Exists(Path.Combine(prj, "SIFFILES", "90107.typ")))
+            Assert.True(File.Exists(Path.Combine(prj, "SIFFILES", "107.Jpeg")))
+            Dim msb As String() = File.ReadAllLines(Path.Combine(prj, "3DSYM", "107.msb"))
+            Assert.Contains("NumSym=16", msb)
+            Assert.Contains("SN=-GARDAVAN09P_", msb)
+            Assert.Contains("SN=-10790PS3", msb)
+            Assert.Contains("Total Height=107", File.ReadAllLines(Path.Combine(prj, "107.pty")))
+            Assert.Equal({"107.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Close_AsksToSave_ThenReturnsToTheProjectManager()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Pick(f.Ex_BaseFrame_S_3)
+        Dim asked, managerShown As Boolean
+        Answering(Function(d)
+                      If d.Text = STITLE AndAlso d IsNot f AndAlso Not asked Then
+                          asked = True
+                          Return Click(d, "No")
+                      ElseIf d.Name = "frmProjectBuilt" Then
+                          managerShown = True
+                          Type.GetType("PanelBuilderLib.mDeclare, PanelBuilderLib").GetField("Design").SetValue(Nothing, False)
+                          d.Close()
+                          Return True
+                      End If
+                      Return False
+                  End Function, Sub() f.mnuClose.PerformClick())
+        Assert.True(asked)
+        Assert.True(managerShown)
+        Assert.False(typeChanged)
+    End Sub
+
+    ''' <summary>The plug-in as a host starts it: its project manager on prj, answered by act.</summary>
+    Private Shared Function Launch(ByVal prj As String, ByVal act As Func(Of Form, Boolean)) As String
+        Environment.SetEnvironmentVariable("Windir", root)
+        Dim ini As String = root & "\PPTOS.ini"
+        cPB.INI_Write("PPTOS", "Project Path", prj, ini)
+        cPB.INI_Write("PPTOS", "Project Name", Path.GetFileName(prj), ini)
+        Dim tmp As String = Path.Combine(root, Guid.NewGuid.ToString("N") & ".SIF")
+        File.WriteAllText(tmp, "")
+        Dim host As Object = CreateObject("DorleFen.Class1")
+        Answering(Function(f) f.GetType() Is GetType(DorleFen.frmProjectBuilt) AndAlso act(f), Sub() Assert.True(host.LaunchPanelBuilder(tmp)))
+        Return tmp
+    End Function
+
+    <Fact>
+    Public Sub PlugIn_PlaceWritesTheChosenTypeIntoTheHostsFile()
+        Dim prj As String = MakeProject()
+        Done(SavedType(prj))
+        Dim placed As Boolean
+        Dim tmp As String = Launch(prj, Function(f)
+                                            If placed Then Return False
+                                            placed = True
+                                            ' A click on the type selects it, then its MouseDown lists the widths.
+                                            Dim types As ListBox = CType(f.Controls.Find("lstTypesBuilt", True)(0), ListBox)
+                                            types.SelectedIndex = 0
+                                            Fire(types, "OnMouseDown")
+                                            CType(f.Controls.Find("lstTypeWidths", True)(0), ListBox).SelectedItem = "90"
+                                            Return Click(f, "cmdPlace")
+                                        End Function)
+        Assert.Equal({"PN=MPS1109", "MC=EOS", "TK=" & prj & "\SIFFILES\90107.typ", "EC=TEK", "ON=FA", "XX=END"}, File.ReadAllLines(tmp))
+    End Sub
+
+    <Fact>
+    Public Sub PlugIn_CloseWithoutPlace_DeletesTheHostsFile()
+        Dim tmp As String = Launch(MakeProject(), Function(f) Click(f, "cmdClose"))
+        Assert.False(File.Exists(tmp))
+    End Sub
+
+End Class
