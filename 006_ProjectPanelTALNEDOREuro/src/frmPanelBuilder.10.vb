@@ -359,10 +359,10 @@ Partial Public Class frmPanelBuilder
 
                 If .ShowDialog = DialogResult.OK Then
 
-                    ' Takes the text after the last backslash and drops the last four characters,
+                    ' Takes the text after the last path separator and drops the last four characters,
                     ' which assumes a four-character extension such as ".pty"; "Types\60ABC.pty"
                     ' becomes "60ABC".
-                    y = InStrRev(.FileName, "\")
+                    y = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
                     mDeclare.strPanelTypeName = .FileName.Substring(y)
                     mDeclare.strPanelTypeName = mDeclare.strPanelTypeName.Substring(0, mDeclare.strPanelTypeName.Length - 4)
                     Me.cboTypes.Text = mDeclare.strPanelTypeName

@@ -286,13 +286,13 @@ Partial Public Class frmPanelBuilder
                             ' only used to check that the file could be opened, and it is closed
                             ' below on both the success and failure paths.
                             If Load_PTY(fd.FileName) Then
-                                PositionBegin = InStrRev(fd.FileName, "\")
-                                ' PositionBegin is the 1-based position of the last "\". Used as a
+                                PositionBegin = InStrRev(fd.FileName, IO.Path.DirectorySeparatorChar)
+                                ' PositionBegin is the 1-based position of the last path separator. Used as a
                                 ' 0-based index, it points at the first character of the file
                                 ' name. Subtracting 4 more drops ".pty", so this assumes the path
                                 ' ends with those four characters. For example, "C:\p\Wall.pty"
                                 ' has length 13 and the last "\" at position 5, so ToCharArray(5,
-                                ' 13 - 5 - 4 = 4) gives "Wall". A path with no "\" leaves
+                                ' 13 - 5 - 4 = 4) gives "Wall". A path with no separator leaves
                                 ' strPanelTypeName unchanged.
                                 If PositionBegin Then strPanelTypeName = New String(CType(fd.FileName.ToCharArray(PositionBegin, fd.FileName.Length - PositionBegin - 4), Char()))
 

@@ -437,4 +437,141 @@ Public Class TalnedorTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TilePopUp_EditColor_TileToDefault_CtrlClickInsert_AndDelete()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), False)
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_1)
+            Dim i As Integer = DropTile(f, f.Ex_Acoustic1)
+            IntcurrentTile = CShort(i)
+            Answering({Shown("frmColorPicker", Sub(d)
+                                                   Fire(Ctl(Of TextBox)(d, "txtColor_2"), "OnClick")
+                                                   Ctl(Of Button)(d, "btnOk").PerformClick()
+                                               End Sub)},
+                      Sub() f.mnuEditColor.PerformClick())
+            Assert.Equal(ColorColor(2).ToArgb(), cTile(i).ButtonColor.ToArgb())
+            Assert.Equal(ColorColor(2).ToArgb(), cTile(i).BackColor.ToArgb())
+            f.mnuTileToDefault.PerformClick()
+            Assert.Equal(f.picStatusBarColor.BackColor, cTile(i).ButtonColor)
+            ' Insert Element captures the tile; Ctrl and a click one level up place a copy there.
+            f.mnuInsertTile.PerformClick()
+            CallPrivate(f, "frmBuilder_KeyDown", f, New KeyEventArgs(Keys.ControlKey))
+            Fire(f.OutsidePanel_0, "OnMouseMove", 5, Tile_Level2 + 1 - f.OutsidePanel_0.Top - Field(Of Integer)(f, "panelTop"))
+            Fire(f.OutsidePanel_0, "OnMouseDown")
+            Dim copy As TSTPAD = cTile.Single(Function(t) t.Placed AndAlso t IsNot cTile(i))
+            Assert.Equal(2, CInt(copy.Level))
+            Assert.Equal("MTHA04xx", copy.PartNumber)
+            IntcurrentTile = CShort(i)
+            f.mnuDeleteTile.PerformClick()
+            Assert.False(cTile(i).Placed)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PanelPopUp_TopTrimOptions_MatchInsideToOutside_AndClearAll()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), False)
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_1)
+            DropTile(f, f.Ex_Acoustic1)
+            Answering({Shown("frmOptionsPanel", Sub(d)
+                                                    Ctl(Of RadioButton)(d, "optRadius").Checked = True
+                                                    Ctl(Of Button)(d, "btnOK").PerformClick()
+                                                End Sub)},
+                      Sub() Fire(f.picTopTrimOption, "OnMouseDown"))
+            Assert.Equal(cTALNEDORPanel.TopTrims.R, cPanel(0).TopTrim)
+            f.mnuCMatch.PerformClick()
+            Dim inside As TSTPAD = cTile.Single(Function(t) t.Placed AndAlso t.PanelLocation = TSTPAD.PanelLocations.PanelInside)
+            Assert.Equal("MTHA04xx", inside.PartNumber)
+            f.mnuCClearAll.PerformClick()
+            Assert.DoesNotContain(cTile, Function(t) t.Placed)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RemoveAll_TakesEveryAddOnOff()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), False)
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_2)
+            PickFrame(f, f.Ex_AddFrame1)
+            PickFrame(f, f.Ex_AddFrame3)
+            Assert.Equal(2, CInt(cPanel(0).StackOnCount))
+            f.mnuCRemoveAll.PerformClick()
+            Assert.Equal(0, CInt(cPanel(0).StackOnCount))
+            Assert.Equal("130", f.lblTotalHeight.Text)
+            Assert.False(cPanel(1).Visible)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SavingAgain_AsksToReplace_ThenTheListOpensTheType()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = OpenDesigner(prj, False)
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_1)
+            ToolBar(f, f.btSave)
+            DropTile(f, f.Ex_Acoustic1)
+            Dim asked As Boolean
+            Answering({Shown("frmPrompt", Sub(d)
+                                              asked = True
+                                              Ctl(Of Button)(d, "cmdOK").PerformClick()
+                                          End Sub)},
+                      Sub() ToolBar(f, f.btSave))
+            Assert.True(asked)
+            Assert.Contains("PN=MTHA0490", File.ReadAllLines(Path.Combine(prj, "SIFFILES", "90107.sif")))
+            f.mnuNew.PerformClick()
+            Assert.Equal("000", f.lblTotalHeight.Text)
+            f.mnuSelectAll.PerformClick()
+            Assert.Equal(1, f.lstTypesList.SelectedItems.Count)
+            GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.lstTypesList, {EventArgs.Empty})
+            Assert.Equal("107", f.lblTotalHeight.Text)
+            Assert.Equal("107", f.cboTypes.Text)
+            Assert.Equal("MTHA04xx", cTile.Single(Function(t) t.Placed).PartNumber)
+            ' Save As names the type after the file picked in the project folder.
+            Answering({New Rule With {.Match = Function(d) d.Text = "Save As", .Once = True,
+                                      .Act = Sub(d)
+                                                 Dim all As New List(Of Control)
+                                                 Dim walk As Action(Of Control) = Sub(c)
+                                                                                      all.Add(c)
+                                                                                      For Each k As Control In c.Controls : walk(k) : Next
+                                                                                  End Sub
+                                                 walk(d)
+                                                 all.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".pty")).Text = "107B.pty"
+                                                 all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                                             End Sub}},
+                      Sub() ToolBar(f, f.btSaveAs))
+            Assert.Equal("107B", f.cboTypes.Text)
+            Assert.True(File.Exists(Path.Combine(prj, "107B.pty")))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SifOptions_Tag2FromItsInputBox_Tag1AndTag3KeptInTheIni()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), False)
+        Try
+            Answering({New Rule With {.Match = Function(d) d.Text = "SIF Tag 2 Value", .Once = True,
+                                      .Act = Sub(d)
+                                                 d.Controls.OfType(Of TextBox)().First().Text = "ROOM 5 WEST WING NORTH SIDE"
+                                                 d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                             End Sub}},
+                      Sub() f.mnuSIFTAG2.PerformClick())
+            Assert.Equal("ROOM 5 WEST WING NOR", f.txtTag2.Text)
+            Dim tag1 As Boolean = f.mnuSIFTag1.Checked
+            f.mnuSIFTag1.PerformClick()
+            Assert.Equal(CStr(Not tag1), cPB.INI_Read("Options", "TAG 1", strPathINI))
+            f.mnuSIFTag3SideLevel.PerformClick()
+            Assert.False(f.mnuSIFTag3Color.Checked)
+            Assert.Equal("False", cPB.INI_Read("Options", "TAG 3 Is Color", strPathINI))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
 End Class
