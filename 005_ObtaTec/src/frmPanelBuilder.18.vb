@@ -234,7 +234,7 @@ Partial Public Class frmPanelBuilder
         SetToolTips(CType(sender, Control), "", "", ToolTipIcon.None)
     End Sub
 
-    Private Sub pnlDesign_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlDesign.MouseMove, OutsidePanel_raceway.MouseMove, lblInside.MouseMove, InsidePanel_raceway.MouseMove, lblPanelType.MouseMove, lblOutside.MouseMove
+    Private Sub pnlDesign_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlDesign.MouseMove, OutsidePanel_raceway.MouseMove, lblInside.MouseMove, InsidePanel_raceway.MouseMove, lblPanelType.MouseMove, lblOutside.MouseMove, pnlRacewayCover.MouseMove
         ' Ctrl held shows the No cursor over the design area.
         If CtrL_Down Then
             Cursor = Cursors.No

@@ -662,7 +662,7 @@ Not_tile:
 
 #End Region
 
-    Private Sub frmBuilder_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmBuilder_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         ' Ctrl counts only while a tile is captured. Any other key clears it.
         If e.KeyCode = Keys.ControlKey And Captured = True Then
@@ -675,7 +675,7 @@ Not_tile:
 
     End Sub
 
-    Private Sub frmBuilder_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmBuilder_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' Any key release ends Ctrl insertion and blanks the location and level slots in the
         ' status bar.
         CtrL_Down = False

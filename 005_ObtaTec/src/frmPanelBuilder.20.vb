@@ -13,7 +13,7 @@ Partial Public Class frmPanelBuilder
     ''' Each toolbar item must carry a Tag matching one of these cases, since Tag.ToString is called
     ''' on it and the Tag text, not the caption, picks the action.
     ''' </summary>
-    Private Sub tlbPanelType_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub tlbPanelType_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tlbPanelType.ItemClicked
         Dim i, j As Integer
         Dim strSelected As String
         Select Case e.ClickedItem.Tag.ToString
@@ -103,7 +103,7 @@ Partial Public Class frmPanelBuilder
         End With
     End Sub
 
-    Private Sub PropertyGrid_PropertyValueChanged(ByVal s As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs)
+    Private Sub PropertyGrid_PropertyValueChanged(ByVal s As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs) Handles PropertyGrid.PropertyValueChanged
         ' The Tag2 value is kept so every property object built later is created with the latest
         ' Tag2.
         If e.ChangedItem.PropertyDescriptor.Name = "Tag2" Then
@@ -133,7 +133,7 @@ Partial Public Class frmPanelBuilder
 
     End Sub
 
-    Private Sub pnlProperty_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub pnlProperty_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pnlProperty.MouseLeave
         If lstTypesList.Height > lstTypeHeight Then
             lstTypesList.Size = New Size(142, lstTypeHeight)
         End If

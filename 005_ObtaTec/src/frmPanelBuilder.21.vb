@@ -36,6 +36,7 @@ Partial Public Class frmPanelBuilder
             cTile(i) = New GaldaLinPAD
             cTile(i).Index = i
             cTile(i).Visible = False
+            cTile(i).ContextMenuStrip = mnuPopupTile
             Me.Controls.Add(cTile(i))
             AddHandler cTile(i).Paint, AddressOf cTile_Paint
             AddHandler cTile(i).MouseDown, AddressOf cTile_MouseDown
@@ -258,6 +259,8 @@ Partial Public Class frmPanelBuilder
         cPanel(0).TopTrimPartnumber = FindPartNumber_TopTrim(cPanel(0).TopTrim, "xx")
         lblTopTrim.Text = cPanel(0).TopTrimPartnumber
         lblTopTrimText.Text = IIf(cPanel(0).TopTrim = cGaldaLinPanel.TopTrims.N, "", "Top Trim")
+        ' The top-trim strip (hidden in the designer) stands above every frame but a door.
+        pnlTopTrim.Visible = (cPanel(0).Type <> cGaldaLinPanel.PanelTypes.Door_Panel)
     End Sub
 
     ''' <summary>

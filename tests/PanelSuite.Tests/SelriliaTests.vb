@@ -44,8 +44,8 @@ Public Class SelriliaTests
     End Function
 
     ''' <summary>Raises a control's mouse event the way the mouse does.</summary>
-    Private Shared Sub Fire(ByVal c As Control, ByVal onEvent As String)
-        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    Private Shared Sub Fire(ByVal c As Control, ByVal onEvent As String, Optional ByVal button As MouseButtons = MouseButtons.Left, Optional ByVal y As Integer = 5)
+        GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(button, 1, 5, y, 0)})
     End Sub
 
     Private Shared Function CallPrivate(ByVal f As Object, ByVal name As String, ParamArray args As Object()) As Object
@@ -196,10 +196,15 @@ Public Class SelriliaTests
         Dim f As frmPanelBuilder = OpenDesigner(prj, True)
         Pick(f.Ex_BaseFrame_S_1)
         Drop(f, f.Ex_Acoustic3, Tile_Level2 + 2)
-        ' In DEMO MODE the Save menu is off; the toolbar's Save is not (its ToolStrip's ItemClicked).
-        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.btSave.Owner, {New ToolStripItemClickedEventArgs(f.btSave)})
+        ' In DEMO MODE the Save menu is off; the toolbar's Save is not.
+        ToolClick(f.btSave)
         Return f
     End Function
+
+    ''' <summary>A toolbar button's click, as its ToolStrip's ItemClicked hands it on.</summary>
+    Private Shared Sub ToolClick(ByVal item As ToolStripItem)
+        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
+    End Sub
 
     <Fact>
     Public Sub Save_WritesTypeSifTypAndMsb_ForEachWidthThePanelIsMadeIn()
@@ -243,6 +248,152 @@ Public Class SelriliaTests
         Assert.True(asked)
         Assert.True(managerShown)
         Assert.False(typeChanged)
+    End Sub
+
+    <Fact>
+    Public Sub TilePopup_CtrlInsertColourPropertiesAndDelete_ActOnThePlacedTile()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), True)
+        Try
+            ' A power frame's third level takes a 38 element; Ctrl-insert takes level 3 or above.
+            Pick(f.Ex_BaseFrame_P_2)
+            Dim i As Integer = Drop(f, f.Ex_Acoustic4, Tile_Level3 + 2)
+            Assert.Equal("mnuPopupTile", cTile(i).ContextMenuStrip.Name)
+            ' A right click makes it the pop-up's tile; Copy/Insert, Ctrl held, a click inside.
+            Fire(cTile(i), "OnMouseDown", MouseButtons.Right)
+            f.mnuInsertTile.PerformClick()
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {New KeyEventArgs(Keys.ControlKey)})
+            Dim y As Integer = Tile_Level3 + 2 - f.InsidePanel_0.Top - f.pnlDesign.Top - f.pnlGroup.Top - f.pnlType.Top
+            Fire(f.InsidePanel_0, "OnMouseMove", MouseButtons.None, y)
+            Fire(f.InsidePanel_0, "OnMouseDown", MouseButtons.Left, y)
+            Dim copy As GaldaLinPAD = cTile.First(Function(t) t.Placed AndAlso t.PanelLocation = GaldaLinPAD.PanelLocations.PanelInside)
+            Assert.Equal(3, CInt(copy.Level))
+            Assert.Equal(cTile(i).PartNumber, copy.PartNumber)
+            ' Edit Color recolours every placed tile of the old colour; Default to Tile takes it.
+            Answering(Function(d)
+                          If d.Name <> "frmColorPicker" Then Return False
+                          d.Controls.Find("lblCurrentColor", True)(0).BackColor = Color.Red
+                          Return Click(d, "btnOk")
+                      End Function, Sub() f.mnuEditColor.PerformClick())
+            Assert.Equal(Color.Red, copy.ButtonColor)
+            f.mnuDefaultToTile.PerformClick()
+            Assert.Equal(Color.Red, f.picStatusBarColor.BackColor)
+            f.mnuTileProperties.PerformClick()
+            Assert.IsType(Of cElementProperty)(f.PropertyGrid.SelectedObject)
+            f.mnuDeleteTile.PerformClick()
+            Assert.False(cTile(i).Placed)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreview_ShowsTheSavedTypeWithItsOptionGrid()
+        Dim f As frmPanelBuilder = SavedType(MakeProject())
+        Dim parts As New List(Of String)
+        Try
+            Answering(Function(d)
+                          If d.Name <> "frmPreview" Then Return False
+                          For Each r As DataGridViewRow In CType(d.Controls.Find("grdOption", True)(0), DataGridView).Rows
+                              parts.Add(CStr(r.Cells(1).Value))
+                          Next
+                          d.Close()
+                          Return True
+                      End Function, Sub() ToolClick(f.btPrintPreview))
+            Assert.Contains("MPAA03xx", parts)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TypeListToolbar_DeletesTheOpenTypesFiles_AndClearsThePanel()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = SavedType(prj)
+        Try
+            f.lstTypesList.SetSelected(0, True)
+            Answering(Function(d) d.Text = "  Confirm Delete" AndAlso Click(d, "Yes"), Sub() ToolClick(f.mnuDeleteType))
+            Assert.Empty(f.lstTypesList.Items)
+            Assert.False(File.Exists(Path.Combine(prj, "107.pty")))
+            Assert.False(File.Exists(Path.Combine(prj, "SIFFILES", "90107.sif")))
+            Assert.False(f.OutsidePanel_0.Visible)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PanelOptions_HandleSwingCatalogueAndTopTrim_ThenMatchAndClearTheTiles()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Try
+            ' A new frame opens the options with its system group; the menu opens them without.
+            ShowOptionWindow = True
+            Answering(Function(d)
+                          If d.Name <> "frmOptionsPanel" Then Return False
+                          For Each o As String In {"optLeverDeadbolt", "optRight", "optESR"}
+                              CType(d.Controls.Find(o, True)(0), RadioButton).Checked = True
+                          Next
+                          Return Click(d, "btnOK")
+                      End Function, Sub() Pick(f.Ex_Door))
+            Assert.Equal(cGaldaLinPanel.DoorHandles.Lever_Deadbolt, cPanel(0).DoorHandle)
+            Assert.True(cPanel(0).DoorSwingRight)
+            Assert.Equal("ESR", CatalogCode)
+            CatalogCode = "EOS"
+            ShowOptionWindow = False
+            Pick(f.Ex_BaseFrame_S_1)
+            Answering(Function(d)
+                          If d.Name <> "frmOptionsPanel" Then Return False
+                          CType(d.Controls.Find("optStandard", True)(0), RadioButton).Checked = True
+                          Return Click(d, "btnOK")
+                      End Function, Sub() f.mnuPanelOptions.PerformClick())
+            Assert.Equal(cGaldaLinPanel.TopTrims.T, cPanel(0).TopTrim)
+            Assert.True(f.lblTopTrim.Visible)
+            Drop(f, f.Ex_Acoustic3, Tile_Level2 + 2)
+            f.mnuMatch.PerformClick()
+            Assert.Contains(cTile, Function(t) t.Placed AndAlso t.PanelLocation = GaldaLinPAD.PanelLocations.PanelInside)
+            f.mnuClearAll.PerformClick()
+            Assert.DoesNotContain(cTile, Function(t) t.Placed)
+        Finally
+            CatalogCode = "EOS"
+            ShowOptionWindow = False
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ViewAndSifOptions_AreReadBackByTheNextDesigner()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        f.mnuPN.PerformClick()
+        f.mnuSIFTag1.PerformClick()
+        f.mnuSIFTag3SideLevel.PerformClick()
+        Done(f)
+        f = OpenDesigner(MakeProject())
+        Try
+            Assert.False(f.mnuPN.Checked)
+            Assert.True(f.mnuSIFTag1.Checked)
+            Assert.True(f.mnuSIFTag3SideLevel.Checked)
+        Finally
+            f.mnuPN.PerformClick()
+            f.mnuSIFTag1.PerformClick()
+            f.mnuSIFTag3Color.PerformClick()
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CatalogueViewMenus_ReadTheOptionsOfTheTileAndTheFrame()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Try
+            Pick(f.Ex_BaseFrame_S_1)
+            Dim i As Integer = Drop(f, f.Ex_Acoustic3, Tile_Level2 + 2)
+            Assert.NotEqual("124.00", cTile(i).sifData.PL)
+            Fire(cTile(i), "OnMouseDown", MouseButtons.Right)
+            f.mnuCatalogView_Tile.PerformClick()
+            Assert.Equal("124.00", cTile(i).sifData.PL)
+            f.mnuCatalogView_Panel.PerformClick()
+            Assert.Equal("236.00", cPanel(0).sifData.PL)
+        Finally
+            Done(f)
+        End Try
     End Sub
 
     ''' <summary>The plug-in as a host starts it: its project manager on prj, answered by act.</summary>
