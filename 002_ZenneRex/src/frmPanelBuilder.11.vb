@@ -259,9 +259,9 @@ Partial Public Class frmPanelBuilder
                         ON_Count = .FrameON_Counter
                         ' The options are passed in before PriceLineInfo is called with the same
                         ' part number, and getPL is read right after.
-                        OptionsPassIntoPriceLineInfo(Options, ON_Count)
-                        PriceLineInfo(FindPartNumber_Full(.PartNumber, ConvertWidth_Code(theWidth)), CatalogCode, Options, False)
-                        .panelPriceLine = getPL()
+                        cPriceLine.OptionsPassIntoPriceLineInfo(Options, ON_Count)
+                        cPriceLine.PriceLineInfo(FindPartNumber_Full(.PartNumber, ConvertWidth_Code(theWidth)), CatalogCode, Options, False)
+                        .panelPriceLine = cPriceLine.getPL()
                         If .panelPriceLine.PL <> "" Then
                             ListPriceTotal += ConvertStrToDbl(.panelPriceLine.PL)
                         End If
@@ -325,9 +325,9 @@ Partial Public Class frmPanelBuilder
                             PrintLine(fileNumber, "PN=" & FindPartNumber_Full(.PartNumber, ConvertWidth_Code(theWidth)))
                             Options = .TileOptions
                             ON_Count = .TileON_Counter
-                            OptionsPassIntoPriceLineInfo(Options, ON_Count)
-                            PriceLineInfo(FindPartNumber_Full(.PartNumber, ConvertWidth_Code(theWidth)), CatalogCode, Options, False)
-                            .PriceLine = getPL()
+                            cPriceLine.OptionsPassIntoPriceLineInfo(Options, ON_Count)
+                            cPriceLine.PriceLineInfo(FindPartNumber_Full(.PartNumber, ConvertWidth_Code(theWidth)), CatalogCode, Options, False)
+                            .PriceLine = cPriceLine.getPL()
                             If .PriceLine.PL <> "" Then
                                 ListPriceTotal += ConvertStrToDbl(.PriceLine.PL)
                             End If
@@ -391,9 +391,9 @@ Partial Public Class frmPanelBuilder
                     PrintLine(fileNumber, "PN=" & FindPartNumber_Full(cPanel(0).TopTrimPartnumber, ConvertWidth_Code(theWidth)))
                     Options = .TopTrimOptions
                     ON_Count = .TopTrimON_Counter
-                    OptionsPassIntoPriceLineInfo(Options, ON_Count)
-                    PriceLineInfo(FindPartNumber_Full(cPanel(0).TopTrimPartnumber, ConvertWidth_Code(theWidth)), CatalogCode, Options, False)
-                    .ToptrimPriceLine = getPL()
+                    cPriceLine.OptionsPassIntoPriceLineInfo(Options, ON_Count)
+                    cPriceLine.PriceLineInfo(FindPartNumber_Full(cPanel(0).TopTrimPartnumber, ConvertWidth_Code(theWidth)), CatalogCode, Options, False)
+                    .ToptrimPriceLine = cPriceLine.getPL()
                     If .ToptrimPriceLine.PL <> "" Then
                         ListPriceTotal += ConvertStrToDbl(.ToptrimPriceLine.PL)
                     End If

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Imports ZenneRex.cMELNORA_EuroPanel
+Imports ZenneRex.cTLE_EuroPanel
 Imports ZenneRex.TormeNex
 
 Partial Public Class frmPanelBuilder

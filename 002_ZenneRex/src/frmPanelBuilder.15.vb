@@ -398,7 +398,7 @@ Partial Public Class frmPanelBuilder
         bmpPanelType = cCopy.GetFormImage(pnlType)
 
         ' Scales to 85%. For example, a 245-pixel-wide panel becomes about 208 pixels wide.
-        bmpPanelType = mComm.ResizedBitmap(0.85, bmpPanelType)
+        bmpPanelType = cPB.ResizedBitmap(0.85, bmpPanelType)
 
         Call OptionCheckMarkerOff(True)
 

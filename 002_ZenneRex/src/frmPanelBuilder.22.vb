@@ -418,7 +418,7 @@ Partial Public Class frmPanelBuilder
          Ex_Metal5.MouseDown, _
           Ex_Metal6.MouseDown, _
            Ex_Metal8.MouseDown, _
-            Ex_Metal10.MouseDown
+            Ex_Metal10.MouseDown, Ex_Metal14.MouseDown
         If e.Button = System.Windows.Forms.MouseButtons.Left And Not mPanelBuilder.RunCatalog Then
             newTile_MouseDown(ConvertStrToInt(CType(sender, UserControl).Tag.ToString), e, TormeNex.TileTypes.Metal, TormeNex.TilePatterns.None, _
                  TormeNex.TileFrameStyles.N, _

@@ -74,7 +74,7 @@ Partial Public Class frmPanelBuilder
 
     Private Sub Wood_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
         Handles Ex_Wood8.MouseDown, Ex_Wood5.MouseDown, Ex_Wood2.MouseDown, Ex_Wood6.MouseDown, _
-        Ex_Wood3.MouseDown, EX_Wood1.MouseDown, Ex_Wood0.MouseDown
+        Ex_Wood3.MouseDown, EX_Wood1.MouseDown, Ex_Wood0.MouseDown, Ex_Wood10.MouseDown, Ex_Wood12.MouseDown, Ex_Wood14.MouseDown
 
         If ((e.Button = Windows.Forms.MouseButtons.Left) And (Not RunCatalog)) Then '- ok
             newTile_MouseDown(ConvertStrToInt(CType(sender, UserControl).Tag.ToString), e, TormeNex.TileTypes.Wood, TormeNex.TilePatterns.None, TormeNex.TileFrameStyles.N, TormeNex.GlazingFinishStyles.None, TormeNex.PowerConfigurations.None, TormeNex.InternationalPowerConfigurations.None, TormeNex.TileFinishStyles.None, TormeNex.WhiteBoardOptions.None)
@@ -123,7 +123,8 @@ Partial Public Class frmPanelBuilder
         Ex_GlazedSymmetric5.MouseLeave, Ex_GlazedSymmetric2.MouseLeave, Ex_ArchGlazed24.MouseLeave, Ex_ArchGlazed15.MouseLeave, Ex_ArchGlazed30.MouseLeave, _
         Ex_ArchGlazedSymmetric30.MouseLeave, Ex_ArchGlazedSymmetric15.MouseLeave, Ex_ArchGlazedSymmetric24.MouseLeave, Ex_ArchGlazedCorridor15.MouseLeave, Ex_ArchGlazedCorridor30.MouseLeave, _
         Ex_ArchGlazedCorridor24.MouseLeave, Ex_Architectural14.MouseLeave, Ex_Architectural_corridor14.MouseLeave, Ex_WhiteboardNO14.MouseLeave, Ex_Whiteboard14.MouseLeave, _
-        Ex_Fabric14.MouseLeave, Ex_Fabric_Corridor14.MouseLeave, Ex_Acoustic14.MouseLeave, Ex_MetalC14.MouseLeave
+        Ex_Fabric14.MouseLeave, Ex_Fabric_Corridor14.MouseLeave, Ex_Acoustic14.MouseLeave, Ex_MetalC14.MouseLeave, _
+        Ex_Wood10.MouseLeave, Ex_Wood12.MouseLeave, Ex_Wood14.MouseLeave, Ex_WoodCorridor10.MouseLeave, Ex_WoodCorridor12.MouseLeave, Ex_WoodCorridor14.MouseLeave, Ex_Metal14.MouseLeave
 
         ' This undoes the cursor set in the MouseMove handler, so the drag cursor does not stay on
         ' the form after the pointer leaves an element.
@@ -172,7 +173,8 @@ Partial Public Class frmPanelBuilder
         Ex_GlazedSymmetric5.MouseMove, Ex_GlazedSymmetric2.MouseMove, Ex_ArchGlazed24.MouseMove, Ex_ArchGlazed15.MouseMove, Ex_ArchGlazed30.MouseMove, _
         Ex_ArchGlazedSymmetric30.MouseMove, Ex_ArchGlazedSymmetric15.MouseMove, Ex_ArchGlazedSymmetric24.MouseMove, Ex_ArchGlazedCorridor15.MouseMove, Ex_ArchGlazedCorridor30.MouseMove, _
         Ex_ArchGlazedCorridor24.MouseMove, Ex_Architectural14.MouseMove, Ex_Architectural_corridor14.MouseMove, Ex_WhiteboardNO14.MouseMove, Ex_Whiteboard14.MouseMove, _
-        Ex_Fabric14.MouseMove, Ex_Fabric_Corridor14.MouseMove, Ex_Acoustic14.MouseMove, Ex_MetalC14.MouseMove
+        Ex_Fabric14.MouseMove, Ex_Fabric_Corridor14.MouseMove, Ex_Acoustic14.MouseMove, Ex_MetalC14.MouseMove, _
+        Ex_Wood10.MouseMove, Ex_Wood12.MouseMove, Ex_Wood14.MouseMove, Ex_WoodCorridor10.MouseMove, Ex_WoodCorridor12.MouseMove, Ex_WoodCorridor14.MouseMove, Ex_Metal14.MouseMove
 
         ' Move events on the source control keep feeding TileMouseMove while a drag is in
         ' progress. The tile index is read from IntcurrentTile, not from the sender.
@@ -232,7 +234,8 @@ Partial Public Class frmPanelBuilder
         Ex_GlazedSymmetric5.MouseUp, Ex_GlazedSymmetric2.MouseUp, Ex_ArchGlazed24.MouseUp, Ex_ArchGlazed15.MouseUp, Ex_ArchGlazed30.MouseUp, _
         Ex_ArchGlazedSymmetric30.MouseUp, Ex_ArchGlazedSymmetric15.MouseUp, Ex_ArchGlazedSymmetric24.MouseUp, Ex_ArchGlazedCorridor15.MouseUp, Ex_ArchGlazedCorridor30.MouseUp, _
         Ex_ArchGlazedCorridor24.MouseUp, Ex_Architectural14.MouseUp, Ex_Architectural_corridor14.MouseUp, Ex_WhiteboardNO14.MouseUp, Ex_Whiteboard14.MouseUp, _
-        Ex_Fabric14.MouseUp, Ex_Fabric_Corridor14.MouseUp, Ex_Acoustic14.MouseUp, Ex_MetalC14.MouseUp
+        Ex_Fabric14.MouseUp, Ex_Fabric_Corridor14.MouseUp, Ex_Acoustic14.MouseUp, Ex_MetalC14.MouseUp, _
+        Ex_Wood10.MouseUp, Ex_Wood12.MouseUp, Ex_Wood14.MouseUp, Ex_WoodCorridor10.MouseUp, Ex_WoodCorridor12.MouseUp, Ex_WoodCorridor14.MouseUp, Ex_Metal14.MouseUp
 
         ' A release only completes a drag that is in progress. The False second argument is passed
         ' on every release through this handler.
@@ -243,7 +246,7 @@ Partial Public Class frmPanelBuilder
 
     Private Sub Ex_WoodCorridor_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
      Handles Ex_WoodCorridor8.MouseDown, Ex_WoodCorridor5.MouseDown, Ex_WoodCorridor2.MouseDown, Ex_WoodCorridor6.MouseDown, _
-     Ex_WoodCorridor3.MouseDown, Ex_WoodCorridor1.MouseDown, Ex_WoodCorridor0.MouseDown
+     Ex_WoodCorridor3.MouseDown, Ex_WoodCorridor1.MouseDown, Ex_WoodCorridor0.MouseDown, Ex_WoodCorridor10.MouseDown, Ex_WoodCorridor12.MouseDown, Ex_WoodCorridor14.MouseDown
         If ((e.Button = Windows.Forms.MouseButtons.Left) And (Not RunCatalog)) Then '- ok
             newTile_MouseDown(ConvertStrToInt(CType(sender, UserControl).Tag.ToString), e, TormeNex.TileTypes.Wood_Corridor, TormeNex.TilePatterns.None, TormeNex.TileFrameStyles.N, TormeNex.GlazingFinishStyles.None, TormeNex.PowerConfigurations.None, TormeNex.InternationalPowerConfigurations.None, TormeNex.TileFinishStyles.None, TormeNex.WhiteBoardOptions.None)
         End If
@@ -438,7 +441,7 @@ Partial Public Class frmPanelBuilder
         ' and the field is then set to match.
         mnuSIFTag4.Checked = Not mnuSIFTag4.Checked
 
-        INI_Write("Options", "TAG 4", CStr(mnuSIFTag4.Checked), strPathINI) 'save it as it will be shared with the v6...
+        cPB.INI_Write("Options", "TAG 4", CStr(mnuSIFTag4.Checked), strPathINI) 'save it as it will be shared with the v6...
         bool_TAG4 = mnuSIFTag4.Checked 'update the bool
     End Sub
 
@@ -576,7 +579,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
-        Call ShowProjectpath()
+        Call cPB.ShowProjectpath()
         ' After the project path dialog, the form stays non-topmost whatever boolAlwaysOnTop
         ' holds.
         Me.TopMost = False

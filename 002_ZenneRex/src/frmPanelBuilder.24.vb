@@ -392,7 +392,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
             ' new checked state.
             btCatalogView.Checked = Not btCatalogView.Checked
             boolCatalogView = btCatalogView.Checked
-            INI_Write("Options", "Catalog View", boolCatalogView, strPathINI)
+            cPB.INI_Write("Options", "Catalog View", boolCatalogView, strPathINI)
             Exit Sub
         End If
     End Sub
@@ -492,7 +492,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
             ' Delete removes the selected panel type from the list.
             Case Windows.Forms.Keys.Delete
                 'Delete.
-                DeletPanelTypeSelected(lstTypesList)
+                cPB.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
             Case Windows.Forms.Keys.Enter
                 ' Enter opens the panel type only when a list entry is selected.
                 If SelectedListIndex >= 0 Then OpenPanelTypeSelected()
@@ -520,27 +520,27 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
     Private Sub GetPanelSettings()
         'Retrieving initialization parameters
         'Get all the settings you are nedded to make the program work.
-        boolAlwaysOnTop = INI_Read("Options", "Always On Top", strPathINI, "True")
+        boolAlwaysOnTop = cPB.INI_Read("Options", "Always On Top", strPathINI, "True")
         Call AllWaysOnTop()
-        boolViewStatusBar = INI_Read("Options", "Status Bar", strPathINI, "True")
+        boolViewStatusBar = cPB.INI_Read("Options", "Status Bar", strPathINI, "True")
         Call ViewStatusbar()
-        boolViewPartNumber = INI_Read("Options", "Part Number", strPathINI, "True")
+        boolViewPartNumber = cPB.INI_Read("Options", "Part Number", strPathINI, "True")
         Call ViewPN()
-        boolViewImgOnTile = INI_Read("Options", "Tile Image", strPathINI, "False")
+        boolViewImgOnTile = cPB.INI_Read("Options", "Tile Image", strPathINI, "False")
         Call ViewImg()
-        boolViewTips = INI_Read("Options", "Show Tip", strPathINI, "True")
+        boolViewTips = cPB.INI_Read("Options", "Show Tip", strPathINI, "True")
         Call ShowTips()
 
         'Determind if TAG 5 is color or number side.
         '0 = side number; 1 = tile color.
-        If INI_Read("Options", "TAG 5 Is Color", strPathINI, "True") = "True" Then
+        If cPB.INI_Read("Options", "TAG 5 Is Color", strPathINI, "True") = "True" Then
             sifOption_Color(True)
         Else
             sifOption_Color(False)
         End If
 
         ' Unlike the other options, TAG 4 defaults to an empty string, so a missing key means off.
-        If INI_Read("Options", "TAG 4", strPathINI, "") = "True" Then
+        If cPB.INI_Read("Options", "TAG 4", strPathINI, "") = "True" Then
             mnuSIFTag4.Checked = True
             bool_TAG4 = True
         Else
@@ -550,14 +550,14 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
 
 
         ' A missing Flattened key counts as True.
-        If INI_Read("Options", "Flattened", strPathINI, "True") = "True" Then
+        If cPB.INI_Read("Options", "Flattened", strPathINI, "True") = "True" Then
             Call SetFormatSwitch(True)
         Else
             Call SetFormatSwitch(False)
         End If
         ' Catalog View is not written back here. It is saved only when the toolbar button is
         ' toggled.
-        boolCatalogView = INI_Read("Options", "Catalog View", strPathINI, "True")
+        boolCatalogView = cPB.INI_Read("Options", "Catalog View", strPathINI, "True")
         btCatalogView.Checked = boolCatalogView
     End Sub
 
@@ -570,7 +570,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
         mnuOnTop.Checked = boolAlwaysOnTop
         TopMost = boolAlwaysOnTop
         strValue = boolAlwaysOnTop
-        INI_Write("Options", "Always On Top", strValue, strPathINI)
+        cPB.INI_Write("Options", "Always On Top", strValue, strPathINI)
     End Sub
 
     Private Sub ViewStatusbar()
@@ -587,7 +587,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
             Me.Height = HeightStatusbar
         End If
         strValue = boolViewStatusBar
-        INI_Write("Options", "Status Bar", strValue, strPathINI)
+        cPB.INI_Write("Options", "Status Bar", strValue, strPathINI)
     End Sub
 
     Private Sub ViewPN()
@@ -595,7 +595,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
         btPN.Checked = boolViewPartNumber
         mnuPN.Checked = boolViewPartNumber
         strValue = boolViewPartNumber
-        INI_Write("Options", "Part Number", strValue, strPathINI)
+        cPB.INI_Write("Options", "Part Number", strValue, strPathINI)
         ' The part numbers are reassigned after the flag is saved, so every tile reflects the new
         ' setting.
         AssignAllPartNumber()
@@ -606,7 +606,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
         btGraphic.Checked = boolViewImgOnTile
         mnuGraphic.Checked = boolViewImgOnTile
         strValue = boolViewImgOnTile
-        INI_Write("Options", "Tile Image", strValue, strPathINI)
+        cPB.INI_Write("Options", "Tile Image", strValue, strPathINI)
         ' The tile images are reassigned after the flag is saved, so every tile reflects the new
         ' setting.
         AssignAllTileImage()
@@ -618,7 +618,7 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
         btToolTip.Checked = boolViewTips
         ToolTip.Active = boolViewTips
         strValue = boolViewTips
-        INI_Write("Options", "Show Tip", strValue, strPathINI)
+        cPB.INI_Write("Options", "Show Tip", strValue, strPathINI)
     End Sub
 
     Private Sub sifOption_Color(ByVal optionColor As Boolean)
@@ -627,12 +627,12 @@ TileTypes.Architectural_Glazed_Corridor            'DON'T ADD GLAZED TILES
             mnuSIFTag5SideLevel.Checked = True
             mnuSIFTag5Color.Checked = False
             bool_TAG5_IsColor = False
-            INI_Write("Options", "TAG 5 Is Color", "False", strPathINI)
+            cPB.INI_Write("Options", "TAG 5 Is Color", "False", strPathINI)
         Else
             mnuSIFTag5Color.Checked = True
             mnuSIFTag5SideLevel.Checked = False
             bool_TAG5_IsColor = True
-            INI_Write("Options", "TAG 5 Is Color", "True", strPathINI)
+            cPB.INI_Write("Options", "TAG 5 Is Color", "True", strPathINI)
         End If
     End Sub
 

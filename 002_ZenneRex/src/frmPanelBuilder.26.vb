@@ -74,7 +74,7 @@ Partial Public Class frmPanelBuilder
                     Next
                 End If
 
-                DeletPanelTypeSelected(lstTypesList)
+                cPB.DeletPanelTypeSelected(lstTypesList, strTheProjectPath, strThe3DSym_Dir, strTheSIFFiles_Dir)
 
                 If strDelete = strPanelTypeName & ".pty" Then
                     ClearAll()

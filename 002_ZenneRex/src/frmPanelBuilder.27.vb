@@ -807,7 +807,7 @@ Partial Public Class frmPanelBuilder
         boolFlattened = tp.Flattened
         ' The choice is saved to the settings file as the text of a Boolean, so it survives a
         ' restart. The field above keeps the same value in memory.
-        INI_Write("Options", "Flattened", CStr(tp.Flattened), strPathINI)
+        cPB.INI_Write("Options", "Flattened", CStr(tp.Flattened), strPathINI)
         tp = Nothing
     End Sub
 

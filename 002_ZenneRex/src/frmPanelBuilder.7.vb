@@ -45,47 +45,47 @@ Partial Public Class frmPanelBuilder
         End If
         ' A file is accepted only when its [PanelBuilder Info] Name equals STITLE. Any other
         ' value, including a missing one, rejects the file.
-        If INI_Read("PanelBuilder Info", "Name", FilePath, "") <> STITLE Then
+        If cPB.INI_Read("PanelBuilder Info", "Name", FilePath, "") <> STITLE Then
             MsgBox(FilePath & vbCr & "The selected file is not a valid file of ProjectPanel for Selrilia European Leverage.", MsgBoxStyle.Exclamation, "  Invalid File")
             Cursor = Cursors.Default
             Return False
         End If
 
-        strPanelTypeName = INI_Read("PanelBuilder Info", "Panel Type", FilePath, "")
+        strPanelTypeName = cPB.INI_Read("PanelBuilder Info", "Panel Type", FilePath, "")
         cboTypes.Text = strPanelTypeName
-        txtPanelTypeDescription.Text = INI_Read("PanelBuilder Info", "Panel Type Discription", FilePath, "")
+        txtPanelTypeDescription.Text = cPB.INI_Read("PanelBuilder Info", "Panel Type Discription", FilePath, "")
 
-        lblBaseHeight.Text = INI_Read("Panels", "Base Height", FilePath, "")
-        lblTotalHeight.Text = INI_Read("Panels", "Total Height", FilePath, "")
-        lblAddOnHeight.Text = INI_Read("Panels", "Total Stack Height", FilePath, "")
-        CatalogCode = INI_Read("Panels", "CatalogCode", FilePath, "")
+        lblBaseHeight.Text = cPB.INI_Read("Panels", "Base Height", FilePath, "")
+        lblTotalHeight.Text = cPB.INI_Read("Panels", "Total Height", FilePath, "")
+        lblAddOnHeight.Text = cPB.INI_Read("Panels", "Total Stack Height", FilePath, "")
+        CatalogCode = cPB.INI_Read("Panels", "CatalogCode", FilePath, "")
         ' A file saved without a catalog code falls back to "ELE".
         CatalogCode = IIf(CatalogCode = "", "ELE", CatalogCode)
-        strSifTag2 = INI_Read("Panels", "strSifTag2", FilePath, "")
+        strSifTag2 = cPB.INI_Read("Panels", "strSifTag2", FilePath, "")
 
-        lblTopTrim.Text = INI_Read("Panels", "Top Trim", FilePath, "")
+        lblTopTrim.Text = cPB.INI_Read("Panels", "Top Trim", FilePath, "")
         With cPanel(0)
-            .TopTrim = CInt(INI_Read("Panels", "Top Trim", FilePath, ""))
-            .TopTrimOptionComplete = INI_Read("Panels", 0 & "_trON_Complete", FilePath, "")
-            .TopTrimON_Counter = ConvertStrToInt(INI_Read("Panels", 0 & "_" & GTable & "_trON_Counter", FilePath, ""))
-            .TopTrim_Gtable_Counter = ConvertStrToInt(INI_Read("Panels", 0 & "_trGtable_Counter", FilePath, ""))
+            .TopTrim = CInt(cPB.INI_Read("Panels", "Top Trim", FilePath, ""))
+            .TopTrimOptionComplete = cPB.INI_Read("Panels", 0 & "_trON_Complete", FilePath, "")
+            .TopTrimON_Counter = ConvertStrToInt(cPB.INI_Read("Panels", 0 & "_" & GTable & "_trON_Counter", FilePath, ""))
+            .TopTrim_Gtable_Counter = ConvertStrToInt(cPB.INI_Read("Panels", 0 & "_trGtable_Counter", FilePath, ""))
 
             If .TopTrim_Gtable_Counter > 0 Then
                 ' Arrays are 1-based in use. A counter of 3 gives elements 0 to 3, and element 0
                 ' is never filled.
                 ReDim .TopTrimON_Level(.TopTrim_Gtable_Counter)
                 For GTable = 1 To .TopTrim_Gtable_Counter
-                    .TopTrimON_Level(GTable) = ConvertStrToInt(INI_Read("Panels", 0 & "_" & GTable & "_trON_G_Counter", FilePath, ""))
+                    .TopTrimON_Level(GTable) = ConvertStrToInt(cPB.INI_Read("Panels", 0 & "_" & GTable & "_trON_G_Counter", FilePath, ""))
                 Next GTable
             End If
 
-            .TopTrimOption.PD = INI_Read("Panels", 0 & "_" & GTable & "_trPD", FilePath, "")
-            .TopTrimOption.PL = INI_Read("Panels", 0 & "_" & GTable & "_trPL", FilePath, "")
-            .TopTrimOption.WT = INI_Read("Panels", 0 & "_" & GTable & "_trWT", FilePath, "")
-            .TopTrimOption.PZ = INI_Read("Panels", 0 & "_" & GTable & "_trPZ", FilePath, "")
-            .TopTrimOption.IM = INI_Read("Panels", 0 & "_" & GTable & "_trIM", FilePath, "")
-            .TopTrimOption.CG = INI_Read("Panels", 0 & "_" & GTable & "_trCG", FilePath, "")
-            .TopTrimOption.VO = INI_Read("Panels", 0 & "_" & GTable & "_trVO", FilePath, "")
+            .TopTrimOption.PD = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trPD", FilePath, "")
+            .TopTrimOption.PL = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trPL", FilePath, "")
+            .TopTrimOption.WT = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trWT", FilePath, "")
+            .TopTrimOption.PZ = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trPZ", FilePath, "")
+            .TopTrimOption.IM = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trIM", FilePath, "")
+            .TopTrimOption.CG = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trCG", FilePath, "")
+            .TopTrimOption.VO = cPB.INI_Read("Panels", 0 & "_" & GTable & "_trVO", FilePath, "")
 
             ' When the trim is N, the option picture is cleared and no trim options are read.
             If .TopTrim = cTLE_EuroPanel.PanelTopTrim.N Then
@@ -102,10 +102,10 @@ Partial Public Class frmPanelBuilder
                 ' option 3 reads key "0_2_3_trON".
                 For LoadON = 1 To .TopTrim_Gtable_Counter
                     For GTable = 1 To .TopTrimON_Level(LoadON)
-                        .TopTrimOption.ONs(LoadON, GTable) = INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trON", FilePath, "")
-                        .TopTrimOption.ODs(LoadON, GTable) = INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trOD", FilePath, "")
-                        .TopTrimOption.OGs(LoadON, GTable) = INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trOG", FilePath, "")
-                        .TopTrimOption.OLs(LoadON, GTable) = INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trOL", FilePath, "")
+                        .TopTrimOption.ONs(LoadON, GTable) = cPB.INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trON", FilePath, "")
+                        .TopTrimOption.ODs(LoadON, GTable) = cPB.INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trOD", FilePath, "")
+                        .TopTrimOption.OGs(LoadON, GTable) = cPB.INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trOG", FilePath, "")
+                        .TopTrimOption.OLs(LoadON, GTable) = cPB.INI_Read("Panels", 0 & "_" & LoadON & "_" & GTable & "_trOL", FilePath, "")
                         ' Every option and description is appended with a trailing space. Two
                         ' options A and B give "A B ".
                         .TopTrimOptions = .TopTrimOptions & .TopTrimOption.ONs(LoadON, GTable) & " "
@@ -127,10 +127,10 @@ Partial Public Class frmPanelBuilder
         ' Slot 0 is the base panel and slots 1 to 3 are stacked add-ons. A slot is loaded only
         ' when its _Visible value is exactly "True".
         For k = 0 To 3
-            If INI_Read("Panels", k & "_Visible", FilePath, "") = "True" Then
+            If cPB.INI_Read("Panels", k & "_Visible", FilePath, "") = "True" Then
                 With cPanel(k)
-                    .Type = ConvertPanelType_STR_PT(ConvertStrToInt(INI_Read("Panels", k & "_pType", FilePath, "")))
-                    .pHeight = ConvertPanelHeight_STR_PH(INI_Read("Panels", k & "_pHeightSTR", FilePath, ""), 0)
+                    .Type = ConvertPanelType_STR_PT(ConvertStrToInt(cPB.INI_Read("Panels", k & "_pType", FilePath, "")))
+                    .pHeight = ConvertPanelHeight_STR_PH(cPB.INI_Read("Panels", k & "_pHeightSTR", FilePath, ""), 0)
                     ' An add-on stored as PH_76 is turned into PHA_76 so that the 76 branch below
                     ' sets bool80Binchadded for it. The base panel keeps PH_76 unchanged.
                     If k > 0 And .pHeight = cTLE_EuroPanel.PanelHeights.PH_76 Then .pHeight = cTLE_EuroPanel.PanelHeights.PHA_76
@@ -154,30 +154,30 @@ Partial Public Class frmPanelBuilder
                     ' panel.
                     .PartNumber = FindPartNumber_Panel(cPanel(k).Type, cPanel(k).pHeightSTR, "xx", k)
 
-                    Dim strPFlattened As String = INI_Read("Panels", k & "_pFlattened", FilePath, "")
+                    Dim strPFlattened As String = cPB.INI_Read("Panels", k & "_pFlattened", FilePath, "")
                     ' A missing flattened value means not flattened. Any other text is converted
                     ' to Boolean on assignment.
                     If strPFlattened = "" Then .Flattened = False Else .Flattened = strPFlattened
 
-                    .FrameON_Counter = ConvertStrToInt(INI_Read("Panels", k & "_pONCounter", FilePath, ""))
-                    .GTable_Counter = ConvertStrToInt(INI_Read("Panels", k & "_pGtableCounter", FilePath, ""))
+                    .FrameON_Counter = ConvertStrToInt(cPB.INI_Read("Panels", k & "_pONCounter", FilePath, ""))
+                    .GTable_Counter = ConvertStrToInt(cPB.INI_Read("Panels", k & "_pGtableCounter", FilePath, ""))
 
                     If .GTable_Counter > 0 Then
                         ReDim .FrameON_Level(.GTable_Counter)
                         For GTable = 1 To .GTable_Counter
-                            .FrameON_Level(GTable) = ConvertStrToInt(INI_Read("Panels", k & "_" & GTable & "_pONGtableCounter", FilePath, ""))
+                            .FrameON_Level(GTable) = ConvertStrToInt(cPB.INI_Read("Panels", k & "_" & GTable & "_pONGtableCounter", FilePath, ""))
                         Next GTable
                     End If
 
-                    .Complete = CBool(INI_Read("Panels", k & "_pComplete", FilePath, ""))
+                    .Complete = CBool(cPB.INI_Read("Panels", k & "_pComplete", FilePath, ""))
 
-                    .sifData.PD = INI_Read("Panels", k & "_pPD", FilePath, "")
-                    .sifData.PL = INI_Read("Panels", k & "_pPL", FilePath, "")
-                    .sifData.WT = INI_Read("Panels", k & "_pWT", FilePath, "")
-                    .sifData.PZ = INI_Read("Panels", k & "_pPZ", FilePath, "")
-                    .sifData.IM = INI_Read("Panels", k & "_pIM", FilePath, "")
-                    .sifData.CG = INI_Read("Panels", k & "_pCG", FilePath, "")
-                    .sifData.VO = INI_Read("Panels", k & "_pVO", FilePath, "")
+                    .sifData.PD = cPB.INI_Read("Panels", k & "_pPD", FilePath, "")
+                    .sifData.PL = cPB.INI_Read("Panels", k & "_pPL", FilePath, "")
+                    .sifData.WT = cPB.INI_Read("Panels", k & "_pWT", FilePath, "")
+                    .sifData.PZ = cPB.INI_Read("Panels", k & "_pPZ", FilePath, "")
+                    .sifData.IM = cPB.INI_Read("Panels", k & "_pIM", FilePath, "")
+                    .sifData.CG = cPB.INI_Read("Panels", k & "_pCG", FilePath, "")
+                    .sifData.VO = cPB.INI_Read("Panels", k & "_pVO", FilePath, "")
 
                     If .FrameON_Counter > 0 Then
                         ReDim .sifData.ONs(.GTable_Counter, .FrameON_Counter)
@@ -187,15 +187,15 @@ Partial Public Class frmPanelBuilder
                         ReDim .sifData.OLs(.GTable_Counter, .FrameON_Counter)
                         For LoadON = 1 To .GTable_Counter
                             For GTable = 1 To .FrameON_Level(LoadON)
-                                .sifData.ONs(LoadON, GTable) = INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pON", FilePath, "")
-                                .sifData.OriginalON(LoadON, GTable) = INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOriginalOn", FilePath, "")
-                                .sifData.ODs(LoadON, GTable) = INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOD", FilePath, "")
+                                .sifData.ONs(LoadON, GTable) = cPB.INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pON", FilePath, "")
+                                .sifData.OriginalON(LoadON, GTable) = cPB.INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOriginalOn", FilePath, "")
+                                .sifData.ODs(LoadON, GTable) = cPB.INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOD", FilePath, "")
                                 .FrameOptions = .FrameOptions & cPanel(k).sifData.ONs(LoadON, GTable) & " "
                                 .FrameOptionDescriptions = .FrameOptionDescriptions & cPanel(k).sifData.ODs(LoadON, GTable) & " "
                                 .sifData.OGs(LoadON, GTable) = _
-                                    INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOG", FilePath, "")
+                                    cPB.INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOG", FilePath, "")
                                 .sifData.OLs(LoadON, GTable) = _
-                                    INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOL", FilePath, "")
+                                    cPB.INI_Read("Panels", k & "_" & LoadON & "_" & GTable & "_pOL", FilePath, "")
                             Next GTable
                         Next LoadON
                         ' A panel with no options always shows the incomplete picture, whatever
@@ -227,11 +227,11 @@ Partial Public Class frmPanelBuilder
                             Tab_Page5.SelectedTab = tbSemi_Seg
                         Case Else
                             TabG_7.Checked = True
-                            cPanel(0).DoorSwingRight = CBool(INI_Read("Panels", k & "_pDoorSwingRight", FilePath, ""))
-                            cPanel(0).DoorHandle = ConvertStrToInt(INI_Read("Panels", k & "_pDoorHandle", FilePath, ""))
+                            cPanel(0).DoorSwingRight = CBool(cPB.INI_Read("Panels", k & "_pDoorSwingRight", FilePath, ""))
+                            cPanel(0).DoorHandle = ConvertStrToInt(cPB.INI_Read("Panels", k & "_pDoorHandle", FilePath, ""))
                     End Select
                     ' The frame style is assigned before SetBaseFrameInfo runs for the base panel.
-                    cPanel(0).panelFrameStyle = ConvertStrToInt(INI_Read("Panels", k & "_pFrameStyle", FilePath, ""))
+                    cPanel(0).panelFrameStyle = ConvertStrToInt(cPB.INI_Read("Panels", k & "_pFrameStyle", FilePath, ""))
                     SetBaseFrameInfo(cPanel(0).Type, False)
                     SetPanelOptionLabel()
                 Else
@@ -254,7 +254,7 @@ Partial Public Class frmPanelBuilder
         ' k is the tile slot in the file (0 to 14), while iTile is the free form slot returned by
         ' FindAvailableTileIndex. The two numbers can differ.
         For k = 0 To 14
-            If INI_Read("Tiles", "Tile_" & k & "_tPlaced", FilePath, "") = "True" Then
+            If cPB.INI_Read("Tiles", "Tile_" & k & "_tPlaced", FilePath, "") = "True" Then
                 iTile = FindAvailableTileIndex()
                 ' 100 means no free tile is left. The load then returns False, but the panels and
                 ' any tiles already placed stay on the form.
@@ -265,7 +265,7 @@ Partial Public Class frmPanelBuilder
                 End If
                 With cTile(iTile)
                     .Index = iTile
-                    .Specials.sWidth = INI_Read("Tiles", "Tile_" & k & "_tSpecialWidth", FilePath, "")
+                    .Specials.sWidth = cPB.INI_Read("Tiles", "Tile_" & k & "_tSpecialWidth", FilePath, "")
                     ' An empty special width is stored as "xx". Any other width marks the tile as
                     ' special and shows it in red.
                     If .Specials.sWidth = "" Then .Specials.sWidth = "xx"
@@ -273,43 +273,43 @@ Partial Public Class frmPanelBuilder
                         .ForeColor = Color.Red
                         .Specials.special = True
                     End If
-                    .Specials.sCustomerRequest = INI_Read("Tiles", "Tile_" & k & "_tSpecialCustomerRequest", FilePath, "")
-                    .Specials.sListPrice = INI_Read("Tiles", "Tile_" & k & "_tSpecialListPrice", FilePath, "")
-                    .Specials.sPartDescription = INI_Read("Tiles", "Tile_" & k & "_tSpecialPartDescription", FilePath, "")
-                    .Specials.sSIFNote = INI_Read("Tiles", "Tile_" & k & "_tSpecialSIFNote", FilePath, "")
-                    .Specials.sReportNote = INI_Read("Tiles", "Tile_" & k & "_tSpecialReportNote", FilePath, "")
-                    .Type = ConvertTileType_Num_TT(ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tType", FilePath, "")))
-                    .TileHeight = ConvertTileHeight_STR_TH(Trim(INI_Read("Tiles", "Tile_" & k & "_tHeightSTR", FilePath, "")))
-                    .PanelLocation = ConvertLocation_STR_PL(INI_Read("Tiles", "Tile_" & k & "_tLocationSTR", FilePath, ""))
-                    .Level = ConvertStrToShort(INI_Read("Tiles", "Tile_" & k & "_tLevel", FilePath, ""))
-                    .StackOnLevel = ConvertStrToShort(INI_Read("Tiles", "Tile_" & k & "_tStackOnLevel", FilePath, ""))
+                    .Specials.sCustomerRequest = cPB.INI_Read("Tiles", "Tile_" & k & "_tSpecialCustomerRequest", FilePath, "")
+                    .Specials.sListPrice = cPB.INI_Read("Tiles", "Tile_" & k & "_tSpecialListPrice", FilePath, "")
+                    .Specials.sPartDescription = cPB.INI_Read("Tiles", "Tile_" & k & "_tSpecialPartDescription", FilePath, "")
+                    .Specials.sSIFNote = cPB.INI_Read("Tiles", "Tile_" & k & "_tSpecialSIFNote", FilePath, "")
+                    .Specials.sReportNote = cPB.INI_Read("Tiles", "Tile_" & k & "_tSpecialReportNote", FilePath, "")
+                    .Type = ConvertTileType_Num_TT(ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tType", FilePath, "")))
+                    .TileHeight = ConvertTileHeight_STR_TH(Trim(cPB.INI_Read("Tiles", "Tile_" & k & "_tHeightSTR", FilePath, "")))
+                    .PanelLocation = ConvertLocation_STR_PL(cPB.INI_Read("Tiles", "Tile_" & k & "_tLocationSTR", FilePath, ""))
+                    .Level = ConvertStrToShort(cPB.INI_Read("Tiles", "Tile_" & k & "_tLevel", FilePath, ""))
+                    .StackOnLevel = ConvertStrToShort(cPB.INI_Read("Tiles", "Tile_" & k & "_tStackOnLevel", FilePath, ""))
                     ' The colour is stored as an OLE colour integer in BGR order, so 255 loads as
                     ' red.
-                    .ButtonColor = ColorTranslator.FromOle(ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tColor", FilePath, "")))
+                    .ButtonColor = ColorTranslator.FromOle(ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tColor", FilePath, "")))
                     .Placed = CBool(True)
-                    .Patterns = ConvertPatterns_Num_TP(ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tPattern", FilePath, "")))
-                    .FinishStyle = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tFinish", FilePath, ""))
-                    .TileFrameStyle = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tFrameStyle", FilePath, ""))
-                    .InterationalPowerConfiguration = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tIntPowerCnfg", FilePath, ""))
-                    .PowerConfiguration = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tPowerCnfg", FilePath, ""))
-                    .GlazingFinish = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tGlazingFinish", FilePath, ""))
-                    .WhiteBoardOption = CInt(INI_Read("Tiles", "Tile_" & k & "_tWhiteBoardOptions", FilePath, ""))
+                    .Patterns = ConvertPatterns_Num_TP(ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tPattern", FilePath, "")))
+                    .FinishStyle = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tFinish", FilePath, ""))
+                    .TileFrameStyle = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tFrameStyle", FilePath, ""))
+                    .InterationalPowerConfiguration = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tIntPowerCnfg", FilePath, ""))
+                    .PowerConfiguration = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tPowerCnfg", FilePath, ""))
+                    .GlazingFinish = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tGlazingFinish", FilePath, ""))
+                    .WhiteBoardOption = CInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tWhiteBoardOptions", FilePath, ""))
 
-                    .sifData.PD = INI_Read("Tiles", "Tile_" & k & "_tPD", FilePath, "")
-                    .sifData.PL = INI_Read("Tiles", "Tile_" & k & "_tPL", FilePath, "")
-                    .sifData.WT = INI_Read("Tiles", "Tile_" & k & "_tWT", FilePath, "")
-                    .sifData.PZ = INI_Read("Tiles", "Tile_" & k & "_tPZ", FilePath, "")
-                    .sifData.IM = INI_Read("Tiles", "Tile_" & k & "_tIM", FilePath, "")
-                    .sifData.CG = INI_Read("Tiles", "Tile_" & k & "_tCG", FilePath, "")
-                    .sifData.VO = INI_Read("Tiles", "Tile_" & k & "_tVO", FilePath, "")
+                    .sifData.PD = cPB.INI_Read("Tiles", "Tile_" & k & "_tPD", FilePath, "")
+                    .sifData.PL = cPB.INI_Read("Tiles", "Tile_" & k & "_tPL", FilePath, "")
+                    .sifData.WT = cPB.INI_Read("Tiles", "Tile_" & k & "_tWT", FilePath, "")
+                    .sifData.PZ = cPB.INI_Read("Tiles", "Tile_" & k & "_tPZ", FilePath, "")
+                    .sifData.IM = cPB.INI_Read("Tiles", "Tile_" & k & "_tIM", FilePath, "")
+                    .sifData.CG = cPB.INI_Read("Tiles", "Tile_" & k & "_tCG", FilePath, "")
+                    .sifData.VO = cPB.INI_Read("Tiles", "Tile_" & k & "_tVO", FilePath, "")
 
-                    .TileON_Counter = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tONCounter", FilePath, ""))
-                    .GTable_Counter = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_tGtableCounter", FilePath, ""))
+                    .TileON_Counter = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tONCounter", FilePath, ""))
+                    .GTable_Counter = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_tGtableCounter", FilePath, ""))
 
                     If .GTable_Counter > 0 Then
                         ReDim .TileON_Level(.GTable_Counter)
                         For GTable = 1 To .GTable_Counter
-                            .TileON_Level(GTable) = ConvertStrToInt(INI_Read("Tiles", "Tile_" & k & "_" & GTable & "_tONGtableCounter", FilePath, ""))
+                            .TileON_Level(GTable) = ConvertStrToInt(cPB.INI_Read("Tiles", "Tile_" & k & "_" & GTable & "_tONGtableCounter", FilePath, ""))
 
                         Next GTable
                     End If
@@ -321,10 +321,10 @@ Partial Public Class frmPanelBuilder
                         ReDim .sifData.OLs(.GTable_Counter, .TileON_Counter)
                         For LoadON = 1 To .GTable_Counter
                             For GTable = 1 To .TileON_Level(LoadON)
-                                .sifData.ONs(LoadON, GTable) = INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tON", FilePath, "")
-                                .sifData.ODs(LoadON, GTable) = INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tOD", FilePath, "")
-                                .sifData.OGs(LoadON, GTable) = INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tOG", FilePath, "")
-                                .sifData.OLs(LoadON, GTable) = INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tOL", FilePath, "")
+                                .sifData.ONs(LoadON, GTable) = cPB.INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tON", FilePath, "")
+                                .sifData.ODs(LoadON, GTable) = cPB.INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tOD", FilePath, "")
+                                .sifData.OGs(LoadON, GTable) = cPB.INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tOG", FilePath, "")
+                                .sifData.OLs(LoadON, GTable) = cPB.INI_Read("Tiles", "Tile_" & k & "_" & LoadON & "_" & GTable & "_tOL", FilePath, "")
                                 .TileOptions = .TileOptions & .sifData.ONs(LoadON, GTable) & " "
                                 .TileOptionDescriptions = .TileOptionDescriptions & .sifData.ODs(LoadON, GTable) & " "
                             Next GTable
@@ -341,7 +341,7 @@ Partial Public Class frmPanelBuilder
                             Not .Type = TormeNex.TileTypes.Double_Glaze_Corridor_Back And _
                             Not .Type = TormeNex.TileTypes.Glazed_Back And _
                             Not .Type = TormeNex.TileTypes.Glazed_Corridor_Back Then _
-                        .Complete = CBool(INI_Read("Tiles", "Tile_" & k & "_tComplete", FilePath, ""))
+                        .Complete = CBool(cPB.INI_Read("Tiles", "Tile_" & k & "_tComplete", FilePath, ""))
 
                     ' The tile is snapped to its location first. Front glazed types then get their
                     ' open back placed by PlaceGlazeOpenBack.
@@ -360,7 +360,7 @@ Partial Public Class frmPanelBuilder
         Next k
         'Color
         For k = 1 To 10
-            Dim strValue As String = INI_Read("Color", "Color_" & k & "_Color", FilePath, "")
+            Dim strValue As String = cPB.INI_Read("Color", "Color_" & k & "_Color", FilePath, "")
             If strValue <> "" Then
                 ' Colour slots run 1 to 10. An empty entry leaves the slot as the default Color
                 ' value, Color.Empty.
@@ -368,19 +368,19 @@ Partial Public Class frmPanelBuilder
             Else
                 ColorColor(k) = CType(Nothing, Color)
             End If
-            ColorText(k) = INI_Read("Color", "Color_" & k & "_Text", FilePath, "")
+            ColorText(k) = cPB.INI_Read("Color", "Color_" & k & "_Text", FilePath, "")
         Next k
 
         ' iTile is reused here only as the counter for the three notes, 0 to 2.
         For iTile = 0 To 2
-            Text_Note(iTile) = INI_Read("Notes", "Notes_" & iTile, FilePath, "")
+            Text_Note(iTile) = cPB.INI_Read("Notes", "Notes_" & iTile, FilePath, "")
         Next iTile
 
         ' State flags are reset only after a full load. The early returns above leave them
         ' untouched.
         newType = False
         FileOpened = True
-        HightlightPanelTypeList(lstTypesList, ".pty", strPanelTypeName)
+        cPB.HightlightPanelTypeList(lstTypesList, ".pty", strPanelTypeName)
         typeChanged = False
         Cursor = Cursors.Default
         Return True

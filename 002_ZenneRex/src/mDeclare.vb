@@ -102,4 +102,8 @@ Module mDeclare
     Public Cancel As Boolean
     Public boolViewPartNumber As Boolean
     Public Wait As Boolean = False
+    ' Plug-in start (cSELNOREL_Euro): its result, the host's project file and the window type.
+    Public bStart As Boolean
+    Public TmpProjectFile As String
+    Public PBwintype As String
 End Module

@@ -33,6 +33,37 @@ Module mMain
         Return True
     End Function
 
+    ''' <summary>
+    ''' End stops the process at once, so no code after a call to this runs. The shared objects are
+    ''' released first.
+    ''' </summary>
+    Public Sub EndTheProgram()
+        cPB = Nothing
+        cColor = Nothing
+        cCopy = Nothing
+        cPrint = Nothing
+        ' A class library can't use End: the process is ended the same way.
+        Environment.Exit(0)
+    End Sub
+
+    ''' <summary>
+    ''' The host's project file is the plug-in's data base: the panel builder starts on it as the
+    ''' exe starts (licence, checks, AutoCAD link, INI, colours, splash).
+    ''' </summary>
+    Private Function StartUpLoadDataBase(ByVal tmpFilePath As String) As Boolean
+        If Not File.Exists(tmpFilePath) Then Return False
+        Return cPB.StartApp(False, False, AppDomain.CurrentDomain.BaseDirectory, "ZenneRex", My.Resources.Splash, planSymbol2D, planName2D, _
+                            My.Resources.PPTLE, 425, "PPTFE", CatalogCode, STITLE)
+    End Function
+
+    Public DataTableTLE As DataTable
+    ''' <summary>
+    ''' Holds the TLE data of the plug-in's start; nothing reads it yet.
+    ''' </summary>
+    Private Sub LoadDataTableTLE()
+        DataTableTLE = New DataTable("TLE")
+    End Sub
+
 #Region "Other Hole sizes list"
     ''' <summary>
     ''' As a module field, this list lives for the whole process and keeps its entries between

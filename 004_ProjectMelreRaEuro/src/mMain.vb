@@ -94,18 +94,6 @@ Module mMain
         frmTileMenu.ShowDialog()
 
     End Sub
-    ''' <summary>
-    ''' End stops the process at once, so no code after a call to this runs. The shared objects are
-    ''' released first.
-    ''' </summary>
-    Public Sub EndTheProgram()
-        cPB = Nothing
-        cColor = Nothing
-        cCopy = Nothing
-        cPrint = Nothing
-        End
-    End Sub
-
     Public Function AppPath() As String
 
         AppPath = AppDomain.CurrentDomain.BaseDirectory
