@@ -170,13 +170,13 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     ''' <summary>
-    ''' Back to the project manager; Design there opens a new builder, Close ends the program.
-    ''' </summary>
-    ''' <summary>
     ''' Set by the plug-in (003), whose own project manager takes over when the designer closes.
     ''' </summary>
     Friend PlugIn As Boolean
 
+    ''' <summary>
+    ''' Back to the project manager; Design there opens a new builder, Close ends the program.
+    ''' </summary>
     Private Sub CloseBuilder()
         Me.Hide()
         If PlugIn Then Exit Sub
@@ -299,7 +299,7 @@ Partial Public Class frmPanelBuilder
     Private Sub SetupPanelLevel()
         ClearTileLevel()
         Dim lv As New List(Of Integer)
-        Dim k As Integer = 1
+        Dim k As Integer
         If cPanel(0).Type = cGaldaLinPanel.PanelTypes.PT_None Then
             If Not Outsidepanel(1).Visible Then Exit Sub
             Tile_Level0 = Outsidepanel(1).Top + Outsidepanel(1).Height + panelTop

@@ -25,6 +25,15 @@ Public Class PanelBuilderLibTests
         Public Once As Boolean
     End Class
 
+    ''' <summary>
+    ''' True once f's Load has returned (Mono's Form sets is_loaded then, just before Shown). A Load
+    ''' that pumps messages (DoEvents in its type-list loop) lets the timer tick inside it; a window
+    ''' answered there is closed before it is shown, and Load then runs on over the closed form.
+    ''' </summary>
+    Private Shared Function Loaded(ByVal f As Form) As Boolean
+        Return CBool(GetType(Form).GetField("is_loaded", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+    End Function
+
     ''' <summary>Applies the rules to the visible forms until the blocking call returns.</summary>
     Private Shared Sub Answering(ByVal rules As Rule(), ByVal call_ As Action)
         Dim pending As New List(Of Rule)(rules)
@@ -33,7 +42,7 @@ Public Class PanelBuilderLibTests
         AddHandler t.Tick,
             Sub()
                 ticks += 1
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso Loaded(x)).ToList()
                     For Each r As Rule In pending.ToList()
                         If r.Match(f) Then
                             If r.Once Then pending.Remove(r)

@@ -15,13 +15,22 @@ Public Class SelriliaTests
     Private Shared started As Boolean
     Private Shared root As String = Path.Combine(Path.GetTempPath(), "selrilia" & Process.GetCurrentProcess().Id)
 
+    ''' <summary>
+    ''' True once f's Load has returned (Mono's Form sets is_loaded then, just before Shown). A Load
+    ''' that pumps messages (DoEvents in its type-list loop) lets the timer tick inside it; a window
+    ''' answered there is closed before it is shown, and Load then runs on over the closed form.
+    ''' </summary>
+    Private Shared Function Loaded(ByVal f As Form) As Boolean
+        Return CBool(GetType(Form).GetField("is_loaded", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+    End Function
+
     ''' <summary>Runs call_ while a timer hands each visible form to answer until it says done.</summary>
     Private Shared Sub Answering(ByVal answer As Func(Of Form, Boolean), ByVal call_ As Action)
         Dim t As New Timer With {.Interval = 150}
         Dim ticks As Integer
         AddHandler t.Tick, Sub()
                                ticks += 1
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso Loaded(x)).ToList()
                                    If answer(f) Then Exit For
                                Next
                                ' A window nothing answers would hang the run.
@@ -362,14 +371,16 @@ Public Class SelriliaTests
     <Fact>
     Public Sub ViewAndSifOptions_AreReadBackByTheNextDesigner()
         Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        ' The INI outlives the run (a run stopped here leaves these two toggled), so each is read first.
+        Dim pn As Boolean = f.mnuPN.Checked, tag1 As Boolean = f.mnuSIFTag1.Checked
         f.mnuPN.PerformClick()
         f.mnuSIFTag1.PerformClick()
         f.mnuSIFTag3SideLevel.PerformClick()
         Done(f)
         f = OpenDesigner(MakeProject())
         Try
-            Assert.False(f.mnuPN.Checked)
-            Assert.True(f.mnuSIFTag1.Checked)
+            Assert.Equal(Not pn, f.mnuPN.Checked)
+            Assert.Equal(Not tag1, f.mnuSIFTag1.Checked)
             Assert.True(f.mnuSIFTag3SideLevel.Checked)
         Finally
             f.mnuPN.PerformClick()
