@@ -61,11 +61,12 @@ Public Class cCatalogreaderdll32
 
     ''' <summary>
     ''' Ansi marshals every string as a single-byte code page string, so characters outside that
-    ''' code page do not reach the native side intact.
+    ''' code page do not reach the native side intact. chON is passed in only (LPStr): a Declare
+    ''' copies its other strings back, and the options' no-break spaces did not survive that trip.
     ''' </summary>
     Private Declare Ansi Function PriceInformation Lib "CatalogReaderDll.dll" (ByVal chPN As String, _
                                                                                ByVal chMFC As String, ByVal chPZ As String, _
-                                                                               ByVal chON As String, ByVal chOD As String, _
+                                                                               <MarshalAs(UnmanagedType.LPStr)> ByVal chON As String, ByVal chOD As String, _
                                                                                ByVal chPL As String, ByVal chPD As String, _
                                                                                ByVal lpsTempFile As String, ByVal bUpdatePD As Boolean, _
                                                                                ByVal nPID As Integer) As Integer

@@ -432,7 +432,11 @@ Partial Public Class frmPanelBuilder
         ' The extension comes from the format name, so "C:\x\P1" is saved as "C:\x\P1.Jpeg" in
         ' JPEG format.
         strPic = strCompletePhysicalPath & "." & fm.ToString
-        bmpPanelType.Save(strPic, fm)
+        ' Written through a file stream: the image library itself would take a path with '\'
+        ' separators as one file name.
+        Using fs As New IO.FileStream(strPic, IO.FileMode.Create)
+            bmpPanelType.Save(fs, fm)
+        End Using
 
     End Sub
 

@@ -488,7 +488,9 @@ Partial Public Class frmPanelBuilder
                     g.DrawLine(linePen, lineX1st, panelTop + CInt(Outsidepanel(i).Height / 2 + 5), lineX1st, panelTop + Outsidepanel(i).Height)
                 End If
             Next
-            linePen.Dispose() : g.Dispose()
+            ' e.Graphics belongs to the caller, which paints on with it after this handler (also
+            ' for the transparent controls on this panel), so only the pen is disposed here.
+            linePen.Dispose()
         End If
     End Sub
     Private Sub txtPanelTypeDescription_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPanelTypeDescription.TextChanged

@@ -144,7 +144,7 @@ Module mPanelInfo
     End Function
     ''' <summary>
     ''' Only the heights listed here have a millimetre value; every other height returns "". PH_76
-    ''' gives "764" and PHA_76 gives "762", so the two stay distinct here.
+    ''' and PHA_76 share one value, so both give "764" from the first Case.
     ''' </summary>
     Public Function ConvertPanelHeight_Millimeters(ByVal panelheight As cMELNORA_EuroPanel.PanelHeights) As String
         Select Case panelheight

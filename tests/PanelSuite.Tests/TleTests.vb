@@ -1,0 +1,235 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports ZenneRex
+
+''' <summary>
+''' 002_ZenneRex / 004_ProjectMelreRaEuro: the TLE plug-in start (cSELNOREL_Euro, in DEMO MODE
+''' behind the licence check), the designer as the project manager's Design opens it, and the rules
+''' of the panel class. Modal windows are answered by a WinForms timer inside their modal loop.
+''' </summary>
+Public Class TleTests
+
+    Private Shared root As String = Path.Combine(Path.GetTempPath(), "tle" & Process.GetCurrentProcess().Id)
+
+    ''' <summary>Runs call_ while a timer answers each visible form that act picks out.</summary>
+    Private Shared Sub Answering(ByVal act As Func(Of Form, Boolean), ByVal call_ As Action)
+        Dim t As New Timer With {.Interval = 150}
+        Dim ticks As Integer
+        AddHandler t.Tick, Sub()
+                               ticks += 1
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                                   act(f)
+                               Next
+                               ' A window nothing answers would hang the run.
+                               If ticks > 400 Then Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(x) x.Close())
+                           End Sub
+        t.Start()
+        Try
+            call_()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+    End Sub
+
+    Private Shared Function Click(ByVal f As Form, ByVal button As String) As Boolean
+        Dim b As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
+        If b Is Nothing Then Return False
+        b.PerformClick()
+        Return True
+    End Function
+
+    Private Shared Function CallPrivate(ByVal f As frmPanelBuilder, ByVal name As String, ParamArray args As Object()) As Object
+        Return GetType(frmPanelBuilder).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
+    End Function
+
+    ''' <summary>
+    ''' The host's call: the plug-in starts on the project file (DEMO MODE message answered) and shows
+    ''' the project manager, here answered with Design when design is set, else closed.
+    ''' </summary>
+    Private Shared Function Launch(ByVal csn As String, ByVal design As Boolean, ByRef demo As Boolean) As Boolean
+        Dim seen As Boolean
+        Dim result As Boolean
+        Answering(Function(f)
+                      If f.Text.Contains("DEMO MODE") AndAlso Click(f, "OK") Then
+                          seen = True
+                      ElseIf f.Name = "frmProjectBuilt" Then
+                          If design Then
+                              CType(f.Controls.Find("cmdDesign", True)(0), Button).PerformClick()
+                          Else
+                              f.Close()
+                          End If
+                      Else
+                          Click(f, "Yes")
+                      End If
+                      Return True
+                  End Function,
+                  Sub() result = CType(CreateObject("ZenneRex.cSELNOREL_Euro"), Object).LaunchPanelBuilder(csn))
+        demo = seen
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub PlugIn_LaunchesTheProjectManager_OnACsnFileOnly()
+        Directory.CreateDirectory(root)
+        Dim csn As String = Path.Combine(root, "Job.csn")
+        File.WriteAllText(csn, "[Project]")
+        Dim demo As Boolean
+        Assert.False(Launch(Path.Combine(root, "Job.txt"), False, demo))
+        Assert.True(Launch(csn, False, demo))
+        Assert.True(demo)
+        Assert.Equal(csn, ZenneRex.mDeclare.TmpProjectFile)
+        Assert.Equal("TLE", ZenneRex.mDeclare.PBwintype)
+    End Sub
+
+    ''' <summary>
+    ''' The plug-in on a project (as New Project leaves it in the INI), answered with Design, then the
+    ''' designer as mMain.Main shows it, on type when the project manager picked one.
+    ''' </summary>
+    Private Shared Function OpenDesigner(ByVal name As String, Optional ByVal type As String = "") As frmPanelBuilder
+        Directory.CreateDirectory(root)
+        Dim csn As String = Path.Combine(root, name & ".csn")
+        File.WriteAllText(csn, "[Project]")
+        Dim prj As String = Path.Combine(root, name & ".prj")
+        For Each d As String In {"3DSYM", "DRAWINGS", "SIFFILES"}
+            Directory.CreateDirectory(Path.Combine(prj, d))
+        Next
+        Dim ini As String = ZenneRex.mDeclare.cPB.iniPath("PPTFE")
+        Directory.CreateDirectory(Path.GetDirectoryName(ini.Replace("\", "/")))
+        ZenneRex.mDeclare.cPB.INI_Write("PPTFE", "Project Path", prj, ini)
+        ZenneRex.mDeclare.cPB.INI_Write("PPTFE", "Project Name", name & ".prj", ini)
+        Dim demo As Boolean
+        Assert.True(Launch(csn, True, demo))
+        ' What mMain.Main copies once the project manager has closed.
+        ZenneRex.mDeclare.strPathINI = ZenneRex.mDeclare.cPB.PathINI
+        ZenneRex.mDeclare.ShowOptionWindow = False
+        ' The type picked in the project manager (an earlier test's pick stays in the library).
+        ZenneRex.mDeclare.cPB.CurrentSelectedType = type
+        Dim f As New frmPanelBuilder
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Closes the designer without its save prompt; the project manager it goes back to is closed too.</summary>
+    Private Shared Sub Done(ByVal f As frmPanelBuilder)
+        ZenneRex.mDeclare.typeChanged = False
+        Answering(Function(m)
+                      If m.Name = "frmProjectBuilt" Then
+                          Type.GetType("PanelBuilderLib.mDeclare, PanelBuilderLib").GetField("Design").SetValue(Nothing, False)
+                          m.Close()
+                      End If
+                      Return True
+                  End Function, Sub() f.Close())
+    End Sub
+
+    Private Shared Sub Mouse(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal sender As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)
+        CallPrivate(f, handler, sender, New MouseEventArgs(button, 1, 5, 5, 0))
+    End Sub
+
+    <Fact>
+    Public Sub Designer_PicksABaseFrame_ThenStacksAnAddOn()
+        Dim f As frmPanelBuilder = OpenDesigner("Design")
+        Try
+            CallPrivate(f, "Timer_Tick", f, EventArgs.Empty)
+            Assert.EndsWith("- DEMO MODE", f.Text)
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard2)
+            With ZenneRex.mDeclare.cPanel(0)
+                Assert.Equal(cTLE_EuroPanel.PanelTypes.Standard, .Type)
+                Assert.Equal(cTLE_EuroPanel.PanelHeights.PH_130, .pHeight)
+                Assert.Equal("MKPUT130xx", .PartNumber)
+                Assert.Equal("2", .TFR)
+            End With
+            Assert.Equal(153, f.OutsidePanel_0.Height)
+            Assert.Equal("130", f.lblTotalHeight.Text)
+
+            Mouse(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_40, MouseButtons.None)
+            Mouse(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_40)
+            Assert.Equal(1, ZenneRex.mDeclare.cPanel(0).StackOnCount)
+            Assert.Equal("MKPOW040xx", ZenneRex.mDeclare.cPanel(1).PartNumber)
+            Assert.Equal("168", f.lblTotalHeight.Text)
+            Assert.Equal("1", f.lblAddOnNumber40.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Save_WritesTypeSifMsbTypAndPicture_ThenTheTypeOpensAgain()
+        Dim prj As String = Path.Combine(root, "Saved.prj")
+        Dim f As frmPanelBuilder = OpenDesigner("Saved")
+        Try
+            ' A conventional 91 frame, as its option window sets it: a part the catalogue prices.
+            ZenneRex.mDeclare.ShowOptionWindow = True
+            Answering(Function(d)
+                          If d.Name <> "frmOptionsPanel" Then Return False
+                          CType(d.Controls.Find("optConventional", True)(0), RadioButton).Checked = True
+                          CType(d.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                          Return True
+                      End Function, Sub() Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0))
+            ' In DEMO MODE the toolbar's Save is the way in; a message box here would be an error.
+            Dim said As String = ""
+            Answering(Function(m)
+                          If m Is f Then Return False
+                          said &= m.Text & vbLf
+                          Return Click(m, "OK")
+                      End Function,
+                      Sub() GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.btSave.Owner, {New ToolStripItemClickedEventArgs(f.btSave)}))
+            Assert.Equal("", said)
+            Assert.Contains("Total Height=91", File.ReadAllLines(Path.Combine(prj, "91.pty")))
+            Assert.True(File.Exists(Path.Combine(prj, "3DSYM", "91.msb")))
+            Assert.True(File.Exists(Path.Combine(prj, "SIFFILES", "9091.typ")))
+            Assert.True(New FileInfo(Path.Combine(prj, "SIFFILES", "91.Jpeg")).Length > 0)
+            Dim sif As String() = File.ReadAllLines(Path.Combine(prj, "SIFFILES", "9091.sif"))
+            Assert.Equal({"PN=MKPWT09009", "PD=Standard Panel Frame 91h x 90w", "PL=212.00"}, sif.Skip(1).Take(3).ToArray())
+            Assert.Equal({"91.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
+        Finally
+            ZenneRex.mDeclare.ShowOptionWindow = False
+            Done(f)
+        End Try
+        ' Picked in the project manager, the type opens with the designer.
+        f = OpenDesigner("Saved", "91")
+        Try
+            Assert.Equal(cTLE_EuroPanel.PanelHeights.PH_91, ZenneRex.mDeclare.cPanel(0).pHeight)
+            Assert.Equal("MKPWT090xx", ZenneRex.mDeclare.cPanel(0).PartNumber)
+            Assert.Equal("91", f.lblTotalHeight.Text)
+            Assert.True(f.OutsidePanel_0.Visible)
+        Finally
+            ' The style the option window set is kept for the next frame; the next test starts on U.
+            ZenneRex.mDeclare.PrePanelFrameStyle = cTLE_EuroPanel.PanelFrameStyles.U
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PanelClass_StacksAtMostFourAddOns_AndSumsTheirHeights()
+        Dim panels(4) As cTLE_EuroPanel
+        For i As Integer = 0 To 4
+            panels(i) = New cTLE_EuroPanel
+        Next
+        Dim kept() As cTLE_EuroPanel = ZenneRex.mDeclare.cPanel
+        ZenneRex.mDeclare.cPanel = panels
+        Try
+            panels(0).Type = cTLE_EuroPanel.PanelTypes.Standard
+            panels(0).pHeight = cTLE_EuroPanel.PanelHeights.PH_106
+            panels(0).AddOn_Add(cTLE_EuroPanel.PanelHeights.PHA_38, cTLE_EuroPanel.PanelTypes.Symmetric, False)
+            panels(0).AddOn_Add(cTLE_EuroPanel.PanelHeights.PHA_76, cTLE_EuroPanel.PanelTypes.Symmetric, True)
+            Assert.Equal("MKPOBW080xx", panels(2).PartNumber)
+            Assert.Equal("114", panels(0).Find_TotalHeight_StackOnsSTR())
+            panels(0).AddOn_Add(cTLE_EuroPanel.PanelHeights.PHA_23, cTLE_EuroPanel.PanelTypes.Symmetric, False)
+            panels(0).AddOn_Add(cTLE_EuroPanel.PanelHeights.PHA_30, cTLE_EuroPanel.PanelTypes.Non_Symmetric, False)
+            panels(0).AddOn_Add(cTLE_EuroPanel.PanelHeights.PHA_61, cTLE_EuroPanel.PanelTypes.Non_Symmetric, False)
+            Assert.Equal(4, panels(0).StackOnCount)
+            Assert.Equal("167", panels(0).Find_TotalHeight_StackOnsSTR())
+            ' The stack's total height is one value for the panel; the frame heights are pixels.
+            panels(0).pHeightTotal = cTLE_EuroPanel.PanelHeights.PH_144
+            Assert.Equal("144", panels(0).pHeightTotalSTR)
+            Assert.Equal(panels(0).pHeightTotal, ZenneRex.mPanelInfo.ConvertPanelHeight_STR_PH("144"))
+            Assert.Equal(CInt(TormeNex.TileHeights.TH_76), CInt(cTLE_EuroPanel.PanelHeights.PH_76))
+        Finally
+            ZenneRex.mDeclare.cPanel = kept
+            ZenneRex.mDeclare.typeChanged = False
+        End Try
+    End Sub
+End Class
