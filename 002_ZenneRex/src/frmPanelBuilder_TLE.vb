@@ -34,6 +34,8 @@ Partial Public Class frmPanelBuilder
             cTile(i) = New TormeNex
             cTile(i).Index = i
             cTile(i).Visible = False
+            ' As wide as the catalogue tiles, so a tile fits between the frame's sides.
+            cTile(i).Width = Ex_Acoustic0.Width
             cTile(i).ContextMenuStrip = mnuPopupTile
             AddHandler cTile(i).MouseDown, AddressOf cTile_MouseDown
             AddHandler cTile(i).MouseMove, AddressOf cTile_MouseMove

@@ -203,6 +203,35 @@ Public Class TleTests
     End Sub
 
     <Fact>
+    Public Sub Designer_DragsACatalogueTileOntoTheStandardPanel()
+        Dim f As frmPanelBuilder = OpenDesigner("Drag")
+        Try
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0)
+            ' The 30 acoustic tile (catalogue part MKES03009), grabbed at 5,5, follows the pointer onto
+            ' the bottom of the frame.
+            Mouse(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic2)
+            Cursor.Position = f.OutsidePanel_0.PointToScreen(New Point(5, f.OutsidePanel_0.Height - 30))
+            Dim i As Integer = ZenneRex.mTileInfo.IntcurrentTile
+            ' The first move brings the new tile into the work area, the next onto the pointer, the
+            ' third judges it there.
+            For k As Integer = 1 To 3
+                Mouse(f, "Wood_MouseMove", f.Ex_Acoustic2)
+            Next
+            Assert.Equal(TormeNex.PlacementConstants.Place_OK, ZenneRex.mDeclare.cTile(i).Placeable)
+            Mouse(f, "Wood_MouseUp", f.Ex_Acoustic2)
+            With ZenneRex.mDeclare.cTile(i)
+                Assert.True(.Placed)
+                Assert.Equal(TormeNex.PanelLocations.PanelOutside, .PanelLocation)
+                Assert.Equal(1S, .Level)
+                Assert.Equal(ZenneRex.mDeclare.Tile_Level1, .Top)
+                Assert.Equal("MKES030xx", .PartNumber)
+            End With
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PanelClass_StacksAtMostFourAddOns_AndSumsTheirHeights()
         Dim panels(4) As cTLE_EuroPanel
         For i As Integer = 0 To 4
