@@ -8,7 +8,7 @@ Imports ZenneRex
 ''' behind the licence check), the designer as the project manager's Design opens it, and the rules
 ''' of the panel class. Modal windows are answered by a WinForms timer inside their modal loop.
 ''' </summary>
-Public Class TleTests
+Partial Public Class TleTests
 
     Private Shared root As String = Path.Combine(Path.GetTempPath(), "tle" & Process.GetCurrentProcess().Id)
 
@@ -124,6 +124,11 @@ Public Class TleTests
                   End Function, Sub() f.Close())
     End Sub
 
+    ''' <summary>A toolbar button's click, as its ToolStrip raises ItemClicked.</summary>
+    Private Shared Sub ToolClick(ByVal item As ToolStripItem)
+        GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
+    End Sub
+
     Private Shared Sub Mouse(ByVal f As frmPanelBuilder, ByVal handler As String, ByVal sender As Control, Optional ByVal button As MouseButtons = MouseButtons.Left)
         CallPrivate(f, handler, sender, New MouseEventArgs(button, 1, 5, 5, 0))
     End Sub
@@ -175,7 +180,7 @@ Public Class TleTests
                           said &= m.Text & vbLf
                           Return Click(m, "OK")
                       End Function,
-                      Sub() GetType(ToolStrip).GetMethod("OnItemClicked", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.btSave.Owner, {New ToolStripItemClickedEventArgs(f.btSave)}))
+                      Sub() ToolClick(f.btSave))
             Assert.Equal("", said)
             Assert.Contains("Total Height=91", File.ReadAllLines(Path.Combine(prj, "91.pty")))
             Assert.True(File.Exists(Path.Combine(prj, "3DSYM", "91.msb")))
