@@ -530,10 +530,8 @@ Partial Public Class frmPanelBuilder
                 boolViewStatusBar = Not boolViewStatusBar
                 ViewStatusbar()
             Case "Help"
-                ' Each click opens a new modeless About window, so repeated clicks leave several
-                ' open.
-                Dim frmHelp As New frmAbout
-                frmHelp.Show()
+                ' The library's splash form, shown as About: it waits for a click.
+                cPB.ShowSplash(True, My.Resources.Splash)
         End Select
     End Sub
 

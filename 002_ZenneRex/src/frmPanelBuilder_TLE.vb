@@ -254,6 +254,8 @@ Partial Public Class frmPanelBuilder
         For i = 0 To 4
             cPanel(i) = New cTLE_EuroPanel
             cPanel(i).Index = i
+            ' A new frame takes the SIF format in force (Flattened or Panel Matrix).
+            cPanel(i).Flattened = boolFlattened
             Outsidepanel(i).Visible = False
             Insidepanel(i).Visible = False
         Next i
@@ -517,10 +519,14 @@ Partial Public Class frmPanelBuilder
         cPanel(n) = New cTLE_EuroPanel
         cPanel(n).Index = n
         cPanel(0).StackOnCount = n - 1
+        ' Only a 38 Add-On is left below the removed one, and it takes another above it.
+        boolNon_stackable_Add_On = False
         lblNumberOfAddOn.Text = "(" & cPanel(0).StackOnCount & ")"
         lblAddOnHeight.Text = cPanel(0).Find_TotalHeight_StackOnsSTR()
         lblTotalHeight.Text = CStr(CInt(cPanel(0).pHeightSTR) + CInt(lblAddOnHeight.Text))
         cPanel(0).pHeightTotal = ConvertPanelHeight_STR_PH(lblTotalHeight.Text, 0)
+        strPanelTypeName = lblTotalHeight.Text
+        cboTypes.Text = strPanelTypeName
         ClearExFrameImage()
         SetExFrameImage(cPanel(0).Type)
         panelTop = pnlDesign.Top + pnlGroup.Top + pnlType.Top
