@@ -15,51 +15,10 @@ Public Class SelriliaTests
     Private Shared started As Boolean
     Private Shared root As String = Path.Combine(Path.GetTempPath(), "selrilia" & Process.GetCurrentProcess().Id)
 
-    ''' <summary>
-    ''' True once f's Load has returned (Mono's Form sets is_loaded then, just before Shown). A Load
-    ''' that pumps messages (DoEvents in its type-list loop) lets the timer tick inside it; a window
-    ''' answered there is closed before it is shown, and Load then runs on over the closed form.
-    ''' </summary>
-    Private Shared Function Loaded(ByVal f As Form) As Boolean
-        Return CBool(GetType(Form).GetField("is_loaded", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-    End Function
-
-    ''' <summary>Runs call_ while a timer hands each visible form to answer until it says done.</summary>
-    Private Shared Sub Answering(ByVal answer As Func(Of Form, Boolean), ByVal call_ As Action)
-        Dim t As New Timer With {.Interval = 150}
-        Dim ticks As Integer
-        AddHandler t.Tick, Sub()
-                               ticks += 1
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso Loaded(x)).ToList()
-                                   If answer(f) Then Exit For
-                               Next
-                               ' A window nothing answers would hang the run.
-                               If ticks > 400 Then Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(x) x.Close())
-                           End Sub
-        t.Start()
-        Try
-            call_()
-        Finally
-            t.Dispose()
-        End Try
-    End Sub
-
-    Private Shared Function Click(ByVal f As Form, ByVal button As String) As Boolean
-        Dim b As Control = f.Controls.Find(button, True).FirstOrDefault()
-        If b Is Nothing Then b = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
-        If b Is Nothing Then Return False
-        CType(b, Button).PerformClick()
-        Return True
-    End Function
-
     ''' <summary>Raises a control's mouse event the way the mouse does.</summary>
     Private Shared Sub Fire(ByVal c As Control, ByVal onEvent As String, Optional ByVal button As MouseButtons = MouseButtons.Left, Optional ByVal y As Integer = 5)
         GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(button, 1, 5, y, 0)})
     End Sub
-
-    Private Shared Function CallPrivate(ByVal f As Object, ByVal name As String, ParamArray args As Object()) As Object
-        Return f.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
-    End Function
 
     Private Shared Function MakeProject() As String
         Dim prj As String = Path.Combine(root, "Job" & Guid.NewGuid.ToString("N").Substring(0, 6) & ".prj")

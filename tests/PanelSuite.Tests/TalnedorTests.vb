@@ -17,75 +17,10 @@ Public Class TalnedorTests
 
     '--- answering modal windows ---------------------------------------------------------------
 
-    Private Class Rule
-        Public Match As Func(Of Form, Boolean)
-        Public Act As Action(Of Form)
-        Public Once As Boolean
-    End Class
-
-    ''' <summary>
-    ''' True once f's Load has returned (Mono's Form sets is_loaded then, just before Shown). A Load
-    ''' that pumps messages (DoEvents in its type-list loop) lets the timer tick inside it; a window
-    ''' answered there is closed before it is shown, and Load then runs on over the closed form.
-    ''' </summary>
-    Private Shared Function Loaded(ByVal f As Form) As Boolean
-        Return CBool(GetType(Form).GetField("is_loaded", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-    End Function
-
-    Private Shared Sub Answering(ByVal rules As Rule(), ByVal call_ As Action)
-        Dim pending As New List(Of Rule)(rules)
-        Dim ticks As Integer
-        Dim t As New Timer With {.Interval = 150}
-        AddHandler t.Tick,
-            Sub()
-                ticks += 1
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible AndAlso Loaded(x)).ToList()
-                    For Each r As Rule In pending.ToList()
-                        If r.Match(f) Then
-                            If r.Once Then pending.Remove(r)
-                            r.Act(f)
-                            Exit For
-                        End If
-                    Next
-                Next
-                ' A window nothing answers would hang the run: close the modal ones after 60 s.
-                If ticks > 400 Then
-                    For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                        f.Close()
-                    Next
-                End If
-            End Sub
-        t.Start()
-        Try
-            call_()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
-
-    Private Shared Function Box(ByVal caption As String, ByVal button As String) As Rule
-        Return New Rule With {
-            .Match = Function(f) f.Text = caption,
-            .Act = Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()}
-    End Function
-
-    Private Shared Function Shown(ByVal formName As String, ByVal act As Action(Of Form)) As Rule
-        Return New Rule With {.Match = Function(f) f.Name = formName, .Act = act, .Once = True}
-    End Function
-
-    Private Shared Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
-        Return CType(f.Controls.Find(name, True)(0), T)
-    End Function
-
     ''' <summary>Raises a control's event the way a mouse does (OnMouseDown and the like).</summary>
     Private Shared Sub Fire(ByVal c As Control, ByVal onEvent As String, Optional ByVal x As Integer = 5, Optional ByVal y As Integer = 5)
         GetType(Control).GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
     End Sub
-
-    Private Shared Function CallPrivate(ByVal f As frmPanelBuilder, ByVal name As String, ParamArray args As Object()) As Object
-        Return GetType(frmPanelBuilder).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
-    End Function
 
     Private Shared Function Field(Of T)(ByVal f As frmPanelBuilder, ByVal name As String) As T
         Return CType(GetType(frmPanelBuilder).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), T)
