@@ -122,7 +122,7 @@ Partial Public Class frmPanelBuilder
         Call OutsidePanelMouseMove(index, ex, ey)
     End Sub
 
-    Private Sub frmBuilder_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmBuilder_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Ctrl counts only while a tile is captured. It also ends any drag, so the drag and
         ' Ctrl-insert modes do not run together. Any other key clears CtrL_Down.
         If e.KeyCode = System.Windows.Forms.Keys.ControlKey And mDeclare.Captured Then
@@ -133,7 +133,7 @@ Partial Public Class frmPanelBuilder
         End If
     End Sub
 
-    Private Sub frmBuilder_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmBuilder_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         ' Releasing any key ends insert mode and blanks the side and level shown in the status
         ' bar.
         Me.CtrL_Down = False
@@ -305,7 +305,7 @@ Partial Public Class frmPanelBuilder
         End If
     End Sub
 
-    Private Sub PropertyGrid_PropertyValueChanged(ByVal s As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs)
+    Private Sub PropertyGrid_PropertyValueChanged(ByVal s As Object, ByVal e As System.Windows.Forms.PropertyValueChangedEventArgs) Handles PropertyGrid.PropertyValueChanged
         ' A Tag2 edit is kept in strsifTag2 for later property objects. A Color edit is applied to
         ' the tile colour straight away.
         If e.ChangedItem.PropertyDescriptor.Name = "Tag2" Then

@@ -27,6 +27,8 @@ Partial Public Class frmPanelBuilder
         outsidePanelLeft = OutsidePanel_0.Left + panelLeft + 2
         Stack_Ok = True
         typeItem = New cTypeStructure
+        ' Ctrl reaches frmBuilder_KeyDown/KeyUp whichever control has the focus (Ctrl-click insert).
+        KeyPreview = True
 
         ' 15 tiles (0 to 14) and 5 panels (0 to 4): the loops of this form are bound to these.
         ReDim cTile(0 To 14)
@@ -391,13 +393,17 @@ Partial Public Class frmPanelBuilder
     End Function
 
     ''' <summary>
-    ''' True when the tile's top is no higher than the top of the frame it sits on (the base, or the
-    ''' add-on StackOnLevel), with the drift allowance.
+    ''' As the 40, 80, 90 and 120 rules, with their 3 of slack: the tile's top is no higher than the
+    ''' top of the frame it sits on (the base, or the add-on StackOnLevel), and from the level line
+    ''' it snaps to, the tile ends within that frame.
     ''' </summary>
     Private Function TileWithinFrame(ByVal index As Integer, ByVal StackOnLevel As Integer) As Boolean
         Dim Frame As Integer = StackOnLevel
         If Frame = 0 And cPanel(0).Type = cTLE_EuroPanel.PanelTypes.PT_None Then Frame = 1
-        If cTile(index).Top >= Outsidepanel(Frame).Top + panelTop - TILEDRIFTALLOWANCE Then Return True
+        Dim Levels() As Integer = {cTile(index).Top, Tile_Level1, Tile_Level2, Tile_Level3, Tile_Level4, Tile_Level5, Tile_Level6}
+        Dim FrameTop As Integer = Outsidepanel(Frame).Top + panelTop
+        If cTile(index).Top >= FrameTop - TILEDRIFTALLOWANCE And _
+           Levels(CheckTileLevel(cTile(index).Top)) + cTile(index).Height <= FrameTop + Outsidepanel(Frame).Height + TILEDRIFTALLOWANCE Then Return True
         Status_Text_Icon(StatusBar, "The element does not fit on the frame here.", My.Resources.Button_Red)
         Return False
     End Function
