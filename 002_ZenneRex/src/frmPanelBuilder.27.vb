@@ -71,6 +71,8 @@ Partial Public Class frmPanelBuilder
                     End If
 
                     If Pass_True Then
+                        ' The type ends at END=TP also when the panel has no top trim.
+                        If Label = "END=" And Data = "TP" Then keyComplete = True
 
                         If Label = "ITP=" Then
                             If UCase(Data) = "KTRXX" Or UCase(Data) = "KTRDXX" Then

@@ -19,6 +19,8 @@ Partial Public Class frmPanelBuilder
         strTheSIFFiles_Dir = cPB.TheSIFFiles_Dir
         If strTheMDBPath = "" Then strTheMDBPath = strTheProjectPath
         strPanelTypeName = cPB.CurrentSelectedType
+        ' The type list opens out on MouseEnter and folds back to its designed height.
+        lstTypeHeight = lstTypesList.Height
 
         HeightStatusbar = Me.Height
         HeightNoStatusbar = Me.Height - StatusBar.Height

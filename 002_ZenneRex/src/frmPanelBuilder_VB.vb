@@ -105,6 +105,7 @@ Partial Public Class frmPanelBuilder
                                 'this is the description of the type, i.e. SD40 Single door...directly on the type card....
                                 .TypeDescription = StringData
                                 .TFR = PanelTFR
+                                ConverteTFRtoPaneltypeFrameStyles(PanelTFR, p)
                                 .Index = p
 
                                 'Set the panel height	

@@ -689,8 +689,6 @@ Module mXpressPanelTypeData
                     Return
                 End If
                 Dim strElementTypeName As String = typecode.Substring(0, typecode.Length - 2)
-                ' SetupElementFromImport works on cTile(IntcurrentTile), so IntcurrentTile must be
-                ' set before this call.
                 SetupElementFromImport(strElementTypeName, IntcurrentTile)
                 ' This reads cPanel(0), so ImportingPanelFrame must run first. X and Y frame
                 ' styles keep the stored level; all others add one. Example: a stored level of 2
@@ -714,13 +712,13 @@ Module mXpressPanelTypeData
     End Sub
 
     ''' <summary>
-    ''' Sets the type and related styles on cTile(IntcurrentTile) from element name pn. A name not
+    ''' Sets the type and related styles on cTile(r) from element name pn. A name not
     ''' listed leaves the tile unchanged. Each branch sets only the fields it names, so other fields
     ''' keep their earlier values.
     ''' </summary>
     Public Sub SetupElementFromImport(ByVal pn As String, ByVal r As Integer)
         Dim pt As String
-        With cTile(IntcurrentTile)
+        With cTile(r)
             pt = pn
             If pt = "MKES" Then
                 .Type = TormeNex.TileTypes.Acoustic
