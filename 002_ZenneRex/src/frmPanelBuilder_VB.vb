@@ -251,6 +251,8 @@ Partial Public Class frmPanelBuilder
                                             Else
                                                 .Complete = True
                                             End If
+                                            ' Kept for SwitchBaseFrameOptions, as the add-ons keep theirs.
+                                            .sifData.OriginalON(k, ONlocal) = .sifData.ONs(k, ONlocal)
 
                                             .sifData.ODs(k, ONlocal) = PanelFrameOD(k, ONlocal)
                                             ' Each value is appended with a trailing space, so ON

@@ -58,11 +58,11 @@ Partial Public Class TleTests
             "IT=ITEM", "ITP=MKEWD30", "ITD=Wood", "IOR=0", "ISD=1", "IHT=30", "END=IT",
             "IT=ITEM", "ITP=KPOW04", "ITD=Add-on 38", "IOR=1", "ISD=2", "IHT=38",
             "ISL=0", "IOG=Finish", "ION=G2", "IOD=Grey", "IOP=0", "END=IT",
-            "IT=ITEM", "ITP=KTRXX", "ITD=Metal Top Trim", "IOR=2", "ISD=2", "IHT=4.00",
+            "IT=ITEM", "ITP=KTRXX", "IOR=2", "ISD=2", "IHT=4.00", "ITD=Metal Top Trim",
             "ISL=0", "IOG=Colour", "ION=T1", "IOD=Silver", "IOP=0", "END=IT",
             "END=TP",
             "PN=MKPUT13009", "PD=Standard Panel Frame", "PL=212.00", "WT=10",
-            "OSL=0", "OG=Panel Type", "ON=~", "OD=Bare Frame", "OP=0",
+            "OSL=0", "OG=Panel Type", "ON=PT1", "OD=Bare Frame", "OP=0",
             "OSL=0", "OG=Finish", "ON=F1", "OD=Grey", "OP=0", "TK=1",
             "END=GR"})
         Try
@@ -72,11 +72,18 @@ Partial Public Class TleTests
             With ZenneRex.mDeclare.cPanel(0)
                 Assert.Equal(cTLE_EuroPanel.PanelTypes.Standard, .Type)
                 Assert.Equal("MKPUT130xx", .PartNumber)
-                Assert.Equal("~ F1 ", .FrameOptions)
+                Assert.Equal("PT1 F1 ", .FrameOptions)
                 Assert.Equal("T1", .TopTrimOption.ONs(1, 1))
             End With
             Assert.Equal("MKPOW040xx", ZenneRex.mDeclare.cPanel(1).PartNumber)
+            Assert.Equal("Add-on 38", ZenneRex.mDeclare.cPanel(1).sifData.PD)
             Assert.Equal("G2", ZenneRex.mDeclare.cPanel(1).sifData.ONs(1, 1))
+            ' Panel Matrix names the bare frame after the type; Flattened gives the imported number back.
+            CallPrivate(f, "SetFormatSwitch", False)
+            Assert.Equal("IMP130", ZenneRex.mDeclare.cPanel(0).sifData.ONs(1, 1))
+            CallPrivate(f, "SetFormatSwitch", True)
+            Assert.Equal("PT1", ZenneRex.mDeclare.cPanel(0).sifData.ONs(1, 1))
+            CallPrivate(f, "SetFormatSwitch", False)
             ' Each item is set up on the tile it was read into.
             With ZenneRex.mDeclare.cTile(0)
                 Assert.Equal(TormeNex.TileTypes.Acoustic, .Type)
