@@ -8,6 +8,8 @@ Public Class frmImporting
     Private Sub frmImporting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ImportPanelTypeName = Nothing
         ImportPanelTypeIndex = -1
+        ' A cancel left by an earlier import (Project PTY reads none) does not stop this one.
+        Cancel = False
         chklstPanelType.Items.Clear()
         If ImportPanelType = ImportInfo.Xpress Then
             For Each dr As DataRow In dsPanelTypes.Tables("panelTypes").Rows
@@ -33,8 +35,9 @@ Public Class frmImporting
         PanelTypeElementOptionData = Nothing
         PanelAddOnData = Nothing
         PanelAddOnOPtionData = Nothing
-        dsPanelToptrim = New cXpressPanelTypeData(importFileName).GetTopTrim(FindPartNumber_TopTrim(cTLE_EuroPanel.PanelTopTrim.P, "xx"), FindPartNumber_TopTrim(cTLE_EuroPanel.PanelTopTrim.W, "xx"))
-        dsPanelToptrimOptions = New cXpressPanelTypeData(importFileName).GetTopTrimOptions(FindPartNumber_TopTrim(cTLE_EuroPanel.PanelTopTrim.P, "xx"), FindPartNumber_TopTrim(cTLE_EuroPanel.PanelTopTrim.W, "xx"))
+        ' The top trim rows ImportingPanelFrame reads as KTR (metal) and KTRD (wood).
+        dsPanelToptrim = New cXpressPanelTypeData(importFileName).GetTopTrim("KTR", "KTRD")
+        dsPanelToptrimOptions = New cXpressPanelTypeData(importFileName).GetTopTrimOptions("KTR", "KTRD")
         dsPanelElements = New cXpressPanelTypeData(importFileName).GetTypeElements("< >", "^", " ", "~")
         dsTypeElementOptions = New cXpressPanelTypeData(importFileName).GetTypeElementOptions("< >", "^", " ", "~")
         dsPanelFrameOptions = New cXpressPanelTypeData(importFileName).GetPanelFrameOptions()

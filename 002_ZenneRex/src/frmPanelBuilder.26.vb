@@ -266,7 +266,8 @@ Partial Public Class frmPanelBuilder
                         ' imported.
                         intStart = InStrRev(.FileName, ".mdb")
                         If intStart > 0 Then
-                            importFileName = .FileName
+                            ' Split at "\" below, as the dialog gives it on Windows.
+                            importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                             ' InStrRev is 1-based. For "C:\data\x.mdb" the last "\" is at 8, so
                             ' Substring(0, 7) gives "C:\data" without the trailing backslash.
                             intCounter = InStrRev(importFileName, "\")
@@ -275,6 +276,7 @@ Partial Public Class frmPanelBuilder
                             cXpressPanelTypeData.DataModule = New cXpressPanelTypeData(importFileName)
                             dsPanelTypes = cXpressPanelTypeData.DataModule.GetPanelTypes()
                             If tableRows("panelTypes") > 0 Then
+                                ImportPanelType = ImportInfo.Xpress
                                 objImporting = New frmImporting
                                 objImporting.ShowDialog()
                             Else
@@ -313,7 +315,7 @@ Partial Public Class frmPanelBuilder
                                     ' height go through the add-on importer. Top-trim and
                                     ' base-frame setup are skipped.
                                     If cPanel(0).Type = cTLE_EuroPanel.PanelTypes.PT_None Then
-                                        ImportingAddOnFrame(0, cPanel(1).PartNumber, PanelFrameData(3, 0).Trim)
+                                        ImportingAddOnFrame(0, cPanel(1).PartNumber, PanelFrameData(3, r).Trim)
                                         If cPanel(1).FrameON_Counter = 0 Then
                                             IncompleteOptions(True, 1)
                                         End If

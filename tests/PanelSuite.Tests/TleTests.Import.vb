@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports Xunit
 Imports ZenneRex
 
@@ -8,28 +9,38 @@ Imports ZenneRex
 ''' </summary>
 Partial Public Class TleTests
 
+    Private Shared Function ImportControls(ByVal d As Control) As List(Of Control)
+        Dim all As New List(Of Control) From {d}
+        For Each c As Control In d.Controls
+            all.AddRange(ImportControls(c))
+        Next
+        Return all
+    End Function
+
     ''' <summary>Types name into a file dialog's name box and opens it.</summary>
     Private Shared Function ImportPick(ByVal d As Form, ByVal name As String) As Boolean
-        Dim all As New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c)
-                                             all.Add(c)
-                                             For Each k As Control In c.Controls : walk(k) : Next
-                                         End Sub
-        walk(d)
+        Dim all As List(Of Control) = ImportControls(d)
         all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
         all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
         Return True
     End Function
 
     ''' <summary>
-    ''' Runs an import: the file dialog titled title gets file, frmImporting ticks all its types;
+    ''' Runs an import: the file dialog titled title gets file (the folder dialog, the folder named
+    ''' file in the tests' folder), frmImporting ticks all its types;
     ''' any other window is answered OK and its text returned.
     ''' </summary>
     Private Shared Function Importing(ByVal title As String, ByVal file As String, ByVal call_ As Action) As String
         Dim said As String = ""
-        Dim listed As String = ""
         Answering(Function(d)
                       If d.Text = title Then Return ImportPick(d, file)
+                      Dim tree As TreeView = ImportControls(d).OfType(Of TreeView)().FirstOrDefault()
+                      If tree IsNot Nothing Then
+                          ' The folder dialog's pick (Mono's tree holds the dialog it picks for).
+                          Dim dialog As Object = tree.GetType().GetField("parentDialog", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tree)
+                          CType(dialog, FolderBrowserDialog).SelectedPath = Path.Combine(root, file)
+                          Return Click(d, "OK")
+                      End If
                       If d.Name = "frmImporting" Then
                           Click(d, "Select All")
                           Return Click(d, "Import")
@@ -102,6 +113,55 @@ Partial Public Class TleTests
             Assert.Equal("168", f.lblTotalHeight.Text)
         Finally
             ZenneRex.mDeclare.ShowOptionWindow = False
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Import_ProjectPty_CopiesTheTypesOfAnotherProject()
+        ' A type of another project, as its designer saves it.
+        Dim f As frmPanelBuilder = OpenDesigner("PtySrc")
+        Try
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard2)
+            Mouse(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_40, MouseButtons.None)
+            Mouse(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_40)
+            f.cboTypes.Text = "P168"
+            Assert.True(CType(CallPrivate(f, "SaveFiles", True), Boolean))
+        Finally
+            Done(f)
+        End Try
+        Dim prj As String = Path.Combine(root, "PtyDest.prj")
+        f = OpenDesigner("PtyDest")
+        Try
+            Assert.Equal("", Importing("", "PtySrc.prj", Sub() f.mnuImport_Project.PerformClick()))
+            Assert.Equal({"P168.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
+            Assert.Contains("Total Height=168", File.ReadAllLines(Path.Combine(prj, "P168.pty")))
+            Assert.True(File.Exists(Path.Combine(prj, "SIFFILES", "90P168.sif")))
+            Assert.Equal("MKPOW040xx", ZenneRex.mDeclare.cPanel(1).PartNumber)
+            Assert.Equal("168", f.lblTotalHeight.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Import_XpressDb_RefusesOtherFiles_AndTellsWhenTheDatabaseCannotBeRead()
+        Dim f As frmPanelBuilder = OpenDesigner("Xpress")
+        Try
+            Dim other As String = Path.Combine(root, "Types.txt")
+            Dim mdb As String = Path.Combine(root, "Types.mdb")
+            File.WriteAllText(other, "")
+            File.WriteAllText(mdb, "")
+            Dim title As String = "Open mdb file for importing panel types"
+            Assert.Equal("", Importing(title, other, Sub() f.mnuImport_Express.PerformClick()))
+            Assert.Null(ZenneRex.mDeclare.importFileName)
+            ' An .mdb is taken and its folder kept for the next time; with no Jet engine here its
+            ' reading fails, which is told, and nothing is imported.
+            Assert.StartsWith(ZenneRex.mDeclare.STITLE & ":", Importing(title, mdb, Sub() f.mnuImport_Express.PerformClick()))
+            Assert.Equal(root.Replace(Path.DirectorySeparatorChar, "\"c), ZenneRex.mDeclare.strTheMDBPath)
+            Assert.Equal(-1, ZenneRex.mDeclare.ImportPanelTypeIndex)
+            Assert.Equal(0, f.lstTypesList.Items.Count)
+        Finally
             Done(f)
         End Try
     End Sub
