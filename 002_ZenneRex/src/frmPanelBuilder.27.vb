@@ -141,6 +141,9 @@ Partial Public Class frmPanelBuilder
                     ReDim .TopTrimOption.ODs(N_Counter, J_Counter)
                     ReDim .TopTrimOption.OGs(N_Counter, J_Counter)
                     ReDim .TopTrimOption.OLs(N_Counter, J_Counter)
+                    ' The option text follows the imported options alone, as the catalogue's do.
+                    .TopTrimOptions = ""
+                    .TopTrimOptiondescriptions = ""
                     For i = 1 To .TopTrim_Gtable_Counter
                         .TopTrimON_Level(i) = ONC(i)
                         For m As Integer = 1 To .TopTrimON_Level(i)
@@ -152,8 +155,7 @@ Partial Public Class frmPanelBuilder
                             End If
                             .TopTrimOption.ODs(i, m) = ODT(i, m)
                             ' Option numbers are joined with a trailing space, so "A" and "B" give
-                            ' "A B ". The text is appended, so it builds on whatever the field
-                            ' already holds.
+                            ' "A B ".
                             .TopTrimOptions &= ONT(i, m) & " "
                             .TopTrimOptiondescriptions &= ODT(i, m) & " "
                             .TopTrimOption.OGs(i, m) = OGT(i, m)

@@ -70,7 +70,7 @@ Partial Public Class TleTests
             "IT=ITEM", "ITP=KPOW04", "ITD=Add-on 38", "IOR=1", "ISD=2", "IHT=38",
             "ISL=0", "IOG=Finish", "ION=G2", "IOD=Grey", "IOP=0", "END=IT",
             "IT=ITEM", "ITP=KTRXX", "IOR=2", "ISD=2", "IHT=4.00", "ITD=Metal Top Trim",
-            "ISL=0", "IOG=Colour", "ION=T1", "IOD=Silver", "IOP=0", "END=IT",
+            "ISL=0", "IOG=Trim Finish", "ION=TB", "IOD=Trim Black", "IOP=0", "END=IT",
             "END=TP",
             "PN=MKPUT13009", "PD=Standard Panel Frame", "PL=212.00", "WT=10",
             "OSL=0", "OG=Panel Type", "ON=PT1", "OD=Bare Frame", "OP=0",
@@ -84,7 +84,7 @@ Partial Public Class TleTests
                 Assert.Equal(cTLE_EuroPanel.PanelTypes.Standard, .Type)
                 Assert.Equal("MKPUT130xx", .PartNumber)
                 Assert.Equal("PT1 F1 ", .FrameOptions)
-                Assert.Equal("T1", .TopTrimOption.ONs(1, 1))
+                Assert.Equal("TB", .TopTrimOption.ONs(1, 1))
             End With
             Assert.Equal("MKPOW040xx", ZenneRex.mDeclare.cPanel(1).PartNumber)
             Assert.Equal("Add-on 38", ZenneRex.mDeclare.cPanel(1).sifData.PD)
@@ -107,6 +107,10 @@ Partial Public Class TleTests
             Assert.Equal({"IMP130.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
             Dim pty As String() = File.ReadAllLines(Path.Combine(prj, "IMP130.pty"))
             Assert.Contains("Total Height=168", pty)
+            ' The order lines hold the imported top trim finish, not the option window's default.
+            Dim lines As String() = File.ReadAllLines(Path.Combine(prj, "SIFFILES", "90IMP130.sif"))
+            Assert.Contains("ON=TB", lines)
+            Assert.DoesNotContain("ON=TS", lines)
             ZenneRex.mDeclare.ShowOptionWindow = False
             Assert.Contains("already exists", Importing("Select sif file for importing", sif, Sub() f.mnuImport_SIF.PerformClick()))
             Assert.Equal(cTLE_EuroPanel.PanelTopTrim.N, ZenneRex.mDeclare.cPanel(0).TopTrim)
