@@ -105,6 +105,7 @@ Partial Public Class frmPanelBuilder
                                 'this is the description of the type, i.e. SD40 Single door...directly on the type card....
                                 .TypeDescription = StringData
                                 .TFR = PanelTFR
+                                ConverteTFRtoPaneltypeFrameStyles(PanelTFR, p)
                                 .Index = p
 
                                 'Set the panel height	
@@ -250,6 +251,8 @@ Partial Public Class frmPanelBuilder
                                             Else
                                                 .Complete = True
                                             End If
+                                            ' Kept for SwitchBaseFrameOptions, as the add-ons keep theirs.
+                                            .sifData.OriginalON(k, ONlocal) = .sifData.ONs(k, ONlocal)
 
                                             .sifData.ODs(k, ONlocal) = PanelFrameOD(k, ONlocal)
                                             ' Each value is appended with a trailing space, so ON
