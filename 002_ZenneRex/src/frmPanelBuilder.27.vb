@@ -71,6 +71,8 @@ Partial Public Class frmPanelBuilder
                     End If
 
                     If Pass_True Then
+                        ' The type ends at END=TP also when the panel has no top trim.
+                        If Label = "END=" And Data = "TP" Then keyComplete = True
 
                         If Label = "ITP=" Then
                             If UCase(Data) = "KTRXX" Or UCase(Data) = "KTRDXX" Then
@@ -139,6 +141,9 @@ Partial Public Class frmPanelBuilder
                     ReDim .TopTrimOption.ODs(N_Counter, J_Counter)
                     ReDim .TopTrimOption.OGs(N_Counter, J_Counter)
                     ReDim .TopTrimOption.OLs(N_Counter, J_Counter)
+                    ' The option text follows the imported options alone, as the catalogue's do.
+                    .TopTrimOptions = ""
+                    .TopTrimOptiondescriptions = ""
                     For i = 1 To .TopTrim_Gtable_Counter
                         .TopTrimON_Level(i) = ONC(i)
                         For m As Integer = 1 To .TopTrimON_Level(i)
@@ -150,8 +155,7 @@ Partial Public Class frmPanelBuilder
                             End If
                             .TopTrimOption.ODs(i, m) = ODT(i, m)
                             ' Option numbers are joined with a trailing space, so "A" and "B" give
-                            ' "A B ". The text is appended, so it builds on whatever the field
-                            ' already holds.
+                            ' "A B ".
                             .TopTrimOptions &= ONT(i, m) & " "
                             .TopTrimOptiondescriptions &= ODT(i, m) & " "
                             .TopTrimOption.OGs(i, m) = OGT(i, m)
