@@ -173,6 +173,8 @@ Partial Public Class TleTests
                           CType(d.Controls.Find("btnOK", True)(0), Button).PerformClick()
                           Return True
                       End Function, Sub() Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0))
+            ' The .typ files are written in the Panel Matrix format only.
+            Answering(Function(m) m IsNot f AndAlso Click(m, "Yes"), Sub() f.mnuPanelMatrix.PerformClick())
             ' In DEMO MODE the toolbar's Save is the way in; a message box here would be an error.
             Dim said As String = ""
             Answering(Function(m)
