@@ -12,38 +12,6 @@ Partial Public Class TleTests
 
     Private Shared root As String = Path.Combine(Path.GetTempPath(), "tle" & Process.GetCurrentProcess().Id)
 
-    ''' <summary>Runs call_ while a timer answers each visible form that act picks out.</summary>
-    Private Shared Sub Answering(ByVal act As Func(Of Form, Boolean), ByVal call_ As Action)
-        Dim t As New Timer With {.Interval = 150}
-        Dim ticks As Integer
-        AddHandler t.Tick, Sub()
-                               ticks += 1
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
-                                   act(f)
-                               Next
-                               ' A window nothing answers would hang the run.
-                               If ticks > 400 Then Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList().ForEach(Sub(x) x.Close())
-                           End Sub
-        t.Start()
-        Try
-            call_()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-    End Sub
-
-    Private Shared Function Click(ByVal f As Form, ByVal button As String) As Boolean
-        Dim b As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = button)
-        If b Is Nothing Then Return False
-        b.PerformClick()
-        Return True
-    End Function
-
-    Private Shared Function CallPrivate(ByVal f As frmPanelBuilder, ByVal name As String, ParamArray args As Object()) As Object
-        Return GetType(frmPanelBuilder).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, args)
-    End Function
-
     ''' <summary>
     ''' The host's call: the plug-in starts on the project file (DEMO MODE message answered) and shows
     ''' the project manager, here answered with Design when design is set, else closed.
