@@ -27,9 +27,9 @@ Partial Public Class frmPanelBuilder
                 .InitialDirectory = strTheProjectPath
                 .FileName = strPanelTypeName & ".pty"
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
-                    ' InStrRev gives the 1-based position of the last backslash, so Substring
+                    ' InStrRev gives the 1-based position of the last path separator, so Substring
                     ' starts just after it. For "C:\p\A12.pty" this is 5, which gives "A12.pty".
-                    dot_pos = InStrRev(.FileName, "\")
+                    dot_pos = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
                     strPanelTypeName = .FileName.Substring(dot_pos)
                     ' Drops the last four characters, so "A12.pty" becomes "A12".
                     strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)

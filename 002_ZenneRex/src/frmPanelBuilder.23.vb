@@ -493,10 +493,10 @@ Partial Public Class frmPanelBuilder
                             If Load_PTY(.FileName) Then 'pass the full file path
                                 'so we need to change the title label
                                 'update the project type picturebox
-                                intPathPos = InStrRev(.FileName, "\")
-                                ' InStrRev gives the 1-based position of the last backslash, and
+                                intPathPos = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
+                                ' InStrRev gives the 1-based position of the last path separator, and
                                 ' the String constructor takes a 0-based start, so using that
-                                ' position as the start skips the backslash itself. The last 4
+                                ' position as the start skips the separator itself. The last 4
                                 ' characters (".pty") are dropped from the length. Example: for
                                 ' "C:\p\ab.pty" (length 11) the last "\" is at position 5, so the
                                 ' start is 5 and the length is 11 - 5 - 4 = 2, giving "ab".

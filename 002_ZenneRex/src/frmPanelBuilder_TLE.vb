@@ -20,6 +20,8 @@ Partial Public Class frmPanelBuilder
         If strTheMDBPath = "" Then strTheMDBPath = strTheProjectPath
         strPanelTypeName = cPB.CurrentSelectedType
 
+        ' The type list opens out on MouseEnter and folds back to its designed height.
+        lstTypeHeight = lstTypesList.Height
         HeightStatusbar = Me.Height
         HeightNoStatusbar = Me.Height - StatusBar.Height
         panelLeft = pnlDesign.Left + pnlGroup.Left + pnlType.Left
@@ -687,11 +689,13 @@ Partial Public Class frmPanelBuilder
             If pnlTypeName(Index) <> "" Then
                 If Load_PTY(strTheProjectPath & "\" & pnlTypeName(Index)) = False Then Exit For
                 Application.DoEvents()
-                PreviewPanelType(PanelCount - 1) = strPanelTypeName
+                ' The preview takes the type's name from its picture's path.
+                PreviewPanelType(PanelCount - 1) = strTheProjectPath & "\" & strPanelTypeName & ".bmp"
                 PreviewPanelTypeDescription(PanelCount - 1) = cPanel(0).TypeDescription
                 TileColorTextLabel(PanelCount) = ColorTextLabel(False)
                 TileColorTextLabelTop(PanelCount) = ColorTextLabel(True)
                 PanelTypeBitmap(PanelCount - 1) = cCopy.GetFormImage(pnlDesign)
+                SetupPanelOptionStructure(PanelCount - 1)
                 For k = 0 To 1
                     strFabricLegend(PanelCount - 1, k) = FabricColorLegend()
                 Next
@@ -705,6 +709,74 @@ Partial Public Class frmPanelBuilder
         ShowPrintPreview(PanelCount - 1)
         Visible = True
         Preview = False
+    End Sub
+
+    ''' <summary>
+    ''' The option rows of print type m: the top trim, the visible panels, then the placed tiles
+    ''' with options. ItemCount is the last row, -1 when there is none.
+    ''' </summary>
+    Private Sub SetupPanelOptionStructure(ByVal m As Integer)
+        Dim I, Index, JJ As Integer
+        ReDim Preserve PanelOptionPreview(m)
+        PanelOptionPreview(m).ItemCount = -1
+        With cPanel(0)
+            If .TopTrim_Gtable_Counter > 0 And .TopTrim <> cTLE_EuroPanel.PanelTopTrim.N Then
+                AddPanelOption(m, .TopTrimPartnumber, " ", 10)
+                For Index = 1 To .TopTrim_Gtable_Counter
+                    For JJ = 1 To .TopTrimON_Level(Index)
+                        AddPanelOptionText(m, .TopTrimOption.ONs(Index, JJ), .TopTrimOption.ODs(Index, JJ), .TopTrimOption.OLs(Index, JJ))
+                    Next
+                Next
+            End If
+        End With
+        For I = 0 To 4
+            With cPanel(I)
+                If .Visible And .GTable_Counter > 0 Then
+                    AddPanelOption(m, .PartNumber, " ", I + 6)
+                    For Index = 1 To .GTable_Counter
+                        For JJ = 1 To .FrameON_Level(Index)
+                            If .sifData.ONs(Index, JJ) <> "" Then AddPanelOptionText(m, .sifData.ONs(Index, JJ), .sifData.ODs(Index, JJ), .sifData.OLs(Index, JJ))
+                        Next
+                    Next
+                End If
+            End With
+        Next
+        For I = 0 To 14
+            With cTile(I)
+                If .Placed And .GTable_Counter > 0 Then
+                    AddPanelOption(m, .PartNumber, ConvertTileLocation_Str(.PanelLocation), .VeritcalPosition)
+                    For Index = 1 To .GTable_Counter
+                        For JJ = 1 To .TileON_Level(Index)
+                            AddPanelOptionText(m, .sifData.ONs(Index, JJ), .sifData.ODs(Index, JJ), .sifData.OLs(Index, JJ))
+                        Next
+                    Next
+                End If
+            End With
+        Next
+    End Sub
+
+    ''' <summary>A new option row of print type m; its six arrays grow together.</summary>
+    Private Sub AddPanelOption(ByVal m As Integer, ByVal PN As String, ByVal Side As String, ByVal Level As Integer)
+        Dim K As Integer = PanelOptionPreview(m).ItemCount + 1
+        PanelOptionPreview(m).ItemCount = K
+        ReDim Preserve PanelOptionPreview(m).PN(K)
+        ReDim Preserve PanelOptionPreview(m).OC(K)
+        ReDim Preserve PanelOptionPreview(m).OD(K)
+        ReDim Preserve PanelOptionPreview(m).UL(K)
+        ReDim Preserve PanelOptionPreview(m).Side(K)
+        ReDim Preserve PanelOptionPreview(m).IndexLevel(K)
+        PanelOptionPreview(m).PN(K) = PN
+        PanelOptionPreview(m).Side(K) = Side
+        PanelOptionPreview(m).IndexLevel(K) = Level
+    End Sub
+
+    ''' <summary>Adds one option to the last row of print type m, each value on its own line.</summary>
+    Private Sub AddPanelOptionText(ByVal m As Integer, ByVal OC As String, ByVal OD As String, ByVal UL As String)
+        With PanelOptionPreview(m)
+            If .OC(.ItemCount) = "" Then .OC(.ItemCount) = OC Else .OC(.ItemCount) &= Environment.NewLine & OC
+            If .OD(.ItemCount) = "" Then .OD(.ItemCount) = OD Else .OD(.ItemCount) &= Environment.NewLine & OD
+            If .UL(.ItemCount) = "" Then .UL(.ItemCount) = UL Else .UL(.ItemCount) &= Environment.NewLine & UL
+        End With
     End Sub
 
     ''' <summary>
