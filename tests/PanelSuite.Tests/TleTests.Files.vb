@@ -1,0 +1,203 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports ZenneRex
+
+''' <summary>
+''' 002_ZenneRex: the TLE designer's files and print jobs (issue 11, jobs 7 to 10): opening a type
+''' from the File menu and the type list, Save / Save As with the replace prompt, the special and
+''' Flattened branches of the save, print and print preview, and the type list's toolbar.
+''' </summary>
+Partial Public Class TleTests
+
+    ''' <summary>A 91 standard frame, saved from the toolbar as type 91 of a new project.</summary>
+    Private Shared Function FilesSavedType(ByVal name As String) As frmPanelBuilder
+        Dim f As frmPanelBuilder = OpenDesigner(name)
+        Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0)
+        ' Nothing is to be answered here; Answering only keeps a stray window from hanging the run.
+        Answering(Function(d) False, Sub() ToolClick(f.btSave))
+        Return f
+    End Function
+
+    ''' <summary>Answers the file dialog titled title with the file name.</summary>
+    Private Shared Function FilesPick(ByVal d As Form, ByVal title As String, ByVal file As String) As Boolean
+        If d.Text <> title Then Return False
+        If filesPicked.Contains(d) Then Return True
+        Dim all As New List(Of Control)
+        Dim walk As Action(Of Control) = Sub(c)
+                                             all.Add(c)
+                                             For Each k As Control In c.Controls : walk(k) : Next
+                                         End Sub
+        walk(d)
+        Dim name As ComboBox = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        If name Is Nothing Then Return False
+        filesPicked.Add(d)
+        name.Text = file
+        Dim ok As Button = all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = title.Split(" "c)(0))
+        ' Clicked once this tick is over: a question the dialog asks then gets its own ticks.
+        d.BeginInvoke(New Action(AddressOf ok.PerformClick))
+        Return True
+    End Function
+
+    ''' <summary>File dialogs already answered: each is answered once.</summary>
+    Private Shared filesPicked As New HashSet(Of Form)
+
+    ''' <summary>Closes the preview window once it has drawn its first page, noting "type of count".</summary>
+    Private Shared Function FilesPreview(ByVal d As Form, ByVal seen As List(Of String)) As Boolean
+        If d.Name <> "frmPreview" OrElse CBool(d.GetType().GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d)) Then Return False
+        seen.Add(d.Controls.Find("lblPanelType", True)(0).Text & " of " & d.Controls.Find("lblN", True)(0).Text)
+        d.Close()
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub OpenType_FromTheMenuAndTheTypeList_RefusesAPtyOfAnotherProgram()
+        Dim prj As String = Path.Combine(root, "Opening.prj")
+        Dim f As frmPanelBuilder = FilesSavedType("Opening")
+        Try
+            File.WriteAllLines(Path.Combine(prj, "Other.pty"), {"[PanelBuilder Info]", "Name=Another program", "Panel Type=Other"})
+            f.mnuNew.PerformClick()
+            Assert.Equal("000", f.lblTotalHeight.Text)
+            Dim said As String = ""
+            Answering(Function(d)
+                          If FilesPick(d, "Open PTY File", "Other.pty") Then Return True
+                          If d Is f OrElse Not Click(d, "OK") Then Return False
+                          said &= d.Text
+                          Return True
+                      End Function, Sub() f.mnuOpen.PerformClick())
+            Assert.Equal("  Invalid File", said)
+            Assert.False(f.OutsidePanel_0.Visible)
+            Answering(Function(d) FilesPick(d, "Open PTY File", "91.pty"), Sub() f.mnuOpen.PerformClick())
+            Assert.Equal("91", f.lblTotalHeight.Text)
+            Assert.Equal("91", ZenneRex.mDeclare.strPanelTypeName)
+            ' Enter on the list opens the selected type.
+            f.mnuNew.PerformClick()
+            f.lstTypesList.SelectedIndex = 0
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.lstTypesList, {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("91", f.lblTotalHeight.Text)
+            Assert.True(f.OutsidePanel_0.Visible)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveAs_NamesTheTypeAfterTheFile_AndOntoAnExistingTypeAsksToReplaceIt()
+        Dim prj As String = Path.Combine(root, "SavingAs.prj")
+        Dim f As frmPanelBuilder = OpenDesigner("SavingAs")
+        Try
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0)
+            ' The pointer on its way to the menu crosses the catalogue, which folds the type list.
+            CallPrivate(f, "pnlGroup_MouseEnter", f.pnlGroup, EventArgs.Empty)
+            f.mnuSave.PerformClick()
+            Assert.Equal({"91.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
+            Answering(Function(d) FilesPick(d, "Save As", "Lobby.pty"), Sub() f.mnuSaveAs.PerformClick())
+            Assert.Equal("Lobby", f.cboTypes.Text)
+            Assert.Contains("Panel Type=Lobby", File.ReadAllLines(Path.Combine(prj, "Lobby.pty")))
+            Assert.True(File.Exists(Path.Combine(prj, "SIFFILES", "90Lobby.sif")))
+            Assert.True(File.Exists(Path.Combine(prj, "3DSYM", "Lobby.msb")))
+            ' A 106 frame saved over type 91: the dialog's own question, then the program's.
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard4)
+            Dim asked As Boolean
+            Answering(Function(d)
+                          If FilesPick(d, "Save As", "91.pty") Then Return True
+                          If d.Name = "frmPrompt" Then
+                              asked = True
+                              CType(d.Controls.Find("optReplace", True)(0), RadioButton).Checked = True
+                          ElseIf d Is f Then
+                              Return False
+                          End If
+                          Return Click(d, "OK")
+                      End Function, Sub() f.mnuSaveAs.PerformClick())
+            Assert.True(asked)
+            Dim pty As String() = File.ReadAllLines(Path.Combine(prj, "91.pty"))
+            Assert.Contains("Panel Type=91", pty)
+            Assert.Contains("Total Height=" & f.lblTotalHeight.Text, pty)
+            Assert.NotEqual("91", f.lblTotalHeight.Text)
+            Assert.Equal(2, f.lstTypesList.Items.Count)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Save_OfASpecialTile_WritesOneSpcSif_AndAFlattenedTypeNoTyp()
+        Dim sif As String = Path.Combine(root, "Special.prj", "SIFFILES")
+        Dim f As frmPanelBuilder = OpenDesigner("Special")
+        Try
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0)
+            Mouse(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic2)
+            Dim i As Integer = ZenneRex.mTileInfo.IntcurrentTile
+            Cursor.Position = f.OutsidePanel_0.PointToScreen(New Point(5, f.OutsidePanel_0.Height - 30))
+            For k As Integer = 1 To 3
+                Mouse(f, "Wood_MouseMove", f.Ex_Acoustic2)
+            Next
+            Mouse(f, "Wood_MouseUp", f.Ex_Acoustic2)
+            ' The tile's right click, which opens its pop-up, makes it the current tile.
+            ZenneRex.mTileInfo.IntcurrentTile = i
+            Answering(Function(d)
+                          If d.Name <> "frmSpecials" Then Return False
+                          d.Controls.Find("txtWidth", True)(0).Text = "85"
+                          d.Controls.Find("txtcustomerRequest", True)(0).Text = "CR7"
+                          CType(d.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                          Return True
+                      End Function, Sub() f.mnuMakeSpecials.PerformClick())
+            ' Flattened, as its menu sets it.
+            CallPrivate(f, "SetFormatSwitch", True)
+            ToolClick(f.btSave)
+            Assert.Equal({"8591.sif"}, Directory.GetFiles(sif, "*.sif").Select(Function(p) Path.GetFileName(p)).ToArray())
+            Assert.Contains("MC=SPC", File.ReadAllLines(Path.Combine(sif, "8591.sif")))
+            Assert.Empty(Directory.GetFiles(sif, "*.typ"))
+        Finally
+            ' Back to Panel Matrix (kept in the INI) without the menu's question.
+            CallPrivate(f, "SetFormatSwitch", False)
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintAndPreview_ShowTheSavedTypeInThePreviewWindow()
+        Dim f As frmPanelBuilder = FilesSavedType("Printing")
+        Try
+            Dim seen As New List(Of String)
+            Answering(Function(d) FilesPreview(d, seen), Sub() f.mnuPreviewPanelType.PerformClick())
+            Assert.Equal("91 of 1", seen(0))
+            Assert.True(f.Visible)
+            ' Print asks which types, then shows them in the preview, from which a printer prints.
+            seen.Clear()
+            Answering(Function(d)
+                          If d.Name = "frmPrintSelection" Then Return Click(d, "Check All") And Click(d, "OK")
+                          Return FilesPreview(d, seen)
+                      End Function, Sub() f.mnuPrint.PerformClick())
+            Assert.Equal("91 of 1", seen(0))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TypeListToolbar_SelectsAndPreviewsAll_OpensOne_AndDeletesTheOpenType()
+        Dim prj As String = Path.Combine(root, "Listing.prj")
+        Dim f As frmPanelBuilder = FilesSavedType("Listing")
+        Try
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard4)
+            ToolClick(f.btnSavePanelType)
+            ToolClick(f.ToolStripButton6)
+            Assert.Equal(2, f.lstTypesList.SelectedItems.Count)
+            Dim seen As New List(Of String)
+            Answering(Function(d) FilesPreview(d, seen), Sub() ToolClick(f.btnPreviewPanelType))
+            Assert.Equal("91 of 2", seen(0))
+            f.lstTypesList.ClearSelected()
+            f.lstTypesList.SetSelected(0, True)
+            ToolClick(f.btnOpenPanelType)
+            Assert.Equal("91", f.lblTotalHeight.Text)
+            Answering(Function(d) d.Text = "  Confirm Delete" AndAlso Click(d, "Yes"), Sub() ToolClick(f.mnuDeleteType))
+            Assert.Equal(1, f.lstTypesList.Items.Count)
+            Assert.False(File.Exists(Path.Combine(prj, "91.pty")))
+            Assert.Empty(Directory.GetFiles(Path.Combine(prj, "SIFFILES"), "*91.*"))
+            Assert.False(f.OutsidePanel_0.Visible)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+End Class
