@@ -22,8 +22,6 @@ Partial Public Class frmPanelBuilder
         ' The type list opens out on MouseEnter and folds back to its designed height.
         lstTypeHeight = lstTypesList.Height
 
-        ' The type list opens out on MouseEnter and folds back to its designed height.
-        lstTypeHeight = lstTypesList.Height
         HeightStatusbar = Me.Height
         HeightNoStatusbar = Me.Height - StatusBar.Height
         panelLeft = pnlDesign.Left + pnlGroup.Left + pnlType.Left

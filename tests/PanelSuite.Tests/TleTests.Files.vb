@@ -19,10 +19,9 @@ Partial Public Class TleTests
         Return f
     End Function
 
-    ''' <summary>Answers the file dialog titled title with the file name.</summary>
+    ''' <summary>Answers the file dialog titled title with the file name, once: a question it asks then is answered in turn.</summary>
     Private Shared Function FilesPick(ByVal d As Form, ByVal title As String, ByVal file As String) As Boolean
-        If d.Text <> title Then Return False
-        If filesPicked.Contains(d) Then Return True
+        If d.Text <> title OrElse filesPicked.Contains(d) Then Return False
         Dim all As New List(Of Control)
         Dim walk As Action(Of Control) = Sub(c)
                                              all.Add(c)
