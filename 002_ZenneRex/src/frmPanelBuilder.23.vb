@@ -40,7 +40,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub Ex_ArchGlazedCorridor_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
-        Handles Ex_ArchGlazedCorridor15.MouseDown, Ex_ArchGlazedCorridor30.MouseDown, Ex_ArchGlazedCorridor24.MouseDown
+        Handles Ex_ArchGlazedCorridor15.MouseDown, Ex_ArchGlazedCorridor30.MouseDown, Ex_ArchGlazedCorridor24.MouseDown, Ex_ArchGlazedCorridor14.MouseDown
         If ((e.Button = Windows.Forms.MouseButtons.Left) And (Not RunCatalog)) Then
             ' The corridor variant differs from the plain one only in frame style N.
             newTile_MouseDown(ConvertStrToInt(CType(sender, PictureBox).Tag.ToString), e, TormeNex.TileTypes.Architectural_Glazed_Corridor, TormeNex.TilePatterns.SquareSolo, TormeNex.TileFrameStyles.N, TormeNex.GlazingFinishStyles.None, TormeNex.PowerConfigurations.None, TormeNex.InternationalPowerConfigurations.None, TormeNex.TileFinishStyles.None, TormeNex.WhiteBoardOptions.None)
@@ -64,7 +64,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub Ex_ArchDoubleGlazedCorridor_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
-        Handles Ex_ArchDoubleGlazedCorridor15.MouseDown, Ex_ArchDoubleGlazedCorridor24.MouseDown, Ex_ArchDoubleGlazedCorridor30.MouseDown
+        Handles Ex_ArchDoubleGlazedCorridor15.MouseDown, Ex_ArchDoubleGlazedCorridor24.MouseDown, Ex_ArchDoubleGlazedCorridor30.MouseDown, Ex_ArchDoubleGlazedCorridor14.MouseDown
         If ((e.Button = Windows.Forms.MouseButtons.Left) And (Not RunCatalog)) Then
             ' The corridor variant of the double architectural glazed element uses frame style N,
             ' the same as the single corridor one.
@@ -124,7 +124,7 @@ Partial Public Class frmPanelBuilder
         Ex_ArchGlazedSymmetric30.MouseLeave, Ex_ArchGlazedSymmetric15.MouseLeave, Ex_ArchGlazedSymmetric24.MouseLeave, Ex_ArchGlazedCorridor15.MouseLeave, Ex_ArchGlazedCorridor30.MouseLeave, _
         Ex_ArchGlazedCorridor24.MouseLeave, Ex_Architectural14.MouseLeave, Ex_Architectural_corridor14.MouseLeave, Ex_WhiteboardNO14.MouseLeave, Ex_Whiteboard14.MouseLeave, _
         Ex_Fabric14.MouseLeave, Ex_Fabric_Corridor14.MouseLeave, Ex_Acoustic14.MouseLeave, Ex_MetalC14.MouseLeave, _
-        Ex_Wood10.MouseLeave, Ex_Wood12.MouseLeave, Ex_Wood14.MouseLeave, Ex_WoodCorridor10.MouseLeave, Ex_WoodCorridor12.MouseLeave, Ex_WoodCorridor14.MouseLeave, Ex_Metal14.MouseLeave
+        Ex_Wood10.MouseLeave, Ex_Wood12.MouseLeave, Ex_Wood14.MouseLeave, Ex_WoodCorridor10.MouseLeave, Ex_WoodCorridor12.MouseLeave, Ex_WoodCorridor14.MouseLeave, Ex_Metal14.MouseLeave, Ex_ArchGlazedCorridor14.MouseLeave, Ex_ArchDoubleGlazedCorridor14.MouseLeave
 
         ' This undoes the cursor set in the MouseMove handler, so the drag cursor does not stay on
         ' the form after the pointer leaves an element.
@@ -174,7 +174,7 @@ Partial Public Class frmPanelBuilder
         Ex_ArchGlazedSymmetric30.MouseMove, Ex_ArchGlazedSymmetric15.MouseMove, Ex_ArchGlazedSymmetric24.MouseMove, Ex_ArchGlazedCorridor15.MouseMove, Ex_ArchGlazedCorridor30.MouseMove, _
         Ex_ArchGlazedCorridor24.MouseMove, Ex_Architectural14.MouseMove, Ex_Architectural_corridor14.MouseMove, Ex_WhiteboardNO14.MouseMove, Ex_Whiteboard14.MouseMove, _
         Ex_Fabric14.MouseMove, Ex_Fabric_Corridor14.MouseMove, Ex_Acoustic14.MouseMove, Ex_MetalC14.MouseMove, _
-        Ex_Wood10.MouseMove, Ex_Wood12.MouseMove, Ex_Wood14.MouseMove, Ex_WoodCorridor10.MouseMove, Ex_WoodCorridor12.MouseMove, Ex_WoodCorridor14.MouseMove, Ex_Metal14.MouseMove
+        Ex_Wood10.MouseMove, Ex_Wood12.MouseMove, Ex_Wood14.MouseMove, Ex_WoodCorridor10.MouseMove, Ex_WoodCorridor12.MouseMove, Ex_WoodCorridor14.MouseMove, Ex_Metal14.MouseMove, Ex_ArchGlazedCorridor14.MouseMove, Ex_ArchDoubleGlazedCorridor14.MouseMove
 
         ' Move events on the source control keep feeding TileMouseMove while a drag is in
         ' progress. The tile index is read from IntcurrentTile, not from the sender.
@@ -235,7 +235,7 @@ Partial Public Class frmPanelBuilder
         Ex_ArchGlazedSymmetric30.MouseUp, Ex_ArchGlazedSymmetric15.MouseUp, Ex_ArchGlazedSymmetric24.MouseUp, Ex_ArchGlazedCorridor15.MouseUp, Ex_ArchGlazedCorridor30.MouseUp, _
         Ex_ArchGlazedCorridor24.MouseUp, Ex_Architectural14.MouseUp, Ex_Architectural_corridor14.MouseUp, Ex_WhiteboardNO14.MouseUp, Ex_Whiteboard14.MouseUp, _
         Ex_Fabric14.MouseUp, Ex_Fabric_Corridor14.MouseUp, Ex_Acoustic14.MouseUp, Ex_MetalC14.MouseUp, _
-        Ex_Wood10.MouseUp, Ex_Wood12.MouseUp, Ex_Wood14.MouseUp, Ex_WoodCorridor10.MouseUp, Ex_WoodCorridor12.MouseUp, Ex_WoodCorridor14.MouseUp, Ex_Metal14.MouseUp
+        Ex_Wood10.MouseUp, Ex_Wood12.MouseUp, Ex_Wood14.MouseUp, Ex_WoodCorridor10.MouseUp, Ex_WoodCorridor12.MouseUp, Ex_WoodCorridor14.MouseUp, Ex_Metal14.MouseUp, Ex_ArchGlazedCorridor14.MouseUp, Ex_ArchDoubleGlazedCorridor14.MouseUp
 
         ' A release only completes a drag that is in progress. The False second argument is passed
         ' on every release through this handler.

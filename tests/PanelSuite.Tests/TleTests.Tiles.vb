@@ -41,7 +41,8 @@ Partial Public Class TleTests
             ' Glazed, whiteboard, floor-flush and power tiles each start a new tile of their kind.
             For Each k As KeyValuePair(Of Control, TormeNex.TileTypes) In New Dictionary(Of Control, TormeNex.TileTypes) From {
                     {f.Ex_DoubleGlazedCorridor2, TormeNex.TileTypes.Double_Glazed_Corridor}, {f.Ex_Whiteboard2, TormeNex.TileTypes.Whiteboard},
-                    {f.Ex_Acoustic_FloorFlush20, TormeNex.TileTypes.Acoustic_FloorFlush}, {f.Ex_WoodPower, TormeNex.TileTypes.Wood_PowerComm}}
+                    {f.Ex_Acoustic_FloorFlush20, TormeNex.TileTypes.Acoustic_FloorFlush}, {f.Ex_WoodPower, TormeNex.TileTypes.Wood_PowerComm},
+                    {f.Ex_ArchGlazedCorridor14, TormeNex.TileTypes.Architectural_Glazed_Corridor}}
                 PressCatalogueTile(k.Key)
                 Assert.Equal(k.Value, ZenneRex.mDeclare.cTile(ZenneRex.mTileInfo.IntcurrentTile).Type)
                 ZenneRex.mTileInfo.ClearTile(ZenneRex.mTileInfo.IntcurrentTile)
