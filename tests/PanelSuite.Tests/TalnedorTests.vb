@@ -479,12 +479,7 @@ Public Class TalnedorTests
             ' Save As names the type after the file picked in the project folder.
             Answering({New Rule With {.Match = Function(d) d.Text = "Save As", .Once = True,
                                       .Act = Sub(d)
-                                                 Dim all As New List(Of Control)
-                                                 Dim walk As Action(Of Control) = Sub(c)
-                                                                                      all.Add(c)
-                                                                                      For Each k As Control In c.Controls : walk(k) : Next
-                                                                                  End Sub
-                                                 walk(d)
+                                                 Dim all As List(Of Control) = AllControls(d)
                                                  all.OfType(Of ComboBox)().First(Function(c) c.Text.EndsWith(".pty")).Text = "107B.pty"
                                                  all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
                                              End Sub}},

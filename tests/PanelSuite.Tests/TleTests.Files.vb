@@ -22,12 +22,7 @@ Partial Public Class TleTests
     ''' <summary>Answers the file dialog titled title with the file name, once: a question it asks then is answered in turn.</summary>
     Private Shared Function FilesPick(ByVal d As Form, ByVal title As String, ByVal file As String) As Boolean
         If d.Text <> title OrElse filesPicked.Contains(d) Then Return False
-        Dim all As New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c)
-                                             all.Add(c)
-                                             For Each k As Control In c.Controls : walk(k) : Next
-                                         End Sub
-        walk(d)
+        Dim all As List(Of Control) = AllControls(d)
         Dim name As ComboBox = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
         If name Is Nothing Then Return False
         filesPicked.Add(d)

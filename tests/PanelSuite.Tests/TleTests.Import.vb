@@ -9,17 +9,9 @@ Imports ZenneRex
 ''' </summary>
 Partial Public Class TleTests
 
-    Private Shared Function ImportControls(ByVal d As Control) As List(Of Control)
-        Dim all As New List(Of Control) From {d}
-        For Each c As Control In d.Controls
-            all.AddRange(ImportControls(c))
-        Next
-        Return all
-    End Function
-
     ''' <summary>Types name into a file dialog's name box and opens it.</summary>
     Private Shared Function ImportPick(ByVal d As Form, ByVal name As String) As Boolean
-        Dim all As List(Of Control) = ImportControls(d)
+        Dim all As List(Of Control) = AllControls(d)
         all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
         all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
         Return True
@@ -34,7 +26,7 @@ Partial Public Class TleTests
         Dim said As String = ""
         Answering(Function(d)
                       If d.Text = title Then Return ImportPick(d, file)
-                      Dim tree As TreeView = ImportControls(d).OfType(Of TreeView)().FirstOrDefault()
+                      Dim tree As TreeView = AllControls(d).OfType(Of TreeView)().FirstOrDefault()
                       If tree IsNot Nothing Then
                           ' The folder dialog's pick (Mono's tree holds the dialog it picks for).
                           Dim dialog As Object = tree.GetType().GetField("parentDialog", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tree)

@@ -74,6 +74,15 @@ Friend Module Windows
         Return True
     End Function
 
+    ''' <summary>c and every control inside it, at any depth (a file dialog's name box and buttons).</summary>
+    Friend Function AllControls(ByVal c As Control) As List(Of Control)
+        Dim all As New List(Of Control) From {c}
+        For Each k As Control In c.Controls
+            all.AddRange(AllControls(k))
+        Next
+        Return all
+    End Function
+
     Friend Function Ctl(Of T As Control)(ByVal f As Form, ByVal name As String) As T
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function
