@@ -120,22 +120,10 @@ Partial Public Class TleTests
         Dim f As frmPanelBuilder = OpenDesigner("Special")
         Try
             Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0)
-            Mouse(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic2)
-            Dim i As Integer = ZenneRex.mTileInfo.IntcurrentTile
-            Cursor.Position = f.OutsidePanel_0.PointToScreen(New Point(5, f.OutsidePanel_0.Height - 30))
-            For k As Integer = 1 To 3
-                Mouse(f, "Wood_MouseMove", f.Ex_Acoustic2)
-            Next
-            Mouse(f, "Wood_MouseUp", f.Ex_Acoustic2)
+            Dim i As Integer = DropTileAt(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic2, f.OutsidePanel_0.Height - 30)
             ' The tile's right click, which opens its pop-up, makes it the current tile.
             ZenneRex.mTileInfo.IntcurrentTile = i
-            Answering(Function(d)
-                          If d.Name <> "frmSpecials" Then Return False
-                          d.Controls.Find("txtWidth", True)(0).Text = "85"
-                          d.Controls.Find("txtcustomerRequest", True)(0).Text = "CR7"
-                          CType(d.Controls.Find("btnOk", True)(0), Button).PerformClick()
-                          Return True
-                      End Function, Sub() f.mnuMakeSpecials.PerformClick())
+            SpecialTile(f, "85", "CR7")
             ' Flattened, as its menu sets it.
             CallPrivate(f, "SetFormatSwitch", True)
             ToolClick(f.btSave)

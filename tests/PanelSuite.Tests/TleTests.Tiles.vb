@@ -31,6 +31,16 @@ Partial Public Class TleTests
         Return i
     End Function
 
+    ''' <summary>Make Specials on the current tile, frmSpecials answered with a width and a customer request.</summary>
+    Private Shared Sub SpecialTile(ByVal f As frmPanelBuilder, ByVal width As String, ByVal request As String)
+        Answering(Function(d)
+                      If d.Name <> "frmSpecials" Then Return False
+                      d.Controls.Find("txtWidth", True)(0).Text = width
+                      d.Controls.Find("txtcustomerRequest", True)(0).Text = request
+                      Return Click(d, "btnOk")
+                  End Function, Sub() f.mnuMakeSpecials.PerformClick())
+    End Sub
+
     <Fact>
     Public Sub Tiles_PagesSwitch_EveryKindStartsADrag_APlacedTileMovesAndPopsUp()
         Dim f As frmPanelBuilder = OpenDesigner("Tiles")
@@ -105,13 +115,7 @@ Partial Public Class TleTests
             f.mnuDefaultToTile.PerformClick()
             Assert.Equal(Color.Red, f.picStatusBarColor.BackColor)
             ' A special: a width and a customer request number.
-            Answering(Function(d)
-                          If d.Name <> "frmSpecials" Then Return False
-                          d.Controls.Find("txtWidth", True)(0).Text = "75"
-                          d.Controls.Find("txtcustomerRequest", True)(0).Text = "CR1"
-                          CType(d.Controls.Find("btnOk", True)(0), Button).PerformClick()
-                          Return True
-                      End Function, Sub() f.mnuMakeSpecials.PerformClick())
+            SpecialTile(f, "75", "CR1")
             Assert.True(t.Specials.special)
             Assert.Equal("75", t.Specials.sWidth)
             Assert.Equal("CR1", t.Specials.sCustomerRequest)
