@@ -23,6 +23,7 @@ Public Class cSELNOREL_Euro
             Dim frm As New frmProjectBuilt
             ' ShowDialog is modal, so True is returned only after the user closes the form.
             frm.ShowDialog()
+            If mDeclare.cPB.PanelDesign Then mMain.ShowPanelBuilder("PPTFE", New frmPanelBuilder)
             Return True
         End If
         Return False

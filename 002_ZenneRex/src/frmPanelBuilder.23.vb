@@ -394,8 +394,10 @@ Partial Public Class frmPanelBuilder
         UpdateElementProperty(IntcurrentTile)
 
         'if exists then make it like the current one
-        cTile(FindTile_OppositeSide_Index(IntcurrentTile)).GlazingFinish = cTile(CInt(IntcurrentTile)).GlazingFinish
-        AssignTileImage(FindTile_OppositeSide_Index(IntcurrentTile))
+        If FindTile_OppositeSide_Index(IntcurrentTile) <> 100 Then
+            cTile(FindTile_OppositeSide_Index(IntcurrentTile)).GlazingFinish = cTile(CInt(IntcurrentTile)).GlazingFinish
+            AssignTileImage(FindTile_OppositeSide_Index(IntcurrentTile))
+        End If
     End Sub
 
     Private Sub mnuPattern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
@@ -415,8 +417,10 @@ Partial Public Class frmPanelBuilder
         Select Case cTile(CInt(IntcurrentTile)).Type
             Case TormeNex.TileTypes.Glazed, TormeNex.TileTypes.Glazed_Corridor, TormeNex.TileTypes.Double_Glazed, _
                  TormeNex.TileTypes.Architectural_Glazed, TormeNex.TileTypes.Architectural_Glazed_Corridor, TormeNex.TileTypes.Double_Architectural_Glazed, TormeNex.TileTypes.Double_Architectural_Glazed_Corridor
-                cTile(FindTile_OppositeSide_Index(IntcurrentTile)).Patterns = cTile(CInt(IntcurrentTile)).Patterns
-                AssignTileImage(FindTile_OppositeSide_Index(IntcurrentTile))
+                If FindTile_OppositeSide_Index(IntcurrentTile) <> 100 Then
+                    cTile(FindTile_OppositeSide_Index(IntcurrentTile)).Patterns = cTile(CInt(IntcurrentTile)).Patterns
+                    AssignTileImage(FindTile_OppositeSide_Index(IntcurrentTile))
+                End If
         End Select
     End Sub
 

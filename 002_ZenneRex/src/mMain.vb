@@ -47,6 +47,25 @@ Module mMain
     End Sub
 
     ''' <summary>
+    ''' The step after the project manager has closed on a project, in the exe's Main and in the
+    ''' plug-in: the project's folders, the version in the INI, then the designer (modal).
+    ''' </summary>
+    Public Sub ShowPanelBuilder(ByVal AppProdName As String, ByVal frmTileMenu As frmPanelBuilder)
+        ' These paths are copied only after ShowProjectBuilt, once the project is chosen.
+        strThe3DSym_Dir = CPB.The3DSym_Dir
+        strTheProjectName = CPB.ThheProjectNam
+        strTheProjectPath = CPB.TheProjectPath
+        strPathINI = CPB.PathINI
+        strTheSIFFiles_Dir = CPB.TheSIFFiles_Dir
+        strVersion = Application.ProductVersion.ToString()
+        ' Writes the version under section PPTFE, key Version.
+        CPB.INI_Write(AppProdName, "Version", strVersion, strPathINI)
+        Application.DoEvents()
+
+        frmTileMenu.ShowDialog()
+    End Sub
+
+    ''' <summary>
     ''' The host's project file is the plug-in's data base: the panel builder starts on it as the
     ''' exe starts (licence, checks, AutoCAD link, INI, colours, splash).
     ''' </summary>

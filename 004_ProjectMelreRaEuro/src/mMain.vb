@@ -80,18 +80,7 @@ Module mMain
             EndTheProgram()
         End Try
         
-        ' These paths are copied only after ShowProjectBuilt, once the project is chosen.
-        strThe3DSym_Dir = CPB.The3DSym_Dir
-        strTheProjectName = CPB.ThheProjectNam
-        strTheProjectPath = CPB.TheProjectPath
-        strPathINI = CPB.PathINI
-        strTheSIFFiles_Dir = CPB.TheSIFFiles_Dir
-        strVersion = Application.ProductVersion.ToString()
-        ' Writes the version under section PPTFE, key Version.
-        CPB.INI_Write(AppProdName, "Version", strVersion, strPathINI)
-        Application.DoEvents()
-
-        frmTileMenu.ShowDialog()
+        ShowPanelBuilder(AppProdName, frmTileMenu)
 
     End Sub
     Public Function AppPath() As String

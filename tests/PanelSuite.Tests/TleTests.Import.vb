@@ -9,14 +9,6 @@ Imports ZenneRex
 ''' </summary>
 Partial Public Class TleTests
 
-    ''' <summary>Types name into a file dialog's name box and opens it.</summary>
-    Private Shared Function ImportPick(ByVal d As Form, ByVal name As String) As Boolean
-        Dim all As List(Of Control) = AllControls(d)
-        all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
-        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-        Return True
-    End Function
-
     ''' <summary>
     ''' Runs an import: the file dialog titled title gets file (the folder dialog, the folder named
     ''' file in the tests' folder), frmImporting ticks all its types;
@@ -25,7 +17,7 @@ Partial Public Class TleTests
     Private Shared Function Importing(ByVal title As String, ByVal file As String, ByVal call_ As Action) As String
         Dim said As String = ""
         Answering(Function(d)
-                      If d.Text = title Then Return ImportPick(d, file)
+                      If FilePick(d, title, file) Then Return True
                       Dim tree As TreeView = AllControls(d).OfType(Of TreeView)().FirstOrDefault()
                       If tree IsNot Nothing Then
                           ' The folder dialog's pick (Mono's tree holds the dialog it picks for).

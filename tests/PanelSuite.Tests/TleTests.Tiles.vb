@@ -84,7 +84,7 @@ Partial Public Class TleTests
     End Sub
 
     <Fact>
-    Public Sub TilePopup_CatalogPropertiesColoursSpecialsPatternAndDelete()
+    Public Sub TilePopup_CatalogPropertiesColoursSpecialsPatternGlazingFinishAndDelete()
         Dim f As frmPanelBuilder = OpenDesigner("Popup")
         Try
             Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard2)
@@ -138,6 +138,28 @@ Partial Public Class TleTests
                           Return True
                       End Function, Sub() f.mnuPattern.PerformClick())
             Assert.NotEqual(before, t.PartNumber)
+
+            ' In its place a glazed tile, with its back on the inside: its Glazing Finish goes to
+            ' both, and still to the tile once the back is deleted.
+            f.mnuDeleteTile.PerformClick()
+            Answering(Function(d) d.Name = "frmTileOptions" AndAlso Click(d, "btnOK"), Sub() i = DropTileAt(f, "Ex_Glazed_MouseDown", f.Ex_Glazed3, 5))
+            t = ZenneRex.mDeclare.cTile(i)
+            Dim back As TormeNex = ZenneRex.mDeclare.cTile(ZenneRex.mTileInfo.FindTile_OppositeSide_Index(i))
+            Dim Finish = Sub(opt As String)
+                             CallPrivate(f, "cTile_MouseDown", t, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+                             Answering(Function(d)
+                                           If d.Name <> "frmTileOptions" Then Return False
+                                           Ctl(Of RadioButton)(d, opt).Checked = True
+                                           Return Click(d, "btnOK")
+                                       End Function, Sub() f.mnuGlazingFinish.PerformClick())
+                         End Sub
+            Finish("optFrost")
+            Assert.Equal("MKETS6040xx", t.PartNumber)
+            Assert.Equal(TormeNex.GlazingFinishStyles.Frost, back.GlazingFinish)
+            CallPrivate(f, "cTile_MouseDown", back, New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+            f.mnuDeleteTile.PerformClick()
+            Finish("optClear")
+            Assert.Equal("MKETS5040xx", t.PartNumber)
         Finally
             Done(f)
         End Try

@@ -14,19 +14,28 @@ Partial Public Class TleTests
 
     ''' <summary>
     ''' The host's call: the plug-in starts on the project file (DEMO MODE message answered) and shows
-    ''' the project manager, here answered with Design when design is set, else closed.
+    ''' the project manager, here answered with Design when design is set, else closed. The designer
+    ''' Design opens is closed again, its project noted in designed; the project manager it goes back
+    ''' to is closed.
     ''' </summary>
-    Private Shared Function Launch(ByVal csn As String, ByVal design As Boolean, ByRef demo As Boolean) As Boolean
+    Private Shared Function Launch(ByVal csn As String, ByVal design As Boolean, ByRef demo As Boolean, Optional ByRef designed As String = Nothing) As Boolean
         Dim seen As Boolean
         Dim result As Boolean
+        Dim shownOn As String = Nothing
         Answering(Function(f)
                       If f.Text.Contains("DEMO MODE") AndAlso Click(f, "OK") Then
                           seen = True
                       ElseIf f.Name = "frmProjectBuilt" Then
-                          If design Then
+                          If design AndAlso shownOn Is Nothing Then
                               CType(f.Controls.Find("cmdDesign", True)(0), Button).PerformClick()
                           Else
-                              f.Close()
+                              CloseManager(f)
+                          End If
+                      ElseIf TypeOf f Is frmPanelBuilder Then
+                          If shownOn Is Nothing Then
+                              shownOn = ZenneRex.mDeclare.strTheProjectName
+                              ZenneRex.mDeclare.typeChanged = False
+                              f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
                           End If
                       Else
                           Click(f, "Yes")
@@ -35,27 +44,31 @@ Partial Public Class TleTests
                   End Function,
                   Sub() result = CType(CreateObject("ZenneRex.cSELNOREL_Euro"), Object).LaunchPanelBuilder(csn))
         demo = seen
+        designed = shownOn
         Return result
     End Function
 
+    ''' <summary>The project manager closed with Design off, as its Close leaves it, but the process kept.</summary>
+    Private Shared Sub CloseManager(ByVal m As Form)
+        Type.GetType("PanelBuilderLib.mDeclare, PanelBuilderLib").GetField("Design").SetValue(Nothing, False)
+        m.Close()
+    End Sub
+
     <Fact>
-    Public Sub PlugIn_LaunchesTheProjectManager_OnACsnFileOnly()
-        Directory.CreateDirectory(root)
-        Dim csn As String = Path.Combine(root, "Job.csn")
-        File.WriteAllText(csn, "[Project]")
+    Public Sub PlugIn_OnACsnFileOnly_DesignOpensTheDesignerOnTheProject()
         Dim demo As Boolean
+        Dim designed As String = Nothing
         Assert.False(Launch(Path.Combine(root, "Job.txt"), False, demo))
-        Assert.True(Launch(csn, False, demo))
+        Dim csn As String = NewProject("Plug")
+        Assert.True(Launch(csn, True, demo, designed))
         Assert.True(demo)
         Assert.Equal(csn, ZenneRex.mDeclare.TmpProjectFile)
         Assert.Equal("TLE", ZenneRex.mDeclare.PBwintype)
+        Assert.Equal("Plug.prj", designed)
     End Sub
 
-    ''' <summary>
-    ''' The plug-in on a project (as New Project leaves it in the INI), answered with Design, then the
-    ''' designer as mMain.Main shows it, on type when the project manager picked one.
-    ''' </summary>
-    Private Shared Function OpenDesigner(ByVal name As String, Optional ByVal type As String = "") As frmPanelBuilder
+    ''' <summary>A project as New Project leaves it (its folders, and in the INI), and the host's file on it.</summary>
+    Private Shared Function NewProject(ByVal name As String) As String
         Directory.CreateDirectory(root)
         Dim csn As String = Path.Combine(root, name & ".csn")
         File.WriteAllText(csn, "[Project]")
@@ -67,9 +80,17 @@ Partial Public Class TleTests
         Directory.CreateDirectory(Path.GetDirectoryName(ini.Replace("\", "/")))
         ZenneRex.mDeclare.cPB.INI_Write("PPTFE", "Project Path", prj, ini)
         ZenneRex.mDeclare.cPB.INI_Write("PPTFE", "Project Name", name & ".prj", ini)
+        Return csn
+    End Function
+
+    ''' <summary>
+    ''' The plug-in on a new project, its project manager closed, then the designer as
+    ''' ShowPanelBuilder shows it, but not modal, on type when the project manager picked one.
+    ''' </summary>
+    Private Shared Function OpenDesigner(ByVal name As String, Optional ByVal type As String = "") As frmPanelBuilder
         Dim demo As Boolean
-        Assert.True(Launch(csn, True, demo))
-        ' What mMain.Main copies once the project manager has closed.
+        Assert.True(Launch(NewProject(name), False, demo))
+        ' What ShowPanelBuilder copies once the project manager has closed.
         ZenneRex.mDeclare.strPathINI = ZenneRex.mDeclare.cPB.PathINI
         ZenneRex.mDeclare.ShowOptionWindow = False
         ' The type picked in the project manager (an earlier test's pick stays in the library).
@@ -84,10 +105,7 @@ Partial Public Class TleTests
     Private Shared Sub Done(ByVal f As frmPanelBuilder)
         ZenneRex.mDeclare.typeChanged = False
         Answering(Function(m)
-                      If m.Name = "frmProjectBuilt" Then
-                          Type.GetType("PanelBuilderLib.mDeclare, PanelBuilderLib").GetField("Design").SetValue(Nothing, False)
-                          m.Close()
-                      End If
+                      If m.Name = "frmProjectBuilt" Then CloseManager(m)
                       Return True
                   End Function, Sub() f.Close())
     End Sub

@@ -74,6 +74,14 @@ Friend Module Windows
         Return True
     End Function
 
+    ''' <summary>Types file into the name box of the file dialog titled title and clicks its Open or Save button.</summary>
+    Friend Function FilePick(ByVal d As Form, ByVal title As String, ByVal file As String) As Boolean
+        If d.Text <> title Then Return False
+        AllControls(d).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        CType(d.AcceptButton, Button).PerformClick()
+        Return True
+    End Function
+
     ''' <summary>c and every control inside it, at any depth (a file dialog's name box and buttons).</summary>
     Friend Function AllControls(ByVal c As Control) As List(Of Control)
         Dim all As New List(Of Control) From {c}
