@@ -303,7 +303,7 @@ Public Class frmProjectBuilt
         Try
             'First try and make the folders
             MkDir(FolderPathToCheck)
-            MkDir(FolderPathToCheck & "\3DSYM ")
+            MkDir(FolderPathToCheck & "\3DSYM")
             MkDir(FolderPathToCheck & "\DRAWINGS")
             MkDir(FolderPathToCheck & "\SIFFILES")
         Catch When Err.Number = 75  '75=AlreadyExists
@@ -341,7 +341,7 @@ Public Class frmProjectBuilt
         Try
             'First try and make the folders
             MkDir(strTheProjectPath)
-            MkDir(strTheProjectPath & "\3DSYM ")
+            MkDir(strTheProjectPath & "\3DSYM")
             MkDir(strTheProjectPath & "\DRAWINGS")
             MkDir(strTheProjectPath & "\SIFFILES")
         Catch When Err.Number = 75  '75=AlreadyExists

@@ -30,10 +30,10 @@ Partial Public Class frmPanelBuilder
 						myStream = .OpenFile()
 						If Not (myStream Is Nothing) Then
 							If Load_PTY(.FileName) Then 'Get all the informatin from the file.
-								intPos2 = InStrRev(.FileName, "\")
+								intPos2 = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
 								' The file name is taken from the character after the last
-								' backslash, and the last four characters are dropped as the
-								' extension. For example, with "C:\a\Box.pty" the backslash is at
+								' path separator, and the last four characters are dropped as the
+								' extension. For example, with "C:\a\Box.pty" the separator is at
 								' position 5, so the copy starts at index 5 and takes 12 - 5 - 4 =
 								' 3 characters, giving "Box".
 								If intPos2 > 0 Then mDeclare.strPanelTypeName = New String(CType(.FileName.ToCharArray(intPos2, .FileName.Length - intPos2 - 4), Char()))
@@ -216,7 +216,7 @@ Partial Public Class frmPanelBuilder
 	End Sub
 	
 	Private Sub mnuCProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCProperties.Click
-		UpdateElementProperty(intcurrentTile)
+		UpdateFrameProperty(0)
 	End Sub
 	
 	Private Sub mnuDeleteTile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDeleteTile.Click

@@ -31,7 +31,7 @@ Partial Public Class frmPanelBuilder
                         ' importFileName is cleared (see the Else below).
                         checkForNTFS = InStrRev(.FileName, ".mdb")
                         If checkForNTFS > 0 Then
-                            importFileName = .FileName
+                            importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                             lastslash = InStrRev(importFileName, "\")
                             ' InStrRev is 1-based, so lastslash - 1 is the length up to the slash.
                             ' For "C:\data\a.mdb", lastslash = 8 and the kept folder is "C:\data".

@@ -338,9 +338,9 @@ Partial Public Class frmPanelBuilder
 				dialog.InitialDirectory = strTheProjectPath
 				dialog.FileName = strPanelTypeName & ".pty"
 				If dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-					' Keeps the text after the last backslash and drops the last four characters,
+					' Keeps the text after the last path separator and drops the last four characters,
 					' taken to be ".pty". C:\p\ABC.pty gives ABC.
-					intLoc = InStrRev(.FileName, "\")
+					intLoc = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
 					strPanelTypeName = .FileName.Substring(intLoc)
 					'remove pty file type, keep just panel type name
 					strPanelTypeName = strPanelTypeName.Substring(0, strPanelTypeName.Length - 4)

@@ -366,6 +366,91 @@ Public Class SelriliaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PanelPopup_Properties_ShowsTheFrame_AfterATileIsDropped()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Try
+            Pick(f.Ex_BaseFrame_S_1)
+            Drop(f, f.Ex_Acoustic3, Tile_Level2 + 2)
+            f.mnuCProperties.PerformClick()
+            Assert.IsType(Of cPanelFrameProperty)(f.PropertyGrid.SelectedObject)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveAs_NamesTheTypeAfterTheFile_AndWritesItInTheProject()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = SavedType(prj)
+        Try
+            Answering(Function(d) FilePick(d, "Save As", "Alpha.pty"), Sub() ToolClick(f.btSaveAs))
+            Assert.Equal("Alpha", f.cboTypes.Text)
+            Assert.Contains("Total Height=107", File.ReadAllLines(Path.Combine(prj, "Alpha.pty")))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Open_TakesTheTypesNameFromTheFile()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = SavedType(prj)
+        Try
+            File.Copy(Path.Combine(prj, "107.pty"), Path.Combine(prj, "Beta.pty"))
+            f.mnuNew.PerformClick()
+            Answering(Function(d) FilePick(d, "Open PTY File", "Beta.pty"), Sub() f.mnuOpen.PerformClick())
+            Assert.Equal("Beta", strPanelTypeName)
+            Assert.Equal("107", f.lblTotalHeight.Text)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveOverTheType_AsksEachTime_CancelKeepsTheFile_ReplaceWritesIt()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = SavedType(prj)
+        Try
+            f.mnuClearAll.PerformClick()
+            ' Cancel writes nothing, and the next Save asks again; Replace + OK writes.
+            Dim asked As Integer
+            For Each answer As String In {"cmdCancel", "cmdOK"}
+                Answering({Shown("frmPrompt", Sub(d)
+                                                  asked += 1
+                                                  Ctl(Of Button)(d, answer).PerformClick()
+                                              End Sub)},
+                          Sub() ToolClick(f.btSave))
+                Assert.Equal(answer = "cmdCancel", File.ReadAllLines(Path.Combine(prj, "SIFFILES", "90107.sif")).Contains("PN=MPAA0309"))
+            Next
+            Assert.Equal(2, asked)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Import_ExpressDb_KeepsItsFolder_AndTellsWhenTheDatabaseCannotBeRead()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Dim mdb As String = Path.Combine(root, "Types.mdb")
+        File.WriteAllText(mdb, "")
+        Dim said As String = ""
+        Try
+            Answering(Function(d)
+                          If FilePick(d, "Open mdb file for importing panel types", mdb) Then Return True
+                          If d Is f OrElse Not Click(d, "OK") Then Return False
+                          said &= d.Text & ": " & CStr(d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d))
+                          Return True
+                      End Function, Sub() f.mnuImport.PerformClick())
+            ' The folder is kept for the next time; with no Jet engine here the database's reading fails, which is told.
+            Assert.Equal(root.Replace(Path.DirectorySeparatorChar, "\"c), strTheMDBPath)
+            Assert.StartsWith(STITLE, said)
+            Assert.Empty(f.lstTypesList.Items)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
     ''' <summary>The plug-in as a host starts it: its project manager on prj, answered by act.</summary>
     Private Shared Function Launch(ByVal prj As String, ByVal act As Func(Of Form, Boolean)) As String
         Environment.SetEnvironmentVariable("Windir", root)
@@ -380,8 +465,28 @@ Public Class SelriliaTests
     End Function
 
     <Fact>
-    Public Sub PlugIn_PlaceWritesTheChosenTypeIntoTheHostsFile()
-        Dim prj As String = MakeProject()
+    Public Sub PlugIn_NewProject_ThenPlaceWritesTheSavedTypeIntoTheHostsFile()
+        ' New Project in the plug-in's own project manager: a folder, a name, Yes; then Close.
+        Dim name As String = "Plug" & Guid.NewGuid.ToString("N").Substring(0, 6)
+        Dim prj As String = Path.Combine(root, name & ".prj")
+        Dim made As Boolean
+        Launch(prj, Function(f)
+                        If made Then Return False
+                        made = True
+                        Answering(Function(d)
+                                      Dim tree As TreeView = AllControls(d).OfType(Of TreeView)().FirstOrDefault()
+                                      If tree IsNot Nothing Then
+                                          CType(tree.GetType().GetField("parentDialog", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog).SelectedPath = root
+                                          Return Click(d, "OK")
+                                      ElseIf d.Text = "  Enter The Project Name" Then
+                                          d.Controls.OfType(Of TextBox)().First().Text = name
+                                          Return Click(d, "OK")
+                                      End If
+                                      Return d.Text = "  Verify Information" AndAlso Click(d, "Yes")
+                                  End Function, Sub() Click(f, "cmdProject"))
+                        Return Click(f, "cmdClose")
+                    End Function)
+        Assert.Equal({"3DSYM", "DRAWINGS", "SIFFILES"}, Directory.GetDirectories(prj).Select(AddressOf Path.GetFileName).OrderBy(Function(d) d))
         Done(SavedType(prj))
         Dim placed As Boolean
         Dim tmp As String = Launch(prj, Function(f)
