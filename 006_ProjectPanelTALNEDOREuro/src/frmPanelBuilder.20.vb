@@ -559,7 +559,7 @@ Partial Public Class frmPanelBuilder
                         ' All files filter.
                         iLoc = InStrRev(.FileName, ".mdb") 'SHORT file name position
                         If iLoc > 0 Then
-                            importFileName = .FileName
+                            importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                             r = InStrRev(importFileName, "\")
                             ' The folder is kept for the next dialog. For "C:\data\x.mdb" the last
                             ' backslash is at position 8, so Substring(0, 7) gives "C:\data".

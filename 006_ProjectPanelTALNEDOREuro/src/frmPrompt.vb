@@ -5,13 +5,13 @@ Public Class frmPrompt
     ''' form closes.
     ''' </summary>
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Me.Close()
         Cancel = True
+        Me.Close()
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
-        Me.Close()
         Cancel = False
+        Me.Close()
     End Sub
 
     ''' <summary>

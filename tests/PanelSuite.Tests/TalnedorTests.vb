@@ -460,14 +460,17 @@ Public Class TalnedorTests
             PickFrame(f, f.Ex_BaseFrame_MP_1)
             ToolBar(f, f.btSave)
             DropTile(f, f.Ex_Acoustic1)
-            Dim asked As Boolean
-            Answering({Shown("frmPrompt", Sub(d)
-                                              asked = True
-                                              Ctl(Of Button)(d, "cmdOK").PerformClick()
-                                          End Sub)},
-                      Sub() ToolBar(f, f.btSave))
-            Assert.True(asked)
-            Assert.Contains("PN=MTHA0490", File.ReadAllLines(Path.Combine(prj, "SIFFILES", "90107.sif")))
+            ' Cancel writes nothing, and the next Save asks again; Replace + OK writes.
+            Dim asked As Integer
+            For Each answer As String In {"cmdCancel", "cmdOK"}
+                Answering({Shown("frmPrompt", Sub(d)
+                                                  asked += 1
+                                                  Ctl(Of Button)(d, answer).PerformClick()
+                                              End Sub)},
+                          Sub() ToolBar(f, f.btSave))
+                Assert.Equal(answer = "cmdOK", File.ReadAllLines(Path.Combine(prj, "SIFFILES", "90107.sif")).Contains("PN=MTHA0490"))
+            Next
+            Assert.Equal(2, asked)
             f.mnuNew.PerformClick()
             Assert.Equal("000", f.lblTotalHeight.Text)
             f.mnuSelectAll.PerformClick()
@@ -486,6 +489,28 @@ Public Class TalnedorTests
                       Sub() ToolBar(f, f.btSaveAs))
             Assert.Equal("107B", f.cboTypes.Text)
             Assert.True(File.Exists(Path.Combine(prj, "107B.pty")))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Import_XpressDb_KeepsItsFolder_AndTellsWhenTheDatabaseCannotBeRead()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject(), False)
+        Try
+            Dim mdb As String = Path.Combine(root, "Types.mdb")
+            File.WriteAllText(mdb, "")
+            Dim told As Boolean
+            Answering(Function(d)
+                          If FilePick(d, "Open mdb file for importing panel types", mdb) Then Return True
+                          If d.Text <> "Importing panel type" Then Return False
+                          told = Click(d, "OK")
+                          Return True
+                      End Function, Sub() f.mnuImport.PerformClick())
+            ' The folder is kept for the next time; with no Jet engine here the reading fails, which is told.
+            Assert.Equal(root.Replace(Path.DirectorySeparatorChar, "\"c), strTheMDBPath)
+            Assert.True(told)
+            Assert.Empty(f.lstTypesList.Items)
         Finally
             Done(f)
         End Try
