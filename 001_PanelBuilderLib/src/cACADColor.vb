@@ -10,7 +10,7 @@ Public Class cACADColor
 
     Public Shared ColorPal_Color(10) As Color
     Public Shared ColorPal_Label(10) As String
-    Public Shared ColorPal_Code(10) As String
+    Public Shared ColorPal_Code() As String = {"", "", "", "", "", "", "", "", "", "", ""}
 
     Public PreviouseColor As Color
     Public ColorToChangeTo As Color

@@ -65,8 +65,8 @@ Public Class frmExportToExcel
             .DefaultExt = ".xls"
             If .ShowDialog() = DialogResult.OK Then
                 ' InStrRev is 1-based, so for "C:\a\b.xls" it returns 5. Substring(5) gives
-                ' "b.xls", and the first five characters give "C:\a\" with its trailing backslash.
-                tmp2 = InStrRev(.FileName, "\")
+                ' "b.xls", and the first five characters give "C:\a\" with its trailing separator.
+                tmp2 = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
                 tmp = .FileName.Substring(tmp2)
                 FilePath = New String(.FileName.ToCharArray(0, tmp2))
                 ' Picking the workbook already shown returns the default False, so it is not
@@ -216,7 +216,7 @@ Public Class frmExportToExcel
                 strFullNameOfFile = FilePath & BookName
 
                 xlAPP.DisplayAlerts = False
-                ' FilePath ends in a backslash, so this builds the full path. An existing .xls is
+                ' FilePath ends in a separator, so this builds the full path. An existing .xls is
                 ' saved in place, and otherwise SaveAs creates the file.
                 If System.IO.File.Exists(strFullNameOfFile & ".xls") Then
                     ' TopMost is turned off while saving, so Excel windows can appear above this

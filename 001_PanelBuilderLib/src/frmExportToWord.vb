@@ -43,7 +43,7 @@ Public Class frmExportToWord
                 Dim fn As String
                 ' Splits the chosen path: "C:\a\b.doc" gives fn "b.doc" and FilePath "C:\a\",
                 ' which SaveDoc reuses.
-                iPos = InStrRev(.FileName, "\")
+                iPos = InStrRev(.FileName, IO.Path.DirectorySeparatorChar)
                 fn = .FileName.Substring(iPos)
                 FilePath = New String(.FileName.ToCharArray(0, iPos))
                 ' Only the file name is compared, not the folder.

@@ -23,6 +23,16 @@ Public Class PanelBuilderLibTests
         Return CType(f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), ToolStripItem)
     End Function
 
+    ''' <summary>Clicks the button once this tick is over, so a window it opens gets its own ticks.</summary>
+    Private Shared Sub Later(ByVal f As Form, ByVal button As String)
+        f.BeginInvoke(New Action(Sub() Click(f, button)))
+    End Sub
+
+    ''' <summary>Answers the file dialog titled title with the file's full path, once.</summary>
+    Private Shared Function Picking(ByVal title As String, ByVal file As String) As Rule
+        Return New Rule With {.Match = Function(d) d.Text = title, .Once = True, .Act = Sub(d) FilePick(d, title, file)}
+    End Function
+
     '--- the program's start and an open project ----------------------------------------------
 
     ''' <summary>
@@ -66,6 +76,21 @@ Public Class PanelBuilderLibTests
                                             End Sub)},
                   Sub() cPB.ShowProjectBuilt())
     End Sub
+
+    ''' <summary>The print preview of type T100 with one option row, as a designer opens it.</summary>
+    Private Shared Sub ShowPreview()
+        Dim view(0) As cPanelTypePreview.PanelOptionPreviewType
+        With view(0)
+            .ItemCount = 0 : .Side = {"In"} : .PN = {"PN-24"} : .OC = {"OC1"} : .OD = {"Option"} : .UL = {"0"} : .IndexLevel = {0}
+        End With
+        cPrint.LoadPrintPreview({New Bitmap(40, 30)}, "10|20", "C1|C2", {"x\T100.pty"}, {{"Fab A,Fab B", "Fab A,Fab B"}},
+                                600, New Bitmap(40, 10), {{"n1", "n2", "n3"}}, 0, 1, {"A type"}, view)
+    End Sub
+
+    ''' <summary>True for the preview once it has drawn its pages.</summary>
+    Private Shared Function PreviewReady(ByVal f As Form) As Boolean
+        Return f.Name = "frmPreview" AndAlso Not CBool(GetType(frmPreview).GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+    End Function
 
     '--- one test a job -------------------------------------------------------------------------
 
@@ -115,25 +140,40 @@ Public Class PanelBuilderLibTests
     Public Sub PrintPreview_SavesNotesIntoThePty_AndTheBitmap()
         Dim prj As String = MakeProject()
         OpenProject(prj)
-        Dim view(0) As cPanelTypePreview.PanelOptionPreviewType
-        With view(0)
-            .ItemCount = 0 : .Side = {"In"} : .PN = {"PN-24"} : .OC = {"OC1"} : .OD = {"Option"} : .UL = {"0"} : .IndexLevel = {0}
-        End With
-        Dim notReady As Func(Of Form, Boolean) = Function(f) CBool(GetType(frmPreview).GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
         Answering({New Rule With {
-                      .Match = Function(f) f.Name = "frmPreview" AndAlso Not notReady(f), .Once = True,
+                      .Match = AddressOf PreviewReady, .Once = True,
                       .Act = Sub(f)
                                  Ctl(Of TextBox)(f, "txtNote_1").Text = "Hello"
                                  MenuItem(f, "mnuSave").PerformClick()
                                  MenuItem(f, "mnuBitmap").PerformClick()
                                  MenuItem(f, "mnuExit").PerformClick()
                              End Sub}},
-                  Sub() cPrint.LoadPrintPreview({New Bitmap(40, 30)}, "10|20", "C1|C2", {"x\T100.pty"}, {{"Fab A,Fab B", "Fab A,Fab B"}},
-                                                 600, New Bitmap(40, 10), {{"n1", "n2", "n3"}}, 0, 1, {"A type"}, view))
+                  AddressOf ShowPreview)
         Dim pty As String() = File.ReadAllLines(Path.Combine(prj, "T100.pty"))
         Assert.Equal({"[Panel]", "Name=T100", "[Notes]", "Notes_0=Hello", "Notes_1=n2", "Notes_2=n3"}, pty)
         Assert.True(File.Exists(Path.Combine(prj, "T100.bmp")))
         Assert.Equal("True", cPB.INI_Read("Print", "Note TextBox", cPB.PathINI))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreview_ExportToExcelAndWord_ExportIntoTheFilePicked()
+        Dim prj As String = MakeProject()
+        OpenProject(prj)
+        Dim other As String = Path.Combine(prj, "files", "Other")
+        Directory.CreateDirectory(other)
+        For Each export As String() In {({"Excel", "txtBook", "Browse for Excel file...", "Old.xls"}), ({"Word", "txtDoc", "Browse for Existing Document", "Old.doc"})}
+            Dim picked As String = Path.Combine(other, export(3))
+            File.WriteAllText(picked, "")
+            Dim named As Func(Of Form, Boolean) = Function(f) f.Name = "frmExportTo" & export(0) AndAlso Ctl(Of TextBox)(f, export(1)).Text <> ""
+            ' Exist opens the file picked; Export pastes the type into it and Save writes it there.
+            Answering({New Rule With {.Match = AddressOf PreviewReady, .Once = True, .Act = Sub(f) f.BeginInvoke(New Action(AddressOf MenuItem(f, "mnu" & export(0)).PerformClick))},
+                       Shown("frmExportTo" & export(0), Sub(f) Later(f, "bntExist")),
+                       Picking(export(2), picked),
+                       New Rule With {.Match = named, .Once = True, .Act = Sub(f) Array.ForEach({"bntOk", "bntSave", "bntClose"}, Sub(b) Click(f, b))},
+                       New Rule With {.Match = AddressOf PreviewReady, .Once = True, .Act = Sub(f) MenuItem(f, "mnuExit").PerformClick()}},
+                      AddressOf ShowPreview)
+            Assert.Contains("png", File.ReadAllText(picked))
+        Next
     End Sub
 
     <Fact>
@@ -161,6 +201,32 @@ Public Class PanelBuilderLibTests
         Assert.Equal(Color.Red.ToArgb, clr.ColorToChangeTo.ToArgb)
         Assert.Equal(Color.FromArgb(0, 255, 0).ToArgb, clr.ColorPal_Color(2).ToArgb)
         Assert.Equal("BLUE", New cACADColor().ColorPal_Label(3))
+    End Sub
+
+    <Fact>
+    Public Sub ColorPicker_SaveColorThenOpenColor_BringsThePaletteBack()
+        Start()
+        Directory.CreateDirectory(root)
+        Dim pal As String = Path.Combine(root, "pal" & Guid.NewGuid.ToString("N").Substring(0, 6) & ".pbp")
+        Dim clr As New cACADColor
+        Dim changed As Boolean
+        Answering({Shown("frmColorPicker", Sub(f) Later(f, "btnSave")),
+                   Picking("Save color ", pal),
+                   New Rule With {.Match = Function(f) f.Name = "frmColorPicker" AndAlso File.Exists(pal), .Once = True,
+                                  .Act = Sub(f)
+                                             Ctl(Of TextBox)(f, "txtColor_1").BackColor = Color.Black
+                                             Ctl(Of TextBox)(f, "txtColor_1").Text = "CHANGED"
+                                             changed = True
+                                             Later(f, "btnLoad")
+                                         End Sub},
+                   Picking("Open color", pal),
+                   New Rule With {.Match = Function(f) f.Name = "frmColorPicker" AndAlso changed AndAlso Ctl(Of TextBox)(f, "txtColor_1").Text = "RED", .Once = True,
+                                  .Act = Sub(f) Click(f, "btnOk")}},
+                  Sub() clr.LoadColorPicker(Color.Red, "255 65280 16711680 0 0 0 0 0 0 0", "RED GREEN BLUE D E F G H I J"))
+        Assert.Contains("Label_10=J", File.ReadAllLines(pal))
+        Assert.Contains("Code_10=", File.ReadAllLines(pal))
+        Assert.Equal(Color.Red.ToArgb, clr.ColorPal_Color(1).ToArgb)
+        Assert.Equal("RED", clr.ColorPal_Label(1))
     End Sub
 
     <Fact>
