@@ -111,7 +111,7 @@ Public Class cHelp
     ByVal hwnd As IntPtr, _
     <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.VBByRefStr)> ByRef lpHelpFile As String, _
     ByVal wCommand As Integer, _
-    ByVal dwData As cHelp.HELPWININFO) As Integer
+    ByRef dwData As cHelp.HELPWININFO) As Integer
     End Function
 
     <DllImport("user32", EntryPoint:="WinHelpA", CharSet:=System.Runtime.InteropServices.CharSet.Ansi, ExactSpelling:=True, CallingConvention:=System.Runtime.InteropServices.CallingConvention.StdCall, SetLastError:=True)> _
@@ -271,7 +271,7 @@ Public Class cHelp
         hwi.wMax = 1
 
         lngReturnValue = WinHelp(lngCallingHandle, strHelpFile, HELP_SETWINPOS, hwi)
-        lngReturnValue = 1
+        If lngReturnValue <> 0 Then lngReturnValue = 1
     End Sub
 
     ''' <summary>
