@@ -190,6 +190,8 @@ Public Class cPanelBuilder
         resizedBmp = New Bitmap(CType(bmp2.Width * RatioTrackValue, Integer), CType(bmp2.Height * RatioTrackValue, Integer))
         grp = Graphics.FromImage(resizedBmp)
         grp.DrawImage(bmp2, 0, 0, resizedBmp.Width + 1, resizedBmp.Height + 1)
+        grp.Dispose()
+        bmp2.Dispose()
 
         Return resizedBmp
 
@@ -452,12 +454,14 @@ Public Class cPanelBuilder
         ShowAsAbout = showAbout
         splash.picPicture.Image = btmp
         splash.ShowDialog()
+        splash.Dispose()
     End Sub
 
     Public Sub ShowProjectPath()
         'project explorer
         Dim fmExp As New frmProjectExplorer
         fmExp.ShowDialog()
+        fmExp.Dispose()
     End Sub
 
     ''' <summary>
@@ -470,6 +474,7 @@ Public Class cPanelBuilder
         bmpPanelType = panelBmp
         Dim fmBuilt As New frmProjectBuilt
         fmBuilt.ShowDialog()
+        fmBuilt.Dispose()
     End Sub
 
     Public Function PanelClose() As Boolean
