@@ -205,6 +205,8 @@ Public Class cPanelTypePreview
         ReDim OptionGridRows(TypeIndex - 1)
         ReDim OptionGridColWidth(TypeIndex - 1, 5)
 
+        If frm.IsDisposed Then frm = New frmPreview
+
         With frm
             FormPreviewHeight = frmHeight
 
@@ -394,8 +396,9 @@ Public Class cPanelTypePreview
         ' GetFiles throws if strTheProjectPath does not exist. An empty folder only beeps.
         Dim dir() As String = IO.Directory.GetFiles(strTheProjectPath)
         If dir.Length > 0 Then
-            Dim myPrint As New frmPrintSelection
-            myPrint.ShowDialog()
+            Using myPrint As New frmPrintSelection
+                myPrint.ShowDialog()
+            End Using
         Else
             Beep()
         End If
