@@ -14,6 +14,8 @@ Public Class frmColorPicker
     ''' </summary>
     Dim PreviousColor(10) As System.Drawing.Color
     Dim PreviousText(10) As String
+    Dim PreviousCode(10) As String
+    Dim PreviousPalColor(10) As System.Drawing.Color
     Dim StartingDefault As Boolean
     Dim ColorText As String
     Dim ColorColor As System.Drawing.Color
@@ -64,6 +66,8 @@ Public Class frmColorPicker
         For Col = 1 To 10
             PreviousText(Col) = txtColor(Col).Text
             PreviousColor(Col) = txtColor(Col).BackColor
+            PreviousCode(Col) = cClr.ColorPal_Code(Col)
+            PreviousPalColor(Col) = cClr.ColorPal_Color(Col)
         Next Col
 
         ' The dialog opens in the narrow layout, and double-clicking a slot widens it.
@@ -86,6 +90,14 @@ Public Class frmColorPicker
     End Sub
 
     Private Sub btnCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnCancel.Click
+        'Back to the values the dialog opened with
+        ColorIndex = 0
+        For Col As Short = 1 To 10
+            txtColor(Col).Text = PreviousText(Col)
+            txtColor(Col).BackColor = PreviousColor(Col)
+            cClr.ColorPal_Code(Col) = PreviousCode(Col)
+            cClr.ColorPal_Color(Col) = PreviousPalColor(Col)
+        Next Col
         ColorOk = False
         Close()
     End Sub
@@ -509,11 +521,15 @@ Public Class frmColorPicker
     Private Sub txtColor_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtColor_1.TextChanged, txtColor_2.TextChanged, txtColor_3.TextChanged, txtColor_4.TextChanged, txtColor_5.TextChanged, txtColor_6.TextChanged, txtColor_7.TextChanged, txtColor_8.TextChanged, txtColor_9.TextChanged, txtColor_10.TextChanged
         ' ColorIndex is 0 until Load sets it, so text assigned before then is left as it is.
         If ColorIndex > 0 Then
-            ' This acts on the box at ColorIndex, not the sender, so ColorIndex must already point
-            ' at the box being typed in. Replacing Text puts the caret at the start, and the END
-            ' key moves it back so typing continues at the end.
-            txtColor(ColorIndex).Text = UCase(txtColor(ColorIndex).Text)
-            SendKeys.Send("{END}")
+            ' Only the box whose text changed is upper-cased, and only when it has lower-case
+            ' letters. Replacing Text puts the caret at the start, so it is moved back to the end
+            ' to let typing continue there.
+            With CType(eventSender, TextBox)
+                If .Text <> UCase(.Text) Then
+                    .Text = UCase(.Text)
+                    .SelectionStart = Len(.Text)
+                End If
+            End With
         End If
     End Sub
 
