@@ -100,9 +100,10 @@ Public Class frmExportToExcel
         ' BookName comes from txtBook. While it is empty, Export does nothing.
         If BookName <> "" Then
             Me.Cursor = Cursors.WaitCursor
+            selectedItem = 0
             With lstPanelTypes
                 For i = 0 To lstPanelTypes.Items.Count - 1
-                    If .GetSelected(i) Then
+                    If .GetItemChecked(i) Then
                         selectedItem = selectedItem + 1
                     End If
                 Next
@@ -218,7 +219,7 @@ Public Class frmExportToExcel
                 xlAPP.DisplayAlerts = False
                 ' FilePath ends in a separator, so this builds the full path. An existing .xls is
                 ' saved in place, and otherwise SaveAs creates the file.
-                If System.IO.File.Exists(strFullNameOfFile & ".xls") Then
+                If System.IO.File.Exists(strFullNameOfFile) Then
                     ' TopMost is turned off while saving, so Excel windows can appear above this
                     ' form.
                     Me.TopMost = False
