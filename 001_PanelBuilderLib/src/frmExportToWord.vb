@@ -73,10 +73,11 @@ Public Class frmExportToWord
         Cursor = Cursors.WaitCursor
         If DocName <> "" Then
             PreDocName = DocName
+            selectedItem = 0
             With lstPanelTypes
                 Dim i As Integer
                 For i = 0 To .Items.Count - 1
-                    If .GetSelected(i) Then
+                    If .GetItemChecked(i) Then
                         selectedItem += 1
                     End If
                 Next
@@ -173,7 +174,7 @@ Public Class frmExportToWord
                 FileName = FilePath & DocName
                 ' Stops Word prompts from halting the save.
                 wdApp.DisplayAlerts = Microsoft.Office.Interop.Word.WdAlertLevel.wdAlertsNone
-                If System.IO.File.Exists(FileName & ".doc") Then
+                If System.IO.File.Exists(FileName) Then
                     ' TopMost is dropped while Word saves so its windows are not hidden behind
                     ' this form.
                     TopMost = False
