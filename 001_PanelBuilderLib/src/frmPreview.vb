@@ -16,6 +16,7 @@ Public Class frmPreview
     Dim TextNotes(2) As TextBox
     Dim ColorText_In() As Label
     Dim ColorText_Out() As Label
+    Dim boolShowColorLabel As Boolean = True
     Dim Wait As Boolean = False
     Dim OptionGridHeight As Integer
     Dim typeHeight As Integer
@@ -222,6 +223,7 @@ Public Class frmPreview
     ''' any page is painted.
     ''' </summary>
     Public Sub SetControlArray(ByVal CreateControl As Boolean)
+        boolShowColorLabel = CreateControl
         Call RemoveControls()
         Call CreateControls(CreateControl)
         ColorLegend_Text(0) = lblFabricColorLegend1
@@ -254,6 +256,7 @@ Public Class frmPreview
                 .TopMost = True
                 .Text = "Print Preview"
                 .ShowDialog()
+                .Dispose()
             End With
         End If
         TopMost = True
@@ -377,6 +380,8 @@ Public Class frmPreview
             ' Reset so the next print or preview starts again at the first type.
             Next_Type = 0
         Catch ex As Exception
+            Next_Type = 0
+            more = False
             System.Windows.Forms.MessageBox.Show(ex.Message & vbCr & ex.ToString, "Print error")
         End Try
     End Sub
@@ -410,6 +415,7 @@ Public Class frmPreview
         Dim frmEW As New frmExportToWord
         Hide()
         frmEW.ShowDialog()
+        frmEW.Dispose()
         Application.DoEvents()
         Me.Visible = True
     End Sub
@@ -418,6 +424,7 @@ Public Class frmPreview
         Dim frmEE As New frmExportToExcel
         Hide()
         frmEE.ShowDialog()
+        frmEE.Dispose()
         Application.DoEvents()
         Me.Visible = True
     End Sub
@@ -573,9 +580,10 @@ Public Class frmPreview
                     If OutsideColorTextLabel(Index, i, j) <> "" Then
                         ColorText_Out(j).Text = OutsideColorTextLabel(Index, i, j)
                         ColorText_Out(j).Top = OutsideColorTextTop(Index, i, j)
+                        ColorText_Out(j).Visible = boolShowColorLabel
                     Else
-                        ' A label with empty text is hidden. Nothing in PaintPage shows it again
-                        ' on a later type.
+                        ' A label with empty text is hidden, and shown again (when the labels are
+                        ' shown at all) for a later type that has text.
                         ColorText_Out(j).Visible = False
                     End If
                 Next
@@ -584,6 +592,7 @@ Public Class frmPreview
                     If InsideColorTextLabel(Index, i, j) <> "" Then
                         ColorText_In(j).Text = InsideColorTextLabel(Index, i, j)
                         ColorText_In(j).Top = InsideColorTextTop(Index, i, j)
+                        ColorText_In(j).Visible = boolShowColorLabel
                     Else
                         ColorText_In(j).Visible = False
                     End If
@@ -662,6 +671,7 @@ Public Class frmPreview
     End Sub
 
     Private Sub TextBoxKeyDown(ByVal sender As System.Windows.Forms.TextBox, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If Wait Then Exit Sub
         Dim currpnlIndex As Integer
         currpnlIndex = CInt(lblM.Text) - 1
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Down Then
@@ -745,10 +755,12 @@ Public Class frmPreview
     End Sub
 
     Private Function TextSize(ByVal txt As String, ByVal fnt_name As String, ByVal fnt_size As Single) As SizeF
-        Dim the_font As New Font(fnt_name, fnt_size)
-        Dim gr As Graphics = Me.CreateGraphics
-        Dim text_size As SizeF = gr.MeasureString(txt, the_font)
-        Return text_size
+        Using the_font As New Font(fnt_name, fnt_size)
+            Using gr As Graphics = Me.CreateGraphics
+                Dim text_size As SizeF = gr.MeasureString(txt, the_font)
+                Return text_size
+            End Using
+        End Using
     End Function
 
     Private Sub mnuWord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWord.Click
@@ -798,6 +810,7 @@ Public Class frmPreview
         Call SaveNotes(CShort(lblM.Text) - 1)
         Me.Hide()
         AutoCADWait.ShowDialog()
+        AutoCADWait.Dispose()
         If AutoCADError Then
             Me.Close()
             Exit Sub
@@ -817,13 +830,14 @@ Public Class frmPreview
 
     Private Sub PasteToAutoCAD_17(Optional ByVal pg As Short = 0, Optional ByVal pasteAll As Boolean = True)
         Dim i As Short
-        Me.Hide()
         If Wait Then Exit Sub
+        Me.Hide()
         Try
             App_Activate(objACAD.Caption, "", False)
             objACAD.visible = True
         Catch ex As Exception
             NoLinkToAutoCAD(True, False)
+            Me.Show()
             Exit Sub
         End Try
         If pasteAll Then
@@ -955,6 +969,7 @@ Public Class frmPreview
     End Sub
 
     Private Sub Last_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Last.Click
+        If Wait Then Exit Sub
         Call NavigatePage("Last", CInt(lblM.Text) - 1)
     End Sub
 
