@@ -65,6 +65,7 @@ Module mACADLink
             frm.Close()
             Return objACAD
         End Try
+        frm.Close()
         Return objACAD
 
     End Function
@@ -130,6 +131,7 @@ Module mACADLink
                 Try
                     objACAD = CreateObject(ACAD_CLASS_CurVer) 'Start AutoCAD
                 Catch ex As System.Exception
+                    frm.Close()
                     MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Starting AutoCAD - error")
                     Return False
                 End Try
@@ -320,6 +322,7 @@ keepgoing:
                 Application.DoEvents()
 
                 sPanelType = ""
+                sTextData = ""
                 objSymBuild = objBuild
 
                 ' Placement is copied before Erase below, because the replacement must reuse the
@@ -335,7 +338,7 @@ keepgoing:
                 ' GetAttributes returns an empty array (UBound -1) for a block without attributes,
                 ' and the tag scan is skipped. An entity that is not a block reference raises an
                 ' error on the reads above, which ends the whole loop in the Catch. Blocks already
-                ' swapped stay swapped and the progress form stays open.
+                ' swapped stay swapped.
                 If UBound(objAttributes) > -1 Then
                     'know which attribute is which TAG STRING value
                     'trying to find the symbol with the text type of information using CAP letters for searching
@@ -344,7 +347,7 @@ keepgoing:
                         If UCase(objAttributes(iCtr).TagString) = "ITEXT1" Then
                             'build the ITEXT1 tag string so the current PANEL TYPE
                             'description can be found
-                            sTextData = objAttributes(iCtr).TextString
+                            sTextData = UCase(objAttributes(iCtr).TextString)
                         End If
                         'check latest version that uses "ITEXT"
                         If UCase(objAttributes(iCtr).TagString) = "ITEXT" Then
@@ -359,10 +362,8 @@ keepgoing:
                                 ' The new text is the part before the ITEXT1 text, so "P1 4 V.36H
                                 ' X 24W" with ITEXT1 "4 V.36H X 24W" gives "P1 ". If sTextData is
                                 ' empty, Contains is true and IndexOf returns 0, so sPanelType
-                                ' becomes empty and the block is skipped. Contains is
-                                ' case-sensitive and only sTagExpanded is upper-cased, so
-                                ' lowercase letters in the ITEXT1 text make the whole expanded
-                                ' text the result.
+                                ' becomes empty and the block is skipped. Both texts are
+                                ' upper-cased, so the match does not depend on case.
                                 sPanelType = sTagExpanded.Substring(0, sTagExpanded.IndexOf(sTextData))
                             Else
                                 sPanelType = sTagExpanded
@@ -418,6 +419,7 @@ keepgoing:
             frmP.Close()
 
         Catch ex As System.Exception
+            If frmP IsNot Nothing Then frmP.Close()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ProjetPanel - Error")
             Return False
         End Try
