@@ -564,9 +564,8 @@ Public Class TormeNex
         End Get
         Set(ByVal Type_in As TileTypes)
             ' Each branch sets ButtonColor, which also repaints BackColor, and the Tag naming the
-            ' material. A type matched by no Case, such as None_PT, Architectural_Glazed_Back or
-            ' Architectural_Glazed_Corridor_Back, keeps the colour and Tag left by the type before
-            ' it.
+            ' material. A type matched by no Case, such as None_PT, keeps the colour and Tag left
+            ' by the type before it.
             Select Case Type_in
                 Case TileTypes.Acoustic, _
                      TileTypes.Acoustic_Corridor, _
@@ -586,7 +585,8 @@ Public Class TormeNex
                      TileTypes.Double_Architectural_Glazed_Corridor, _
                      TileTypes.Double_Architectural_Glazed_Back, _
                      TileTypes.Double_Architectural_Glazed_Corridor_Back, _
-                     63
+                     TileTypes.Architectural_Glazed_Back, _
+                     TileTypes.Architectural_Glazed_Corridor_Back
                     ButtonColor = cColor.tileColorGlazed
                     Tag = "Architectural Glazed"
                 Case TileTypes.Glazed, _
