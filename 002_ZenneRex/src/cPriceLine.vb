@@ -48,15 +48,15 @@ Public Class cPriceLine
 
     ''' <summary>
     ''' Returns True as soon as a line starts with "ON=" (trimmed, case-insensitive). An empty file
-    ''' returns False. A line shorter than three characters throws in Substring.
+    ''' returns False. A line shorter than three characters does not match.
     ''' </summary>
     Private Shared Function OptionsSavedInFile() As Boolean
-        Dim filereader As StreamReader = New System.IO.StreamReader(sTempFileNamePL)
+        Using filereader As StreamReader = New System.IO.StreamReader(sTempFileNamePL)
         Dim tmpStr As String
         Dim DataString As String
         Do While filereader.Peek <> -1
             DataString = filereader.ReadLine
-            tmpStr = Trim$(UCase(DataString.Substring(0, 3)))
+            tmpStr = Trim$(UCase(Left$(DataString, 3)))
             If tmpStr = "ON=" Then
                 OptionsSavedInFile = True
                 Exit Do
@@ -66,7 +66,7 @@ Public Class cPriceLine
 
         Loop
 
-        filereader.Close()
+        End Using
 
     End Function
 
@@ -111,8 +111,8 @@ Public Class cPriceLine
                     sData = filereader.ReadLine
                     ' Each line is a three-character key followed by its value. A later line with
                     ' the same key overwrites the earlier one.
-                    Optionsline = Trim$(sData.Substring(3))
-                    sTemp = Trim$(UCase(sData.Substring(0, 3)))
+                    Optionsline = Trim$(Mid$(sData, 4))
+                    sTemp = Trim$(UCase(Left$(sData, 3)))
                     Select Case sTemp
                         Case "PD="
                             pURL = Optionsline
