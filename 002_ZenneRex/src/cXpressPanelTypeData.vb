@@ -61,6 +61,7 @@ Public Class cXpressPanelTypeData
             ' every exit path.
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -82,6 +83,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -120,6 +122,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -157,6 +160,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -184,6 +188,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -208,6 +213,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -241,6 +247,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -269,6 +276,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
