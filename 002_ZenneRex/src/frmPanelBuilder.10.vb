@@ -100,7 +100,11 @@ Partial Public Class frmPanelBuilder
                     TheTextInfo = "2D"
                     tempcomp = Component2D()
                     ' Only 2D symbols carry attribute blocks, so 3D symbols declare none.
-                    tempattr = 17
+                    If (Not cPanel(0).Visible) Or cPanel(0).Type = cTLE_EuroPanel.PanelTypes.PT_None Then
+                        tempattr = 13
+                    Else
+                        tempattr = 17
+                    End If
                 Else
                     TheTextInfo = "3D"
                     tempcomp = Component3D()
@@ -285,7 +289,9 @@ Partial Public Class frmPanelBuilder
                         ' Width advances only after the 3D symbol, so each 2D and 3D pair share
                         ' one width. It stops at 160. A special size never advances.
                         If Not MakeSpecial() Then
-                            If Length < 160 Then Length = Length + 10
+                            Do
+                                If Length < 160 Then Length = Length + 10 Else Exit Do
+                            Loop Until WidthOK(CInt(Length))
                         End If
                     End If
 
