@@ -144,11 +144,10 @@ Partial Public Class frmPanelBuilder
         ' returns above happen before it is set.
         Wait = True
 
-        ' The PTY file must save first. The SIF, MSB, TYP and bitmap files are written only if it
-        ' succeeds.
-        If Save_PTY(strTheProjectPath & "\" & strPanelTypeName & ".pty", False) = True Then
+        ' The PTY file must save first, then the SIF files. The MSB, TYP and bitmap files are
+        ' written only if both succeed.
+        If Save_PTY(strTheProjectPath & "\" & strPanelTypeName & ".pty", False) = True AndAlso Save_SIF(strTheSIFFiles_Dir) = True Then
 
-            Save_SIF(strTheSIFFiles_Dir)
             Save_MSB(strThe3DSym_Dir & "\" & strPanelTypeName & ".msb")
 
             If boolFlattened = False Then
@@ -439,6 +438,7 @@ Partial Public Class frmPanelBuilder
             ListPriceTotal = 0
 
         Catch ex As Exception
+            ListPriceTotal = 0
             MsgBox(ex.Message & Chr(13) & ex.ToString, 64, "Save SIF File")
             Return False
         End Try
@@ -453,6 +453,7 @@ Partial Public Class frmPanelBuilder
         ' One file number is reused for every width and closed after each one.
         Dim fileNumber As Integer = FreeFile()
         Dim strPTY As String
+        Dim anyFailed As Boolean = False
         Try
             '----------------------------------------------------------------------------------
             'Output path and name. No version will be picked up.
@@ -474,9 +475,10 @@ Partial Public Class frmPanelBuilder
                         ' For example, width 80 and name "A12" give "80A12.sif".
                         strPTY = FilePath & "\" & j & strPanelTypeName & ".sif"
 
-                        ' Each allowed width overwrites the return value, so only the last written
-                        ' width decides it. If no width is allowed, the function returns False.
-                        Save_SIF = Save_SIF_Parts(fileNumber, strPTY, j, CatalogCode)
+                        ' A width that fails makes the whole result False. If no width is allowed,
+                        ' the function returns False.
+                        If Not Save_SIF_Parts(fileNumber, strPTY, j, CatalogCode) Then anyFailed = True
+                        Save_SIF = Not anyFailed
                     End If
 
                     FileClose(fileNumber)
@@ -504,6 +506,7 @@ Partial Public Class frmPanelBuilder
             .Text = txt
             .lblPrompt.Text = "The file '" & Chr(34) & strPanelTypeName & Chr(34) & " already exists."
             .ShowDialog()
+            .Dispose()
         End With
 
         ' The answer is read from the shared Cancel flag, not from ShowDialog. A result of True
