@@ -215,7 +215,7 @@ Partial Public Class frmPanelBuilder
 						If cPanel(0).pHeight = PanelHeights.PH_91 Then
 							If cPanel(1).Visible Then 'panel 1 = lwr near
 								If cPanel(1).pHeight = PanelHeights.PHA_38 Then
-									TheLevelHeight = TileHeights.TH_15
+									TheLevelHeight = TileHeights.TH_38
 								ElseIf cPanel(1).pHeight = PanelHeights.PHA_61 Then
 									TheLevelHeight = TileHeights.TH_61
 								ElseIf cPanel(1).pHeight = PanelHeights.PHA_76 Then
