@@ -277,11 +277,12 @@ Partial Public Class frmPanelBuilder
     End Function
 
     ''' <summary>
-    ''' Returns the result of the last file written. If no width passes WidthOK, the result stays at
+    ''' Returns False if any file written fails. If no width passes WidthOK, the result stays at
     ''' the Boolean default, False.
     ''' </summary>
     Private Function Save_TYP(ByVal filePath As String) As Boolean
         Dim FileToSave As String = ""
+        Dim anyFailed As Boolean = False
         Dim fileNumber As Integer
         Dim i As Integer
         ' One file number is reused for every width. Each pass closes it before the next one
@@ -312,7 +313,8 @@ Partial Public Class frmPanelBuilder
 
                 If WidthOK(i) = True Then
                     FileToSave = filePath & "\" & i & strPanelTypeName & ".typ"
-                    Save_TYP = Save_TYP_Parts(fileNumber, FileToSave, i, CatalogCode)
+                    If Not Save_TYP_Parts(fileNumber, FileToSave, i, CatalogCode) Then anyFailed = True
+                    Save_TYP = Not anyFailed
                 End If
 
                 FileClose(fileNumber)
