@@ -43,7 +43,7 @@ Partial Public Class frmPanelBuilder
                             ' other standard height matches none of the branches below and returns
                             ' False.
                             If cPanel(0).Type = cTLE_EuroPanel.PanelTypes.Standard And cPanel(0).pHeight = cTLE_EuroPanel.PanelHeights.PH_130 Then
-                                Select Case cTile(0).Type
+                                Select Case cTile(index).Type
                                     Case TileTypes.Acoustic_PowerComm, TileTypes.Fabric_PowerComm, TileTypes.Wood_PowerComm, TileTypes.International_PowerComm, TileTypes.Glazed_Corridor, _
                                                 TileTypes.Double_Glazed_Corridor, TileTypes.Architectural_Glazed_Corridor, TileTypes.Double_Architectural_Glazed_Corridor
                                         CheckTilePlacedOnUnversal = False
@@ -125,7 +125,7 @@ Partial Public Class frmPanelBuilder
                                         ' used elsewhere.
                                         If cTile(index).Top >= Tile_Level3 And cTile(index).Top < (Tile_Level2 - 18) Then
                                             CheckTilePlacedOnUnversal = True
-                                        ElseIf cTile(index).Top >= Tile_Level4 And cTile(index).Top < (Tile_Level2 - 18) Then
+                                        ElseIf cTile(index).Top >= Tile_Level4 And cTile(index).Top < (Tile_Level3 - 18) Then
                                             CheckTilePlacedOnUnversal = True
                                         Else
                                             CheckTilePlacedOnUnversal = False
