@@ -181,6 +181,7 @@ Partial Public Class frmPanelBuilder
                     If TileEvent = False Then
                         Dim F As New frmTileOptions()
                         F.ShowDialog()
+                        F.Dispose()
                     End If
                 End If
                 If TileEvent = False Then
@@ -226,6 +227,9 @@ Partial Public Class frmPanelBuilder
     Private Sub PlaceGlazeOpenBack(ByVal Index As Integer)
         Dim Slot As Short
         Slot = mTileInfo.FindAvailableTileIndex()
+        If Slot = 100 Then
+            Exit Sub
+        End If
         With mDeclare.cTile(Slot)
             ' Hidden while its properties are copied, then shown again before the type is set.
             .Visible = False
@@ -497,7 +501,7 @@ Partial Public Class frmPanelBuilder
             Dim ptLeft As Integer
             Dim ptRight As Integer
             ptTop = panelTop + Insidepanel(index).Top
-            ptBottom = ptTop + Insidepanel(index).Bottom
+            ptBottom = ptTop + Insidepanel(index).Height
             ptLeft = panelLeft + Insidepanel(index).Left
             ptRight = ptLeft + Insidepanel(index).Width
             ' Only with Ctrl held does the captured tile test an insert point. The level comes
