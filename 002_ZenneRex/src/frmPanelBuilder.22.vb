@@ -78,7 +78,7 @@ Partial Public Class frmPanelBuilder
         Dim thetiley1 As Integer = (ey + Outsidepanel(index).Top + panelTop)
         thetiley2 = thetiley1 + cTile(Captured_Index).Height
         Dim VisibleBoundsTop As Integer = Outsidepanel(index).Top + panelTop
-        VisibleBoundsBottom = VisibleBoundsTop + Outsidepanel(index).Bottom
+        VisibleBoundsBottom = VisibleBoundsTop + Outsidepanel(index).Height
         VisibleBoundsLeft = Outsidepanel(index).Left + panelLeft
         VisibleBoundsRight = VisibleBoundsLeft + Outsidepanel(index).Width
         If CtrL_Down Then
