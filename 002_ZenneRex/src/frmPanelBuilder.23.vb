@@ -553,9 +553,8 @@ Partial Public Class frmPanelBuilder
             Outsidepanel(intIndex).Visible = False
             Insidepanel(intIndex).Visible = False
             pnlLabel(intIndex).Visible = False
-            ' Only cPanel(0) is reset. It is set again on each pass, and the other panels keep
-            ' their type.
-            cPanel(0).Type = cTLE_EuroPanel.PanelTypes.PT_None
+            ' Each panel's type is reset on its own pass.
+            cPanel(intIndex).Type = cTLE_EuroPanel.PanelTypes.PT_None
         Next
 
         ' These are the zero placeholders shown before any panel is placed.
@@ -620,6 +619,7 @@ Partial Public Class frmPanelBuilder
         Dim TheData As String
 
         ' TopMost is turned off so the modal input box is not covered by this form.
+        Dim boolWasTopMost As Boolean = Me.TopMost
         Me.TopMost = False
         strSIFTag = strsifTag2
         TheData = InputBox("Enter the new SIF Tag 2 value below:", "SIF Tag 2 Value", strSIFTag)
@@ -631,8 +631,8 @@ Partial Public Class frmPanelBuilder
             ' The frame properties are refreshed for panel 0 only.
             UpdateFrameProperty(0)
         End If
-        ' TopMost is set to True here even if it was False before the box opened.
-        Me.TopMost = True
+        ' TopMost is put back to what it was before the box opened.
+        Me.TopMost = boolWasTopMost
     End Sub
 
     Private Sub mnuRemoveTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
