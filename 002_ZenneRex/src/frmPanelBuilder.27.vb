@@ -50,6 +50,7 @@ Partial Public Class frmPanelBuilder
             stat = New System.IO.StreamReader(fileName)
 
             With cPanel(0)
+                Try
                 'read the file's details
                 Do Until keyComplete
                     Data = stat.ReadLine 'reads line
@@ -125,8 +126,10 @@ Partial Public Class frmPanelBuilder
                     End If
                 Loop
 
-                'close stream
-                stat.Close()
+                Finally
+                    'close stream
+                    stat.Close()
+                End Try
 
                 If .TopTrim <> PanelTopTrim.N Then
 
@@ -148,11 +151,13 @@ Partial Public Class frmPanelBuilder
                         .TopTrimON_Level(i) = ONC(i)
                         For m As Integer = 1 To .TopTrimON_Level(i)
                             .TopTrimOption.ONs(i, m) = ONT(i, m)
+                            ' The first option sets the flag, and any unset option clears it.
                             If .TopTrimOption.ONs(i, m) = "??" Or .TopTrimOption.ONs(i, m) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
+                            ElseIf Not complete Then
                                 .TopTrimOptionComplete = True
                             End If
+                            complete = True
                             .TopTrimOption.ODs(i, m) = ODT(i, m)
                             ' Option numbers are joined with a trailing space, so "A" and "B" give
                             ' "A B ".
@@ -191,6 +196,7 @@ Partial Public Class frmPanelBuilder
         If TypeExist(fileName) Then
             'Open sif file
             stat = New System.IO.StreamReader(fileName)
+            Try
 
             Do Until keyComplete
                 Data = stat.ReadLine 'reads line
@@ -265,8 +271,10 @@ Partial Public Class frmPanelBuilder
                 End If
             Loop
 
-            'close stream
-            stat.Close()
+            Finally
+                'close stream
+                stat.Close()
+            End Try
 
             ' Options are read in a second pass, once for each tile index from 0 to the last one
             ' allocated, and each pass reopens the file.
@@ -314,6 +322,7 @@ Partial Public Class frmPanelBuilder
 
         'Open sif file
         stat = New System.IO.StreamReader(fileName)
+        Try
 
         Do Until all_read
 
@@ -348,12 +357,12 @@ Partial Public Class frmPanelBuilder
                 End Select
 
                 If have_Addon Then
-                    ' Once an add-on is active, a new IT=ITEM means the add-ons are over, so
-                    ' reading stops.
+                    ' Once an add-on is active, a new IT=ITEM ends it, and reading stops once
+                    ' the wanted add-on has been passed.
                     If Label = "IT=" Then
                         If UCase(ItemData) = "ITEM" Then
                             have_Addon = False
-                            all_read = True
+                            If SIF_number >= Index Then all_read = True
                         End If
                     End If
                 End If
@@ -398,8 +407,10 @@ Partial Public Class frmPanelBuilder
             End If
         Loop
 
-        'close stream
-        stat.Close()
+        Finally
+            'close stream
+            stat.Close()
+        End Try
         With cPanel(Index)
             .FrameON_Counter = J_Counter
             .GTable_Counter = N_Counter
@@ -413,11 +424,13 @@ Partial Public Class frmPanelBuilder
                 .FrameON_Level(I) = ONC(I)
                 For J As Integer = 1 To .FrameON_Level(I)
                     .sifData.ONs(I, J) = ONT(I, J)
+                    ' The first option sets the flag, and any unset option clears it.
                     If .sifData.ONs(I, J) = "??" Or .sifData.ONs(I, J) = "?" Then
                         .Complete = False
-                    Else
+                    ElseIf Not complete Then
                         .Complete = True
                     End If
+                    complete = True
 
                     ' The imported option number is kept so that SwitchBaseFrameOptions can
                     ' restore it when switching back to Flattened.
@@ -460,10 +473,12 @@ Partial Public Class frmPanelBuilder
         Dim Label As String
         Dim have_panel_type As Boolean
         Dim partnumber As String
+        Dim addon_item As Boolean
 
         If TypeExist(fileName) Then
             'Open sif file
             stat = New System.IO.StreamReader(fileName)
+            Try
 
             Do Until keyComplete
 
@@ -505,6 +520,7 @@ Partial Public Class frmPanelBuilder
 
                                     End Select
                                     have_addon = True
+                                    addon_item = True
                             End Select
                     End Select
 
@@ -526,7 +542,7 @@ Partial Public Class frmPanelBuilder
                     End If
 
 
-                    If have_addon Then
+                    If have_addon And (addon_item Or Label = "END=") Then
 
                         Select Case Label
 
@@ -540,10 +556,11 @@ Partial Public Class frmPanelBuilder
                             ' earlier, so IHT= must come before END=IT. END=GR ends the whole
                             ' read.
                             Case "END="
-                                If Data = "IT" Then
+                                If Data = "IT" And addon_item Then
                                     cPanel(i).Visible = True
                                     cPanel(0).AddOn_Add(cPanel(i).pHeight, cPanel(i).Type, False)
                                     AddOn_Added(i)
+                                    addon_item = False
 
                                 ElseIf Data = "GR" Then
                                     keyComplete = True
@@ -553,8 +570,10 @@ Partial Public Class frmPanelBuilder
                 End If
             Loop
 
-            'close stream
-            stat.Close()
+            Finally
+                'close stream
+                stat.Close()
+            End Try
 
             For a As Integer = 1 To i '1 to allow for the baseform in the array index, as addon index starts at 1
                 GetAddonOptionsFromTekSif(fileName, a, typeName)
@@ -615,6 +634,7 @@ Partial Public Class frmPanelBuilder
                 If find_type Then
                     'finding all the type on the sif
                     stat = New IO.StreamReader(file)
+                    Try
 
                     Do Until complete
 
@@ -648,7 +668,9 @@ Partial Public Class frmPanelBuilder
                         End Select
 
                     Loop
-                    stat.Close()
+                    Finally
+                        stat.Close()
+                    End Try
 
                     importFileName = file
                     ' A value of -1 means no type was found in the file.
