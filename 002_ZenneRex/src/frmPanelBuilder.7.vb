@@ -35,11 +35,13 @@ Partial Public Class frmPanelBuilder
         'Takes the filepath from the open file dialog box and loads the file.
         If FilePath = "" Then
             MsgBox("No file path specified to load from.", MsgBoxStyle.Exclamation, "  No Load Path Specified")
+            ShowOptionWindow = bWasShow
             Cursor = Cursors.Default
             Return False
         End If
         If Not File.Exists(FilePath) Then
             MsgBox(FilePath & vbCr & "This file could not be located to load.", MsgBoxStyle.Exclamation, "  File Not Found")
+            ShowOptionWindow = bWasShow
             Cursor = Cursors.Default
             Return False
         End If
@@ -47,6 +49,7 @@ Partial Public Class frmPanelBuilder
         ' value, including a missing one, rejects the file.
         If cPB.INI_Read("PanelBuilder Info", "Name", FilePath, "") <> STITLE Then
             MsgBox(FilePath & vbCr & "The selected file is not a valid file of ProjectPanel for Selrilia European Leverage.", MsgBoxStyle.Exclamation, "  Invalid File")
+            ShowOptionWindow = bWasShow
             Cursor = Cursors.Default
             Return False
         End If
