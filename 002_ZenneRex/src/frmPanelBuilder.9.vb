@@ -167,10 +167,12 @@ Partial Public Class frmPanelBuilder
 					End If
 				Else
 					If cPanel(0).StackOnCount > 0 Then
-						' Only a count of exactly 2 adds the third height; any other positive
-						' count shows two.
+						' A count of 2 adds the third height and a count of 3 the fourth; any
+						' other positive count shows two.
 						If cPanel(0).StackOnCount = 2 Then
 							sAttrVal = cPanel(0).pHeightSTR & "+" & cPanel(1).pHeightSTR & "+" & cPanel(2).pHeightSTR & "/" & iWid
+						ElseIf cPanel(0).StackOnCount = 3 Then
+							sAttrVal = cPanel(0).pHeightSTR & "+" & cPanel(1).pHeightSTR & "+" & cPanel(2).pHeightSTR & "+" & cPanel(3).pHeightSTR & "/" & iWid
 						Else
 							sAttrVal = cPanel(0).pHeightSTR & "+" & cPanel(1).pHeightSTR & "/" & iWid
 						End If
