@@ -58,14 +58,16 @@ Partial Public Class frmPanelBuilder
             PanelHeightTotal = ""
             DHS_Switch_Value = ""
 
+            Try
             TypeInfoStream = New System.IO.StreamReader(fileName)
             'skip lines until the TYPE= is found, identified by typename..
             'i.e.  get all the typeinfo from the type except the frame options...
             While Not Done
                 ' The loop ends only at the TTH= line of the matching type. TPD=, TFR=, TMC= and
                 ' THT= must come before it within that type, or the panel gets empty strings for
-                ' them. If no matching type reaches TTH=, reading runs past the end of the file.
+                ' them. If no matching type reaches TTH=, the method returns at the end of the file.
                 ImportLine = TypeInfoStream.ReadLine()
+                If ImportLine Is Nothing Then Exit Sub
                 ' InStr is 1-based, so the title keeps the "=". For "THT=2000", Equals is 4,
                 ' SectionTitle is "THT=" and ImportData is "2000". A line with no "=" gives an
                 ' empty title and the whole line as data.
@@ -153,6 +155,7 @@ Partial Public Class frmPanelBuilder
 
                 '3.6.0.0 02/16/2012
                 ImportLine = TypeInfoStream.ReadLine()
+                If ImportLine Is Nothing Then Exit Sub
                 Equals = InStr(ImportLine, "=")
                 SectionTitle = ImportLine.Substring(0, Equals)
                 ImportData = ImportLine.Substring(Equals, ImportLine.Length - Equals)
@@ -211,8 +214,8 @@ Partial Public Class frmPanelBuilder
                                 PanelFrameOD(o, OperatorLocal) = ImportData
                             Case "OP="
                                 PanelFrameOL(o, OperatorLocal) = ImportData
-                            ' TK= ends the read and copies everything into the panel. The matched
-                            ' PN block must contain TK=, or reading runs past the end of the file.
+                            ' TK= ends the read and copies everything into the panel. Without TK= in
+                            ' the matched PN block the method returns at the end of the file.
                             Case "TK="
                                 Done = True
                                 With cPanel(p)
@@ -240,6 +243,7 @@ Partial Public Class frmPanelBuilder
                                     '11/20/12 OX 244
                                     ReDim .sifData.OriginalON(TypeOptionGTableCount, TypeOptionCount)
                                     'set the ONS based on reading up the sif options and filling all the ONS
+                                    .Complete = True
                                     For k = 1 To .GTable_Counter
                                         .FrameON_Level(k) = PanelGTableFrameCount(k)
                                         For ONlocal = 1 To .FrameON_Level(k)
@@ -248,8 +252,6 @@ Partial Public Class frmPanelBuilder
                                             'If one of the options is a "??" then check for "?" because grid had auto update
                                             If .sifData.ONs(k, ONlocal) = "??" Or .sifData.ONs(k, ONlocal) = "?" Then
                                                 .Complete = False
-                                            Else
-                                                .Complete = True
                                             End If
                                             ' Kept for SwitchBaseFrameOptions, as the add-ons keep theirs.
                                             .sifData.OriginalON(k, ONlocal) = .sifData.ONs(k, ONlocal)
@@ -283,7 +285,9 @@ Partial Public Class frmPanelBuilder
                     End If
                 End If
             End While
-            TypeInfoStream.Close()
+            Finally
+                If TypeInfoStream IsNot Nothing Then TypeInfoStream.Close()
+            End Try
         End If
 
     End Sub
@@ -364,8 +368,8 @@ Partial Public Class frmPanelBuilder
                     Select Case SectionTitle
                         Case "PN="
                             ' This pass ends before any panel is filled, so tempPN and the other
-                            ' temp values hold the last value seen in the whole file. Every panel
-                            ' below is given those same values.
+                            ' temp values hold the last value seen in the whole file. Each panel
+                            ' below takes its own values from its PanelTypeInfo entry.
                             tempPN = ImportData
                             .PN = ImportData
                         Case "PD="
@@ -458,6 +462,11 @@ Partial Public Class frmPanelBuilder
                             ' between types, so a type lacking one of those lines keeps the
                             ' previous type's value.
                             Case "TP"
+                                tempPN = mImport.PanelTypeInfo(SplitPanelTypePhNow).PN
+                                tempPD = mImport.PanelTypeInfo(SplitPanelTypePhNow).PD
+                                tempPL = mImport.PanelTypeInfo(SplitPanelTypePhNow).PL
+                                tempTAC = mImport.PanelTypeInfo(SplitPanelTypePhNow).WT
+                                tempTKans = mImport.PanelTypeInfo(SplitPanelTypePhNow).VO
                                 '3.6.0.0 02/16/2012
                                 With cPanel(PanelTN)
                                     'this is the description if the type, i.e. SD40 single door...directly on the type card....
@@ -506,6 +515,7 @@ Partial Public Class frmPanelBuilder
                                 ReDim cPanel(PanelTN).sifData.OLs(TypeOptionGTableCount, TypeOptionCount)
                                 ReDim cPanel(PanelTN).sifData.OriginalON(TypeOptionGTableCount, TypeOptionCount)
 
+                                cPanel(PanelTN).Complete = True
                                 For k = 1 To cPanel(PanelTN).GTable_Counter
                                     cPanel(PanelTN).FrameON_Level(k) = PanelGTableFrameCount(k)
                                     For ONlocal = 1 To cPanel(PanelTN).FrameON_Level(k)
@@ -514,8 +524,6 @@ Partial Public Class frmPanelBuilder
                                         'If one of the options is a "??" then check for "?" because grid had auto update
                                         If cPanel(PanelTN).sifData.ONs(k, ONlocal) = "??" Or cPanel(PanelTN).sifData.ONs(k, ONlocal) = "?" Then
                                             cPanel(PanelTN).Complete = False
-                                        Else
-                                            cPanel(PanelTN).Complete = True
                                         End If
 
                                         '3.1.1.0 07/21/09
