@@ -138,7 +138,7 @@ Public Class GaldaLinPAD
     Private Sub picOption_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picOption.MouseLeave
         sender = Me
         RaiseEvent MouseLeave(sender, e)
-        ToolTip.SetToolTip(sender, "")
+        ToolTip.SetToolTip(picOption, "")
     End Sub
 
     Private Sub lnBottom_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lnBottom.MouseLeave
