@@ -547,6 +547,7 @@ Public Class cTypeStructure
         ' Array.Sort is not stable, so items with equal IOR and ISD may change order. A Nothing
         ' iType throws ArgumentNullException.
         Array.Sort(iType)
+        If myDirection = Direction.Descending Then Array.Reverse(iType)
     End Sub
 
 
