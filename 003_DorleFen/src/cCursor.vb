@@ -19,6 +19,7 @@ Public Class cCursor
             MyStream = System.Reflection.Assembly. _
                 GetExecutingAssembly().GetManifestResourceStream(strNameSpace & "." & cursorFileName(i))
             customCursors(i) = New Cursor(MyStream)
+            MyStream.Dispose()
 
         Next
 
