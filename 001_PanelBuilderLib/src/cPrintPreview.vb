@@ -127,11 +127,13 @@ Friend Class cPrintPreview
                         End If
                     Next
                     CurrentWidth += 8
-                    ' ColumnsWidth gets one entry per visible column, in column order.
+                    ' ColumnsWidth gets one entry per column, in column order; hidden columns get 0.
                     ColumnsWidth.Add(CurrentWidth)
                     If TheDataGridView.Columns(Column).Visible = True Then
                         TheDataGridViewWidth += CurrentWidth
                     End If
+                Else
+                    ColumnsWidth.Add(0.0F)
                 End If
             Next
 
@@ -197,10 +199,11 @@ Friend Class cPrintPreview
         If IsWithPaging = True Then
             PageNumber += 1
             Dim PageString As String = "Page " & PageNumber.ToString
-            Dim myFont As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point)
-            ' Right-aligns the page number 20 units inside the right margin.
-            g.DrawString(PageString, myFont, New SolidBrush(Color.Black), PageWidth - RightMargin - g.MeasureString(PageString, myFont).Width - 20, CurrentY)
-            CurrentY += g.MeasureString(PageString, myFont).Height
+            Using myFont As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point), pageBrush As New SolidBrush(Color.Black)
+                ' Right-aligns the page number 20 units inside the right margin.
+                g.DrawString(PageString, myFont, pageBrush, PageWidth - RightMargin - g.MeasureString(PageString, myFont).Width - 20, CurrentY)
+                CurrentY += g.MeasureString(PageString, myFont).Height
+            End Using
 
         End If
 
@@ -237,6 +240,7 @@ Friend Class cPrintPreview
                 g.DrawString(mDeclare.ColorLegend_Text(i).Text, myFont, Brushes.Black, CurrentX, CurrentY)
                 CurrentY += g.MeasureString(mDeclare.ColorLegend_Text(i).Text, myFont).Height + 1
             Next
+            myFont.Dispose()
         End If
 
     End Sub
@@ -353,6 +357,9 @@ Friend Class cPrintPreview
                     CurrentX += HeaderCellWidth
                 End If
             Next
+            ForeColorBrush.Dispose()
+            aBoxBrush.Dispose()
+            pen.Dispose()
 
             CurrentY += RowHeaderHeight
 
@@ -425,16 +432,21 @@ Friend Class cPrintPreview
 
                 End If
             Next
+            br.Dispose()
+            back.Dispose()
+            b.Dispose()
 
             CurrentY += OptionGridRowHeight(index, CurrentRow)
-            ' The limit is the printable height, e.g. 1100 − 100 − 100 = 900. The row that crosses
+            ' The limit is the bottom of the printable area, e.g. 1100 − 100 = 1000. The row that crosses
             ' it is already drawn, so CurrentRow steps past it before returning.
-            If CInt(CurrentY) > (PageHeight - TopMargin - BottomMargin) Then
+            If CInt(CurrentY) > (PageHeight - BottomMargin) AndAlso CurrentRow + 1 < gridRows Then
                 CurrentRow += 1
+                pen.Dispose()
                 Return True
             End If
             CurrentRow += 1
         End While
+        pen.Dispose()
         ' When a band finishes, its rows restart from 0 for the next band.
         CurrentRow = 0
         mColumnPoint += 1
