@@ -196,7 +196,7 @@ Public Class frmColorPicker
         If CustomColor Then
             Me.Width = 682
             For icnt = 8 To 255
-                If PreviousColor.ToString = ACAD_Color(icnt).ToString Then
+                If PreColor.ToArgb = ACAD_Color(icnt).ToArgb Then
                     lblColorText.Text = icnt
                     lblColor.BackColor = ACAD_Color(icnt)
                     Exit For
@@ -450,12 +450,15 @@ Public Class frmColorPicker
         ' ColorIndex is 0 until Load sets it, so text assigned to the slots before the form loads
         ' is left as given.
         If ColorIndex <= 0 Then Exit Sub
+        Dim Cast As System.Windows.Forms.TextBox = CType(eventSender, System.Windows.Forms.TextBox)
         ' Setting Text here raises TextChanged again, but the second pass finds the text already
         ' upper case and assigning an equal string raises nothing, so this does not recurse.
-        txtColor(ColorIndex).Text = UCase(txtColor(ColorIndex).Text)
-        ' Assigning Text puts the caret at the start; END moves it back so typing continues at the
-        ' end.
-        SendKeys.Send("{END}")
+        If Cast.Text <> UCase(Cast.Text) Then
+            Cast.Text = UCase(Cast.Text)
+            ' Assigning Text puts the caret at the start; moving it to the end lets typing continue
+            ' at the end.
+            Cast.SelectionStart = Len(Cast.Text)
+        End If
     End Sub
     Private Sub lblColorText_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lblColorText.TextChanged
         If lblColorText.Text <> "" Then
