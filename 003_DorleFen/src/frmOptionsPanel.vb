@@ -77,7 +77,11 @@ Public Class frmOptionsPanel
                 grpRacewayCover.Visible = True
                 optRacewayCover.Checked = cPanel(0).RacewayCover
             End If
+        Else
+            optRacewayCover.Checked = cPanel(0).RacewayCover
         End If
+
+        optRight.Checked = cPanel(0).DoorSwingRight
 
 
         Me.Text = "Panel Options"
