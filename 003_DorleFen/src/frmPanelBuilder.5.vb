@@ -15,9 +15,9 @@ Partial Public Class frmPanelBuilder
     Private Function Load_PTY(ByVal FilePath As String) As Boolean
 
 
-        ' Any run-time error from here on is skipped and the next statement runs. A failed CBool
-        ' or CType on a missing key leaves its target unchanged, and the load still returns True.
-        On Error Resume Next
+        ' Any run-time error from here on ends the load. A failed CBool or CType on a missing
+        ' key resets the cursor, and the load returns False.
+        On Error GoTo LoadError
         Dim I As Short, J As Integer
 
         Dim K As Integer
@@ -246,8 +246,8 @@ Partial Public Class frmPanelBuilder
                     .Type = ConvertTileType_Num_TT(mComm.ConvertStrToInt(mComm.INI_Read("Tiles", "Tile_" & panelIndex & "_tType", FilePath, "")))
                     .TileHeight = ConvertTileHeight_STR_TH(Trim(mComm.INI_Read("Tiles", "Tile_" & panelIndex & "_tHeightSTR", FilePath, "")))
                     .PanelLocation = ConvertLocation_STR_PL(mComm.INI_Read("Tiles", "Tile_" & panelIndex & "_tLocationSTR", FilePath, ""))
-                    ' A missing level makes this conversion fail. The field then keeps its
-                    ' previous value.
+                    ' A missing level makes this conversion fail. The load then returns
+                    ' False.
                     .Level = CType(mComm.INI_Read("Tiles", "Tile_" & panelIndex & "_tLevel", FilePath, ""), Short)
                     .StackOnLevel = CType(mComm.INI_Read("Tiles", "Tile_" & panelIndex & "_tStackOnLevel", FilePath, ""), Short)
                     ' Colours are stored as OLE colour integers and converted back here.
@@ -356,6 +356,12 @@ Partial Public Class frmPanelBuilder
         Load_PTY = True
 
         Me.Cursor = Cursors.Default
+        Exit Function
+
+LoadError:
+        Me.Cursor = Cursors.Default
+        MsgBox(FilePath & vbCr & "This file could not be loaded.", MsgBoxStyle.Exclamation, "  Invalid Save File")
+        Return False
     End Function
 
 #End Region
