@@ -300,7 +300,7 @@ Partial Public Class frmPanelBuilder
                     If .ShowDialog = Windows.Forms.DialogResult.OK Then
                         ' InStrRev only needs ".pty" somewhere in the path. Because the filter
                         ' also offers All files, any other file is dropped without a message.
-                        FileExtract = InStrRev(.FileName, ".pty")
+                        FileExtract = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         If FileExtract > 0 Then
                             Open_File = .OpenFile()
                             If Not (Open_File Is Nothing) Then
@@ -359,8 +359,8 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuPath_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuPath.Click
         Dim frm_Path As New frmProjectExplorer
         frm_Path.ShowDialog()
-        ' TopMost is switched off after the project explorer closes, whatever it was before.
-        TopMost = False
+        ' After the project explorer closes, TopMost follows the always-on-top setting.
+        TopMost = boolAlwaysOnTop
     End Sub
     Private Sub mnuOnTop_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
         Menu_Click("OnTop")
@@ -391,8 +391,8 @@ Partial Public Class frmPanelBuilder
 	
     Private Sub mnuSIFTAG2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSIFTAG2.Click
         Dim strResult As String
-        ' The input box is shown while this form is not topmost. Afterwards TopMost is set to True
-        ' in every case.
+        ' The input box is shown while this form is not topmost. Afterwards TopMost follows the
+        ' always-on-top setting.
         Me.TopMost = False
         strResult = InputBox("Enter the new SIF Tag 2 value below:", "SIF Tag 2 Value", strsifTag2)
         ' InputBox returns an empty string on Cancel, so both Cancel and an empty entry keep the
@@ -401,7 +401,7 @@ Partial Public Class frmPanelBuilder
             strsifTag2 = strResult
             UpdateFrameProperty(0)
         End If
-        Me.TopMost = True
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
 #End Region
