@@ -353,6 +353,7 @@ Public Class frmPreview
                 .ShowDialog()
 
             End With
+            prv.Dispose()
         End If
         Me.TopMost = True
     End Sub
@@ -476,6 +477,8 @@ Public Class frmPreview
             Me.Next_Type = 0
 
         Catch ex As Exception
+            Me.Next_Type = 0
+            more = False
             MessageBox.Show(ex.Message & vbCr & ex.ToString, "Print error")
         End Try
 
@@ -674,6 +677,7 @@ Public Class frmPreview
                         If .OutsideColorTextLabel(mypagenum, z, idx) <> "" Then
                             ColorText_Out(idx).Text = .OutsideColorTextLabel(mypagenum, z, idx)
                             ColorText_Out(idx).Top = .OutsideColorTextTop(mypagenum, z, idx)
+                            ColorText_Out(idx).Visible = True
                         Else
                             ColorText_Out(idx).Visible = False
                         End If
@@ -684,6 +688,7 @@ Public Class frmPreview
                         If .InsideColorTextLabel(mypagenum, z, idx) <> "" Then
                             ColorText_In(idx).Text = .InsideColorTextLabel(mypagenum, z, idx)
                             ColorText_In(idx).Top = .InsideColorTextTop(mypagenum, z, idx)
+                            ColorText_In(idx).Visible = True
                         Else
                             ColorText_In(idx).Visible = False
                         End If
@@ -872,9 +877,11 @@ Public Class frmPreview
         End If
     End Sub
     Private Function TextSize(ByVal txt As String, ByVal fnt_name As String, ByVal fnt_size As Single) As SizeF
-        Dim fnt As Font = New Font(fnt_name, fnt_size)
-        Dim grp As Graphics = Me.CreateGraphics()
-        TextSize = grp.MeasureString(txt, fnt)
+        Using fnt As Font = New Font(fnt_name, fnt_size)
+            Using grp As Graphics = Me.CreateGraphics()
+                TextSize = grp.MeasureString(txt, fnt)
+            End Using
+        End Using
 
     End Function
 
