@@ -17,6 +17,7 @@ Public Class frmProjectBuilt
     ''' Clears the shared selection state, so the next opening starts with no type or image.
     ''' </summary>
     Private Sub frmBuilt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
         bmpPanelType = Nothing
         picPanelType.Image = Nothing
         strPanelTypeName = ""
@@ -151,6 +152,7 @@ Public Class frmProjectBuilt
             'Clear the old width list
             lstTypeWidths.Items.Clear()
             picPanelType.Image = Nothing
+            If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
             bmpPanelType = Nothing
             Exit Sub
         End If
@@ -177,16 +179,18 @@ Public Class frmProjectBuilt
         'Load the selected panel and see what widths are available
         UpdatePanelWidthList(strName)
         ' Selecting the first width raises SelectedIndexChanged, which updates LastWidthSelected.
-        lstTypeWidths.SetSelected(0, True)  'Set the listbox cursor to first item
+        If lstTypeWidths.Items.Count > 0 Then lstTypeWidths.SetSelected(0, True) 'Set the listbox cursor to first item
         strName = strName.Substring(0, strName.IndexOf("."))
         strFileLocation = strTheSIFFiles_Dir & "\" & strName & ".Jpeg"
         'Show the proper type bitmap
+        picPanelType.Image = Nothing
+        If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
         If Dir(strFileLocation, FileAttribute.Normal) <> "" Then
             ' A Bitmap built from a path holds the file open until that Bitmap is disposed.
             ' Read through a file stream: the image library itself would take a path with '\'
             ' separators as one file name.
-            Using fs As New IO.FileStream(strFileLocation, IO.FileMode.Open, IO.FileAccess.Read)
-                bmpPanelType = New Bitmap(Image.FromStream(fs))
+            Using fs As New IO.FileStream(strFileLocation, IO.FileMode.Open, IO.FileAccess.Read), img As Image = Image.FromStream(fs)
+                bmpPanelType = New Bitmap(img)
             End Using
         Else
             bmpPanelType = Nothing
@@ -224,7 +228,7 @@ Public Class frmProjectBuilt
                     strLine = LineInput(1)      'Read a line
                     'If we find a panel width, put it in the listbox
                     If strLine > "" Then
-                        If strLine.Substring(0, 3) = "PW=" Then     'Does it contain a width data???
+                        If strLine.StartsWith("PW=", StringComparison.Ordinal) Then     'Does it contain a width data???
                             ssTemp = Trim(strLine.Substring(3))     'Just get the width data
                             ' This keeps the first occurrence of each width and skips repeats.
                             If OnList(ssTemp) = False Then .Items.Add(ssTemp)
@@ -400,6 +404,7 @@ Public Class frmProjectBuilt
         End If
 
         'Clear the bitmap
+        If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
         bmpPanelType = Nothing
         picPanelType.Image = Nothing
 
@@ -496,7 +501,7 @@ Public Class frmProjectBuilt
             If NewProjectPath = "" Then Exit Sub
 
             'Check for existence. IF above fails, the folder the user picked can NOT be used
-            If InStr(UCase(NewProjectPath), ".PRJ") > 0 Then
+            If UCase(NewProjectPath).EndsWith(".PRJ", StringComparison.Ordinal) Then
                 If UCase(NewProjectPath.Substring(Math.Abs(Len(NewProjectPath) - 4), 4)) = ".PRJ" Then
                     MsgBox("Invalid folder was selected to locate the new project in." & vbCr & vbCr, MsgBoxStyle.Exclamation, _
                           "  Invalid Folder Selected")
@@ -518,7 +523,7 @@ Public Class frmProjectBuilt
                         If MsgBox("Are you sure you do not want to create new project?", _
                                     MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Cancel Input New Project") = MsgBoxResult.Yes Then
                             strNewProjectName = ""          'Semaphore to end the process
-                            Me.ShowDialog()
+                            TopMost = True
                             Exit Sub
                         Else
                             strNewProjectName = ""          'Semaphore to loop back
