@@ -99,6 +99,8 @@ Module mComm
         mybmp = New Bitmap(CInt(kbmpNew.Width * rate), CInt(kbmpNew.Height * rate))
         mgraphics = Graphics.FromImage(mybmp)
         mgraphics.DrawImage(kbmpNew, 0, 0, (mybmp.Width + 1), (mybmp.Height + 1))
+        mgraphics.Dispose()
+        kbmpNew.Dispose()
         ResizedBitmap = mybmp
     End Function
     ''' <summary>
