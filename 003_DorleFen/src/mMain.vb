@@ -31,7 +31,10 @@ Module mMain
             ' strPathINI must be set before the INI_Write calls below.
             strPathINI = GetWinPath() & "\" & inifileName & ".ini"
 
-            Call UsingLargFont()
+            If UsingLargFont() Then
+                StartPB = False
+                Exit Function
+            End If
             ' Startup continues whichever button is pressed in this message box.
             If Screen.PrimaryScreen.Bounds.Width < 800 Then
                 MsgBox("Your current screen resolution is " _
