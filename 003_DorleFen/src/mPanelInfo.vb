@@ -132,7 +132,7 @@ Module mPanelInfo
             Case "8" : Return "01"
             Case "15" : Return "02"
             Case "38" : Return "04"
-            Case "80" : Return "08"
+            Case "76" : Return "08"
             Case "91" : Return "09"
             Case "107" : Return "11"
             Case "130" : Return "13"
