@@ -181,6 +181,7 @@ Module mPrint
         Next w
 
         ' Stores the last index, not the count: -1 means no rows, and 0 means one row.
+        ReDim Preserve PanelOptionPreview(m)
         PanelOptionPreview(m).ItemCount = ISub
     End Sub
 
