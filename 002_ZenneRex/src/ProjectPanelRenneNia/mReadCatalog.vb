@@ -73,8 +73,8 @@ Module mReadCatalog
     End Sub
 
     ''' <summary>
-    ''' Counts PO= lines, one per option across all tables. Every line must be at least three
-    ''' characters long, because Substring(0, 3) throws on a shorter one.
+    ''' Counts PO= lines, one per option across all tables. A line shorter than three characters
+    ''' does not match.
     ''' </summary>
     Function OptionCount(ByVal sTempfilenameX As String) As Integer
 
@@ -86,7 +86,7 @@ Module mReadCatalog
 
         While sw.Peek <> -1
             strBuffer = sw.ReadLine
-            strBuffer = Trim(UCase(strBuffer.Substring(0, 3)))
+            strBuffer = Trim(UCase(Left$(strBuffer, 3)))
 
             Select Case strBuffer
                 Case "PO="
@@ -115,7 +115,7 @@ Module mReadCatalog
 		Do While sw.Peek <> - 1
 			
 			strBuffer = sw.ReadLine
-			strBuffer = Trim(UCase(strBuffer.Substring(0, 3)))
+			strBuffer = Trim(UCase(Left$(strBuffer, 3)))
 			intCounter = 0
 			Do 
 				Select Case strBuffer
@@ -135,7 +135,7 @@ Module mReadCatalog
 	End Function
 	''' <summary>
 	''' Parses file X into part fields and per-table option arrays, then copies them onto the frame,
-	''' top trim or tile. Both temp files are deleted unless the method returns before reading.
+	''' top trim or tile. Both temp files are deleted before the method returns.
 	''' </summary>
 	Public Sub ReadCatalogTempFile(ByVal Index As Integer, ByVal sTempfilenameX As String, ByVal sTempFileNameY As String, ByVal isFrame As Boolean, Optional ByVal isTopTrim As Boolean = False, Optional ByVal editOption As Boolean = False)
 				
@@ -184,12 +184,18 @@ Module mReadCatalog
                     CheckForStrays()
                 End If
                 Cancel = True
+                sw.Close()
+                File.Delete(sTempfilenameX)
+                File.Delete(sTempFileNameY)
                 Exit Sub
             End If
         Else
             ' In edit mode, a lookup with no options leaves the stored data of the component as it
             ' was.
             If iOptionCount = 0 Then
+                sw.Close()
+                File.Delete(sTempfilenameX)
+                File.Delete(sTempFileNameY)
                 Exit Sub
             End If
         End If
@@ -219,8 +225,8 @@ Module mReadCatalog
 
             Do While sw.Peek <> -1
                 strBuffer = sw.ReadLine
-                strDummy = Trim(strBuffer.Substring(3))
-                strBuffer = Trim(UCase(strBuffer.Substring(0, 3)))
+                strDummy = Trim(Mid$(strBuffer, 4))
+                strBuffer = Trim(UCase(Left$(strBuffer, 3)))
                 Select Case strBuffer
                     Case "PN="
                         strPN = strDummy
@@ -335,6 +341,7 @@ Module mReadCatalog
                     ReDim .TopTrimOption.OGs(iGTableCount, iOptionCount)
                     ReDim .TopTrimOption.OLs(iGTableCount, iOptionCount)
 
+                    .TopTrimOptionComplete = True
                     For iGTableIndex = 1 To .TopTrim_Gtable_Counter
 
                         .TopTrimON_Level(iGTableIndex) = strPO_Counter(iGTableIndex)
@@ -346,8 +353,6 @@ Module mReadCatalog
                             ' An option number of "?" or "??" marks the option as unresolved.
                             If .TopTrimOption.ONs(iGTableIndex, iOptionIndex) = "??" Or .TopTrimOption.ONs(iGTableIndex, iOptionIndex) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
-                                .TopTrimOptionComplete = True
                             End If
                             .TopTrimOption.ODs(iGTableIndex, iOptionIndex) = strODS(iGTableIndex, iOptionIndex)
                             .TopTrimOption.OGs(iGTableIndex, iOptionIndex) = strOGS(iGTableIndex, iOptionIndex)
@@ -385,6 +390,7 @@ Module mReadCatalog
                     ReDim .sifData.OLs(iGTableCount, iOptionCount)
                     ReDim .sifData.OriginalON(iGTableCount, iOptionCount)
 
+                    .Complete = True
                     For iGTableIndex = 1 To .GTable_Counter
 
                         .FrameON_Level(iGTableIndex) = strPO_Counter(iGTableIndex)
@@ -392,8 +398,6 @@ Module mReadCatalog
                             .sifData.ONs(iGTableIndex, iOptionIndex) = strONS(iGTableIndex, iOptionIndex)
                             If .sifData.ONs(iGTableIndex, iOptionIndex) = "??" Or .sifData.ONs(iGTableIndex, iOptionIndex) = "?" Then
                                 .Complete = False
-                            Else
-                                .Complete = True
                             End If
                             ' OriginalON is copied before the Panel Type swap below. It keeps the
                             ' catalog value while ONs may hold strPanelTypeName.
@@ -469,6 +473,7 @@ Module mReadCatalog
                     ReDim .sifData.OGs(iGTableCount, iOptionCount)
                     ReDim .sifData.OLs(iGTableCount, iOptionCount)
 
+                    .Complete = True
                     For iGTableIndex = 1 To .GTable_Counter
                         .TileON_Level(iGTableIndex) = strPO_Counter(iGTableIndex)
 
@@ -478,8 +483,6 @@ Module mReadCatalog
                             .sifData.ONs(iGTableIndex, iOptionIndex) = strONS(iGTableIndex, iOptionIndex)
                             If .sifData.ONs(iGTableIndex, iOptionIndex) = "??" Or .sifData.ONs(iGTableIndex, iOptionIndex) = "?" Then
                                 .Complete = False
-                            Else
-                                .Complete = True
                             End If
                             .sifData.ODs(iGTableIndex, iOptionIndex) = strODS(iGTableIndex, iOptionIndex)
                             .sifData.OLs(iGTableIndex, iOptionIndex) = strOLS(iGTableIndex, iOptionIndex)
