@@ -58,6 +58,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -92,6 +93,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -146,6 +148,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -199,6 +202,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -236,6 +240,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -275,6 +280,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -324,6 +330,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -377,6 +384,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
