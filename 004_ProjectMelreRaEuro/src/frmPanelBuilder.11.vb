@@ -98,12 +98,12 @@ Partial Public Class frmPanelBuilder
         cboTypes.Text = strPanelTypeName
     End Sub
 
-    Private Sub Ex_BaseFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_Standard0.MouseLeave, Ex_Standard1.MouseLeave, Ex_Standard2.MouseLeave, Ex_Standard3.MouseLeave, Ex_Standard4.MouseLeave, Ex_SegmentedRail0.MouseLeave, Ex_SegmentedRail1.MouseLeave, Ex_SegmentedRail2.MouseLeave, Ex_SegmentedRail3.MouseLeave, Ex_SegmentedRail5.MouseLeave, Ex_Segmented0.MouseLeave, Ex_Segmented1.MouseLeave, Ex_Segmented2.MouseLeave, Ex_Segmented3.MouseLeave, Ex_Segmented4.MouseLeave, Ex_Segmented5.MouseLeave, Ex_Semi_Segmented3.MouseLeave, Ex_Door.MouseLeave
+    Private Sub Ex_BaseFrame_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Ex_Standard0.MouseLeave, Ex_Standard1.MouseLeave, Ex_Standard2.MouseLeave, Ex_Standard3.MouseLeave, Ex_Standard4.MouseLeave, Ex_Standard5.MouseLeave, Ex_SegmentedRail0.MouseLeave, Ex_SegmentedRail1.MouseLeave, Ex_SegmentedRail2.MouseLeave, Ex_SegmentedRail3.MouseLeave, Ex_SegmentedRail5.MouseLeave, Ex_Segmented0.MouseLeave, Ex_Segmented1.MouseLeave, Ex_Segmented2.MouseLeave, Ex_Segmented3.MouseLeave, Ex_Segmented4.MouseLeave, Ex_Segmented5.MouseLeave, Ex_Semi_Segmented3.MouseLeave, Ex_Door.MouseLeave
         CType(sender, Control).Cursor = Cursors.Default
         Status_Text_Icon(StatusBar, "", Nothing)
     End Sub
 
-    Private Sub Ex_BaseFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_Standard0.MouseMove, Ex_Standard1.MouseMove, Ex_Standard2.MouseMove, Ex_Standard3.MouseMove, Ex_Standard4.MouseMove, Ex_SegmentedRail0.MouseMove, Ex_SegmentedRail1.MouseMove, Ex_SegmentedRail2.MouseMove, Ex_SegmentedRail3.MouseMove, Ex_SegmentedRail5.MouseMove, Ex_Segmented0.MouseMove, Ex_Segmented1.MouseMove, Ex_Segmented2.MouseMove, Ex_Segmented3.MouseMove, Ex_Segmented4.MouseMove, Ex_Segmented5.MouseMove, Ex_Semi_Segmented3.MouseMove, Ex_Door.MouseMove
+    Private Sub Ex_BaseFrame_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ex_Standard0.MouseMove, Ex_Standard1.MouseMove, Ex_Standard2.MouseMove, Ex_Standard3.MouseMove, Ex_Standard4.MouseMove, Ex_Standard5.MouseMove, Ex_SegmentedRail0.MouseMove, Ex_SegmentedRail1.MouseMove, Ex_SegmentedRail2.MouseMove, Ex_SegmentedRail3.MouseMove, Ex_SegmentedRail5.MouseMove, Ex_Segmented0.MouseMove, Ex_Segmented1.MouseMove, Ex_Segmented2.MouseMove, Ex_Segmented3.MouseMove, Ex_Segmented4.MouseMove, Ex_Segmented5.MouseMove, Ex_Semi_Segmented3.MouseMove, Ex_Door.MouseMove
         CType(sender, Control).Cursor = Cursors.Hand
         Status_Text_Icon(StatusBar, "Click to select a base frame.", Nothing)
     End Sub
@@ -186,6 +186,7 @@ Partial Public Class frmPanelBuilder
     Private Sub pnlDesign_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlDesign.Paint
 
         Dim myPen As New Drawing.Pen(Color.DarkBlue, 1)
+        Dim myFont As New Drawing.Font("Arial", 6.75)
         Dim myBrush As Brush = Brushes.DarkBlue
         Dim myGraphic As Graphics, capStyleArrow As Drawing2D.LineCap, capStyleNone As Drawing2D.LineCap, i As Integer
         Dim pnlTP As Integer, pnlBP As Integer
@@ -204,9 +205,12 @@ Partial Public Class frmPanelBuilder
         ' not previewing.
         If Preview = False Then
             Dim aPen As New Drawing.Pen(Color.DeepSkyBlue, 1)
+            Dim aFont As New Drawing.Font("Arial", 8)
             aPen.DashStyle = Drawing2D.DashStyle.Dash
             myGraphic.DrawLine(aPen, 0, 115, 400, 115)
-            myGraphic.DrawString("Max Height", New Drawing.Font("Arial", 8), Brushes.DeepSkyBlue, 280, 100)
+            myGraphic.DrawString("Max Height", aFont, Brushes.DeepSkyBlue, 280, 100)
+            aFont.Dispose()
+            aPen.Dispose()
         End If
         ' Paints The outsidepanel fromwhere the basepanel comes from
         i = IIf(cPanel(0).Type = cMELNORA_EuroPanel.PanelTypes.PT_None, 1, 0)
@@ -237,14 +241,14 @@ Partial Public Class frmPanelBuilder
                     ' rounds it to 56, since CInt rounds halves to the nearest even number.
                     myGraphic.DrawLine(myPen, aX1, pnlTP, aX1, pnlTP + CInt(Outsidepanel(0).Height / 2 - pOH))
                     myGraphic.DrawLine(myPen, aX1, pnlTP + CInt(Outsidepanel(0).Height / 2 + pOH), aX1, pOL)
-                    myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, textH, pnlTP + CInt(Outsidepanel(0).Height / 2 - pOH))
+                    myGraphic.DrawString(str, myFont, myBrush, textH, pnlTP + CInt(Outsidepanel(0).Height / 2 - pOH))
 
                     myGraphic.DrawLine(myPen, textH, pOL, leftH, pOL)
                     myGraphic.DrawLine(myPen, textH, pnlTP, leftH, pnlTP)
                 Else
                     myGraphic.DrawLine(myPen, aX1, pnlTP, aX1, pnlTP + CInt(Outsidepanel(0).Height / 2 - pOH))
                     myGraphic.DrawLine(myPen, aX1, pnlTP + CInt(Outsidepanel(0).Height / 2 + pOH), aX1, pOL)
-                    myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, textH, pnlTP + CInt(Outsidepanel(0).Height / 2 - pOH))
+                    myGraphic.DrawString(str, myFont, myBrush, textH, pnlTP + CInt(Outsidepanel(0).Height / 2 - pOH))
 
                     myGraphic.DrawLine(myPen, textH, pOL, leftH, pOL)
                     myGraphic.DrawLine(myPen, textH, pnlTP, leftH, pnlTP)
@@ -256,7 +260,7 @@ Partial Public Class frmPanelBuilder
                     ' never reaches this branch because the outer test already handled it.
                     If cPanel(0).Type <> cMELNORA_EuroPanel.PanelTypes.Door And cPanel(0).Type <> cMELNORA_EuroPanel.PanelTypes.Non_Symmetric And cPanel(0).Type <> cMELNORA_EuroPanel.PanelTypes.Symmetric Then
                         myGraphic.DrawLine(myPen, topH, pOL - 16, topH, pOL - 13)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pOL - 13)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pOL - 13)
                         myGraphic.DrawLine(myPen, topH, pOL - 4, topH, pOL - 1)
                     End If
                     ' Segmented PH_76 and PH_152 place every segment at fixed offsets from pnlTP.
@@ -265,42 +269,42 @@ Partial Public Class frmPanelBuilder
                         If cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_76 Then
                             str = "23"
                             myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 8)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 9)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 9)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 18, topH, pnlTP + 29)
                             myGraphic.DrawLine(myPen, anchorH, pnlTP + 29, leftH, pnlTP + 29)
 
 
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pnlTP + 29, topH, pnlTP + 45)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 46)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 46)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 56, topH, pOL - 18)
                             myGraphic.DrawLine(myPen, anchorH, pOL - 18, leftH, pOL - 18)
                         ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_152 Then
                             str = "23"
                             myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 8)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 9)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 9)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 18, topH, pnlTP + 29)
                             myGraphic.DrawLine(myPen, anchorH, pnlTP + 29, leftH, pnlTP + 29)
 
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pnlTP + 29, topH, pnlTP + 45)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 46)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 46)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 56, topH, pnlTP + 73)
                             myGraphic.DrawLine(myPen, anchorH, pnlTP + 73, leftH, pnlTP + 73)
 
                             myGraphic.DrawLine(myPen, topH, pnlTP + 73, topH, pnlTP + 89)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 90)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 90)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 100, topH, pnlTP + 117)
                             myGraphic.DrawLine(myPen, anchorH, pnlTP + 117, leftH, pnlTP + 117)
 
                             myGraphic.DrawLine(myPen, topH, pOL - 60, topH, pOL - 45)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pOL - 45)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pOL - 45)
                             myGraphic.DrawLine(myPen, topH, pOL - leftH, topH, pOL - 16)
                             myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
                         Else
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pnlBP, topH, pnlBP + 18)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 18)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 18)
                             myGraphic.DrawLine(myPen, topH, pnlBP + 29, topH, pnlBP + 45)
                             myGraphic.DrawLine(myPen, anchorH, pnlBP + 45, leftH, pnlBP + 45)
 
@@ -310,29 +314,29 @@ Partial Public Class frmPanelBuilder
                             If cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_106 Then
                                 str = "15"
                                 myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 4)
-                                myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 4)
+                                myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 4)
                                 myGraphic.DrawLine(myPen, topH, pnlTP + 14, topH, pnlBP)
                                 myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_130 Then
                                 myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 18)
-                                myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 18)
+                                myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 18)
                                 myGraphic.DrawLine(myPen, topH, pnlTP + 27, topH, pnlBP)
                                 myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_167 Then
                                 myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 18)
-                                myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 18)
+                                myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 18)
                                 myGraphic.DrawLine(myPen, topH, pnlTP + 27, topH, pnlBP - 45)
                                 myGraphic.DrawLine(myPen, anchorH, pnlTP + 45, leftH, pnlTP + 45)
 
                                 myGraphic.DrawLine(myPen, topH, pnlTP + 45, topH, pnlTP + 63)
-                                myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 63)
+                                myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 63)
                                 myGraphic.DrawLine(myPen, topH, pnlTP + 72, topH, pnlBP)
                                 myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             End If
 
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pOL - 60, topH, pOL - 45)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pOL - 45)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pOL - 45)
                             myGraphic.DrawLine(myPen, topH, pOL - leftH, topH, pOL - 16)
                             myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
                         End If
@@ -341,85 +345,85 @@ Partial Public Class frmPanelBuilder
 
                         myGraphic.DrawLine(myPen, anchorH, pnlBP + 18, leftH, pnlBP + 18)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 18, topH, pnlBP + 58)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 58)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 58)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 69, topH, pOL - 16)
                         myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
 
                         str = "15"
                         myGraphic.DrawLine(myPen, topH, pnlBP, topH, pnlBP + 4)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 4)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 4)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 14, topH, pnlBP + 16)
 
                         If cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_106 Then
                             myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             str = "15"
                             myGraphic.DrawLine(myPen, topH, pnlBP - 4, topH, pnlBP - 6)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP - 13)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP - 13)
                             myGraphic.DrawLine(myPen, topH, pnlBP - 14, topH, pnlBP - 16)
                         ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_130 Then
                             myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 19)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 19)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 19)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 28, topH, pnlBP)
                         ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_152 Then
                             myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             str = "23"
                             myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 8)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 9)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 9)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 18, topH, pnlTP + 29)
                             myGraphic.DrawLine(myPen, anchorH, pnlTP + 29, leftH, pnlTP + 29)
 
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pnlTP + 29, topH, pnlTP + 45)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 46)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 46)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 56, topH, pnlTP + 73)
                             myGraphic.DrawLine(myPen, anchorH, pnlTP + 73, leftH, pnlTP + 73)
                         ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_167 Then
                             myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                             str = "38"
                             myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 19)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 19)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 19)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 30, topH, pnlBP - 45)
                             myGraphic.DrawLine(myPen, anchorH, pnlBP - 45, leftH, pnlBP - 45)
 
                             myGraphic.DrawLine(myPen, topH, pnlTP + 45, topH, pnlTP + 63)
-                            myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 64)
+                            myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 64)
                             myGraphic.DrawLine(myPen, topH, pnlTP + 74, topH, pnlBP)
                         End If
 
                     ElseIf cPanel(0).Type = cMELNORA_EuroPanel.PanelTypes.Semi_Segmented Then
                         str = "76"
                         myGraphic.DrawLine(myPen, topH, pnlBP, topH, pnlBP + 40)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 40)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 40)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 51, topH, pOL - 16)
                         myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
 
                         str = "38"
                         myGraphic.DrawLine(myPen, anchorH, pnlBP, leftH, pnlBP)
                         myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + 19)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 19)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 19)
                         myGraphic.DrawLine(myPen, topH, pnlTP + 28, topH, pnlBP - 45)
                         myGraphic.DrawLine(myPen, anchorH, pnlTP + 45, leftH, pnlTP + 45)
                         myGraphic.DrawLine(myPen, topH, pnlTP + 45, topH, pnlTP + 62)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + 63)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + 63)
                         myGraphic.DrawLine(myPen, topH, pnlTP + 73, topH, pnlBP)
                     ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_76 Then
                         str = "61"
                         myGraphic.DrawLine(myPen, topH, pnlBP + anchorH, topH, pnlBP + 55)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 55)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 55)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 66, topH, pOL - 16)
                         myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
                     ElseIf cPanel(0).pHeight = cMELNORA_EuroPanel.PanelHeights.PH_91 Then
                         str = "76"
                         myGraphic.DrawLine(myPen, topH, pnlBP, topH, pnlBP + 40)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 40)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 40)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 51, topH, pOL - 16)
                         myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
                     Else
                         str = "76"
                         myGraphic.DrawLine(myPen, topH, pnlBP, topH, pnlBP + 40)
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlBP + 40)
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlBP + 40)
                         myGraphic.DrawLine(myPen, topH, pnlBP + 51, topH, pOL - 16)
                         myGraphic.DrawLine(myPen, dotH, pOL - 16, anchorDotH, pOL - 16)
 
@@ -438,7 +442,7 @@ Partial Public Class frmPanelBuilder
                         ' rounds half to even, and the label goes at 120 + CInt(35.5) = 156.
                         myGraphic.DrawLine(myPen, topH, pnlTP, topH, pnlTP + CInt((pnlBP - pnlTP) / 2 - 5))
 
-                        myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pnlTP + CInt((pnlBP - pnlTP) / 2 - 4))
+                        myGraphic.DrawString(str, myFont, myBrush, anchorH, pnlTP + CInt((pnlBP - pnlTP) / 2 - 4))
                         myGraphic.DrawLine(myPen, topH, pnlBP - CInt((pnlBP - pnlTP) / 2 - 5), topH, pnlBP)
                     End If
                 End If
@@ -456,14 +460,14 @@ Partial Public Class frmPanelBuilder
                     str = ConvertPanelHeight_PH_STR(cPanel(j).pHeight, cPanel(j).Type)
                     myGraphic.DrawLine(myPen, anchorH, pIH, leftH, pIH)
                     myGraphic.DrawLine(myPen, topH, pIH, topH, pIH + CInt(Outsidepanel(j).Height / 2 - 5))
-                    myGraphic.DrawString(str, New Drawing.Font("Arial", 6.75), myBrush, anchorH, pIH + CInt(Outsidepanel(j).Height / 2 - 5))
+                    myGraphic.DrawString(str, myFont, myBrush, anchorH, pIH + CInt(Outsidepanel(j).Height / 2 - 5))
                     myGraphic.DrawLine(myPen, topH, pIH + CInt(Outsidepanel(j).Height / 2 + 5), topH, pIH + Outsidepanel(j).Height)
 
                 End If
             Next
-            myPen.Dispose()
-            myGraphic.Dispose()
         End If
+        myFont.Dispose()
+        myPen.Dispose()
     End Sub
 
 #End Region
