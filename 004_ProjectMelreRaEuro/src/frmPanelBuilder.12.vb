@@ -28,14 +28,14 @@ Partial Public Class frmPanelBuilder
             tempOGs(TopTrimGTableCount, TopTrimOptionCount), tempOPs(TopTrimGTableCount, TopTrimOptionCount) As String
             Dim tempOLs(TopTrimGTableCount) As Integer
 
-            Dim sr As New StreamReader(fileName)
+            Using sr As New StreamReader(fileName)
 
             With cPanel(0)
 
 
                 ' This loop ends only on END=TP, so that marker must follow the matching type in
                 ' the file.
-                While completeFile = False
+                While completeFile = False And sr.EndOfStream = False
 
                     sLine = sr.ReadLine
                     ' InStr is 1-based, so ts is the count of characters up to and including "=".
@@ -98,6 +98,7 @@ cont:
                     ' options remain.
                     ReDim .TopTrimON_Level(.TopTrim_Gtable_Counter)
                     ReDim .TopTrimOption.ONs(.TopTrim_Gtable_Counter, .TopTrimON_Counter), .TopTrimOption.ODs(.TopTrim_Gtable_Counter, .TopTrimON_Counter), .TopTrimOption.OGs(.TopTrim_Gtable_Counter, .TopTrimON_Counter), .TopTrimOption.OLs(.TopTrim_Gtable_Counter, .TopTrimON_Counter)
+                    If .TopTrimON_Counter > 0 Then .TopTrimOptionComplete = True
                     'FOR each Gtable
                     For k = 1 To .TopTrim_Gtable_Counter
 
@@ -113,8 +114,6 @@ cont:
                             ' An ON of "?" or "??" marks the option as not yet chosen.
                             If .TopTrimOption.ONs(k, ii) = "??" Or .TopTrimOption.ONs(k, ii) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
-                                .TopTrimOptionComplete = True
                             End If
 
 
@@ -138,6 +137,7 @@ cont:
                 End If
 
             End With
+            End Using
         End If
     End Sub
     Private Sub ImportElementFromBELTARASif(ByVal fileName As String, ByVal typeName As String)
@@ -149,10 +149,10 @@ cont:
         If mImportTEKSIF.TypeExist(fileName) Then
             completeFile = False
 
-            Dim sr As New StreamReader(fileName)
+            Using sr As New StreamReader(fileName)
 
 
-            While completeFile = False
+            While completeFile = False And sr.EndOfStream = False
 
                 sLine = sr.ReadLine
                 j = InStr(sLine, "=")
@@ -214,6 +214,7 @@ cont:
 cont:
             End While
             sr.Close()
+            End Using
             ' Options are fetched for every tile index from 0 up to the last one allocated in this
             ' import.
             For c = 0 To i
@@ -243,7 +244,7 @@ cont:
         Dim tempOPs(addOnGTableCount, addOnOptionCount) As String
         Dim sr As New StreamReader(fileName)
 
-        While f = False
+        While f = False And sr.EndOfStream = False
 
             sLine = sr.ReadLine
             ts = InStr(sLine, "=")
@@ -325,6 +326,7 @@ cont:
             ReDim .sifData.OGs(.GTable_Counter, .FrameON_Counter)
             ReDim .sifData.OLs(.GTable_Counter, .FrameON_Counter)
             ReDim .sifData.OriginalON(.GTable_Counter, .FrameON_Counter)
+            .Complete = True
             For k = 1 To .GTable_Counter
                 .FrameON_Level(k) = tempOLs(k)
 
@@ -333,8 +335,6 @@ cont:
 
                     If .sifData.ONs(k, p) = "??" Or .sifData.ONs(k, p) = "?" Then
                         .Complete = False
-                    Else
-                        .Complete = True
                     End If
                     ' A copy of each imported ON is kept so SwitchBaseFrameOptions can put it back
                     ' when switching to Flattened.
@@ -370,7 +370,7 @@ cont:
             Dim sr As New StreamReader(fileName)
 
 
-            While f = False
+            While f = False And sr.EndOfStream = False
 
 
                 sLine = sr.ReadLine
@@ -491,7 +491,7 @@ cont:
                     OpenText = New StreamReader(openFileName)
 
 
-                    While fs = False
+                    While fs = False And OpenText.EndOfStream = False
 
                         'Read the file line by line to find start of type info
                         sLine = OpenText.ReadLine
