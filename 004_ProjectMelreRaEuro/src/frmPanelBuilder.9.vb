@@ -42,6 +42,7 @@ Partial Public Class frmPanelBuilder
 		If FilePath = "" Then
 			MsgBox("No file path specified to load from.", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "  No Load Path Specified")
 			Cursor = Cursors.Default
+			ShowOptionWindow = OWSstate
 			Load_PTY = False
 			Exit Function
 		End If
@@ -51,6 +52,7 @@ Partial Public Class frmPanelBuilder
 			'The file does not exist.
 			MsgBox(FilePath & Chr(13) & "This file could not be located to load.", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "  File Not Found")
 			Cursor = Cursors.Default
+			ShowOptionWindow = OWSstate
 			Load_PTY = False
 			Exit Function
 
@@ -59,6 +61,7 @@ Partial Public Class frmPanelBuilder
 			'this is the wrong type of file
 			MsgBox(FilePath & Chr(13) & "The selected file is not a valid file of ProjectPanel for Selrilia European Leverage.", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "  Invalid File")
 			Cursor = Cursors.Default
+			ShowOptionWindow = OWSstate
 			Load_PTY = False
 			Exit Function
 		End If
