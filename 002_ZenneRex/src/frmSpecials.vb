@@ -15,6 +15,8 @@ Public Class frmSpecials
         'validate width
         If Me.txtWidth.Text.Length = 0 Then
             f = True
+        ElseIf Not IsNumeric(Me.txtWidth.Text) Then
+            f = True
         ElseIf CDbl(Me.txtWidth.Text) <= 0.0# Then
             f = True
         ElseIf CDbl(Me.txtWidth.Text) > 150.0# Then
@@ -36,7 +38,7 @@ Public Class frmSpecials
         'asking for replacing all specials which width are same.
         If (spcWidth <> "") And (spcWidth <> Me.txtWidth.Text) Then
 
-            MB = MsgBox("This width is different from the special width you made previously." & vbCr & vbCr & "Do you wish to replace the width " & spcWidth & "cm with " & Me.txtWidth.Text & "cm ? ", MsgBoxStyle.Critical + MsgBoxStyle.Question + MsgBoxStyle.YesNo, Me.Text)
+            MB = MsgBox("This width is different from the special width you made previously." & vbCr & vbCr & "Do you wish to replace the width " & spcWidth & "cm with " & Me.txtWidth.Text & "cm ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, Me.Text)
 
 
             If MB = MsgBoxResult.No Then
