@@ -20,6 +20,7 @@ Module mImportTEKSIF
         While (strStream.EndOfStream = False)
             sPV = strStream.ReadLine
             If sPV = "GR=TYPES" Then
+                strStream.Close()
                 Return True
             End If
         End While
@@ -43,7 +44,7 @@ Module mImportTEKSIF
 
         Dim strStream As New System.IO.StreamReader(filename)
 
-        While (found = False)
+        While (found = False) And (strStream.EndOfStream = False)
 
             value = strStream.ReadLine
             ' InStr is 1-based, so for "TPN=ABC" pos is 4, tag is "TPN=" and nme is "ABC". A line
@@ -92,7 +93,7 @@ Module mImportTEKSIF
         Dim HorixontalTT As String = ""
         Dim TopTT As String = ""
 
-        While (found = False)
+        While (found = False) And (strStream.EndOfStream = False)
 
             value = strStream.ReadLine
             pos = InStr(value, "=")
@@ -120,6 +121,7 @@ Module mImportTEKSIF
             End If
 
         End While
+        strStream.Close()
 
         ' Example: THT=2 and TTH=3 give True; equal values give False.
         If TopTT <> HorixontalTT And ConvertStrToInt(TopTT) > ConvertStrToInt(HorixontalTT) Then
@@ -150,7 +152,7 @@ Module mImportTEKSIF
 
         Dim GTable_Counter As Integer
 
-        While found = False
+        While found = False And strStream.EndOfStream = False
 
             value = strStream.ReadLine
             IntPosition = InStr(value, "=")
@@ -228,7 +230,7 @@ Module mImportTEKSIF
         Dim lastAddOn As Integer
         Dim x As String
 
-        While found = False
+        While found = False And strStream.EndOfStream = False
 
             value = strStream.ReadLine
             IntPosition = InStr(value, "=")
@@ -377,7 +379,7 @@ Module mImportTEKSIF
 
         ' FindType is the stop flag in this method, while TileFound means the type has been
         ' reached.
-        While FindType = False
+        While FindType = False And strStream.EndOfStream = False
             Value = strStream.ReadLine
             intLine = InStr(Value, "=")
             Tag = Value.Substring(0, intLine)
@@ -480,7 +482,7 @@ Module mImportTEKSIF
         Dim TileCounter As Integer = -1
         Dim strStream As New System.IO.StreamReader(fileName)
 
-        While FoundType = False
+        While FoundType = False And strStream.EndOfStream = False
             value = strStream.ReadLine
             intPosition = InStr(value, "=")
             tag = value.Substring(0, intPosition)
@@ -530,7 +532,7 @@ Module mImportTEKSIF
         Dim iCounter As Integer
         Dim strStream As New System.IO.StreamReader(fileName)
 
-        While FoundType = False
+        While FoundType = False And strStream.EndOfStream = False
             value = strStream.ReadLine
             intPosition = InStr(value, "=")
             tag = value.Substring(0, intPosition)
@@ -589,7 +591,7 @@ Module mImportTEKSIF
 
         Dim iCounter As Integer
 
-        While found = False
+        While found = False And strStream.EndOfStream = False
 
             value = strStream.ReadLine
             IntPosition = InStr(value, "=")
@@ -650,7 +652,7 @@ Module mImportTEKSIF
 
         Dim iCounter As Integer = 0
 
-        While found = False
+        While found = False And strStream.EndOfStream = False
 
             value = strStream.ReadLine
             IntPosition = InStr(value, "=")
