@@ -7,8 +7,8 @@ Module mPanelBuilder
     Public RunCatalog As Boolean
     Public PanelOptionPreview() As PanelBuilderLib.cPanelTypePreview.PanelOptionPreviewType
 
-    Private Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Long
-    Public Declare Function ShowWindow Lib "user32" (ByVal hwnd As Long, ByVal nCmdShow As Long) As Long
+    Private Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As IntPtr
+    Public Declare Function ShowWindow Lib "user32" (ByVal hwnd As IntPtr, ByVal nCmdShow As Integer) As Integer
 
     Public Sub ShowPrintPreview(ByVal pnlIndex As Integer)
 
@@ -51,10 +51,10 @@ Module mPanelBuilder
     Public Sub WindownFocus(ByVal WindowTitle As String)
         ' Retrieve the handle of the window that contains the specified
         ' text.
-        Dim hWnd As Long
+        Dim hWnd As IntPtr
         ' A null class name matches windows by title alone.
         hWnd = FindWindow(vbNullString, WindowTitle)
-        If (hWnd <> 0) Then
+        If (hWnd <> IntPtr.Zero) Then
             ' Restore the window.
             ShowWindow(hWnd, 1)
         End If
