@@ -342,7 +342,7 @@ Module mPanelInfo
         ' The conventional codes here must stay the inverse of LN_Value_TFR, so that a saved code
         ' reads back as the same type and frame style. Example: Segmented with style H is written
         ' as "11" and read back here.
-        Select Case panel.TFR
+        Select Case TFR
             'Conventional
             Case "2"
                 panel.Type = cMELNORA_EuroPanel.PanelTypes.Standard
