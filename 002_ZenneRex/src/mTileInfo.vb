@@ -187,7 +187,7 @@ Module mTileInfo
                 Case TormeNex.TilePatterns.LargeDot : Architectural = "Large Dot, " & H_W
                 Case TormeNex.TilePatterns.LouverSolo : Architectural = "Louvered Solo, " & H_W
                 Case TormeNex.TilePatterns.SquareSolo : Architectural = "Square Solo, " & H_W
-                Case TormeNex.TilePatterns.Louvered : Architectural = "Louvered, "
+                Case TormeNex.TilePatterns.Louvered : Architectural = "Louvered, " & H_W
             End Select
             Select Case .GlazingFinish
                 Case TormeNex.GlazingFinishStyles.Clear : Glazed = "Clear, " & H_W
