@@ -423,7 +423,7 @@ Module mXpressPanelTypeData
         If spcString > 0 Then
             fixName = FindreplaceSpecialChar(strPanelTypeName)
             answer = MsgBox("A panel type name cannot contain space  or any of the following characters: " & vbCr & "\ / : * ? '< > |" & vbCr & "That will be replaced by underscore." & vbCr & vbCr & _
-            "Do you want to replace " & strPanelTypeName & " by " & fixName, MsgBoxStyle.Critical + MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, STITLE)
+            "Do you want to replace " & strPanelTypeName & " by " & fixName, MsgBoxStyle.OkCancel Or MsgBoxStyle.Question, STITLE)
             If answer = MsgBoxResult.Cancel Then
                 Cancel = True
                 strPanelTypeName = ""
@@ -899,7 +899,7 @@ Module mXpressPanelTypeData
                 .Type = TormeNex.TileTypes.Double_Architectural_Glazed
                 .TileFrameStyle = TormeNex.TileFrameStyles.S
                 .Patterns = TormeNex.TilePatterns.SquareSolo
-            ElseIf pt = "MKEGSD401" Then
+            ElseIf pt = "MKEGDS401" Then
                 .Type = TormeNex.TileTypes.Double_Architectural_Glazed
                 .TileFrameStyle = TormeNex.TileFrameStyles.S
                 .Patterns = TormeNex.TilePatterns.DotSolo
