@@ -440,9 +440,12 @@ Public Class cGaldaLinPanel
     End Sub
 
     Public Function Find_TotalHeight_StackOns() As cGaldaLinPanel.PanelHeights
-        ' Adds the heights of cPanel(1) and cPanel(2) only. Each pHeightSTR must convert to a
+        ' Adds the heights of every stack-on counted on cPanel(0). Each pHeightSTR must convert to a
         ' Short, or CShort throws.
-        Dim sum As Short = CShort(cPanel(1).pHeightSTR) + CShort(cPanel(2).pHeightSTR)
+        Dim sum As Short
+        For sx = 1 To cPanel(0).StackOnCount
+            sum += CShort(cPanel(sx).pHeightSTR)
+        Next
         Return ConvertPanelHeight_STR_PH(CStr(sum))
     End Function
     Public Function Find_TotalHeight_StackOnsSTR() As String
