@@ -170,6 +170,7 @@ Public Class cTypeStructure
         ' Uses ItemType.CompareTo. Array.Sort is not stable, so entries with equal IOR and ISD may
         ' swap. It throws if nothing was loaded and iType is still Nothing.
         Array.Sort(iType)
+        If sortBydeir = Direction.Descending Then Array.Reverse(iType)
     End Sub
 
     ''' <summary>
