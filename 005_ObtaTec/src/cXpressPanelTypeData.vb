@@ -60,6 +60,7 @@ Public Class cXpressPanelTypeData
             ' and disposed.
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -90,6 +91,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -130,6 +132,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -175,6 +178,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -206,6 +210,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -239,6 +244,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -284,6 +290,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 
@@ -329,6 +336,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
     End Function
 End Class
