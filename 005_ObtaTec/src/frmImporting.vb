@@ -148,6 +148,20 @@ Public Class frmImporting
     End Sub
 
     ''' <summary>
+    ''' Keeps Checked current when an item is toggled without the selection changing.
+    ''' </summary>
+    Private Sub chklstPanelType_ItemCheck(ByVal sender As Object, ByVal e As ItemCheckEventArgs) Handles chklstPanelType.ItemCheck
+        Dim i As Integer
+        Checked = (e.NewValue = CheckState.Checked)
+        For i = 0 To chklstPanelType.Items.Count - 1
+            If i <> e.Index AndAlso chklstPanelType.GetItemChecked(i) Then
+                Checked = True
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Polls the flag on every tick instead of reacting to check events.
     ''' </summary>
     Private Sub tmChecker_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmChecker.Tick
