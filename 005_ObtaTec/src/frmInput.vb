@@ -3,7 +3,7 @@ Public Class frmInput
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
 
         ' An empty name keeps the dialog open.
-        If txtInput.Text = "" Then
+        If Trim(txtInput.Text) = "" Then
             MsgBox("Please Enter Name for the Special Element.", MsgBoxStyle.Exclamation)
             Exit Sub
         Else
@@ -14,9 +14,10 @@ Public Class frmInput
     End Sub
 
     Private Sub txtInput_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtInput.TextChanged
-        ' Assigning Text moves the caret to the start, so END puts it back for typing.
+        ' Assigning Text moves the caret to the start, so the saved position is restored for typing.
+        Dim pos As Integer = txtInput.SelectionStart
         txtInput.Text = UCase(txtInput.Text)
-        SendKeys.Send("{END}")
+        txtInput.SelectionStart = pos
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -34,6 +35,7 @@ Public Class frmInput
         chkName.Checked = UseSpecialName
         With txtInput
             .Text = UCase(SpecialTileName)
+            SpecialTileName = ""
             .Focus()
         End With
     End Sub
