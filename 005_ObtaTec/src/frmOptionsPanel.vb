@@ -37,8 +37,8 @@ Public Class frmOptionsPanel
                 mDeclare.cPanel(0).TopTrim = cGaldaLinPanel.TopTrims.N
             End If
 
-            ' Swing is written for every panel type, but Load does not restore it, so it saves as
-            ' left unless Right is picked.
+            ' Swing is written for every panel type; Load restores it from the panel, so it saves as
+            ' left unless Right is checked.
             If optRight.Checked Then
                 mDeclare.cPanel(0).DoorSwingRight = True
             Else
@@ -107,6 +107,10 @@ Public Class frmOptionsPanel
             optStandard.Checked = True
         Else
             optNone.Checked = True
+        End If
+
+        If mDeclare.cPanel(0).DoorSwingRight Then
+            optRight.Checked = True
         End If
 
         If mDeclare.ShowOptionWindow = False Then
