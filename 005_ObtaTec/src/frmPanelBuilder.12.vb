@@ -18,9 +18,13 @@ Partial Public Class frmPanelBuilder
         ' Lets the hidden markers and the new panel width repaint before the panel is captured, so
         ' they stay out of the image.
         Application.DoEvents()
+        Dim previousImage As IDisposable = bmpPanelType
         bmpPanelType = cCopy.GetFormImage(pnlType)
+        Dim capturedImage As IDisposable = bmpPanelType
         'this method() will resize the bmpPanelType to 85% of it's original size.
         bmpPanelType = cPB.ResizedBitmap(0.85, bmpPanelType)
+        If capturedImage IsNot Nothing AndAlso capturedImage IsNot bmpPanelType Then capturedImage.Dispose()
+        If previousImage IsNot Nothing AndAlso previousImage IsNot bmpPanelType AndAlso previousImage IsNot capturedImage Then previousImage.Dispose()
         'return the check markers to view
         OptionCheckMarkerOff(True)
     End Sub
@@ -314,6 +318,7 @@ Partial Public Class frmPanelBuilder
 
         Next t
 
+        If PanelOptionPreview Is Nothing OrElse PanelOptionPreview.Length <= m Then ReDim Preserve PanelOptionPreview(m)
         PanelOptionPreview(m).ItemCount = ItemCount
 
     End Sub
