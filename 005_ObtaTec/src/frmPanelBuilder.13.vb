@@ -15,6 +15,7 @@ Partial Public Class frmPanelBuilder
         End If
 
         frmS.ShowDialog()
+        frmS.Dispose()
 
         If boolAlwaysOnTop = True Then
             Me.TopMost = True
@@ -347,19 +348,19 @@ Partial Public Class frmPanelBuilder
                     If T2 >= T1 And T2 <= B1 - 3 Then        'if the top of Tile2 is inside Tile1        
                         ' Horizontal spans are inclusive, so tiles that only touch side by side
                         ' (L2 equal to R1) count as overlapping.
-                        If L2 >= L1 And L2 <= R1 Then
+                        If (L2 >= L1 And L2 <= R1) Or (L2 <= L1 And R2 >= R1) Then
                             Return True
                         ElseIf R2 <= R1 And R2 >= L1 Then 'check left and right side of Tile for overlap
                             Return True
                         End If
                     ElseIf B2 >= T1 + 3 And B2 <= B1 Then 'check if the bottom of Tile 2 is in Tile 1
-                        If L2 >= L1 And L2 <= R1 Then
+                        If (L2 >= L1 And L2 <= R1) Or (L2 <= L1 And R2 >= R1) Then
                             Return True
                         ElseIf R2 <= R1 And R2 >= L1 Then
                             Return True
                         End If
                     ElseIf T2 <= T1 And B2 >= B1 Then 'top of Tile2 is higher then Tile1, bottom of Tile 2 is lower
-                        If L2 >= L1 And L2 <= R1 Then
+                        If (L2 >= L1 And L2 <= R1) Or (L2 <= L1 And R2 >= R1) Then
                             Return True
                         ElseIf R2 <= R1 And R2 >= L1 Then
                             Return True
