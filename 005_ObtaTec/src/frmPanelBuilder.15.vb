@@ -387,6 +387,10 @@ Partial Public Class frmPanelBuilder
         ' own. Its height, level, caption, styles and colour are copied from the front so the two
         ' match.
         Dim openIndex As Short = FindAvailableTileIndex()
+        If openIndex = 100 Then
+            MsgBox("Ran out of Elements.", MsgBoxStyle.Information, "Place Element")
+            Exit Sub
+        End If
 
         With cTile(openIndex)
             .Enabled = False
