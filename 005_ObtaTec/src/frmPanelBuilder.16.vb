@@ -81,7 +81,7 @@ Partial Public Class frmPanelBuilder
         ' text 40 wide the left edge is (120 - 40) / 2 = 40. An odd difference gives x.5, which
         ' the conversion to Integer rounds to the even neighbour. Text wider than the tile gives a
         ' negative offset, so the caption overflows equally on both sides.
-        TextRenderer.DrawText(e.Graphics, cTile(index).Caption, Me.Font, New Rectangle((cTile(index).Width - TextWidth) / 2, (cTile(index).Height - TextHeight) / 2, TextWidth, TextHeight), SystemColors.ControlText, textformat)
+        TextRenderer.DrawText(e.Graphics, cTile(index).Caption, cTile(index).Font, New Rectangle((cTile(index).Width - TextWidth) / 2, (cTile(index).Height - TextHeight) / 2, TextWidth, TextHeight), SystemColors.ControlText, textformat)
     End Sub
     Private Sub cTile_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Dim selectedTileIndex As Short = CType(sender, GaldaLinPAD).Index
