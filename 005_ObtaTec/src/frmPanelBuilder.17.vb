@@ -21,10 +21,10 @@ Partial Public Class frmPanelBuilder
 					.Filter = "pty files (*.pty)|*.pty|All files (*.*)|*.*"
 					.InitialDirectory = strTheProjectPath
 					If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-						' InStrRev returns 0 when ".pty" is not in the path. A file picked through
-						' "All files" without that text then exits here before any stream is
-						' opened.
-						intPos1 = InStrRev(.FileName, ".pty") 'Check the file extension.
+						' InStrRev returns 0 when ".pty", in any letter case, is not in the path. A
+						' file picked through "All files" without that text then exits here before
+						' any stream is opened.
+						intPos1 = InStrRev(.FileName, ".pty", -1, CompareMethod.Text) 'Check the file extension.
                         If intPos1 <= 0 Then Exit Sub
 						'Load the file.
 						myStream = .OpenFile()
@@ -90,9 +90,11 @@ Partial Public Class frmPanelBuilder
 	' The items under Option will call the Menu_click subroutine to handle their 
 	'    actions
 	Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
-		cPB.ShowProjectPath()
-		' TopMost is left off after showing the project path and is not restored here.
+		' TopMost is switched off while the project path is shown and is then restored from
+		' boolAlwaysOnTop.
 		TopMost = False
+		cPB.ShowProjectPath()
+		If boolAlwaysOnTop Then TopMost = True Else TopMost = False
 	End Sub
 	
 	Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
