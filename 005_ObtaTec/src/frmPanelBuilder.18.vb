@@ -438,10 +438,11 @@ Partial Public Class frmPanelBuilder
 
 
         If Not Preview Then
-            Dim max As New Pen(Color.DeepSkyBlue, 1)
-            max.DashStyle = DashStyle.Dash
-            grfx.DrawLine(max, 0, 85, 400, 85)
-            grfx.DrawString("Max Height", New Font("Arial", 8), Brushes.DeepSkyBlue, 280, 88)
+            Using max As New Pen(Color.DeepSkyBlue, 1), maxFont As New Font("Arial", 8)
+                max.DashStyle = DashStyle.Dash
+                grfx.DrawLine(max, 0, 85, 400, 85)
+                grfx.DrawString("Max Height", maxFont, Brushes.DeepSkyBlue, 280, 88)
+            End Using
         End If
 
         If Outsidepanel(0).Visible Then
@@ -464,7 +465,7 @@ Partial Public Class frmPanelBuilder
 
             If cPanel(0).Type = cGaldaLinPanel.PanelTypes.Door_Panel Then
 
-                grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 1, H + CInt(Outsidepanel(0).Height / 2 - 5))
+                grfx.DrawString(msg, myFont, myBrush, 1, H + CInt(Outsidepanel(0).Height / 2 - 5))
                 grfx.DrawLine(bluePen, 2, i - 12, 34, i - 12)
                 grfx.DrawLine(bluePen, 2, H, 34, H)
 
@@ -474,12 +475,12 @@ Partial Public Class frmPanelBuilder
                 If cPanel(0).Type <> cGaldaLinPanel.PanelTypes.Standard_Panel Then
                     msg = "AD"
 
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, h1 + 5)
+                    grfx.DrawString(msg, myFont, myBrush, 6, h1 + 5)
                     grfx.DrawLine(bluePen, 2, h1 + 18, 34, h1 + 18)
                 End If
 
                 msg = "Base"
-                grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, h1 + 42)
+                grfx.DrawString(msg, myFont, myBrush, 6, h1 + 42)
 
 
                 If cPanel(0).Type = cGaldaLinPanel.PanelTypes.Power_Panel Then
@@ -497,7 +498,7 @@ Partial Public Class frmPanelBuilder
 
                         ' Centres the label between the two marks: H 100, h1 231 gives 100 +
                         ' CInt(61.5) = 162, since CInt rounds halves to even.
-                        grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + CInt(((h1 - H) / 2) - 4))
+                        grfx.DrawString(msg, myFont, myBrush, 6, H + CInt(((h1 - H) / 2) - 4))
 
                     End If
                 ElseIf cPanel(0).Type = cGaldaLinPanel.PanelTypes.Standard_Panel Then
@@ -512,25 +513,25 @@ Partial Public Class frmPanelBuilder
                         Case cGaldaLinPanel.PanelHeights.PH_206 : msg = "130cm"
                     End Select
                     grfx.DrawLine(bluePen, 2, h0, 34, h0)
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + CInt(((h0 - H) / 2) - 4))
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + CInt(((h0 - H) / 2) - 4))
                 ElseIf cPanel(0).pHeight = cGaldaLinPanel.PanelHeights.PH_130 Then
                     msg = "38cm"
                     grfx.DrawLine(bluePen, 2, h1, 34, h1)
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + 19)
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + 19)
                 ElseIf cPanel(0).pHeight = cGaldaLinPanel.PanelHeights.PH_168 Then
                     msg = "38cm"
                     grfx.DrawLine(bluePen, 2, h1, 34, h1)
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + 19)
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + 19)
                     grfx.DrawLine(bluePen, 2, H + 45, 34, H + 45)
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + 63)
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + 63)
                 ElseIf cPanel(0).pHeight = cGaldaLinPanel.PanelHeights.PH_206 Then
                     msg = "38cm"
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + 19)
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + 19)
                     grfx.DrawLine(bluePen, 2, H + 45, 34, H + 45)
                     grfx.DrawLine(bluePen, 2, h1, 34, h1)
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + 64)
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + 64)
                     grfx.DrawLine(bluePen, 2, H + 90, 34, H + 90)
-                    grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, H + 109)
+                    grfx.DrawString(msg, myFont, myBrush, 6, H + 109)
                 End If
             End If
         End If
@@ -549,13 +550,13 @@ Partial Public Class frmPanelBuilder
                 msg = ConvertPanelHeight_PH_STR(cPanel(i).pHeight) & "cm"
 
                 grfx.DrawLine(bluePen, 2, extraH, 34, extraH)
-                grfx.DrawString(msg, New Font("Arial", 6.75), myBrush, 6, extraH + CInt(Outsidepanel(i).Height / 2 - 4))
+                grfx.DrawString(msg, myFont, myBrush, 6, extraH + CInt(Outsidepanel(i).Height / 2 - 4))
 
             End If
         Next
 
         bluePen.Dispose()
-        grfx.Dispose()
+        myFont.Dispose()
     End Sub
 
     Private Sub picTopTrimOption_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picTopTrimOption.MouseMove
