@@ -27,9 +27,9 @@ Partial Public Class frmPanelBuilder
 
                 If .ShowDialog = System.Windows.Forms.DialogResult.OK Then
                     If .FileName <> "" Then
-                        ' Only checks that ".mdb" occurs somewhere in the path. Otherwise
-                        ' importFileName is cleared (see the Else below).
-                        checkForNTFS = InStrRev(.FileName, ".mdb")
+                        ' Only checks that ".mdb", in any letter case, occurs somewhere in the
+                        ' path. Otherwise importFileName is cleared (see the Else below).
+                        checkForNTFS = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text)
                         If checkForNTFS > 0 Then
                             importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                             lastslash = InStrRev(importFileName, "\")
@@ -436,7 +436,7 @@ end_import_mDB:
             InsideP_Y2 = InsideP_Y1 + cTile(Captured_Index).Height
 
             InsideP_Top = Insidepanel(index).Top + panelTop
-            InsideP_Bottom = InsideP_Top + Insidepanel(index).Bottom
+            InsideP_Bottom = InsideP_Top + Insidepanel(index).Height
             InsideP_Left = Insidepanel(index).Left + panelLeft
             InsideP_Right = InsideP_Left + Insidepanel(index).Width
 
@@ -610,7 +610,7 @@ Not_tile:
             OutsideP_Y2 = OutsideP_Y1 + cTile(Captured_Index).Height
 
             OutsideP_Top = Outsidepanel(index).Top + panelTop
-            OutsideP_Bottom = OutsideP_Top + Outsidepanel(index).Bottom
+            OutsideP_Bottom = OutsideP_Top + Outsidepanel(index).Height
             OutsideP_Left = Outsidepanel(index).Left + panelLeft
             OutsideP_Right = OutsideP_Left + Outsidepanel(index).Width
 
