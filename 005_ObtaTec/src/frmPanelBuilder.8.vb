@@ -235,7 +235,7 @@ Partial Public Class frmPanelBuilder
 
     ''' <summary>
     ''' Heights not listed and PT_None match no branch and return 0. Power panels with a height
-    ''' strictly between 97 and 114 also return 0.
+    ''' above 97 return 2.
     ''' </summary>
     Private Function FindBaseTopLevel() As Integer
         Select Case cPanel(0).Type
@@ -255,7 +255,7 @@ Partial Public Class frmPanelBuilder
                     ' The height is compared as a number here, not against PanelHeights members.
                     Case Is <= 97
                         Return (1)
-                    Case Is >= 114
+                    Case Is > 97
                         Return (2)
                 End Select
             Case cGaldaLinPanel.PanelTypes.Standard_Panel
@@ -290,9 +290,9 @@ Partial Public Class frmPanelBuilder
                 Select Case cPanel(0).pHeight
                     Case cGaldaLinPanel.PanelHeights.PH_91
                         TopL = 2
-                    Case cGaldaLinPanel.PanelHeights.PH_130
+                    Case cGaldaLinPanel.PanelHeights.PH_107, cGaldaLinPanel.PanelHeights.PH_130
                         TopL = 3
-                    Case cGaldaLinPanel.PanelHeights.PH_168
+                    Case cGaldaLinPanel.PanelHeights.PH_168, cGaldaLinPanel.PanelHeights.PH_183
                         TopL = 4
                     Case cGaldaLinPanel.PanelHeights.PH_206
                         TopL = 5
