@@ -35,7 +35,9 @@ Module mCursor
             ' The resource name is the assembly name, a dot and the file name;
             ' GetManifestResourceStream returns Nothing when that name is not found.
             streamCursor = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(fileName + "." + cursorFileName(cI))
-            customCursors(cI) = New System.Windows.Forms.Cursor(streamCursor)
+            Using streamCursor
+                customCursors(cI) = New System.Windows.Forms.Cursor(streamCursor)
+            End Using
         Next
 
     End Sub
