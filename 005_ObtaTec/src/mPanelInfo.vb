@@ -134,7 +134,7 @@ Module mPanelInfo
                 Return "02"
             Case "38"
                 Return "04"
-            Case "80"
+            Case "76"
                 Return "08"
             Case "91"
                 Return "09"
