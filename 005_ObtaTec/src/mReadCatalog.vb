@@ -91,7 +91,7 @@ Module mReadCatalog
     
     ''' <summary>
     ''' Parses the X file, with one KEY=value line per entry, and stores the result on the top trim,
-    ''' frame or tile. Both temp files are deleted afterward, except on the early exits below.
+    ''' frame or tile. Both temp files are deleted afterward, including on the early exits below.
     ''' </summary>
     Public Sub ReadCatalogTempFile(ByVal Index As Integer, ByVal sTempfilenameX As String, ByVal sTempFileNameY As String, ByVal isFrame As Boolean, Optional ByVal isTopTrim As Boolean = False, Optional ByVal editOption As Boolean = False)
         Dim Countx, z1 As String
@@ -100,6 +100,7 @@ Module mReadCatalog
         Dim ODCounter As Integer
         Dim gTableCounter As Integer
         Dim counter As Integer
+        Dim optionIncomplete As Boolean
         
         ONCounter = OptionCount(sTempfilenameX)
         ODCounter = ONCounter
@@ -131,9 +132,15 @@ Module mReadCatalog
                     End If
                 End If
                 Cancel = True
+                srLine.Close()
+                System.IO.File.Delete(sTempfilenameX)
+                System.IO.File.Delete(sTempFileNameY)
                 Exit Sub
             End If
         ElseIf ONCounter = 0 Then
+            srLine.Close()
+            System.IO.File.Delete(sTempfilenameX)
+            System.IO.File.Delete(sTempFileNameY)
             Exit Sub
         End If
         
@@ -265,10 +272,9 @@ Module mReadCatalog
                             .TopTrimOption.ONs(k, n) = ONs(k, n)
                             '<<<<<<<<<<<<<added 3/06/07 for cartbuilder'
                             If .TopTrimOption.ONs(k, n) = "??" Or .TopTrimOption.ONs(k, n) = "?" Then
-                                .TopTrimOptionComplete = False
-                            Else
-                                .TopTrimOptionComplete = True
+                                optionIncomplete = True
                             End If
+                            .TopTrimOptionComplete = Not optionIncomplete
                             .TopTrimOption.ODs(k, n) = ODs(k, n)
                             .TopTrimOption.OGs(k, n) = OGs(k, n)
                             .TopTrimOption.OLs(k, n) = GOLs(k, n)
@@ -304,10 +310,9 @@ Module mReadCatalog
                             .sifData.ONs(k, n) = ONs(k, n)
                             '<<<<<<<<<<<<added 3/06/07 for cartbuilder'
                             If .sifData.ONs(k, n) = "??" Or .sifData.ONs(k, n) = "?" Then
-                                .Complete = False
-                            Else
-                                .Complete = True
+                                optionIncomplete = True
                             End If
+                            .Complete = Not optionIncomplete
                             .sifData.ODs(k, n) = ODs(k, n)
                             .FrameOptions &= ONs(k, n) & " "
                             .FrameOptionDescriptions &= ODs(k, n) & " "
@@ -348,10 +353,9 @@ Module mReadCatalog
                         .sifData.ONs(k, n) = ONs(k, n)
                         '<<<<<<<<<<<<added 3/06/07 for cartbuilder'
                         If .sifData.ONs(k, n) = "??" Or .sifData.ONs(k, n) = "?" Then
-                            .Complete = False
-                        Else
-                            .Complete = True
+                            optionIncomplete = True
                         End If
+                        .Complete = Not optionIncomplete
                         .sifData.ODs(k, n) = ODs(k, n)
                         .sifData.OLs(k, n) = GOLs(k, n)
                         .TileOptions &= ONs(k, n) & " "
