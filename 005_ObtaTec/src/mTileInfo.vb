@@ -95,7 +95,7 @@ Module mTileInfo
             Case GaldaLinPAD.TileTypes.Laminate, GaldaLinPAD.TileTypes.Laminate_Base
                 Return "Laminate"
             Case GaldaLinPAD.TileTypes.CableModule
-                Return "CableBodule"
+                Return "CableModule"
             Case Else
 
         End Select
