@@ -74,6 +74,7 @@ Module mXPressPanelTypeData
 		Dim tempPONs(,), tempPODs(,), tempPOLs(,), tempPOGs(,) As String
 		Dim mCounter As Integer
 		Dim tempframeON As Integer
+		Dim tempSlots As Integer
 		Dim tempXpressPanelLevel As Integer
 		Dim tbcolumn As Integer
         ' Option data arrays are indexed (column, row), so tbcolumn walks rows even though its
@@ -111,16 +112,20 @@ Module mXPressPanelTypeData
                     End If
                 End If
             Next tbcolumn
-            ' tempframeON holds the option number of the last matching row, not the largest one,
-            ' and it also sizes the arrays below.
+            ' tempframeON holds the option number of the last matching row, not the largest one.
             If tempframeON > 0 Then .Complete = True
 
             .FrameON_Counter = tempframeON
+            ' The second dimension also covers the largest slot count of any group.
+            tempSlots = tempframeON
+            For iCounter = 1 To .GTable_Counter
+                If .FrameON_Level(iCounter) > tempSlots Then tempSlots = .FrameON_Level(iCounter)
+            Next iCounter
             ' Index 0 of both dimensions stays unused because the fill loops start at 1.
-            ReDim tempPONs(.GTable_Counter, tempframeON)
-            ReDim tempPODs(.GTable_Counter, tempframeON)
-            ReDim tempPOLs(.GTable_Counter, tempframeON)
-            ReDim tempPOGs(.GTable_Counter, tempframeON)
+            ReDim tempPONs(.GTable_Counter, tempSlots)
+            ReDim tempPODs(.GTable_Counter, tempSlots)
+            ReDim tempPOLs(.GTable_Counter, tempSlots)
+            ReDim tempPOGs(.GTable_Counter, tempSlots)
             For iCounter = 1 To .GTable_Counter
                 For jCounter = 1 To .FrameON_Level(iCounter)
                     ' tempLevel carries over between slots, so each slot takes the next matching
@@ -139,10 +144,10 @@ Module mXPressPanelTypeData
                 Next jCounter
             Next iCounter
 
-            ReDim .sifData.ONs(.GTable_Counter, .FrameON_Counter)
-            ReDim .sifData.ODs(.GTable_Counter, .FrameON_Counter)
-            ReDim .sifData.OLs(.GTable_Counter, .FrameON_Counter)
-            ReDim .sifData.OGs(.GTable_Counter, .FrameON_Counter)
+            ReDim .sifData.ONs(.GTable_Counter, tempSlots)
+            ReDim .sifData.ODs(.GTable_Counter, tempSlots)
+            ReDim .sifData.OLs(.GTable_Counter, tempSlots)
+            ReDim .sifData.OGs(.GTable_Counter, tempSlots)
             For iCounter = 1 To .GTable_Counter
                 For jCounter = 1 To .FrameON_Level(iCounter)
                     ' Only the slot whose index equals the final option number is marked "??" /
@@ -197,6 +202,7 @@ Module mXPressPanelTypeData
         Dim tempToptrimGs(,) As String
         Dim mCounter As Integer
         Dim tempframeON As Integer
+        Dim tempSlots As Integer
         Dim tbcolumn As Integer
         Dim tablerow As Integer = tableRows("ToptrimOptions")
         Dim intpanelLevel As Integer
@@ -224,10 +230,14 @@ Module mXPressPanelTypeData
             If tempframeON > 0 Then .TopTrimOptionComplete = True
 
             .TopTrimON_Counter = tempframeON
-            ReDim tempToptrimONs(.TopTrim_Gtable_Counter, tempframeON)
-            ReDim tempToptrimODs(.TopTrim_Gtable_Counter, tempframeON)
-            ReDim tempToptrimLs(.TopTrim_Gtable_Counter, tempframeON)
-            ReDim tempToptrimGs(.TopTrim_Gtable_Counter, tempframeON)
+            tempSlots = tempframeON
+            For iCounter = 1 To .TopTrim_Gtable_Counter
+                If .TopTrimON_Level(iCounter) > tempSlots Then tempSlots = .TopTrimON_Level(iCounter)
+            Next iCounter
+            ReDim tempToptrimONs(.TopTrim_Gtable_Counter, tempSlots)
+            ReDim tempToptrimODs(.TopTrim_Gtable_Counter, tempSlots)
+            ReDim tempToptrimLs(.TopTrim_Gtable_Counter, tempSlots)
+            ReDim tempToptrimGs(.TopTrim_Gtable_Counter, tempSlots)
             For iCounter = 1 To .TopTrim_Gtable_Counter
                 For jCounter = 1 To .TopTrimON_Level(iCounter)
                     For mCounter = tempLevel To tablerow - 1
@@ -245,10 +255,10 @@ Module mXPressPanelTypeData
                 Next jCounter
             Next iCounter
 
-            ReDim .TopTrimOption.ONs(.TopTrim_Gtable_Counter, .TopTrimON_Counter)
-            ReDim .TopTrimOption.ODs(.TopTrim_Gtable_Counter, .TopTrimON_Counter)
-            ReDim .TopTrimOption.OGs(.TopTrim_Gtable_Counter, .TopTrimON_Counter)
-            ReDim .TopTrimOption.OLs(.TopTrim_Gtable_Counter, .TopTrimON_Counter)
+            ReDim .TopTrimOption.ONs(.TopTrim_Gtable_Counter, tempSlots)
+            ReDim .TopTrimOption.ODs(.TopTrim_Gtable_Counter, tempSlots)
+            ReDim .TopTrimOption.OGs(.TopTrim_Gtable_Counter, tempSlots)
+            ReDim .TopTrimOption.OLs(.TopTrim_Gtable_Counter, tempSlots)
             For iCounter = 1 To .TopTrim_Gtable_Counter
                 For jCounter = 1 To .TopTrimON_Level(iCounter)
                     If jCounter = tempframeON Then
@@ -298,6 +308,7 @@ Module mXPressPanelTypeData
         Dim tempAddOnPONs(,), tempAddOnPODs(,), tempAddOnPOLs(,), tempAddOnPOGs(,) As String
         Dim mCounter As Integer
         Dim tempAddOnFrameON As Integer
+        Dim tempSlots As Integer
         Dim tempXpressPanelLevel As Integer
         Dim tbcolumn As Integer
         Dim tablerow As Integer = tableRows("AddOnPanelOptions")
@@ -330,14 +341,18 @@ Module mXPressPanelTypeData
             Next tbcolumn
             If tempAddOnFrameON > 0 Then .Complete = True
             .FrameON_Counter = tempAddOnFrameON
-            ReDim tempAddOnPONs(.GTable_Counter, tempAddOnFrameON)
-            ReDim tempAddOnPODs(.GTable_Counter, tempAddOnFrameON)
-            ReDim tempAddOnPOLs(.GTable_Counter, tempAddOnFrameON)
-            ReDim tempAddOnPOGs(.GTable_Counter, tempAddOnFrameON)
+            tempSlots = tempAddOnFrameON
+            For iCounter = 1 To .GTable_Counter
+                If .FrameON_Level(iCounter) > tempSlots Then tempSlots = .FrameON_Level(iCounter)
+            Next iCounter
+            ReDim tempAddOnPONs(.GTable_Counter, tempSlots)
+            ReDim tempAddOnPODs(.GTable_Counter, tempSlots)
+            ReDim tempAddOnPOLs(.GTable_Counter, tempSlots)
+            ReDim tempAddOnPOGs(.GTable_Counter, tempSlots)
             For iCounter = 1 To .GTable_Counter
                 For jCounter = 1 To .FrameON_Level(iCounter)
                     For mCounter = tempLevel To tablerow - 1
-                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, mCounter) Then
+                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, mCounter) AndAlso PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, mCounter) Then
                             tempAddOnPONs(iCounter, jCounter) = PanelAddOnOPtionData(3, mCounter)
                             tempAddOnPODs(iCounter, jCounter) = PanelAddOnOPtionData(4, mCounter)
                             ' Column 6 feeds OL and column 5 feeds OG.
@@ -350,10 +365,10 @@ Module mXPressPanelTypeData
                 Next jCounter
             Next iCounter
 
-            ReDim .sifData.ONs(.GTable_Counter, .FrameON_Counter)
-            ReDim .sifData.ODs(.GTable_Counter, .FrameON_Counter)
-            ReDim .sifData.OLs(.GTable_Counter, .FrameON_Counter)
-            ReDim .sifData.OGs(.GTable_Counter, .FrameON_Counter)
+            ReDim .sifData.ONs(.GTable_Counter, tempSlots)
+            ReDim .sifData.ODs(.GTable_Counter, tempSlots)
+            ReDim .sifData.OLs(.GTable_Counter, tempSlots)
+            ReDim .sifData.OGs(.GTable_Counter, tempSlots)
             For iCounter = 1 To .GTable_Counter
                 For jCounter = 1 To .FrameON_Level(iCounter)
                     If jCounter = tempAddOnFrameON Then
@@ -466,6 +481,7 @@ Module mXPressPanelTypeData
         Dim tempTileGs(,) As String
         Dim mCounter As Integer
         Dim tempTileON As Integer
+        Dim tempSlots As Integer
         Dim tempXpressPanelLevel As Integer
         Dim tbcolumn As Integer
         Dim tablerow As Integer = tableRows("TypeElementOptions")
@@ -493,10 +509,14 @@ Module mXPressPanelTypeData
                 End If
             Next tbcolumn
 
-            ReDim tempxpressTileONs(.GTable_Counter, tempTileON)
-            ReDim tempTileODs(.GTable_Counter, tempTileON)
-            ReDim tempTileLs(.GTable_Counter, tempTileON)
-            ReDim tempTileGs(.GTable_Counter, tempTileON)
+            tempSlots = tempTileON
+            For iCounter = 1 To .GTable_Counter
+                If .TileON_Level(iCounter) > tempSlots Then tempSlots = .TileON_Level(iCounter)
+            Next iCounter
+            ReDim tempxpressTileONs(.GTable_Counter, tempSlots)
+            ReDim tempTileODs(.GTable_Counter, tempSlots)
+            ReDim tempTileLs(.GTable_Counter, tempSlots)
+            ReDim tempTileGs(.GTable_Counter, tempSlots)
             For iCounter = 1 To .GTable_Counter
                 For jCounter = 1 To .TileON_Level(iCounter)
                     For mCounter = tempLevel To tablerow - 1
@@ -518,10 +538,10 @@ Module mXPressPanelTypeData
             If tempTileON > 0 Then
                 .TileON_Counter = tempTileON
                 .Complete = True
-                ReDim .sifData.ONs(.GTable_Counter, .TileON_Counter)
-                ReDim .sifData.ODs(.GTable_Counter, .TileON_Counter)
-                ReDim .sifData.OGs(.GTable_Counter, .TileON_Counter)
-                ReDim .sifData.OLs(.GTable_Counter, .TileON_Counter)
+                ReDim .sifData.ONs(.GTable_Counter, tempSlots)
+                ReDim .sifData.ODs(.GTable_Counter, tempSlots)
+                ReDim .sifData.OGs(.GTable_Counter, tempSlots)
+                ReDim .sifData.OLs(.GTable_Counter, tempSlots)
                 For iCounter = 1 To .GTable_Counter
                     For jCounter = 1 To .TileON_Level(iCounter)
                         ' Unlike the panel frame, an empty code here does not clear Complete; the
@@ -589,6 +609,8 @@ Module mXPressPanelTypeData
                     tempstr = "06"
                 ElseIf InStr(tempstr2, "15") > 0 Then
                     tempstr = "15"
+                ElseIf InStr(tempstr2, "45") > 0 Then
+                    tempstr = "45"
                 ElseIf InStr(tempstr2, "24") > 0 Then
                     tempstr = "24"
                 ElseIf InStr(tempstr2, "26") > 0 Then
@@ -597,8 +619,6 @@ Module mXPressPanelTypeData
                     tempstr = "30"
                 ElseIf InStr(tempstr2, "36") > 0 Then
                     tempstr = "36"
-                ElseIf InStr(tempstr2, "45") > 0 Then
-                    tempstr = "45"
 
                 End If
 
@@ -697,9 +717,9 @@ Module mXPressPanelTypeData
                     Case "APC"
                         .Type = GaldaLinPAD.TileTypes.Communications
                     Case "APCS"
-                        .Type = GaldaLinPAD.TileTypes.Communications_Square
-                    Case "APCS"
                         .Type = GaldaLinPAD.TileTypes.Power_Square
+                    Case "APCS"
+                        .Type = GaldaLinPAD.TileTypes.Communications_Square
                 End Select
                 ' The table level is stored one higher on the tile, so a value of 0 becomes Level
                 ' 1.
