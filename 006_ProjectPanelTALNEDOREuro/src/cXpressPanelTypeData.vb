@@ -87,6 +87,7 @@ Public Class cXpressPanelTypeData
             ' caller.
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -122,6 +123,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -175,6 +177,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -233,6 +236,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -267,6 +271,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -308,6 +313,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -358,6 +364,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
@@ -404,6 +411,7 @@ Public Class cXpressPanelTypeData
         Finally
             conn.Close()
             conn.Dispose()
+            conn = GetConnection()
         End Try
 
     End Function
