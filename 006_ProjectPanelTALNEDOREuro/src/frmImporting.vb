@@ -240,7 +240,7 @@ Public Class frmImporting
 
         totalTypes = chklstPanelType.Items.Count - 1
         ReDim ImportPanelTypeName(0 To totalTypes)
-        ImportPanelTypeIndex = 0
+        ImportPanelTypeIndex = -1
         With chklstPanelType
             For i = 0 To totalTypes
                 If .GetItemCheckState(i) = CheckState.Checked Then
@@ -252,9 +252,9 @@ Public Class frmImporting
             Next
         End With
 
-        ' A value of 0 means nothing was ticked. The dialog then stays open, and
-        ' ImportPanelTypeIndex is no longer -1.
-        If ImportPanelTypeIndex <= 0 Then
+        ' A value of -1 means nothing was ticked. The dialog then stays open, and
+        ' ImportPanelTypeIndex is still -1.
+        If ImportPanelTypeIndex < 0 Then
             MsgBox("Please select panel type(s) to import.", MsgBoxStyle.OKOnly Or MsgBoxStyle.Information, "Importing  panel type form mdb files")
         Else
             Visible = False
