@@ -20,7 +20,7 @@ Partial Public Class frmPanelBuilder
         strFileName = FilePath & ".pty"
 
         Try
-            If strFileName = "" Then
+            If FilePath = "" Then
                 MsgBox("No file path specified to save to.", MsgBoxStyle.Exclamation, "  No Save Path Specified")
                 Cursor = System.Windows.Forms.Cursors.Default
                 Save_PTY = False
@@ -28,7 +28,7 @@ Partial Public Class frmPanelBuilder
             End If
 
             If ReplaceExistingFile Then
-                Kill(strFileName)
+                If File.Exists(strFileName) Then Kill(strFileName)
             Else
                 If File.Exists(strFileName) Then
                     If ConfirmFileOverwrite(strPanelTypeName, STITLE) Then
