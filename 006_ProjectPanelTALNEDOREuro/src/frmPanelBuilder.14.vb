@@ -13,8 +13,11 @@ Partial Public Class frmPanelBuilder
     Private Sub PicturePanelType()
         OptionCheckMarkerOff(False)
         Application.DoEvents()
+        If bmpPanelType IsNot Nothing Then bmpPanelType.Dispose()
         bmpPanelType = cCopy.GetFormImage(pnlType)
+        Dim bmpFullSize As Image = bmpPanelType
         bmpPanelType = cPB.ResizedBitmap(0.85, bmpPanelType)
+        bmpFullSize.Dispose()
         OptionCheckMarkerOff(True)
     End Sub
 
@@ -249,7 +252,8 @@ Partial Public Class frmPanelBuilder
             End With
         Next I
         ' ItemCount holds the last index, not the count. It is -1 when nothing was added. In that
-        ' case PanelOptionPreview(m) is not resized here, so it must already exist.
+        ' case PanelOptionPreview(m) is resized here so that the slot exists.
+        ReDim Preserve PanelOptionPreview(m)
         PanelOptionPreview(m).ItemCount = K
     End Sub
 
@@ -438,8 +442,8 @@ Partial Public Class frmPanelBuilder
         Visible = False
         ShowPrintPreview(SelectedListIndex)
         Visible = True
-        Preview = False
 1:
+        Preview = False
     End Sub
 
     ''' <summary>
