@@ -351,7 +351,7 @@ Partial Public Class frmPanelBuilder
         Me.Cursor = cCursors.customCursors(0)
         IntcurrentTile = FindAvailableTileIndex()
         If IntcurrentTile = 100 Then
-            MsgBox("Run out of index.", CType((MsgBoxStyle.Question + MsgBoxStyle.Information), MsgBoxStyle), "ProjectPanel for Selrilia - Transit")
+            MsgBox("Run out of index.", CType((MsgBoxStyle.Information + MsgBoxStyle.OkOnly), MsgBoxStyle), "ProjectPanel for Selrilia - Transit")
             Exit Sub
         End If
         ' Styles are set before TileMouseDown, which leaves them untouched.
