@@ -391,8 +391,8 @@ Partial Public Class frmPanelBuilder
             End If
             txtTag2.Focus()
         End If
-        ' TopMost is set back to True whatever boolAlwaysOnTop holds.
-        Me.TopMost = True
+        ' TopMost is set back to the value boolAlwaysOnTop holds.
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub txtTag2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTag2.TextChanged
@@ -483,9 +483,9 @@ Partial Public Class frmPanelBuilder
         Me.picStatusBarColor.BackColor = cTile(intcurrentTile).ButtonColor
     End Sub
     Private Sub MnuToolBar_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MnuToolBar.ItemClicked
-        ' Any error raised by the actions below is skipped and execution continues at the next
-        ' statement. A failing save, print or open therefore shows no error from this handler.
-        On Error Resume Next
+        ' Any error raised by the actions below stops the action and is reported to the user, so
+        ' a failing save, print or open is not mistaken for a success.
+        On Error GoTo ToolBarError
         ' Toolbar items are told apart by their Tag string. An item with no Tag, or a Tag not
         ' listed, does nothing.
         Select Case CType(e.ClickedItem.Tag, String)
@@ -524,6 +524,9 @@ Partial Public Class frmPanelBuilder
                 boolCatalogView = btCatalogView.Checked
                 cPB.INI_Write("Options", "Catalog View", boolCatalogView, strPathINI)
         End Select
+        Exit Sub
+ToolBarError:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 
 
