@@ -48,24 +48,24 @@ Partial Public Class frmPanelBuilder
                 ' text sits at start+70.
                 g.DrawLine(MyPen, 5, vertCapStart, 5, vertCapStart + CInt((Outsidepanel(0).Height / 2) - 5))
                 g.DrawLine(MyPen, 5, vertCapStart + CInt((Outsidepanel(0).Height / 2) + 5), 5, vertCapEnd - 18) 'Side
-                g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 1, vertCapStart + CInt((Outsidepanel(0).Height / 2) - 5))
+                g.DrawString(strStandard, Pfont, myBrush, 1, vertCapStart + CInt((Outsidepanel(0).Height / 2) - 5))
                 g.DrawLine(MyPen, 1, vertCapEnd - 18, 34, vertCapEnd - 18) 'TOP
                 g.DrawLine(MyPen, 1, vertCapStart, 34, vertCapStart) 'BOTTOM
             Else
                 g.DrawLine(MyPen, 5, vertCapStart, 5, vertCapStart + CInt((Outsidepanel(0).Height / 2) - 5))
                 g.DrawLine(MyPen, 5, vertCapStart + CInt((Outsidepanel(0).Height / 2) + 5), 5, vertCapEnd - 1)
-                g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 1, vertCapStart + CInt((Outsidepanel(0).Height / 2) - 5))
+                g.DrawString(strStandard, Pfont, myBrush, 1, vertCapStart + CInt((Outsidepanel(0).Height / 2) - 5))
                 g.DrawLine(MyPen, 1, vertCapEnd - 1, 34, vertCapEnd - 1) 'TOP
                 g.DrawLine(MyPen, 1, vertCapStart, 34, vertCapStart) 'BOTTOM
                 ''1 PANEL 15 INCHES
                 strStandard = "15"
                 g.DrawLine(MyPen, 24, vertCapEnd - 18, 24, vertCapEnd - 14) 'upper partial gap
-                g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapEnd - 14)
+                g.DrawString(strStandard, Pfont, myBrush, 18, vertCapEnd - 14)
                 g.DrawLine(MyPen, 24, vertCapEnd - 4, 24, vertCapEnd - 1)
                 ''2 PANEL 38 INCHES
                 strStandard = "38"
                 g.DrawLine(MyPen, 24, vertCapStart46, 24, vertCapStart46 + 18) ' upper partial gap
-                g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart46 + 18)
+                g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart46 + 18)
                 g.DrawLine(MyPen, 24, vertCapStart46 + 29, 24, vertCapStart46 + 45) 'lower partial gap
                 g.DrawLine(MyPen, 18, vertCapStart46 + 46, 34, vertCapStart46 + 46) 'TOP
 
@@ -78,7 +78,7 @@ Partial Public Class frmPanelBuilder
                     strStandard = "15"
                     'draw panel heights lines
                     g.DrawLine(MyPen, 24, vertCapStart, 24, vertCapStart + 4) 'lower partial gap
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 4)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 4)
                     g.DrawLine(MyPen, 24, vertCapStart + 14, 24, vertCapStart46) 'lower partial gap
                     g.DrawLine(MyPen, 18, vertCapStart46, 34, vertCapStart46) 'BOTTOM
                 ElseIf mDeclare.cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_130 Then
@@ -86,7 +86,7 @@ Partial Public Class frmPanelBuilder
                     strStandard = "38"
                     'draw panel heights lines
                     g.DrawLine(MyPen, 24, vertCapStart, 24, vertCapStart + 18) ' upper partial gap
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 18)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 18)
                     g.DrawLine(MyPen, 24, vertCapStart + 27, 24, vertCapStart46) 'lower partial gap
                     g.DrawLine(MyPen, 18, vertCapStart46, 34, vertCapStart46) 'BOTTOM
                 ElseIf mDeclare.cPanel(0).pHeight = cTALNEDORPanel.PanelHeights.PH_168 Then
@@ -94,11 +94,11 @@ Partial Public Class frmPanelBuilder
                     strStandard = "38"
                     'draw panel heights lines
                     g.DrawLine(MyPen, 24, vertCapStart, 24, vertCapStart + 18) ' upper partial gap
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 18)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 18)
                     g.DrawLine(MyPen, 24, vertCapStart + 27, 24, vertCapStart46 - 45) 'lower partial gap
                     g.DrawLine(MyPen, 18, vertCapStart + 45, 34, vertCapStart + 45) 'lower partial gap
                     g.DrawLine(MyPen, 24, vertCapStart + 45, 24, vertCapStart + 63) ' lower partial gap
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 63)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 63)
                     g.DrawLine(MyPen, 24, vertCapStart + 72, 24, vertCapStart46)
                     g.DrawLine(MyPen, 18, vertCapStart46, 34, vertCapStart46) 'Bottom
 
@@ -107,15 +107,15 @@ Partial Public Class frmPanelBuilder
                     strStandard = "38"
                     'draw panel heights lines
                     g.DrawLine(MyPen, 24, vertCapStart, 24, vertCapStart + 18) ' upper partial gap
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 18)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 18)
                     g.DrawLine(MyPen, 24, vertCapStart + 27, 24, vertCapStart46 - 45) ' partial gap after full
                     g.DrawLine(MyPen, 18, vertCapStart + 45, 34, vertCapStart + 45) 'outerlines
                     g.DrawLine(MyPen, 24, vertCapStart + 45, 24, vertCapStart + 63) ' partial gap after full
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 63)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 63)
                     g.DrawLine(MyPen, 24, vertCapStart + 72, 24, vertCapStart46)
                     g.DrawLine(MyPen, 18, vertCapStart + 90, 34, vertCapStart + 90) ' upper partial gap
                     g.DrawLine(MyPen, 24, vertCapStart + 90, 24, vertCapStart + 108) 'lower partial gap
-                    g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapStart + 108)
+                    g.DrawString(strStandard, Pfont, myBrush, 18, vertCapStart + 108)
                     g.DrawLine(MyPen, 24, vertCapStart + 117, 24, vertCapStart46)
                     g.DrawLine(MyPen, 18, vertCapStart46, 34, vertCapStart46) 'Bottom
 
@@ -124,7 +124,7 @@ Partial Public Class frmPanelBuilder
                 strStandard = "38"
                 'draw lines and write panel heights
                 g.DrawLine(MyPen, 24, vertCapEnd - 60, 24, vertCapEnd - 45) 'lower partial gap
-                g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, vertCapEnd - 45)
+                g.DrawString(strStandard, Pfont, myBrush, 18, vertCapEnd - 45)
                 g.DrawLine(MyPen, 24, vertCapEnd - 34, 24, vertCapEnd - 16) 'lower partial gap
                 g.DrawLine(MyPen, 22, vertCapEnd - 18, 26, vertCapEnd - 18) 'lower partial gap
 
@@ -151,7 +151,7 @@ Partial Public Class frmPanelBuilder
                 ' The gap here runs from mid-4 to mid+5, 9 px for the text. Example: height 60
                 ' gives a line to y+26 and a resume at y+35.
                 g.DrawLine(MyPen, 24, Ycoordinate, 24, Ycoordinate + CInt((Outsidepanel(i).Height / 2) - 4))
-                g.DrawString(strStandard, New Font("Arial", 6.75), myBrush, 18, Ycoordinate + CInt((Outsidepanel(i).Height / 2) - 4))
+                g.DrawString(strStandard, Pfont, myBrush, 18, Ycoordinate + CInt((Outsidepanel(i).Height / 2) - 4))
                 g.DrawLine(MyPen, 24, Ycoordinate + CInt((Outsidepanel(i).Height / 2) + 5), 24, Ycoordinate + Outsidepanel(i).Height) 'lower partial gap
             End If
         Next
@@ -173,11 +173,14 @@ Partial Public Class frmPanelBuilder
             End If
             DashedLine.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash
             g.DrawLine(DashedLine, 0, 155, 365, 155)
-            g.DrawString(strHeight, New Font("Arial", 8), Brushes.DeepSkyBlue, Height, 125)
+            Using labelFont As New Font("Arial", 8)
+                g.DrawString(strHeight, labelFont, Brushes.DeepSkyBlue, Height, 125)
+            End Using
+            DashedLine.Dispose()
         End If
 
         MyPen.Dispose()
-        g.Dispose()
+        Pfont.Dispose()
     End Sub
 
 
@@ -208,12 +211,12 @@ Partial Public Class frmPanelBuilder
     ' Purpose: Display the scroll tooltip for the pics in picInfo1 and 2
 
     Private Sub picInfo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picInfo1.MouseMove, picInfo2.MouseMove
-        ' The hint tooltip is always set on picInfo1, whichever picture the mouse is over.
-        SetToolTips(picInfo1, "Use the scroll bar to view more elements.", "", ToolTipIcon.None)
+        ' The hint tooltip is set on the picture the mouse is over.
+        SetToolTips(sender, "Use the scroll bar to view more elements.", "", ToolTipIcon.None)
         Status_Text_Icon("Use the scroll bar to view more elements.", Nothing)
     End Sub
     Private Sub picInfo_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picInfo1.MouseLeave, picInfo2.MouseLeave
-        SetToolTips(picInfo1, "", "", ToolTipIcon.None)
+        SetToolTips(sender, "", "", ToolTipIcon.None)
     End Sub
 
     Private Sub tabSingleGlazed_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles tabSingleGlazed.Scroll
@@ -532,7 +535,7 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub mnuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuImport.Click
-        Dim importFile As OpenFileDialog
+        Dim importFile As OpenFileDialog = Nothing
 
         Dim iLoc As Integer
         Dim j As Integer
@@ -722,6 +725,8 @@ Partial Public Class frmPanelBuilder
             ' Any failure in the import ends here. The cursor and Wait are still reset below
             ' because they sit after End Try.
             MsgBox(er.Message, MsgBoxStyle.Information + MsgBoxStyle.OKOnly, "Importing panel type")
+        Finally
+            If importFile IsNot Nothing Then importFile.Dispose()
         End Try
         Me.Cursor = Cursors.Default
         Wait = False
