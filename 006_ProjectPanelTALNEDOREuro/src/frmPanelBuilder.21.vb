@@ -41,7 +41,7 @@ Partial Public Class frmPanelBuilder
             ' T1 is the panel top in the same coordinate space as Y1, so the two can be compared
             ' directly.
             T1 = .Top + panelTop
-            T2 = T1 + .Bottom
+            T2 = T1 + .Height
             L1 = .Left + panelLeft
             L2 = L1 + .Width
 
@@ -151,7 +151,7 @@ Partial Public Class frmPanelBuilder
             Y2 = Y1 + cTile(Captured_Index).Height
 
             T1 = .Top + panelTop
-            T2 = T1 + .Bottom
+            T2 = T1 + .Height
             L1 = .Left + panelLeft
             L2 = L1 + .Width
 
