@@ -104,7 +104,7 @@ Partial Public Class frmPanelBuilder
         ' A type passed in from the project manager is loaded once, then cleared here and in cPB
         ' so that it is not loaded again.
         If CurrentSelectedType <> "" Then                       'IF STARTED FROM PROJECT MANAGER, LOAD TYPE 
-            Load_PTY(strTheProjectPath & "\" & CurrentSelectedType & ".pty")
+            If Not Load_PTY(strTheProjectPath & "\" & CurrentSelectedType & ".pty") Then ClearAll()
             CurrentSelectedType = ""
             cPB.CurrentSelectedType = ""
         Else
@@ -165,8 +165,6 @@ Partial Public Class frmPanelBuilder
         ' The name is read here and handed to the project manager below.
         Dim cachename As String = strPanelTypeName
 
-        ' This new builder is only shown when the project manager asks for panel design again.
-        Dim frmbuilder As New frmPanelBuilder
         ' Resets these flags so the next builder starts without the earlier add-on state.
         bool6InchAdded = False
         bool30InchAdded = False
@@ -180,8 +178,10 @@ Partial Public Class frmPanelBuilder
 
         Application.DoEvents()
         If cPB.PanelDesign = True Then
-
-            frmbuilder.ShowDialog()
+            ' This new builder is only shown when the project manager asks for panel design again.
+            Using frmbuilder As New frmPanelBuilder
+                frmbuilder.ShowDialog()
+            End Using
         ElseIf cPB.PanelClose = True Then
 
             EndTheProgram()
