@@ -23,13 +23,6 @@ Partial Public Class frmPanelBuilder
 
         Me.Cursor = Cursors.WaitCursor()
 
-        ClearAll()
-
-        If ShowOptionWindow Then
-            ShowWindow = ShowOptionWindow
-            ShowOptionWindow = False
-        End If
-
         If FilePath = "" Then
             MsgBox("No file path specified to load from.", MsgBoxStyle.Exclamation, "  No Load Path Specified")
             Me.Cursor = Cursors.Default()
@@ -48,6 +41,13 @@ Partial Public Class frmPanelBuilder
             MsgBox(FilePath & vbCr & "The selected file is not a valid " & "ProjectPanel for Selrilia Transit" & ".", MsgBoxStyle.Exclamation, "  Invalid File")
             Me.Cursor = Cursors.Default()
             Return False
+        End If
+
+        ClearAll()
+
+        If ShowOptionWindow Then
+            ShowWindow = ShowOptionWindow
+            ShowOptionWindow = False
         End If
 
         strPanelTypeName = cPB.INI_Read("PanelBuilder Info", "Panel Type", FilePath, "")
