@@ -212,9 +212,9 @@ Partial Public Class frmPanelBuilder
         Dim insertionstr As String
 
         ' X is half of ten times the width, so width 24 gives 120 and width 25 gives 125. Ten
-        ' times any width is even, so X is always whole. X and Y are turned to text in the current
-        ' culture's number format before being joined with commas.
-        insertionstr = (((iWidth * 10) / 2) + XOffset) & "," & Y & "," & Z
+        ' times any width is even, so X is always whole. X is turned to text in the current
+        ' culture's number format and Y in the invariant one before being joined with commas.
+        insertionstr = (((iWidth * 10) / 2) + XOffset) & "," & Y.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Z
 
         Return insertionstr
 
