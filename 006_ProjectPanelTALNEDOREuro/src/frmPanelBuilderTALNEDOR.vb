@@ -47,7 +47,7 @@ Partial Public Class frmPanelBuilder
                         strTag1 = b & strPanelTypeName
                     End If
                     strSIFFileName = FilePath & "\" & b & strPanelTypeName & ".sif"
-                    If strSIFFileName = "" Then
+                    If FilePath = "" Then
                         MsgBox("No file path specified to save to.", MsgBoxStyle.Exclamation, "  No Save Path Specified")
                         Return False
                     End If
