@@ -4,7 +4,7 @@ Imports DragButtonLib
 ''' <summary>
 ''' Process-wide shared state: every form and module reads and writes these fields directly.
 ''' </summary>
-Module mDeclare
+Partial Module mDeclare
     '*****************************************************************************************
     '** Constants
     '*****************************************************************************************
