@@ -43,7 +43,7 @@ Module mMain
         Next
 
         ' Entries are paired by position with planName2D, so keep both lists at 12 entries.
-        planSymbol2D = "-TALNEDOR18P_,-TALNEDOR24P_,-TALNEDOR30P_,-TALNEDOR36P_,-TALNEDOR42P_,-TALNEDOR48P_,-TALNEDOR54P_,-TALNEDOR60P_,-TALNEDOR36DL,-TALNEDOR36DR,-TALNEDOR42DL,TALNEDOR42DR"
+        planSymbol2D = "-TALNEDOR18P_,-TALNEDOR24P_,-TALNEDOR30P_,-TALNEDOR36P_,-TALNEDOR42P_,-TALNEDOR48P_,-TALNEDOR54P_,-TALNEDOR60P_,-TALNEDOR36DL,-TALNEDOR36DR,-TALNEDOR42DL,-TALNEDOR42DR"
         planName2D = "18"" Wide Plan,24"" Wide Plan,30"" Wide Plan,36"" Wide Plan,42""Wide Plan,48"" Wide Plan,54"" Wide Plan,60"" Wide Plan,36"" Wide Door (Left Swing),36"" Wide Door (Right Swing),42"" Wide Door (Left Swing),42"" Wide Door (Right Swing)"
 
         Try
