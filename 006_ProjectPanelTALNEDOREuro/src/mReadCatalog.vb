@@ -22,7 +22,11 @@ Module mReadCatalog
         ' Both files are closed before the catalog library is called, so it can open them by name.
         OSBStream.Close()
         OBStream.Close()
-        If PartNumber_Full Is Nothing Then Exit Sub
+        If PartNumber_Full Is Nothing Then
+            Delete(TempfileNameX)
+            Delete(TempfileNameY)
+            Exit Sub
+        End If
         CatalogReturnValue = CatalogReader(CatalogCode, PartNumber_Full, "", "", "", "", "", "", TempfileNameX, TempfileNameY, False, False, "", 301, True, "", "")
         ' Lets the form process pending messages before the results are read.
         Application.DoEvents()
@@ -72,6 +76,9 @@ Module mReadCatalog
         ' When editing, a result with no options leaves the existing record as it is.
         If editOption Then
             If NumOptions = 0 Then
+                OSBReader.Close()
+                Delete(sTempfilenameX)
+                Delete(sTempFileNameY)
                 Exit Sub
             End If
         Else
@@ -85,6 +92,9 @@ Module mReadCatalog
                         End If
                     End If
                 End If
+                OSBReader.Close()
+                Delete(sTempfilenameX)
+                Delete(sTempFileNameY)
                 Cancel = True
                 Exit Sub
             End If
@@ -97,6 +107,7 @@ Module mReadCatalog
         ' so a slot number never passes NumOptions.
         ReDim ON1(NumGTables, NumOptions), OD(NumGTables, NumOptions), OG(NumGTables, NumOptions), OL(NumGTables, NumOptions), OB(NumGTables, NumOptions)
         Dim INDEXT As Integer
+        Dim AnyUnchosen As Boolean
         ReDim Preserve TileON_Level(NumGTables)
         Try
             Do While OSBReader.Peek <> -1
@@ -185,11 +196,12 @@ Module mReadCatalog
 
                         For pointer = 1 To .TopTrimON_Level(TableIndex)
                             .TopTrimOption.ONs(TableIndex, pointer) = ON1(TableIndex, pointer)
-                            ' An option name of "?" or "??" marks an unchosen option. The flag is
-                            ' rewritten for every option copied.
+                            ' An option name of "?" or "??" marks an unchosen option. One unchosen
+                            ' option leaves the flag off for the rest of the options copied.
                             If .TopTrimOption.ONs(TableIndex, pointer) = "??" Or .TopTrimOption.ONs(TableIndex, pointer) = "?" Then
                                 .TopTrimOptionComplete = False
-                            Else
+                                AnyUnchosen = True
+                            ElseIf Not AnyUnchosen Then
                                 .TopTrimOptionComplete = True
                             End If
                             .TopTrimOption.ODs(TableIndex, pointer) = OD(TableIndex, pointer)
@@ -226,7 +238,8 @@ Module mReadCatalog
                             .sifdata.ONs(TableIndex, pointer) = ON1(TableIndex, pointer)
                             If .sifdata.ONs(TableIndex, pointer) = "??" Or .sifdata.ONs(TableIndex, pointer) = "?" Then
                                 .Complete = False
-                            Else
+                                AnyUnchosen = True
+                            ElseIf Not AnyUnchosen Then
                                 .Complete = True
                             End If
                             .sifdata.ODs(TableIndex, pointer) = OD(TableIndex, pointer)
@@ -268,7 +281,8 @@ Module mReadCatalog
                         .sifData.ONs(TableIndex, pointer) = ON1(TableIndex, pointer)
                         If .sifData.ONs(TableIndex, pointer) = "??" Or .sifData.ONs(TableIndex, pointer) = "?" Then
                             .Complete = False
-                        Else
+                            AnyUnchosen = True
+                        ElseIf Not AnyUnchosen Then
                             .Complete = True
                         End If
                         .sifData.ODs(TableIndex, pointer) = OD(TableIndex, pointer)
