@@ -95,16 +95,18 @@ Module mXpressPanelTypeData
             ' The second dimension is the level of the last matching row, which becomes the width
             ' of every group.
             ReDim FrameONs(.GTable_Counter, FrameONLevel), ODs(.GTable_Counter, FrameONLevel), OGs(.GTable_Counter, FrameONLevel), OLs(.GTable_Counter, FrameONLevel)
+            FrameONLevel_temp = -1
             For Gk = 1 To .GTable_Counter
                 For j = 1 To .FrameON_Level(Gk)
-                    ' kt carries on across groups, so each matching row is used once, in table
-                    ' order, one row per slot.
+                    ' kt carries on across groups, so each matching row that raises the level is
+                    ' used once, in table order, one row per slot.
                     For k = kt To tbRows - 1
-                        If ImportPanelTypeName(pr) = PanelFrameOptionData(0, k) Then
+                        If ImportPanelTypeName(pr) = PanelFrameOptionData(0, k) AndAlso CInt(PanelFrameOptionData(4, k)) > FrameONLevel_temp Then
                             FrameONs(Gk, j) = PanelFrameOptionData(1, k)
                             ODs(Gk, j) = PanelFrameOptionData(2, k)
                             OLs(Gk, j) = PanelFrameOptionData(3, k)
                             OGs(Gk, j) = PanelFrameOptionData(5, k)
+                            FrameONLevel_temp = CInt(PanelFrameOptionData(4, k))
                             kt = k + 1
                             Exit For
                         End If
@@ -191,9 +193,9 @@ Module mXpressPanelTypeData
 
             For i = 1 To .GTable_Counter
                 For j = 1 To .FrameON_Level(i)
-                    ' This pass matches on the type name alone.
+                    ' This pass matches on the type name and the add-on code.
                     For k = kt To tbRows - 1
-                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, k) Then
+                        If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, k) AndAlso PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, k) Then
                             addONs(i, j) = PanelAddOnOPtionData(3, k)
                             desc(i, j) = PanelAddOnOPtionData(4, k)
                             power(i, j) = PanelAddOnOPtionData(6, k)
@@ -507,26 +509,25 @@ Module mXpressPanelTypeData
             Dim tilePD As String
             Dim tile As TSTPAD = cTile(IntcurrentTile)
 
-            ' The first height code found wins, in this order, and it may appear anywhere in the
-            ' string, not only at the end. Example: "MTAGD113" contains "11" before "13" is
-            ' tested.
-            If InStr(TypeID, "02", CompareMethod.Binary) > 0 Then
+            ' The height code is read from the end of the string, tested in this order.
+            ' Example: "MTAGD113" gives "13".
+            If TypeID.EndsWith("02") Then
                 strTypeID = "02"
-            ElseIf InStr(TypeID, "04", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("04") Then
                 strTypeID = "04"
-            ElseIf InStr(TypeID, "06", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("06") Then
                 strTypeID = "06"
-            ElseIf InStr(TypeID, "08", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("08") Then
                 strTypeID = "08"
-            ElseIf InStr(TypeID, "09", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("09") Then
                 strTypeID = "09"
-            ElseIf InStr(TypeID, "11", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("11") Then
                 strTypeID = "11"
-            ElseIf InStr(TypeID, "13", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("13") Then
                 strTypeID = "13"
-            ElseIf InStr(TypeID, "15", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("15") Then
                 strTypeID = "15"
-            ElseIf InStr(TypeID, "75", CompareMethod.Binary) > 0 Then
+            ElseIf TypeID.EndsWith("75") Then
                 strTypeID = "75"
             End If
 
