@@ -38,7 +38,7 @@ Partial Public Class frmPanelBuilder
                 If WidthOK(tmpWidth) Then
                     'Write to text file, if user chooses to overwrite - ignore any existing file.
                     tpFileName = filePath & "\" & tmpWidth & strPanelTypeName & ".typ"
-                    If tpFileName = "" Then
+                    If filePath = "" Then
                         MsgBox("No file path specified to save to.", CType((MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation), MsgBoxStyle), "  No Save Path Specified")
                         Return False
                     End If
