@@ -128,7 +128,7 @@ Partial Public Class frmPanelBuilder
                     PrintLine(1, "W1=-220,-220")
                     ' W2 is the width times ten plus the fixed depth, so a width of 60 gives
                     ' "W2=600,9.5".
-                    PrintLine(1, "W2=" & CStr(intPW * 10) & "," & CStr(dblPD))
+                    PrintLine(1, "W2=" & CStr(intPW * 10) & "," & dblPD.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
                     If SymbolType = "2D" Then
                         ' The block name is the width followed by the trimmed type name; the 3D
