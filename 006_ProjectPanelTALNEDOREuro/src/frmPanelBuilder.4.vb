@@ -148,9 +148,9 @@ Partial Public Class frmPanelBuilder
 
     End Sub
     Private Sub frmPanelBuilder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ' Set again on every activation, which keeps this window above others whenever it regains
-        ' focus.
-        TopMost = True
+        ' Set again on every activation from boolAlwaysOnTop, which keeps this window above others
+        ' whenever it regains focus while that option is on.
+        TopMost = boolAlwaysOnTop
     End Sub
 
 
