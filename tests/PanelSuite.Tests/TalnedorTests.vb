@@ -218,6 +218,22 @@ Public Class TalnedorTests
     End Sub
 
     <Fact>
+    Public Sub Save_UnderACommaDecimalLocale_KeepsTheSymbolWidthPointInTwoFields()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = OpenDesigner(prj, False)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_1)
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            ToolBar(f, f.btSave)
+            Assert.Contains("W2=900,9.5", File.ReadAllLines(Path.Combine(prj, "3DSYM", "107.msb")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SavedType_OpensAgainFromTheProjectManager()
         Dim prj As String = MakeProject()
         Dim f As frmPanelBuilder = OpenDesigner(prj)
@@ -489,6 +505,39 @@ Public Class TalnedorTests
                       Sub() ToolBar(f, f.btSaveAs))
             Assert.Equal("107B", f.cboTypes.Text)
             Assert.True(File.Exists(Path.Combine(prj, "107B.pty")))
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveAs_UnderTheOfferedName_WritesTheNewType()
+        Dim prj As String = MakeProject()
+        Dim f As frmPanelBuilder = OpenDesigner(prj, False)
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_1)
+            ' The offered name is the type's own, so the save replaces a file not written yet.
+            Answering({New Rule With {.Match = Function(d) d.Text = "Save As", .Once = True,
+                                      .Act = Sub(d) AllControls(d).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()}},
+                      Sub() ToolBar(f, f.btSaveAs))
+            Assert.True(File.Exists(Path.Combine(prj, "107.pty")))
+            Assert.Equal({"107.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OpeningAnInvalidType_KeepsTheOpenDesign()
+        Dim prj As String = MakeProject()
+        File.WriteAllText(Path.Combine(prj, "Old.pty"), "")
+        Dim f As frmPanelBuilder = OpenDesigner(prj, False)
+        Try
+            PickFrame(f, f.Ex_BaseFrame_MP_1)
+            f.lstTypesList.SetSelected(0, True)
+            Answering({Box("  Invalid File", "OK")}, Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.lstTypesList, {EventArgs.Empty}))
+            Assert.Equal("107", f.lblTotalHeight.Text)
+            Assert.True(cPanel(0).Visible)
         Finally
             Done(f)
         End Try
