@@ -128,6 +128,10 @@ Partial Public Class TleTests
             f.mnuCClearAll.PerformClick()
             Assert.Equal(cTLE_EuroPanel.PanelTypes.PT_None, ZenneRex.mDeclare.cPanel(0).Type)
             Assert.Equal("000", f.lblTotalHeight.Text)
+            ' A type file that cannot be opened leaves the option window on for the next frame.
+            Assert.True(ZenneRex.mDeclare.ShowOptionWindow)
+            Answering(Function(m) m IsNot f AndAlso Click(m, "OK"), Sub() CallPrivate(f, "Load_PTY", IO.Path.Combine(root, "None.pty")))
+            Assert.True(ZenneRex.mDeclare.ShowOptionWindow)
         Finally
             ZenneRex.mDeclare.CatalogCode = "ELE"
             ZenneRex.mDeclare.PrePanelFrameStyle = cTLE_EuroPanel.PanelFrameStyles.U

@@ -216,6 +216,20 @@ Partial Public Class TleTests
             Assert.True(Fits("91", TormeNex.TileHeights.TH_91, L2))
             Assert.True(Fits("114", TormeNex.TileHeights.TH_114, L2 + 10))
             Assert.False(Fits("15", TormeNex.TileHeights.TH_15, L2 - 10))
+            ' On a U frame the rules go by the dropped tile's own type, not by the first slot's: a
+            ' 38 power tile is refused where a 38 fabric tile fits.
+            Dim style As cTLE_EuroPanel.PanelFrameStyles = ZenneRex.mDeclare.cPanel(0).panelFrameStyle
+            ZenneRex.mDeclare.cPanel(0).panelFrameStyle = cTLE_EuroPanel.PanelFrameStyles.U
+            Dim u As TormeNex = ZenneRex.mDeclare.cTile(i + 1)
+            t.Type = TormeNex.TileTypes.Acoustic
+            u.TileHeight = TormeNex.TileHeights.TH_38
+            u.Top = L2
+            u.StackOnLevel = 0
+            u.Type = TormeNex.TileTypes.Acoustic_PowerComm
+            Assert.False(CBool(CallPrivate(f, "CheckTilePlacedOnUnversal", i + 1)))
+            u.Type = TormeNex.TileTypes.Acoustic
+            Assert.True(CBool(CallPrivate(f, "CheckTilePlacedOnUnversal", i + 1)))
+            ZenneRex.mDeclare.cPanel(0).panelFrameStyle = style
             ' On a 23 add-on a 23 tile fits; a 30 tile does not, nor a 38.
             Mouse(f, "Ex_AddFrame_MouseMove", f.Ex_AddFrame_25, MouseButtons.None)
             Mouse(f, "Ex_AddFrame_MouseDown", f.Ex_AddFrame_25)
