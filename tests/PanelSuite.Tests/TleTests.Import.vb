@@ -99,6 +99,9 @@ Partial Public Class TleTests
             Assert.Contains("already exists", Importing("Select sif file for importing", sif, Sub() f.mnuImport_SIF.PerformClick()))
             Assert.Equal(cTLE_EuroPanel.PanelTopTrim.N, ZenneRex.mDeclare.cPanel(0).TopTrim)
             Assert.Equal("168", f.lblTotalHeight.Text)
+            ' The SIF readers let go of the file: it can be written again at once.
+            Assert.True(ZenneRex.mImportTEKSIF.TypeExist(sif) And ZenneRex.mImportTEKSIF.ToptrimExist(sif, "IMP130"))
+            File.AppendAllText(sif, "")
         Finally
             ZenneRex.mDeclare.ShowOptionWindow = False
             Done(f)

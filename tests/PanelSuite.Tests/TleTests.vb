@@ -225,6 +225,19 @@ Partial Public Class TleTests
     End Sub
 
     <Fact>
+    Public Sub Specials_AWidthThatIsNoNumber_GetsTheWidthMessage()
+        Dim said As String = ""
+        Using s As New frmSpecials
+            s.txtWidth.Text = "1..5"
+            Answering(Function(d)
+                          said &= CStr(d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d))
+                          Return Click(d, "OK")
+                      End Function, Sub() CallPrivate(s, "btnOk_Click", s.btnOk, EventArgs.Empty))
+        End Using
+        Assert.Contains("Width cannot", said)
+    End Sub
+
+    <Fact>
     Public Sub PanelClass_StacksAtMostFourAddOns_AndSumsTheirHeights()
         Dim panels(4) As cTLE_EuroPanel
         For i As Integer = 0 To 4
