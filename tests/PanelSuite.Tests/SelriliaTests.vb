@@ -451,6 +451,32 @@ Public Class SelriliaTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PanelOptions_OkKeepsTheDoorsRightSwing()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Try
+            Pick(f.Ex_Door)
+            cPanel(0).DoorSwingRight = True
+            Answering(Function(d) d.Name = "frmOptionsPanel" AndAlso Click(d, "btnOK"), Sub() f.mnuPanelOptions.PerformClick())
+            Assert.True(cPanel(0).DoorSwingRight)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OverPanel76_PartNumberHasItsHeightCode()
+        Dim f As frmPanelBuilder = OpenDesigner(MakeProject())
+        Try
+            Pick(f.Ex_BaseFrame_P_2)
+            Pick(f.Ex_AddFrame_5)
+            Assert.Equal(cGaldaLinPanel.PanelTypes.Over_Panel, cPanel(1).Type)
+            Assert.Equal("MPO08XX", cPanel(1).PartNumber)
+        Finally
+            Done(f)
+        End Try
+    End Sub
+
     ''' <summary>The plug-in as a host starts it: its project manager on prj, answered by act.</summary>
     Private Shared Function Launch(ByVal prj As String, ByVal act As Func(Of Form, Boolean)) As String
         Environment.SetEnvironmentVariable("Windir", root)
