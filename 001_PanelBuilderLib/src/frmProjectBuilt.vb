@@ -686,6 +686,7 @@ Public Class frmProjectBuilt
             Do While bool2DPlanFinished = False
                 Application.DoEvents()
             Loop
+            myForm.Dispose()
 
             ' AutoCADError decides whether the dialog comes back or closes with Design off.
             If Not AutoCADError Then
