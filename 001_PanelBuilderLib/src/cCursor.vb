@@ -24,6 +24,7 @@ Public Class cCursor
             ' missing, the stream comes back as Nothing.
             st = Assembly.GetExecutingAssembly.GetManifestResourceStream(AsmName & "." & cursorFileName(I))
             customCursors(I) = New Cursor(st)
+            st.Dispose()
         Next
     End Sub
 
