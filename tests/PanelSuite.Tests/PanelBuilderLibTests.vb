@@ -156,6 +156,26 @@ Public Class PanelBuilderLibTests
     End Sub
 
     <Fact>
+    Public Sub PrintPreview_ColourTextOfTheFirstType_ShowsAgainAfterATypeWithout()
+        Start()
+        Dim view(1) As cPanelTypePreview.PanelOptionPreviewType
+        For k As Integer = 0 To 1
+            view(k) = New cPanelTypePreview.PanelOptionPreviewType With {.ItemCount = 0, .Side = {"In"}, .PN = {"PN"}, .OC = {"OC"}, .OD = {"Option"}, .UL = {"0"}, .IndexLevel = {0}}
+        Next
+        Dim shown As Boolean
+        Answering({New Rule With {
+                      .Match = Function(f) PreviewReady(f) AndAlso Ctl(Of Label)(f, "lblN").Text = "2", .Once = True,
+                      .Act = Sub(f)
+                                 shown = Ctl(Of Label)(f, "lblColorText_Out0").Visible
+                                 MenuItem(f, "mnuExit").PerformClick()
+                             End Sub}},
+                  Sub() cPrint.LoadPrintPreview({New Bitmap(40, 30), New Bitmap(40, 30)}, "10|20;|", "Red|Grey;|", {"x\T100.pty", "x\Q2.pty"},
+                                                {{"Fab A,Fab B", "Fab A,Fab B"}, {"Fab A,Fab B", "Fab A,Fab B"}}, 600, New Bitmap(40, 10),
+                                                {{"n1", "n2", "n3"}, {"n1", "n2", "n3"}}, 0, 2, {"A type", "Q type"}, view))
+        Assert.True(shown)
+    End Sub
+
+    <Fact>
     Public Sub PrintPreview_ExportToExcelAndWord_ExportIntoTheFilePicked()
         Dim prj As String = MakeProject()
         OpenProject(prj)
@@ -227,6 +247,29 @@ Public Class PanelBuilderLibTests
         Assert.Contains("Code_10=", File.ReadAllLines(pal))
         Assert.Equal(Color.Red.ToArgb, clr.ColorPal_Color(1).ToArgb)
         Assert.Equal("RED", clr.ColorPal_Label(1))
+    End Sub
+
+    <Fact>
+    Public Sub ColorPicker_CancelAfterOpenColor_LeavesThePaletteAsItWas()
+        Start()
+        Directory.CreateDirectory(root)
+        Dim pal As String = Path.Combine(root, "pal" & Guid.NewGuid.ToString("N").Substring(0, 6) & ".pbp")
+        cPB.INI_Write("Program", "Name", IniName, pal)
+        For i As Integer = 1 To 10
+            cPB.INI_Write("Palette Colors", "Color_" & i, "0", pal)
+        Next
+        cPB.INI_Write("Palette Labels", "Label_1", "OTHER", pal)
+        cPB.INI_Write("Palette Codes", "Code_1", "C1", pal)
+        Dim clr As New cACADColor
+        Dim code As String = cACADColor.ColorPal_Code(1)
+        Answering({Shown("frmColorPicker", Sub(f) Later(f, "btnLoad")),
+                   Picking("Open color", pal),
+                   New Rule With {.Match = Function(f) f.Name = "frmColorPicker" AndAlso Ctl(Of TextBox)(f, "txtColor_1").Text = "OTHER", .Once = True,
+                                  .Act = Sub(f) Click(f, "btnCancel")}},
+                  Sub() clr.LoadColorPicker(Color.Red, "255 65280 16711680 0 0 0 0 0 0 0", "RED GREEN BLUE D E F G H I J"))
+        Assert.False(clr.OkToChangeColor)
+        Assert.Equal("RED", clr.ColorPal_Label(1))
+        Assert.Equal(code, cACADColor.ColorPal_Code(1))
     End Sub
 
     <Fact>
