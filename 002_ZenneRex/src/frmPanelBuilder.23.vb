@@ -484,8 +484,9 @@ Partial Public Class frmPanelBuilder
 
                         ' The filter also offers All files, so a chosen name may hold no ".pty".
                         ' InStrRev returns 0 in that case and the sub exits before the stream is
-                        ' opened. A ".pty" anywhere in the name is enough to pass this check.
-                        ipos = InStrRev(.FileName, ".pty")
+                        ' opened. A ".pty", in any letter case, anywhere in the name is enough to pass
+                        ' this check.
+                        ipos = InStrRev(.FileName, ".pty", -1, CompareMethod.Text)
                         If ipos <= 0 Then Exit Sub
 
                         ' The stream is only held open while Load_PTY reads the same file by its

@@ -264,7 +264,7 @@ Partial Public Class frmPanelBuilder
                         ' ".mdb" must appear in the name, because the "All files" filter lets
                         ' other files through. Otherwise importFileName is cleared and nothing is
                         ' imported.
-                        intStart = InStrRev(.FileName, ".mdb")
+                        intStart = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text)
                         If intStart > 0 Then
                             ' Split at "\" below, as the dialog gives it on Windows.
                             importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)

@@ -273,9 +273,8 @@ Partial Public Class frmPanelBuilder
 
                     ' InStrRev returns the 1-based position of the last ".pty", or 0 if there is
                     ' none. A nonzero result counts as True. A file picked through "All files"
-                    ' whose name lacks ".pty" is ignored without a message. The default binary
-                    ' comparison means ".PTY" in capitals does not match.
-                    Position = InStrRev(fd.FileName, ".pty")
+                    ' whose name lacks ".pty", in any letter case, is ignored without a message.
+                    Position = InStrRev(fd.FileName, ".pty", -1, CompareMethod.Text)
 
                     If Position Then
                         Dim filestreamread As System.IO.Stream

@@ -560,7 +560,7 @@ Partial Public Class frmPanelBuilder
 
                         ' Any name containing ".mdb" is accepted, including one picked through the
                         ' All files filter.
-                        iLoc = InStrRev(.FileName, ".mdb") 'SHORT file name position
+                        iLoc = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text) 'SHORT file name position
                         If iLoc > 0 Then
                             importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                             r = InStrRev(importFileName, "\")
