@@ -145,8 +145,9 @@ Partial Public Class frmPanelBuilder
     End Sub
 
     Private Sub frmPanelBuilder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        ' Set again on each activation to keep the builder above other windows.
-        Me.TopMost = True
+        ' Set again on each activation from boolAlwaysOnTop, to keep the builder above other windows
+        ' while that option is on.
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     ''' <summary>
