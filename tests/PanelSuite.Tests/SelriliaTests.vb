@@ -534,4 +534,64 @@ Public Class SelriliaTests
         Assert.False(File.Exists(tmp))
     End Sub
 
+    <Fact>
+    Public Sub PlugIn_TypeClick_ListsItsWidthsOnce_AndNoneForATypeWithout()
+        Dim prj As String = MakeProject()
+        File.WriteAllLines(Path.Combine(prj, "3DSYM", "Wide.msb"), {"PN=MPS1109", "TK", "PW=90", "PW=120", "PW=90"})
+        File.WriteAllLines(Path.Combine(prj, "3DSYM", "Bare.msb"), {"PN=MPS1109"})
+        Dim listed As New Dictionary(Of String, String())
+        Dim failed As Exception = Nothing
+        Dim clicked As Boolean
+        Launch(prj, Function(f)
+                        If clicked Then Return False
+                        clicked = True
+                        Dim types As ListBox = Ctl(Of ListBox)(f, "lstTypesBuilt")
+                        Try
+                            For Each name As String In {"Wide.msb", "Bare.msb"}
+                                Dim i As Integer = types.Items.IndexOf(name)
+                                types.ClearSelected()
+                                types.SetSelected(i, True)
+                                Answering(Function(d) d IsNot f AndAlso Click(d, "OK"), Sub() Fire(types, "OnMouseDown", y:=types.GetItemRectangle(i).Top + 2))
+                                listed(name) = Ctl(Of ListBox)(f, "lstTypeWidths").Items.Cast(Of String)().ToArray()
+                            Next
+                        Catch ex As Exception
+                            failed = ex
+                        End Try
+                        Return Click(f, "cmdClose")
+                    End Function)
+        Assert.Null(failed)
+        Assert.Equal({"90", "120"}, listed("Wide.msb"))
+        Assert.Empty(listed("Bare.msb"))
+    End Sub
+
+    <Fact>
+    Public Sub PlugIn_NewProject_CancelledName_EndsQuietly_AndStaysOnTop()
+        Dim said As String = ""
+        Dim onTop As Boolean
+        Dim asked As Boolean
+        Launch(MakeProject(), Function(f)
+                                  If asked Then Return False
+                                  asked = True
+                                  Answering(Function(d)
+                                                Dim tree As TreeView = AllControls(d).OfType(Of TreeView)().FirstOrDefault()
+                                                If tree IsNot Nothing Then
+                                                    CType(tree.GetType().GetField("parentDialog", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tree), FolderBrowserDialog).SelectedPath = root
+                                                    Return Click(d, "OK")
+                                                ElseIf d.Text = "  Enter The Project Name" Then
+                                                    Return Click(d, "Cancel")
+                                                ElseIf d.Text = "Cancel Input New Project" Then
+                                                    Return Click(d, "Yes")
+                                                ElseIf d IsNot f Then
+                                                    said &= d.Text
+                                                    Return Click(d, "OK")
+                                                End If
+                                                Return False
+                                            End Function, Sub() Click(f, "cmdProject"))
+                                  onTop = f.TopMost
+                                  Return Click(f, "cmdClose")
+                              End Function)
+        Assert.Equal("", said)
+        Assert.True(onTop)
+    End Sub
+
 End Class
