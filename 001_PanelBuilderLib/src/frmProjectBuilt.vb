@@ -7,6 +7,7 @@ Public Class frmProjectBuilt
 
 
     Private Sub frmBuilt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
         bmpPanelType = Nothing
         picPanelType.Image = Nothing
     End Sub
@@ -161,6 +162,7 @@ Public Class frmProjectBuilt
             lstTypesBuilt.ClearSelected()
             lstTypeWidths.Items.Clear()
             picPanelType.Image = Nothing
+            If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
             bmpPanelType = Nothing
             Exit Sub
         End If
@@ -185,6 +187,8 @@ Public Class frmProjectBuilt
             ' The preview for "T100.msb" is read from "<SIFFILES dir>\T100.Jpeg".
             strTheBitMapName = strTheSIFFiles_Dir & "\" & strTheSelectedPanelTypeFile & ".Jpeg"
 
+            picPanelType.Image = Nothing
+            If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
             If Dir(strTheBitMapName) <> "" Then
                 ' GDI+ opens the file itself, so the path takes this system's separator.
                 bmpPanelType = New Bitmap(strTheBitMapName.Replace("\", IO.Path.DirectorySeparatorChar))
@@ -216,11 +220,9 @@ Public Class frmProjectBuilt
                 .BeginUpdate()
                 While (Not (EOF(1)))
                     strLineRead = LineInput(1)
-                    ' Each width line has the form "PW=<width>", so "PW= 48" adds "48". A
-                    ' non-empty line shorter than three characters makes Substring throw, which
-                    ' lands in the Catch below.
+                    ' Each width line has the form "PW=<width>", so "PW= 48" adds "48".
                     If strLineRead > "" Then
-                        If strLineRead.Substring(0, 3) = "PW=" Then
+                        If strLineRead.StartsWith("PW=", StringComparison.Ordinal) Then
                             PanelWidth = Trim(strLineRead.Substring(3))
                             ' Duplicate widths are skipped, so the list keeps the order in which
                             ' each width first appears.
@@ -413,6 +415,7 @@ Public Class frmProjectBuilt
             strTheSIFFiles_Dir = strTheProjectPath & "\SIFFILES"
             ' Unlike CloseForm, this closes with Design = True and does not call EndTheProgram.
             Design = True
+            If Not bmpPanelType Is Nothing Then bmpPanelType.Dispose()
             bmpPanelType = Nothing
             picPanelType.Image = Nothing
             Me.Visible = False
@@ -501,7 +504,7 @@ Public Class frmProjectBuilt
 
             'Project path given does not point to a project folder
             'Therefore we will consider the project to be new.
-            If InStr(UCase(theProjectLocation), ".PRJ") > 0 Then
+            If UCase(theProjectLocation).EndsWith(".PRJ", StringComparison.Ordinal) Then
                 temp = theProjectLocation.Substring(Math.Abs(Len(theProjectLocation) - 4), 4)
                 If UCase(temp) = ".PRJ" Then
                     MsgBox("Invalid folder was selected to locate the new project in." & vbCr & vbCr, _
