@@ -582,9 +582,8 @@ Partial Public Class frmPanelBuilder
 
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
         Call cPB.ShowProjectpath()
-        ' After the project path dialog, the form stays non-topmost whatever boolAlwaysOnTop
-        ' holds.
-        Me.TopMost = False
+        ' After the project path dialog, TopMost follows the always-on-top setting.
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click

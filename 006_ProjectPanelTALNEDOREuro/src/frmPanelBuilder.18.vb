@@ -344,8 +344,8 @@ Partial Public Class frmPanelBuilder
 
     Private Sub mnuPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPath.Click
         cPB.ShowProjectPath()
-        ' After the path dialog the form is left not topmost; boolAlwaysOnTop is not changed here.
-        Me.TopMost = False
+        ' After the path dialog, TopMost follows the always-on-top setting.
+        Me.TopMost = boolAlwaysOnTop
     End Sub
 
     Private Sub mnuOnTop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOnTop.Click
