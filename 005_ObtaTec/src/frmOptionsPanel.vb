@@ -96,6 +96,8 @@ Public Class frmOptionsPanel
                 Me.grpRacewayCover.Visible = True
                 Me.optRacewayCover.Checked = mDeclare.cPanel(0).RacewayCover
             End If
+        Else
+            Me.optRacewayCover.Checked = mDeclare.cPanel(0).RacewayCover
         End If
 
         Me.Text = "Panel Options"
