@@ -87,11 +87,6 @@ Public Class PanelBuilderLibTests
                                 600, New Bitmap(40, 10), {{"n1", "n2", "n3"}}, 0, 1, {"A type"}, view)
     End Sub
 
-    ''' <summary>True for the preview once it has drawn its pages.</summary>
-    Private Shared Function PreviewReady(ByVal f As Form) As Boolean
-        Return f.Name = "frmPreview" AndAlso Not CBool(GetType(frmPreview).GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
-    End Function
-
     '--- one test a job -------------------------------------------------------------------------
 
     <Fact>

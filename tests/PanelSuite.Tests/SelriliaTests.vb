@@ -260,7 +260,7 @@ Public Class SelriliaTests
         Dim parts As New List(Of String)
         Try
             Answering(Function(d)
-                          If d.Name <> "frmPreview" Then Return False
+                          If Not PreviewReady(d) Then Return False
                           For Each r As DataGridViewRow In CType(d.Controls.Find("grdOption", True)(0), DataGridView).Rows
                               parts.Add(CStr(r.Cells(1).Value))
                           Next

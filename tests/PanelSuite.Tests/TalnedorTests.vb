@@ -311,9 +311,8 @@ Public Class TalnedorTests
             PickFrame(f, f.Ex_BaseFrame_MP_1)
             DropTile(f, f.Ex_Acoustic1)
             ToolBar(f, f.btSave)
-            Dim notReady As Func(Of Form, Boolean) = Function(d) CBool(GetType(frmPreview).GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d))
             Dim shownPreview As Boolean
-            Answering({New Rule With {.Match = Function(d) d.Name = "frmPreview" AndAlso Not notReady(d), .Once = True,
+            Answering({New Rule With {.Match = AddressOf PreviewReady, .Once = True,
                                       .Act = Sub(d)
                                                  shownPreview = True
                                                  d.Close()

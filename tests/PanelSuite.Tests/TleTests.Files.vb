@@ -38,7 +38,7 @@ Partial Public Class TleTests
 
     ''' <summary>Closes the preview window once it has drawn its first page, noting "type of count".</summary>
     Private Shared Function FilesPreview(ByVal d As Form, ByVal seen As List(Of String)) As Boolean
-        If d.Name <> "frmPreview" OrElse CBool(d.GetType().GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d)) Then Return False
+        If Not PreviewReady(d) Then Return False
         seen.Add(d.Controls.Find("lblPanelType", True)(0).Text & " of " & d.Controls.Find("lblN", True)(0).Text)
         d.Close()
         Return True

@@ -21,6 +21,15 @@ Friend Module Windows
         Return CBool(GetType(Form).GetField("is_loaded", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
     End Function
 
+    ''' <summary>
+    ''' True for the preview once it has drawn its pages. The preview is shown again and again, and draws
+    ''' them in its Shown handler; Mono's Form sets shown_raised when that handler has returned.
+    ''' </summary>
+    Friend Function PreviewReady(ByVal f As Form) As Boolean
+        Return f.Name = "frmPreview" AndAlso CBool(GetType(Form).GetField("shown_raised", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)) _
+            AndAlso Not CBool(f.GetType().GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
+    End Function
+
     ''' <summary>Runs call_ while a timer hands each visible form to answer until it says done.</summary>
     Friend Sub Answering(ByVal answer As Func(Of Form, Boolean), ByVal call_ As Action)
         Dim t As New Timer With {.Interval = 150}
