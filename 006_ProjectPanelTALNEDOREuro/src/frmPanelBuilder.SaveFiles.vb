@@ -446,7 +446,6 @@ Partial Public Class frmPanelBuilder
         Dim boolOK As Boolean
         Dim strHeight As String
         Dim tempPTY As String
-        Dim X As ListBox
 
         strHeight = Me.lblTotalHeight.Text
         boolOK = True
@@ -497,20 +496,16 @@ Partial Public Class frmPanelBuilder
 
             With lstTypesList
 
-                X = lstTypesList
-
                 'if it is not already on the list, add the new pty file
-                If X.FindString(tempPTY) < 0 Then
-                    X.Items.Add(tempPTY)
+                If .FindString(tempPTY) < 0 Then
+                    .Items.Add(tempPTY)
                 End If
 
                 ' Clears any current selection so only the saved type is left selected.
                 For y = 0 To lstTypesList.Items.Count - 1
-                    If X.SelectedIndex = y Then X.SetSelected(y, False)
+                    If .SelectedIndex = y Then .SetSelected(y, False)
                 Next y
-                X.SelectedIndex = X.FindString(tempPTY)
-
-                X = Nothing
+                .SelectedIndex = .FindString(tempPTY)
 
             End With
 
