@@ -4,7 +4,7 @@ Imports Xunit
 Imports ZenneRex
 
 ''' <summary>
-''' 002_ZenneRex: the TLE designer's files and print jobs (issue 11, jobs 7 to 10): opening a type
+''' 002_ZenneRex: the TLE designer's files and print jobs: opening a type
 ''' from the File menu and the type list, Save / Save As with the replace prompt, the special and
 ''' Flattened branches of the save, print and print preview, and the type list's toolbar.
 ''' </summary>
