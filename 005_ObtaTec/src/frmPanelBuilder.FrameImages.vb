@@ -6,8 +6,6 @@ Partial Public Class frmPanelBuilder
 
     '*************************************************************
     'ClearExFrameImage
-    'Use Change: 1
-    'Step: 1
     Private Sub ClearExFrameImage()
         'sets the side images to non activated
         Ex_MPBaseFrame(0).Image = My.Resources.Base36
@@ -48,8 +46,6 @@ Partial Public Class frmPanelBuilder
     End Sub
     '*************************************************************
     'SetExFrameImage
-    'Use Change: 1
-    'Step: 1
     Private Sub SetExFrameImage(ByVal pnlType As cGaldaLinPanel.PanelTypes)
         'sets the side image of the chosen panel to activated
 
@@ -149,8 +145,6 @@ Partial Public Class frmPanelBuilder
     End Sub
     '*************************************************************
     'SetPanelFrameHeights
-    'Use Change: 1
-    'Step: 1 3 5
     Private Sub SetPanelFrameHeights(ByVal index As Integer, ByVal PnlHeight As cGaldaLinPanel.PanelHeights)
 
         cPanel(index).Visible = True
@@ -350,15 +344,11 @@ Partial Public Class frmPanelBuilder
 
     '*************************************************************
     'ClearPartnumberList
-    'Use Change: 1
-    'Step: 2 4 5
     Private Sub ClearPartnumberList()
 
     End Sub
     '*************************************************************
     'SetToolTips
-    'Use Change: 1000
-    'Step: 1
     Private Sub SetToolTips(ByVal sender As Object, ByVal text As String, Optional ByVal title As String = "", Optional ByVal ico As ToolTipIcon = System.Windows.Forms.ToolTipIcon.None)
 
         With ToolTip
@@ -373,8 +363,6 @@ Partial Public Class frmPanelBuilder
     End Sub
     '*************************************************************
     'SetListPanelPartnumber
-    'Use Change: 1000
-    'Step: 1
     Private Sub SetListPanelPartnumber(ByVal listCount As Integer, ByVal PN As String)
 
         AssignPanelPartnumber(listCount)
