@@ -76,9 +76,8 @@ Module mXPressPanelTypeData
 		Dim tempframeON As Integer
 		Dim tempSlots As Integer
 		Dim tempXpressPanelLevel As Integer
-		Dim tbcolumn As Integer
-        ' Option data arrays are indexed (column, row), so tbcolumn walks rows even though its
-        ' name says column.
+		Dim tbrow As Integer
+        ' Option data arrays are indexed (column, row).
         Dim tablerow As Integer = tableRows("PanelFrameOptions")
         Dim intpanelLevel As Integer
 
@@ -86,19 +85,19 @@ Module mXPressPanelTypeData
         tempXpressPanelLevel = -1
 		tempframeON = Nothing
 		With cPanel(0)
-            For tbcolumn = 0 To tablerow - 1
-                If ImportPanelTypeName(pr) = PanelFrameOptionData(0, tbcolumn) Then
-                    tempframeON = ConvertStrToInt(PanelFrameOptionData(4, tbcolumn))
+            For tbrow = 0 To tablerow - 1
+                If ImportPanelTypeName(pr) = PanelFrameOptionData(0, tbrow) Then
+                    tempframeON = ConvertStrToInt(PanelFrameOptionData(4, tbrow))
                     ' PD is overwritten by every matching row, so the last matching row in table
                     ' order wins.
-                    .sifData.PD = PanelFrameOptionData(6, tbcolumn)
+                    .sifData.PD = PanelFrameOptionData(6, tbrow)
 
                     ' A row is counted only when its option number (column 4) exceeds the highest
                     ' one counted so far. A level value (column 7) of 0 opens a new group, and any
                     ' other value adds to the current group. For example, option numbers 1, 2, 3
                     ' with levels 0, 1, 1 give one group holding three slots.
                     If tempframeON > tempXpressPanelLevel Then
-                        intpanelLevel = ConvertStrToInt(PanelFrameOptionData(7, tbcolumn))
+                        intpanelLevel = ConvertStrToInt(PanelFrameOptionData(7, tbrow))
                         If intpanelLevel = 0 Then
                             ' This adds to whatever group count cPanel(0) already holds; the count
                             ' is not reset here.
@@ -111,7 +110,7 @@ Module mXPressPanelTypeData
                         tempXpressPanelLevel = tempframeON
                     End If
                 End If
-            Next tbcolumn
+            Next tbrow
             ' tempframeON holds the option number of the last matching row, not the largest one.
             If tempframeON > 0 Then .Complete = True
 
@@ -203,7 +202,7 @@ Module mXPressPanelTypeData
         Dim mCounter As Integer
         Dim tempframeON As Integer
         Dim tempSlots As Integer
-        Dim tbcolumn As Integer
+        Dim tbrow As Integer
         Dim tablerow As Integer = tableRows("ToptrimOptions")
         Dim intpanelLevel As Integer
 
@@ -211,13 +210,13 @@ Module mXPressPanelTypeData
         tempframeON = Nothing
         With cPanel(0)
 
-            For tbcolumn = 0 To tablerow - 1
-                If ImportPanelTypeName(pr) = PanelToptrimOptionData(0, tbcolumn) Then
-                    tempframeON = ConvertStrToInt(PanelToptrimOptionData(2, tbcolumn))
+            For tbrow = 0 To tablerow - 1
+                If ImportPanelTypeName(pr) = PanelToptrimOptionData(0, tbrow) Then
+                    tempframeON = ConvertStrToInt(PanelToptrimOptionData(2, tbrow))
                     ' PD is overwritten by every matching row, so the last matching row wins.
-                    .TopTrimOption.PD = PanelToptrimOptionData(7, tbcolumn)
+                    .TopTrimOption.PD = PanelToptrimOptionData(7, tbrow)
                     If tempframeON > tempXpressTopTrimON Then
-                        intpanelLevel = ConvertStrToInt(PanelToptrimOptionData(8, tbcolumn))
+                        intpanelLevel = ConvertStrToInt(PanelToptrimOptionData(8, tbrow))
                         If intpanelLevel = 0 Then
                             .TopTrim_Gtable_Counter = .TopTrim_Gtable_Counter + 1
                             ReDim Preserve .TopTrimON_Level(.TopTrim_Gtable_Counter)
@@ -226,7 +225,7 @@ Module mXPressPanelTypeData
                         tempXpressTopTrimON = tempframeON
                     End If
                 End If
-            Next tbcolumn
+            Next tbrow
             If tempframeON > 0 Then .TopTrimOptionComplete = True
 
             .TopTrimON_Counter = tempframeON
@@ -310,7 +309,7 @@ Module mXPressPanelTypeData
         Dim tempAddOnFrameON As Integer
         Dim tempSlots As Integer
         Dim tempXpressPanelLevel As Integer
-        Dim tbcolumn As Integer
+        Dim tbrow As Integer
         Dim tablerow As Integer = tableRows("AddOnPanelOptions")
         Dim intpanelLevel As Integer
 
@@ -321,14 +320,14 @@ Module mXPressPanelTypeData
 
         With cPanel(cPanel(0).StackOnCount)
 
-            For tbcolumn = 0 To tablerow - 1
-                If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, tbcolumn) Then
+            For tbrow = 0 To tablerow - 1
+                If ImportPanelTypeName(pr) = PanelAddOnOPtionData(0, tbrow) Then
                     ' Column 8 of the option row is compared with column 3 of add-on panel row ar.
-                    If PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, tbcolumn) Then
-                        tempAddOnFrameON = ConvertStrToInt(PanelAddOnOPtionData(2, tbcolumn))
-                        .sifData.PD = PanelAddOnOPtionData(7, tbcolumn)
+                    If PanelAddOnData(3, ar) = PanelAddOnOPtionData(8, tbrow) Then
+                        tempAddOnFrameON = ConvertStrToInt(PanelAddOnOPtionData(2, tbrow))
+                        .sifData.PD = PanelAddOnOPtionData(7, tbrow)
                         If tempAddOnFrameON > tempXpressPanelLevel Then
-                            intpanelLevel = ConvertStrToInt(PanelAddOnOPtionData(9, tbcolumn))
+                            intpanelLevel = ConvertStrToInt(PanelAddOnOPtionData(9, tbrow))
                             If intpanelLevel = 0 Then
                                 .GTable_Counter = .GTable_Counter + 1
                                 ReDim Preserve .FrameON_Level(.GTable_Counter)
@@ -338,7 +337,7 @@ Module mXPressPanelTypeData
                         End If
                     End If
                 End If
-            Next tbcolumn
+            Next tbrow
             If tempAddOnFrameON > 0 Then .Complete = True
             .FrameON_Counter = tempAddOnFrameON
             tempSlots = tempAddOnFrameON
@@ -483,7 +482,7 @@ Module mXPressPanelTypeData
         Dim tempTileON As Integer
         Dim tempSlots As Integer
         Dim tempXpressPanelLevel As Integer
-        Dim tbcolumn As Integer
+        Dim tbrow As Integer
         Dim tablerow As Integer = tableRows("TypeElementOptions")
         Dim intpanelLevel As Integer
 
@@ -491,13 +490,13 @@ Module mXPressPanelTypeData
         ' later block is skipped.
         tempXpressPanelLevel = -1
         With cTile(Index)
-            For tbcolumn = 0 To tablerow - 1
-                If PanelElementData(0, er) = PanelTypeElementOptionData(0, tbcolumn) Then
-                    If typeID = PanelTypeElementOptionData(1, tbcolumn) Then
-                        tempTileON = ConvertStrToInt(PanelTypeElementOptionData(3, tbcolumn))
-                        .sifData.PD = PanelTypeElementOptionData(8, tbcolumn)
+            For tbrow = 0 To tablerow - 1
+                If PanelElementData(0, er) = PanelTypeElementOptionData(0, tbrow) Then
+                    If typeID = PanelTypeElementOptionData(1, tbrow) Then
+                        tempTileON = ConvertStrToInt(PanelTypeElementOptionData(3, tbrow))
+                        .sifData.PD = PanelTypeElementOptionData(8, tbrow)
                         If tempTileON > tempXpressPanelLevel Then
-                            intpanelLevel = ConvertStrToInt(PanelTypeElementOptionData(10, tbcolumn))
+                            intpanelLevel = ConvertStrToInt(PanelTypeElementOptionData(10, tbrow))
                             If intpanelLevel = 0 Then
                                 .GTable_Counter = .GTable_Counter + 1
                                 ReDim Preserve .TileON_Level(.GTable_Counter)
@@ -507,7 +506,7 @@ Module mXPressPanelTypeData
                         End If
                     End If
                 End If
-            Next tbcolumn
+            Next tbrow
 
             tempSlots = tempTileON
             For iCounter = 1 To .GTable_Counter
