@@ -9,7 +9,7 @@ Partial Public Class frmPanelBuilder
     Private Sub mnuImport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuImport.Click
         Try
             Dim dlgOpen As OpenFileDialog
-            Dim checkForNTFS As Integer
+            Dim mdbPos As Integer
             Dim addOnPanels As Integer
             Dim tileStart As Integer
             Dim typeToImport As Integer
@@ -29,8 +29,8 @@ Partial Public Class frmPanelBuilder
                     If .FileName <> "" Then
                         ' Only checks that ".mdb", in any letter case, occurs somewhere in the
                         ' path. Otherwise importFileName is cleared (see the Else below).
-                        checkForNTFS = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text)
-                        If checkForNTFS > 0 Then
+                        mdbPos = InStrRev(.FileName, ".mdb", -1, CompareMethod.Text)
+                        If mdbPos > 0 Then
                             importFileName = .FileName.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                             lastslash = InStrRev(importFileName, "\")
                             ' InStrRev is 1-based, so lastslash - 1 is the length up to the slash.
