@@ -414,8 +414,7 @@ Public Class cGaldaLinPanel
             End Select
         End Set
         Get
-            Dim pt = Panel_Type
-            Return pt
+            Return Panel_Type
         End Get
     End Property
 
@@ -426,7 +425,6 @@ Public Class cGaldaLinPanel
     ''' </summary>
     Public Sub AddOn_Add(ByVal StackOnHeight As PanelHeights, ByVal PanelType As PanelTypes)
         If (cPanel(0).StackOnCount >= 4) Then Exit Sub
-        Dim a = StackOnHeight
         Dim i As Integer
         ' The count is raised before it is used, so the first stack-on lands in slot 1 and slot 0
         ' stays the base panel.
@@ -434,8 +432,8 @@ Public Class cGaldaLinPanel
         i = cPanel(0).StackOnCount
         ' Setting Type here also gives the new slot that type's default colour.
         cPanel(i).Type = PanelType
-        cPanel(i).pHeight = a
-        cPanel(i).PartNumber = FindPartNumber_Panel(PanelType, ConvertPanelHeight_PH_STR(a), "XX")
+        cPanel(i).pHeight = StackOnHeight
+        cPanel(i).PartNumber = FindPartNumber_Panel(PanelType, ConvertPanelHeight_PH_STR(StackOnHeight), "XX")
         typeChanged = True
     End Sub
 
