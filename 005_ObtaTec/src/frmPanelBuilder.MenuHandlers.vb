@@ -36,7 +36,7 @@ Partial Public Class frmPanelBuilder
 								' extension. For example, with "C:\a\Box.pty" the separator is at
 								' position 5, so the copy starts at index 5 and takes 12 - 5 - 4 =
 								' 3 characters, giving "Box".
-								If intPos2 > 0 Then mDeclare.strPanelTypeName = New String(CType(.FileName.ToCharArray(intPos2, .FileName.Length - intPos2 - 4), Char()))
+								If intPos2 > 0 Then mDeclare.strPanelTypeName = New String(.FileName.ToCharArray(intPos2, .FileName.Length - intPos2 - 4))
 								PicturePanelType() 'turn a selected list item into a Picture box.
 							Else
 								' When the load fails, the list selection goes back to the first
