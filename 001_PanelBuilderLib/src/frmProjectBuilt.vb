@@ -867,9 +867,8 @@ Public Class frmProjectBuilt
     End Sub
 
     Private Sub Timer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer.Tick
-        ' 27 is the Escape virtual key. A negative result means the high bit is set, so the key is
-        ' down right now.
-        If GetAsyncKeyState(27) < 0 Then    'Is ESC key pressed
+        ' A negative result means the high bit is set, so the Escape key is down right now.
+        If GetAsyncKeyState(KEY_ESCAPE) < 0 Then    'Is ESC key pressed
             ProcessCanceled = True
             Try
                 App_Activate(objACAD.Caption, "", False)

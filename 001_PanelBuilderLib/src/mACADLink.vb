@@ -429,7 +429,7 @@ keepgoing:
     Private Function CheckIfKeysPressed() As Boolean
 
         ' Check state of CTRL, ALT and SHIFT keys
-        If mCaptureKey.GetAsyncKeyState(17) < 0 AndAlso mCaptureKey.GetAsyncKeyState(18) < 0 AndAlso mCaptureKey.GetAsyncKeyState(16) < 0 Then
+        If mCaptureKey.GetAsyncKeyState(KEY_CONTROL) < 0 AndAlso mCaptureKey.GetAsyncKeyState(KEY_MENU) < 0 AndAlso mCaptureKey.GetAsyncKeyState(KEY_SHIFT) < 0 Then
             Return True
         Else
             Return False
