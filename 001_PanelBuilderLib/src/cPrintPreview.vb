@@ -87,12 +87,12 @@ Friend Class cPrintPreview
             Dim Row As Integer
             Dim Column As Integer
             Dim ColumnIndex As Integer
-            Dim LastColumn As Integer
+            Dim FirstColumn As Integer
             Dim TheDataGridViewWidthForPrint As Single
             Dim size As SizeF = New SizeF
             Dim HeaderFont As System.Drawing.Font
             Dim CurrentWidth As Single
-            Dim CurrentCellHeight As Single
+            Dim ScreenColumnWidth As Single
 
             TheDataGridViewWidth = 0
             For Column = 0 To TheDataGridView.Columns.Count - 1
@@ -104,12 +104,11 @@ Friend Class cPrintPreview
                     size = g.MeasureString(TheDataGridView.Columns(Column).HeaderText, HeaderFont)
                     CurrentWidth = size.Width
 
-                    ' Despite the name, this holds the column's on-screen width, used as a
-                    ' minimum.
-                    CurrentCellHeight = TheDataGridView.Columns(Column).Width
+                    ' The column's on-screen width is used as a minimum.
+                    ScreenColumnWidth = TheDataGridView.Columns(Column).Width
 
-                    If CurrentWidth < CurrentCellHeight Then
-                        CurrentWidth = CurrentCellHeight
+                    If CurrentWidth < ScreenColumnWidth Then
+                        CurrentWidth = ScreenColumnWidth
                     End If
                     RowHeaderHeight = size.Height
                     For Row = 0 To TheDataGridView.Rows.Count - 1
@@ -138,10 +137,10 @@ Friend Class cPrintPreview
             Next
 
             ' Finds the first visible column. If none is visible, it stays 0.
-            LastColumn = 0
+            FirstColumn = 0
             For ColumnIndex = 0 To TheDataGridView.Columns.Count - 1
                 If TheDataGridView.Columns(ColumnIndex).Visible = True Then
-                    LastColumn = ColumnIndex
+                    FirstColumn = ColumnIndex
                     Exit For
                 End If
             Next
@@ -164,9 +163,9 @@ Friend Class cPrintPreview
                         TheDataGridViewWidthForPrint += ColumnsWidth(Column)
                         If TheDataGridViewWidthForPrint > PrintWidth Then
                             TheDataGridViewWidthForPrint -= ColumnsWidth(Column)
-                            mColumnPoints.Add(New Integer() {LastColumn, ColumnIndex})
+                            mColumnPoints.Add(New Integer() {FirstColumn, ColumnIndex})
                             mColumnPointsWidth.Add(TheDataGridViewWidthForPrint)
-                            LastColumn = Column
+                            FirstColumn = Column
                             TheDataGridViewWidthForPrint = CSng(ColumnsWidth(Column))
                         End If
                     End If
@@ -176,7 +175,7 @@ Friend Class cPrintPreview
 
             End If
             ' The final band is always added, so mColumnPoints has at least one entry.
-            mColumnPoints.Add(New Integer() {LastColumn, ColumnIndex})
+            mColumnPoints.Add(New Integer() {FirstColumn, ColumnIndex})
             mColumnPointsWidth.Add(TheDataGridViewWidthForPrint)
             mColumnPoint = 0
         End If
