@@ -180,14 +180,13 @@ Public Class cPanelBuilder
     Function ResizedBitmap(ByVal RT As Single, ByVal bmp As Bitmap) As Bitmap
 
         Dim resizedBmp As Bitmap
-        Dim RatioTrackValue As Single = RT    'trackedvalue.
 
         Dim grp As Graphics
         Dim bmp2 As New Bitmap(bmp)   'orig bitmap
 
         ' RT is the scale factor. For example, 0.5 on a 200x100 bitmap gives 100x50. CType rounds
         ' to even, so 0.5 x 101 gives 50.
-        resizedBmp = New Bitmap(CType(bmp2.Width * RatioTrackValue, Integer), CType(bmp2.Height * RatioTrackValue, Integer))
+        resizedBmp = New Bitmap(CType(bmp2.Width * RT, Integer), CType(bmp2.Height * RT, Integer))
         grp = Graphics.FromImage(resizedBmp)
         grp.DrawImage(bmp2, 0, 0, resizedBmp.Width + 1, resizedBmp.Height + 1)
         grp.Dispose()

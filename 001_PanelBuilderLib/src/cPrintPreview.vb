@@ -466,8 +466,7 @@ Friend Class cPrintPreview
     Public Function DrawDataGridView(ByRef g As Graphics, index As Integer, GridCols As Integer, GridRows As Integer) As Boolean
 
         Try
-            Dim hasMorePages As Boolean = DrawRows(g, index, GridCols, GridRows)
-            Return hasMorePages
+            Return DrawRows(g, index, GridCols, GridRows)
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString & vbCr & ex.ToString, MsgBoxStyle.Information, "Error print grid")

@@ -757,8 +757,7 @@ Public Class frmPreview
     Private Function TextSize(ByVal txt As String, ByVal fnt_name As String, ByVal fnt_size As Single) As SizeF
         Using the_font As New Font(fnt_name, fnt_size)
             Using gr As Graphics = Me.CreateGraphics
-                Dim text_size As SizeF = gr.MeasureString(txt, the_font)
-                Return text_size
+                Return gr.MeasureString(txt, the_font)
             End Using
         End Using
     End Function
