@@ -102,13 +102,11 @@ Public Class frmExportToWord
         Dim Num As Integer
         Dim PanelCheck As Integer
         Dim Num2 As Integer = lstPanelTypes.Items.Count - 1
-        Dim SizeRatio As Double
 
         ' Drops the last character, which cmbSize_LostFocus keeps as "%", then scales to a
         ' fraction: "75%" gives "75", then 0.75.
         SizePercent = New String(cmbSize.Text.ToCharArray(0, Len(cmbSize.Text) - 1))
         SizePercent = SizePercent / 100
-        SizeRatio = SizePercent / 100
         Try
             ' Pictures always go into Word's active document, and the box is updated to show its
             ' name.

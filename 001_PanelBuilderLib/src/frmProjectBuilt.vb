@@ -634,7 +634,6 @@ Public Class frmProjectBuilt
     End Sub
 
     Private Sub mnuTypesSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim msREttemp As String
         With CType(sender, MenuItem)
             Select Case .Index
                 ' Menu index 0 is Delete and 2 is Refresh; 1 is the separator.
@@ -642,8 +641,7 @@ Public Class frmProjectBuilt
                     If CStr(lstTypesBuilt.SelectedItem) = "" Then
                         MsgBox("No type is selected to delete.", , "  No Type Selected")
                     Else
-                        msREttemp = "Are you sure you want to delete the panel type(s)?"
-                        If MsgBox(msREttemp, MsgBoxStyle.Question + MsgBoxStyle.YesNo, "  Confirm Delete") = MsgBoxResult.Yes Then
+                        If MsgBox("Are you sure you want to delete the panel type(s)?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "  Confirm Delete") = MsgBoxResult.Yes Then
                             Dim lb As Windows.Forms.ListBox = lstTypesBuilt
                             Dim intI As Integer
                             Dim strFileName() As String
