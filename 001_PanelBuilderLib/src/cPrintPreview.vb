@@ -307,11 +307,11 @@ Friend Class cPrintPreview
             ' Only columns in the current band are drawn.
             CurrentX = XPosition()
             RowHeaderHeight = TheDataGridView.ColumnHeadersHeight
-            Dim HeaderTextBrush As Color = TheDataGridView.ColumnHeadersDefaultCellStyle.ForeColor
-            If HeaderTextBrush.IsEmpty Then
-                HeaderTextBrush = TheDataGridView.DefaultCellStyle.ForeColor
+            Dim HeaderTextColor As Color = TheDataGridView.ColumnHeadersDefaultCellStyle.ForeColor
+            If HeaderTextColor.IsEmpty Then
+                HeaderTextColor = TheDataGridView.DefaultCellStyle.ForeColor
             End If
-            Dim ForeColorBrush As New SolidBrush(HeaderTextBrush)
+            Dim ForeColorBrush As New SolidBrush(HeaderTextColor)
 
             Dim HeaderBackground As Color = TheDataGridView.ColumnHeadersDefaultCellStyle.BackColor
             If HeaderBackground.IsEmpty Then
@@ -392,17 +392,17 @@ Friend Class cPrintPreview
         Dim ForeColor As System.Drawing.Color
         Dim br As SolidBrush
         Dim back As SolidBrush
-        Dim aBoxBrush As Color
+        Dim BoxColor As Color
         Dim col As RectangleF
 
         While gridRows > CurrentRow
             CellFont = TheDataGridView.DefaultCellStyle.Font
             ForeColor = TheDataGridView.DefaultCellStyle.ForeColor
             br = New SolidBrush(ForeColor)
-            aBoxBrush = Color.White
-            back = New SolidBrush(aBoxBrush)
+            BoxColor = Color.White
+            back = New SolidBrush(BoxColor)
 
-            Dim b As New SolidBrush(aBoxBrush) 'color of the background
+            Dim b As New SolidBrush(BoxColor) 'color of the background
 
             NextCell = XPosition()
             Dim rectangle As New RectangleF(NextCell, CurrentY, CSng(mColumnPointsWidth.Item(mColumnPoint)), OptionGridRowHeight(index, CurrentRow))
