@@ -15,7 +15,7 @@ Public Class cCursor
         Dim MyStream As Stream
 
 
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To NUM_OF_CURSORS - 1
             MyStream = System.Reflection.Assembly. _
                 GetExecutingAssembly().GetManifestResourceStream(strNameSpace & "." & cursorFileName(i))
             customCursors(i) = New Cursor(MyStream)
