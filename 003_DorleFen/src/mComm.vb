@@ -83,7 +83,7 @@ Module mComm
     ''' The return code is not checked, so a failed write raises no error.
     ''' </summary>
     Public Sub INI_Write(ByVal SectionName As String, ByVal KeyName As String, ByVal Value As String, ByVal INIPath As [String])
-        Dim intResult As Integer = WritePrivateProfileString(SectionName, KeyName, Value, INIPath)
+        WritePrivateProfileString(SectionName, KeyName, Value, INIPath)
     End Sub
     ''' <summary>
     ''' Rt is parsed with the current culture and throws if not numeric. CInt rounds half to even:
