@@ -439,7 +439,7 @@ Public Class SelriliaTests
             Answering(Function(d)
                           If FilePick(d, "Open mdb file for importing panel types", mdb) Then Return True
                           If d Is f OrElse Not Click(d, "OK") Then Return False
-                          said &= d.Text & ": " & CStr(d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d))
+                          said &= d.Text & ": " & MessageText(d)
                           Return True
                       End Function, Sub() f.mnuImport.PerformClick())
             ' The folder is kept for the next time; with no Jet engine here the database's reading fails, which is told.

@@ -230,7 +230,7 @@ Partial Public Class TleTests
         Using s As New frmSpecials
             s.txtWidth.Text = "1..5"
             Answering(Function(d)
-                          said &= CStr(d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d))
+                          said &= MessageText(d)
                           Return Click(d, "OK")
                       End Function, Sub() CallPrivate(s, "btnOk_Click", s.btnOk, EventArgs.Empty))
         End Using

@@ -30,6 +30,11 @@ Friend Module Windows
             AndAlso Not CBool(f.GetType().GetField("Wait", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f))
     End Function
 
+    ''' <summary>The text of a message box (Mono's MessageBox form keeps it in msgbox_text).</summary>
+    Friend Function MessageText(ByVal d As Form) As String
+        Return CStr(d.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d))
+    End Function
+
     ''' <summary>Runs call_ while a timer hands each visible form to answer until it says done.</summary>
     Friend Sub Answering(ByVal answer As Func(Of Form, Boolean), ByVal call_ As Action)
         Dim t As New Timer With {.Interval = 150}
