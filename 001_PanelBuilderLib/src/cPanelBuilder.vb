@@ -581,10 +581,15 @@ Public Class cPanelBuilder
             Kill(strThe3DSym_Dir & "\" & PanelFileNameMain & ".msb")
             ' The extensions are spelt as the programs write them (x.pty, x.msb, <width>x.sif), which
             ' matters where file names are case-sensitive.
-            ' The leading * removes every .sif and .typ file whose name ends with the base name.
-            ' For base P1, that includes both P1.sif and 48P1.sif.
-            Kill(strTheSIFFiles_Dir & "\" & "*" & PanelFileNameMain & ".sif")
-            Kill(strTheSIFFiles_Dir & "\" & "*" & PanelFileNameMain & ".typ")
+            ' Only a .sif or .typ file whose name is the base name behind a width's digits goes.
+            ' For base P1, that is both P1.sif and 48P1.sif, but not 48AP1.sif of type AP1.
+            For Each strExt As String In New String() {".sif", ".typ"}
+                Dim strFile As String = Dir(strTheSIFFiles_Dir & "\" & "*" & PanelFileNameMain & strExt)
+                Do While strFile <> ""
+                    If Not Left(strFile, Len(strFile) - Len(PanelFileNameMain & strExt)) Like "*[!0-9]*" Then Kill(strTheSIFFiles_Dir & "\" & strFile)
+                    strFile = Dir()
+                Loop
+            Next
         End If
     End Sub
 

@@ -298,9 +298,11 @@ Public Class frmPreview
     End Sub
 
     Private PageLandscape As Boolean = False
+    Private PageMargins As New System.Drawing.Printing.Margins(40, 40, 40, 40)
     ''' <summary>
-    ''' The landscape choice is kept in PageLandscape for the next dialog. Margins are in hundredths
-    ''' of an inch, so 40 means 0.4 inch on each side. A new cPrintPreview is built for every print
+    ''' The landscape choice is kept in PageLandscape for the next dialog, and Page Setup sets it
+    ''' and PageMargins. Margins are in hundredths of an inch, so 40 means 0.4 inch on each side
+    ''' until Page Setup changes them. A new cPrintPreview is built for every print
     ''' with the centering answer.
     ''' </summary>
     Private Function SetupThePrinting() As Boolean
@@ -321,8 +323,7 @@ Public Class frmPreview
             .DocumentName = "Project Panel"
             .PrinterSettings = MyPrinterDialog.PrinterSettings
             .DefaultPageSettings = MyPrinterDialog.PrinterSettings.DefaultPageSettings
-            .DefaultPageSettings.Margins = _
-            New System.Drawing.Printing.Margins(40, 40, 40, 40)
+            .DefaultPageSettings.Margins = PageMargins
         End With
         If MsgBox("Do you want the report to be centered on the page?", _
                vbYesNo, "Centered On the Page?") = MsgBoxResult.Yes Then
@@ -406,6 +407,8 @@ Public Class frmPreview
             If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                 myPrintDocument.DefaultPageSettings = .PageSettings
                 myPrintDocument.PrinterSettings = .PrinterSettings
+                PageLandscape = .PageSettings.Landscape
+                PageMargins = .PageSettings.Margins
                 .Document = myPrintDocument
             End If
         End With

@@ -43,8 +43,6 @@ Public Class frmOptionsPanel
 
         End If
 
-        ' For a door panel, Load never restores TopTrim, so the designer default, Metal, is saved
-        ' unless the user changes it.
         If optTopTrimNone.Checked Then
             cPanel(0).TopTrim = cTLE_EuroPanel.PanelTopTrim.N
         ElseIf optTopTrimWood.Checked Then
@@ -156,16 +154,16 @@ Public Class frmOptionsPanel
             ElseIf cPanel(0).panelFrameStyle = cTLE_EuroPanel.PanelFrameStyles.Y Then
                 optHighFloorFlush.Checked = True
             End If
-
-            Select Case cPanel(0).TopTrim
-                Case cTLE_EuroPanel.PanelTopTrim.N
-                    optTopTrimNone.Checked = True
-                Case cTLE_EuroPanel.PanelTopTrim.W
-                    optTopTrimWood.Checked = True
-                Case cTLE_EuroPanel.PanelTopTrim.P
-                    optTopTrimMetal.Checked = True
-            End Select
         End If
+
+        Select Case cPanel(0).TopTrim
+            Case cTLE_EuroPanel.PanelTopTrim.N
+                optTopTrimNone.Checked = True
+            Case cTLE_EuroPanel.PanelTopTrim.W
+                optTopTrimWood.Checked = True
+            Case cTLE_EuroPanel.PanelTopTrim.P
+                optTopTrimMetal.Checked = True
+        End Select
         If mDeclare.CatalogCode = "SLE" Then
             optSLE.Checked = True
         Else

@@ -338,8 +338,8 @@ Partial Public Class frmPanelBuilder
                                             If ImportPanelTypeName(r) = PanelAddOnData(0, intAddOn) Then
                                                 ImportingAddOnFrame(intAddOn, PanelAddOnData(1, intAddOn), PanelAddOnData(2, intAddOn))
                                                 ImportingAddOnPanelOptions(r, intAddOn)
-                                                If cPanel(intAddOn).FrameON_Counter = 0 Then
-                                                    IncompleteOptions(True, intAddOn)
+                                                If cPanel(cPanel(0).StackOnCount).FrameON_Counter = 0 Then
+                                                    IncompleteOptions(True, cPanel(0).StackOnCount)
                                                 End If
                                             End If
                                         Next

@@ -347,12 +347,16 @@ Partial Public Class frmPanelBuilder
             TypeInfoStream = New System.IO.StreamReader(fileName)
 
             Dim SplitPanelTypePhNow As Integer = -1
+            ' The level before each type's first one, so each type takes only its own levels.
+            Dim TypeLevelStart() As Integer = Nothing
             Do Until TypeInfoStream.EndOfStream
                 ImportLine = TypeInfoStream.ReadLine()
 
                 If ImportLine = "TP=TYPE" Then
                     '3.6.0.0 02/16/2012
                     SplitPanelTypePhNow = SplitPanelTypePhNow + 1
+                    ReDim Preserve TypeLevelStart(SplitPanelTypePhNow)
+                    TypeLevelStart(SplitPanelTypePhNow) = OperatorLocal
 
                 End If
 
@@ -390,7 +394,7 @@ Partial Public Class frmPanelBuilder
                             If ImportData = "0" Then
                                 ' Levels are counted across the whole file and never reset per
                                 ' type, so these tables hold every level of every type in file
-                                ' order. Each panel filled below receives all of them.
+                                ' order. Each panel filled below takes its own from TypeLevelStart.
                                 OperatorLocal = OperatorLocal + 1
                                 ODLocal = 0
                             End If
@@ -507,7 +511,8 @@ Partial Public Class frmPanelBuilder
 
                                 '3.6.0.0 02/16/2012
                                 cPanel(PanelTN).FrameON_Counter = TypeOptionCount 'Count based previosly on TPN Count
-                                cPanel(PanelTN).GTable_Counter = TypeOptionGTableCount
+                                Dim LevelStart As Integer = TypeLevelStart(SplitPanelTypePhNow)
+                                cPanel(PanelTN).GTable_Counter = If(SplitPanelTypePhNow < UBound(TypeLevelStart), TypeLevelStart(SplitPanelTypePhNow + 1), OperatorLocal) - LevelStart
                                 ReDim cPanel(PanelTN).FrameON_Level(TypeOptionGTableCount)
                                 ReDim cPanel(PanelTN).sifData.ONs(TypeOptionGTableCount, TypeOptionCount)
                                 ReDim cPanel(PanelTN).sifData.ODs(TypeOptionGTableCount, TypeOptionCount)
@@ -517,9 +522,9 @@ Partial Public Class frmPanelBuilder
 
                                 cPanel(PanelTN).Complete = True
                                 For k = 1 To cPanel(PanelTN).GTable_Counter
-                                    cPanel(PanelTN).FrameON_Level(k) = PanelGTableFrameCount(k)
+                                    cPanel(PanelTN).FrameON_Level(k) = PanelGTableFrameCount(LevelStart + k)
                                     For ONlocal = 1 To cPanel(PanelTN).FrameON_Level(k)
-                                        cPanel(PanelTN).sifData.ONs(k, ONlocal) = PanelFrameON(k, ONlocal)
+                                        cPanel(PanelTN).sifData.ONs(k, ONlocal) = PanelFrameON(LevelStart + k, ONlocal)
 
                                         'If one of the options is a "??" then check for "?" because grid had auto update
                                         If cPanel(PanelTN).sifData.ONs(k, ONlocal) = "??" Or cPanel(PanelTN).sifData.ONs(k, ONlocal) = "?" Then
@@ -530,12 +535,12 @@ Partial Public Class frmPanelBuilder
                                         '5/11/10 fix to spec change 2010-ES-2007: used to store original ON=
                                         cPanel(PanelTN).sifData.OriginalON(k, ONlocal) = cPanel(PanelTN).sifData.ONs(k, ONlocal)
 
-                                        cPanel(PanelTN).sifData.ODs(k, ONlocal) = PanelFrameOD(k, ONlocal)
-                                        cPanel(PanelTN).FrameOptions = cPanel(PanelTN).FrameOptions + PanelFrameON(k, ONlocal) + " "
-                                        cPanel(PanelTN).FrameOptionDescriptions = cPanel(PanelTN).FrameOptionDescriptions + PanelFrameOD(k, ONlocal) + " "
+                                        cPanel(PanelTN).sifData.ODs(k, ONlocal) = PanelFrameOD(LevelStart + k, ONlocal)
+                                        cPanel(PanelTN).FrameOptions = cPanel(PanelTN).FrameOptions + PanelFrameON(LevelStart + k, ONlocal) + " "
+                                        cPanel(PanelTN).FrameOptionDescriptions = cPanel(PanelTN).FrameOptionDescriptions + PanelFrameOD(LevelStart + k, ONlocal) + " "
 
-                                        cPanel(PanelTN).sifData.OGs(k, ONlocal) = PanelFrameOG(k, ONlocal)
-                                        cPanel(PanelTN).sifData.OLs(k, ONlocal) = PanelFrameOL(k, ONlocal)
+                                        cPanel(PanelTN).sifData.OGs(k, ONlocal) = PanelFrameOG(LevelStart + k, ONlocal)
+                                        cPanel(PanelTN).sifData.OLs(k, ONlocal) = PanelFrameOL(LevelStart + k, ONlocal)
 
                                     Next
                                 Next

@@ -346,6 +346,7 @@ Module mImportTEKSIF
     Public Sub GetElementOptionsFromTekSif(ByVal filename As String, ByVal index As Integer, ByVal typename As String)
 
         Dim FindType As Boolean
+        Dim complete As Boolean
 
         Dim TileFound As Boolean
         Dim IntPosition As Integer
@@ -447,13 +448,13 @@ Module mImportTEKSIF
             tmpPad.TileON_Level(VerticalTileCounter) = tmpGlevel(VerticalTileCounter)
             For intLine = 1 To tmpPad.TileON_Level(VerticalTileCounter)
                 tmpPad.sifData.ONs(VerticalTileCounter, intLine) = tmpGtable(VerticalTileCounter, intLine)
-                ' Complete is reassigned for every option, so the value left over comes from the
-                ' last option of the last group. For example, "??" followed by "A" leaves it True.
+                ' The first option sets the flag, and any unset option clears it.
                 If tmpPad.sifData.ONs(VerticalTileCounter, intLine) = "??" Or tmpPad.sifData.ONs(VerticalTileCounter, intLine) = "?" Then
                     tmpPad.Complete = False
-                Else
+                ElseIf Not complete Then
                     tmpPad.Complete = True
                 End If
+                complete = True
 
                 tmpPad.sifData.ODs(VerticalTileCounter, intLine) = tmpLevel(VerticalTileCounter, intLine)
                 ' Options are appended with a trailing space, for example "A B ". Earlier text in

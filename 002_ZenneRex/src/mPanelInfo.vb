@@ -400,11 +400,11 @@ Module mPanelInfo
                 panel.panelFrameStyle = cMELNORA_EuroPanel.PanelFrameStyles.Y
             'Cleanroom
             Case "4"
-                panel.Type = cMELNORA_EuroPanel.PanelTypes.Symmetric
+                panel.Type = cMELNORA_EuroPanel.PanelTypes.Non_Symmetric
             Case "86"
                 panel.Type = cMELNORA_EuroPanel.PanelTypes.Non_Symmetric
             Case "87"
-                panel.Type = cMELNORA_EuroPanel.PanelTypes.Non_Symmetric
+                panel.Type = cMELNORA_EuroPanel.PanelTypes.Symmetric
             Case "19"
                 panel.Type = cMELNORA_EuroPanel.PanelTypes.Symmetric
         End Select

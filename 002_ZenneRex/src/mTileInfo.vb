@@ -265,6 +265,7 @@ Module mTileInfo
             Case TormeNex.TileHeights.TH_91 : ConvertTileHeight_Millimeters = "914.4"
             Case TormeNex.TileHeights.TH_114 : ConvertTileHeight_Millimeters = "1143"
             Case TormeNex.TileHeights.TH_40 : ConvertTileHeight_Millimeters = "508"
+            Case TormeNex.TileHeights.TH_45 : ConvertTileHeight_Millimeters = "457.2"
             Case TormeNex.TileHeights.TH_60 : ConvertTileHeight_Millimeters = "1524"
             Case TormeNex.TileHeights.TH_80 : ConvertTileHeight_Millimeters = "2032"
             Case TormeNex.TileHeights.TH_90 : ConvertTileHeight_Millimeters = "2286"

@@ -118,8 +118,8 @@ Partial Public Class frmPanelBuilder
                                             If ImportPanelTypeName(typeToImport) = PanelAddOnData(0, addOnToImport) Then
                                                 ImportingAddOnFrame(addOnToImport)
                                                 mXPressPanelTypeData.ImportingAddOnPanelOptions(typeToImport, addOnToImport)
-                                                If cPanel(addOnToImport).FrameON_Counter = 0 Then
-                                                    IncompleteOptions(True, addOnToImport)
+                                                If cPanel(cPanel(0).StackOnCount).FrameON_Counter = 0 Then
+                                                    IncompleteOptions(True, cPanel(0).StackOnCount)
                                                 End If
                                             End If
                                         Next

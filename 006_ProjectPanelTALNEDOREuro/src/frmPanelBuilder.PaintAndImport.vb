@@ -642,8 +642,8 @@ Partial Public Class frmPanelBuilder
                                             If ImportPanelTypeName(j) = PanelAddOnData(0, r) Then
                                                 Me.ImportingAddOnFrame(r)
                                                 mXpressPanelTypeData.ImportingAddOnPanelOptions(j, r)
-                                                If mDeclare.cPanel(r).FrameON_Counter = 0 Then
-                                                    Me.IncompleteOptions(True, r)
+                                                If mDeclare.cPanel(mDeclare.cPanel(0).StackOnCount).FrameON_Counter = 0 Then
+                                                    Me.IncompleteOptions(True, mDeclare.cPanel(0).StackOnCount)
                                                 End If
 
                                             End If
