@@ -274,6 +274,7 @@ Public Class PanelBuilderLibTests
         File.WriteAllText(Path.Combine(sif, "24T100.sif"), "")
         File.WriteAllText(Path.Combine(sif, "36T100.sif"), "")
         File.WriteAllText(Path.Combine(sif, "T100.typ"), "")
+        File.WriteAllText(Path.Combine(sif, "24AT100.sif"), "")
         Dim lst As New ListBox With {.SelectionMode = SelectionMode.MultiExtended}
         lst.Items.AddRange({"Q2.pty", "T100.pty"})
         lst.SetSelected(1, True)
@@ -283,7 +284,7 @@ Public Class PanelBuilderLibTests
         Assert.True(deleted)
         Assert.Equal({"Q2.pty"}, lst.Items.Cast(Of String).ToArray())
         Dim left As String() = Directory.GetFiles(prj, "*", SearchOption.AllDirectories).Select(Function(p) p.Substring(prj.Length + 1)).OrderBy(Function(s) s).ToArray()
-        Assert.Equal({"3DSYM/Q2.msb", "Q2.pty", "SIFFILES/24Q2.sif", "SIFFILES/Q2.Jpeg", "SIFFILES/Q2.typ"}, left)
+        Assert.Equal({"3DSYM/Q2.msb", "Q2.pty", "SIFFILES/24AT100.sif", "SIFFILES/24Q2.sif", "SIFFILES/Q2.Jpeg", "SIFFILES/Q2.typ"}, left)
     End Sub
 
     '--- the rules the jobs rest on -------------------------------------------------------------

@@ -125,6 +125,10 @@ Partial Public Class TleTests
             PanelOptions({"optRight", "optBall"}, Sub() CallPrivate(f, "Ex_Door_Click", f.Ex_Door, EventArgs.Empty))
             Assert.Equal(cTLE_EuroPanel.DoorHandles.Ball, ZenneRex.mDeclare.cPanel(0).DoorHandle)
             Assert.Equal("R", f.lblDoorSwing.Text)
+            ' The door's stored top trim outlasts an OK without changes.
+            ZenneRex.mDeclare.cPanel(0).TopTrim = cTLE_EuroPanel.PanelTopTrim.W
+            PanelOptions({}, Sub() f.mnuPanelOptions.PerformClick())
+            Assert.Equal(cTLE_EuroPanel.PanelTopTrim.W, ZenneRex.mDeclare.cPanel(0).TopTrim)
             f.mnuCClearAll.PerformClick()
             Assert.Equal(cTLE_EuroPanel.PanelTypes.PT_None, ZenneRex.mDeclare.cPanel(0).Type)
             Assert.Equal("000", f.lblTotalHeight.Text)
