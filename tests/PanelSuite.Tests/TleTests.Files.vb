@@ -138,6 +138,27 @@ Partial Public Class TleTests
     End Sub
 
     <Fact>
+    Public Sub Save_OfAn18InchOutsideTile_PutsTheTopTrimOfTheMsbAboveIt()
+        Dim f As frmPanelBuilder = OpenDesigner("Trim45")
+        Dim catalog As Boolean = f.btCatalogView.Checked
+        Try
+            ' A conventional 91 frame with a metal top trim takes any tile that lies on it; with the
+            ' catalogue view off the 45 tile is placed without a catalogue look-up.
+            Mouse(f, "Ex_Standard_MouseDown", f.Ex_Standard0)
+            PanelOptions({"optConventional", "optTopTrimMetal"}, Sub() f.mnuPanelOptions.PerformClick())
+            If catalog Then ToolClick(f.btCatalogView)
+            Dim i As Integer = DropTileAt(f, "Ex_Acoustic_MouseDown", f.Ex_Acoustic14, 30)
+            Assert.True(ZenneRex.mDeclare.cTile(i).Placed)
+            ToolClick(f.btSave)
+            ' The 3D top trim sits on the 18" (457.2 mm) tile, then 127 and 27.5 higher.
+            Assert.Contains("IP=0,0,611.7", File.ReadAllLines(Path.Combine(root, "Trim45.prj", "3DSYM", "91.msb")))
+        Finally
+            If f.btCatalogView.Checked <> catalog Then ToolClick(f.btCatalogView)
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PrintAndPreview_ShowTheSavedTypeInThePreviewWindow()
         Dim f As frmPanelBuilder = FilesSavedType("Printing")
         Try
