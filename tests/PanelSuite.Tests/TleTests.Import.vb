@@ -50,7 +50,8 @@ Partial Public Class TleTests
             "TP=TYPE", "TPN=IMP130", "TPD=Imported 130 panel", "TMC=ELE", "TFR=2", "THT=130", "TTH=168",
             "IT=ITEM", "ITP=MKES30", "ITD=Acoustic", "IOR=0", "ISD=0", "IHT=30",
             "ISL=0", "IOG=Fabric", "ION=A1", "IOD=Blue", "IOP=0", "END=IT",
-            "IT=ITEM", "ITP=MKEWD30", "ITD=Wood", "IOR=0", "ISD=1", "IHT=30", "END=IT",
+            "IT=ITEM", "ITP=MKEWD30", "ITD=Wood", "IOR=0", "ISD=1", "IHT=30",
+            "ISL=0", "IOG=Veneer", "ION=??", "IOD=", "IOP=0", "IOG=Edge", "ION=E1", "IOD=Oak", "IOP=0", "END=IT",
             "IT=ITEM", "ITP=KPOW04", "ITD=Add-on 38", "IOR=1", "ISD=2", "IHT=38",
             "ISL=0", "IOG=Finish", "ION=G2", "IOD=Grey", "IOP=0", "END=IT",
             "IT=ITEM", "ITP=KTRXX", "IOR=2", "ISD=2", "IHT=4.00", "ITD=Metal Top Trim",
@@ -87,6 +88,9 @@ Partial Public Class TleTests
             End With
             Assert.Equal(TormeNex.TileTypes.Wood, ZenneRex.mDeclare.cTile(1).Type)
             Assert.Equal(TormeNex.PanelLocations.PanelInside, ZenneRex.mDeclare.cTile(1).PanelLocation)
+            ' An unset option ahead of a set one leaves the item incomplete.
+            Assert.False(ZenneRex.mDeclare.cTile(1).Complete)
+            Assert.True(ZenneRex.mDeclare.cTile(0).Complete)
             Assert.Equal("168", f.lblTotalHeight.Text)
             Assert.Equal({"IMP130.pty"}, f.lstTypesList.Items.Cast(Of String)().ToArray())
             Dim pty As String() = File.ReadAllLines(Path.Combine(prj, "IMP130.pty"))
@@ -104,6 +108,23 @@ Partial Public Class TleTests
             File.AppendAllText(sif, "")
         Finally
             ZenneRex.mDeclare.ShowOptionWindow = False
+            Done(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Import_OrderEntrySif_ReadsTfr4AsNonSymmetric()
+        Dim sif As String = Path.Combine(root, "TFR4.sif")
+        Dim f As frmPanelBuilder = OpenDesigner("SifTfr4")
+        File.WriteAllLines(sif, {"GR=TYPES",
+            "TP=TYPE", "TPN=IMP38", "TPD=Imported 38 add-on", "TMC=ELE", "TFR=4", "THT=38", "TTH=38",
+            "END=TP", "END=GR"})
+        Try
+            Assert.Equal("", Importing("Select sif file for importing", sif, Sub() f.mnuImport_SIF.PerformClick()))
+            ' TFR 4 is the code the designer writes for a non-symmetric add-on without KP_080.
+            Assert.Equal(cTLE_EuroPanel.PanelTypes.Non_Symmetric, ZenneRex.mDeclare.cPanel(1).Type)
+            Assert.Equal("4", ZenneRex.mDeclare.cPanel(1).TFR)
+        Finally
             Done(f)
         End Try
     End Sub
